@@ -1,0 +1,392 @@
+Imports MySql.Data.MySqlClient
+
+Public Class CombinedReport
+    Dim con As New MySqlConnection
+    Dim cmd, cmd1 As New MySqlCommand
+    Dim dr As MySqlDataReader
+    Dim ds As DataSet
+    Dim Da As New MySqlDataAdapter
+    Dim Dtab, Dtab1, Dtab2, Dtab3 As New DataTable
+    Dim gbvar1 As Integer
+    Dim CNT As Integer = 0
+    Private Sub CombinedReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Button2.Enabled = False
+    End Sub
+    ''' <summary>
+    ''' Every item row is seeded with "0" in the eight activity columns, so a failed or empty query
+    ''' later leaves zero rather than an empty cell. Column 11 takes stock straight from the item
+    ''' table.
+    ''' </summary>
+    Public Sub LoadItem()
+        DataGridView1.Rows.Clear()
+        Dim cnt As Integer = 0
+
+        Try
+            ' The single shared connection is opened and closed around each query. Its connection
+            ' string is set again each time, which is done only while it is closed.
+            con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "select Item_Name, Barcode, Group_Name, Stock from item"
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            While dr.Read
+                DataGridView1.Rows.Add(1)
+                DataGridView1.Item(0, cnt).Value = dr.Item(0)
+                DataGridView1.Item(1, cnt).Value = dr.Item(1)
+                DataGridView1.Item(2, cnt).Value = dr.Item(2)
+                DataGridView1.Item(3, cnt).Value = "0"
+                DataGridView1.Item(4, cnt).Value = "0"
+                DataGridView1.Item(5, cnt).Value = "0"
+                DataGridView1.Item(6, cnt).Value = "0"
+                DataGridView1.Item(7, cnt).Value = "0"
+                DataGridView1.Item(8, cnt).Value = "0"
+                DataGridView1.Item(9, cnt).Value = "0"
+                DataGridView1.Item(10, cnt).Value = "0"
+                DataGridView1.Item(11, cnt).Value = dr.Item(3)
+                cnt = cnt + 1
+            End While
+
+            ' Closing the connection also ends the open reader, so the next query can reuse cmd
+            ' and con.
+            con.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            con.Close()
+        End Try
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        LoadItem()
+        Dim s As String = DateTimePicker1.Text
+        Dim strArr() As String
+        strArr = s.Split("/")
+        ' The picker shows dd/MM/yyyy. Swapping the split parts gives yyyy-MM-dd, which is passed
+        ' as the date bound for the MySQL comparison. Changing the picker's CustomFormat breaks
+        ' this split.
+        Dim DFrom As String = strArr(2) & "-" & strArr(1) & "-" & strArr(0)
+        Dim s1 As String = DateTimePicker2.Text
+        Dim strArr1() As String
+        strArr1 = s1.Split("/")
+        Dim DTo As String = strArr1(2) & "-" & strArr1(1) & "-" & strArr1(0)
+        Dim count As Integer = 0
+        ' Rows.Count - 1 skips the new-row placeholder. count only advances when a row is kept,
+        ' because RemoveAt shifts the next row into the current index.
+        Do While count < DataGridView1.Rows.Count - 1
+            Try
+                con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+                con.Open()
+                ' The purchase quantity counts free quantity as well as billed quantity. The
+                ' purchase-return query does the same, but the sales and sales-return queries do
+                ' not.
+                cmd.CommandText = "select (Sum(Qty)+Sum(Free_Qty)), Sum(Total_Amt) from purchaseinvoice where Barcode=@Barcode AND Invoice_Date >= @DFrom AND Invoice_Date <= @DTo"
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@Barcode", Trim(DataGridView1.Item(1, count).Value))
+                cmd.Parameters.AddWithValue("@DFrom", DFrom)
+                cmd.Parameters.AddWithValue("@DTo", DTo)
+                cmd.Connection = con
+                dr = cmd.ExecuteReader
+                If dr.Read Then
+                    DataGridView1.Item(3, count).Value = dr.Item(0)
+                    DataGridView1.Item(4, count).Value = dr.Item(1)
+                    ' SUM returns NULL when no invoice rows match. Convert.ToString turns DBNull
+                    ' into "", so both cells go back to "0" and the row can still be tested for
+                    ' removal.
+                    If Convert.ToString(dr.Item(0)) = "" Then
+                        DataGridView1.Item(3, count).Value = "0"
+                        DataGridView1.Item(4, count).Value = "0"
+                    End If
+                End If
+                con.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                con.Close()
+            End Try
+            Try
+                con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+                con.Open()
+                cmd.CommandText = "select (Sum(Qty_Ret)+Sum(Free_Qty)), Sum(Total_Amt) from purchasereturn where Barcode=@Barcode AND Return_Date >= @DFrom AND Return_Date <= @DTo"
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@Barcode", Trim(DataGridView1.Item(1, count).Value))
+                cmd.Parameters.AddWithValue("@DFrom", DFrom)
+                cmd.Parameters.AddWithValue("@DTo", DTo)
+                cmd.Connection = con
+                dr = cmd.ExecuteReader
+                If dr.Read Then
+                    DataGridView1.Item(5, count).Value = dr.Item(0)
+                    DataGridView1.Item(6, count).Value = dr.Item(1)
+                    If Convert.ToString(dr.Item(0)) = "" Then
+                        DataGridView1.Item(5, count).Value = "0"
+                        DataGridView1.Item(6, count).Value = "0"
+                    End If
+                End If
+                con.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                con.Close()
+            End Try
+            Try
+                con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+                con.Open()
+                cmd.CommandText = "select Sum(Qty), Sum(Total_Amt) from salesinvoice where Barcode=@Barcode AND Bill_Date >= @DFrom AND Bill_Date <= @DTo"
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@Barcode", Trim(DataGridView1.Item(1, count).Value))
+                cmd.Parameters.AddWithValue("@DFrom", DFrom)
+                cmd.Parameters.AddWithValue("@DTo", DTo)
+                cmd.Connection = con
+                dr = cmd.ExecuteReader
+                If dr.Read Then
+                    DataGridView1.Item(7, count).Value = dr.Item(0)
+                    DataGridView1.Item(8, count).Value = dr.Item(1)
+                    If Convert.ToString(dr.Item(0)) = "" Then
+                        DataGridView1.Item(7, count).Value = "0"
+                        DataGridView1.Item(8, count).Value = "0"
+                    End If
+                End If
+                con.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                con.Close()
+            End Try
+            Try
+                con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+                con.Open()
+                cmd.CommandText = "select Sum(Qty_Ret), Sum(Total_Amt) from salesreturn where Barcode=@Barcode AND Return_Date >= @DFrom AND Return_Date <= @DTo"
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@Barcode", Trim(DataGridView1.Item(1, count).Value))
+                cmd.Parameters.AddWithValue("@DFrom", DFrom)
+                cmd.Parameters.AddWithValue("@DTo", DTo)
+                cmd.Connection = con
+                dr = cmd.ExecuteReader
+                If dr.Read Then
+                    DataGridView1.Item(9, count).Value = dr.Item(0)
+                    DataGridView1.Item(10, count).Value = dr.Item(1)
+                    If Convert.ToString(dr.Item(0)) = "" Then
+                        DataGridView1.Item(9, count).Value = "0"
+                        DataGridView1.Item(10, count).Value = "0"
+                    End If
+                End If
+                con.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                con.Close()
+            End Try
+            ' A row is dropped only when all eight activity cells still hold "0". Current stock is
+            ' not part of the test, so a stocked item with no activity in the range is removed.
+            If DataGridView1.Item(3, count).Value = "0" And DataGridView1.Item(4, count).Value = "0" And DataGridView1.Item(5, count).Value = "0" And DataGridView1.Item(6, count).Value = "0" And DataGridView1.Item(7, count).Value = "0" And DataGridView1.Item(8, count).Value = "0" And DataGridView1.Item(9, count).Value = "0" And DataGridView1.Item(10, count).Value = "0" Then
+                DataGridView1.Rows.RemoveAt(count)
+            Else
+                count = count + 1
+            End If
+            ' Print is enabled only after Show has processed at least one item row. If the grid is
+            ' empty, Print stays disabled.
+            Button2.Enabled = True
+        Loop
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Landscape must be set before the preview opens, because the preview renders pages with
+        ' the current default page settings.
+        PrintDocument1.DefaultPageSettings.Landscape = True
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ' Reset only returns both pickers to today and disables Print. The grid keeps its rows
+        ' until Show runs again.
+        DateTimePicker1.Text = Date.Today
+        DateTimePicker2.Text = Date.Today
+        Button2.Enabled = False
+    End Sub
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim Line1 As String
+        Dim Line2 As String
+        Dim FLine As String
+        Try
+            con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "select Header_Line_1, Header_Line_2, Footer_Line from printsetting "
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            If dr.Read Then
+                Line1 = dr.Item(0)
+                Line2 = dr.Item(1)
+                FLine = dr.Item(2)
+            End If
+            con.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            con.Close()
+        End Try
+        Try
+            con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            Dim Data() As Byte
+            ' This replaces the shared cmd with a new command. Later Show runs still work because
+            ' each query sets cmd.Connection and cmd.Parameters again.
+            cmd = New MySqlCommand("select Logo from printsetting", con)
+            Data = cmd.ExecuteScalar
+            ' When no logo is stored, the logo is left out and the rest of the page still prints.
+            If Not Data Is Nothing Then
+                Dim mstream As New System.IO.MemoryStream(Data, 0, Data.Length)
+                Using mstream
+                    mstream.Write(Data, 0, Data.Length)
+                    Dim newImage As Image = Image.FromStream(mstream, True)
+                    Dim newloc As New Point(10, 10)
+                    ' The logo is drawn at its own size at the top-left corner. The header text
+                    ' starts at x = 350 so it sits to the right of the logo.
+                    e.Graphics.DrawImage(newImage, newloc)
+                End Using
+            End If
+            con.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            con.Close()
+        End Try
+        Dim h As New Font("Calibri", 10, FontStyle.Bold)
+        Dim a As New Font("Calibri", 11, FontStyle.Bold)
+        Dim b As New Font("Calibri", 11, FontStyle.Regular)
+        Dim c As New Font("Calibri", 10, FontStyle.Regular)
+        Dim i As New Font("Calibri", 14, FontStyle.Bold)
+        Dim f As New Font("Calibri", 22, FontStyle.Bold)
+        Dim X As Int32 = 100
+        e.Graphics.DrawString(Line1, f, Brushes.Black, 350, 20)
+        e.Graphics.DrawString(Line2, c, Brushes.Black, 350, 60)
+        e.Graphics.DrawString("Combined Sales-Purchase Report from " + DateTimePicker1.Text + " To " + DateTimePicker2.Text, i, Brushes.Black, 10, X + 10)
+        e.Graphics.DrawString("Item Name", h, Brushes.Black, 10, X + 70)
+        e.Graphics.DrawString("Group Name", h, Brushes.Black, 250, X + 70)
+        e.Graphics.DrawString("Pur. Qty", h, Brushes.Black, 350, X + 70)
+        e.Graphics.DrawString("Pur. Amt", h, Brushes.Black, 430, X + 70)
+        e.Graphics.DrawString("Pur.RetQty", h, Brushes.Black, 510, X + 70)
+        e.Graphics.DrawString("Pur.RetAmt", h, Brushes.Black, 590, X + 70)
+        e.Graphics.DrawString("Sale Qty", h, Brushes.Black, 670, X + 70)
+        e.Graphics.DrawString("Sale Amt", h, Brushes.Black, 750, X + 70)
+        e.Graphics.DrawString("SaleRetQty", h, Brushes.Black, 830, X + 70)
+        e.Graphics.DrawString("SaleRetAmt", h, Brushes.Black, 910, X + 70)
+        e.Graphics.DrawString("Current Stock", h, Brushes.Black, 990, X + 70)
+        Dim cprint As Integer = X + 90
+        ' RowCount - 1 leaves out the grid's trailing new-row placeholder. With no data rows iRow
+        ' is 0, the outer loop is skipped, and only the header and column titles are printed.
+        Dim iRow As Int32 = DataGridView1.RowCount - 1
+        ' These totals are locals, so they restart at zero on every PrintPage call and only cover
+        ' the rows drawn on the current page. They are Integers, so each Double added is rounded
+        ' back to a whole number.
+        Dim PQ1, PA2, PRQ3, PRA4, SQ5, SA6, SRQ7, SRA8 As Integer
+        PQ1 = 0
+        PA2 = 0
+        PRQ3 = 0
+        PRA4 = 0
+        SQ5 = 0
+        SA6 = 0
+        SRQ7 = 0
+        SRA8 = 0
+        ' CNT is a class field, not a local, so it survives between PrintPage calls and each new
+        ' page resumes at the next unprinted row. It is set back to 0 only after the last page, so
+        ' the next preview starts again from the first row.
+        Do While CNT <= iRow - 1
+            ' Rows start at X + 90 and step 20 while below X + 690, which gives 30 rows per page:
+            ' (690 - 90) / 20 = 30.
+            Do While cprint < X + 690
+                Dim ItemName As String = DataGridView1.Item(0, CNT).Value
+                e.Graphics.DrawString(ItemName, c, Brushes.Black, 10, cprint)
+                Dim K As String = DataGridView1.Item(2, CNT).Value
+                e.Graphics.DrawString(K, c, Brushes.Black, 250, cprint)
+                Dim L As String = DataGridView1.Item(3, CNT).Value
+                e.Graphics.DrawString(L, c, Brushes.Black, 350, cprint)
+                Dim M As String = DataGridView1.Item(4, CNT).Value
+                e.Graphics.DrawString(M, c, Brushes.Black, 430, cprint)
+                Dim N As String = DataGridView1.Item(5, CNT).Value
+                e.Graphics.DrawString(N, c, Brushes.Black, 510, cprint)
+                Dim O As String = DataGridView1.Item(6, CNT).Value
+                e.Graphics.DrawString(O, c, Brushes.Black, 590, cprint)
+                Dim P As String = DataGridView1.Item(7, CNT).Value
+                e.Graphics.DrawString(P, c, Brushes.Black, 670, cprint)
+                Dim Q As String = DataGridView1.Item(8, CNT).Value
+                e.Graphics.DrawString(Q, c, Brushes.Black, 750, cprint)
+                Dim R As String = DataGridView1.Item(9, CNT).Value
+                e.Graphics.DrawString(R, c, Brushes.Black, 830, cprint)
+                Dim S As String = DataGridView1.Item(10, CNT).Value
+                e.Graphics.DrawString(S, c, Brushes.Black, 910, cprint)
+                Dim J As String = DataGridView1.Item(11, CNT).Value
+                e.Graphics.DrawString(J, c, Brushes.Black, 990, cprint)
+
+                ' The names do not match the columns: PQ1 takes column 4 (purchase amount), PRQ3
+                ' takes column 6 (purchase-return amount), PRA4 takes column 8 (sales amount) and
+                ' SRQ7 takes column 10 (sale-return amount). Only these four are printed as the
+                ' "(Rs.)" totals below.
+                PQ1 = PQ1 + Convert.ToDouble(M)
+                PA2 = PA2 + Convert.ToDouble(L)
+                PRA4 = PRA4 + Convert.ToDouble(Q)
+                SA6 = SA6 + Convert.ToDouble(P)
+                PRQ3 = PRQ3 + Convert.ToDouble(O)
+                SQ5 = SQ5 + Convert.ToDouble(N)
+                SRQ7 = SRQ7 + Convert.ToDouble(S)
+                SRA8 = SRA8 + Convert.ToDouble(R)
+                cprint = cprint + 20
+                CNT = CNT + 1
+                If CNT = iRow Then
+                    Exit Do
+                End If
+            Loop
+            e.Graphics.DrawString("Total Purchase (Rs.) :", h, Brushes.Black, 10, X + 40)
+            e.Graphics.DrawString(PQ1, c, Brushes.Black, 140, X + 40)
+            e.Graphics.DrawString("Total Pur Return (Rs.) :", h, Brushes.Black, 270, X + 40)
+            e.Graphics.DrawString(PRQ3, c, Brushes.Black, 420, X + 40)
+            e.Graphics.DrawString("Total Sale (Rs.) :", h, Brushes.Black, 510, X + 40)
+            e.Graphics.DrawString(PRA4, c, Brushes.Black, 620, X + 40)
+            e.Graphics.DrawString("Total Sale Ret (Rs.) :", h, Brushes.Black, 750, X + 40)
+            e.Graphics.DrawString(SRQ7, c, Brushes.Black, 880, X + 40)
+            e.Graphics.DrawString(FLine, h, Brushes.Black, 10, X + 700)
+            e.Graphics.DrawLine(Pens.Black, 5, X + 695, 1169, X + 695)
+            e.Graphics.DrawLine(Pens.Black, 5, X + 5, 1169, X + 5)
+            e.Graphics.DrawLine(Pens.Black, 5, X + 690, 1075, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 5, X + 65, 1075, X + 65)
+            e.Graphics.DrawLine(Pens.Black, 5, X + 88, 1075, X + 88)
+            e.Graphics.DrawLine(Pens.Black, 5, X + 65, 5, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 245, X + 65, 245, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 345, X + 65, 345, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 425, X + 65, 425, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 505, X + 65, 505, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 585, X + 65, 585, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 665, X + 65, 665, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 745, X + 65, 745, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 825, X + 65, 825, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 905, X + 65, 905, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 985, X + 65, 985, X + 690)
+            e.Graphics.DrawLine(Pens.Black, 1075, X + 65, 1075, X + 690)
+            ' Returning with HasMorePages set makes the print system raise PrintPage again for the
+            ' next page.
+            If Not CNT = iRow Then
+                e.HasMorePages = True
+                cprint = X
+                Return
+            End If
+        Loop
+        e.HasMorePages = False
+        CNT = 0
+    End Sub
+
+    Private Sub dateTimePicker1_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DateTimePicker1.KeyPress
+        Dim dtp As DateTimePicker = CType(sender, DateTimePicker)
+        If (Char.IsControl(e.KeyChar)) Then
+            ' Enter moves focus to the next control in tab order. Marking the key handled stops
+            ' the picker from processing it further.
+            If (e.KeyChar.Equals(ChrW(Keys.Enter))) Then
+                Me.SelectNextControl(dtp, True, True, True, True)
+                e.Handled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub DateTimePicker2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DateTimePicker2.KeyPress
+        Dim dtp As DateTimePicker = CType(sender, DateTimePicker)
+        If (Char.IsControl(e.KeyChar)) Then
+            If (e.KeyChar.Equals(ChrW(Keys.Enter))) Then
+                Me.SelectNextControl(dtp, True, True, True, True)
+                e.Handled = True
+            End If
+        End If
+    End Sub
+End Class

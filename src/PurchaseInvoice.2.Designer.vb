@@ -1,0 +1,53 @@
+Partial Class PurchaseInvoice
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents label7 As System.Windows.Forms.Label
+    Private WithEvents comboBox2 As System.Windows.Forms.ComboBox
+    Private WithEvents label5 As System.Windows.Forms.Label
+    Private WithEvents textBox4 As System.Windows.Forms.TextBox
+    Private WithEvents label4 As System.Windows.Forms.Label
+    Private WithEvents comboBox1 As System.Windows.Forms.ComboBox
+    Private WithEvents dateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Private WithEvents label3 As System.Windows.Forms.Label
+    Private WithEvents label2 As System.Windows.Forms.Label
+    Private WithEvents label1 As System.Windows.Forms.Label
+    Private WithEvents textBox1 As System.Windows.Forms.TextBox
+    Private WithEvents button2 As System.Windows.Forms.Button
+    Private WithEvents button1 As System.Windows.Forms.Button
+    Private WithEvents textBox14 As System.Windows.Forms.TextBox
+    Private WithEvents textBox15 As System.Windows.Forms.TextBox
+    Private WithEvents label14 As System.Windows.Forms.Label
+    Private WithEvents textBox11 As System.Windows.Forms.TextBox
+    Private WithEvents label15 As System.Windows.Forms.Label
+    Private WithEvents textBox12 As System.Windows.Forms.TextBox
+    Private WithEvents label16 As System.Windows.Forms.Label
+    Private WithEvents textBox13 As System.Windows.Forms.TextBox
+    Private WithEvents label11 As System.Windows.Forms.Label
+    Private WithEvents textBox8 As System.Windows.Forms.TextBox
+    Private WithEvents label12 As System.Windows.Forms.Label
+    Private WithEvents textBox9 As System.Windows.Forms.TextBox
+    Private WithEvents label13 As System.Windows.Forms.Label
+    Private WithEvents textBox10 As System.Windows.Forms.TextBox
+    Private WithEvents label10 As System.Windows.Forms.Label
+    Private WithEvents textBox7 As System.Windows.Forms.TextBox
+    Private WithEvents label8 As System.Windows.Forms.Label
+    Private WithEvents textBox6 As System.Windows.Forms.TextBox
+    Private WithEvents label9 As System.Windows.Forms.Label
+    Private WithEvents textBox5 As System.Windows.Forms.TextBox
+    Private WithEvents Label6 As System.Windows.Forms.Label
+    Private WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Private WithEvents Label17 As System.Windows.Forms.Label
+    Private WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Private WithEvents Label18 As System.Windows.Forms.Label
+    Private WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Private WithEvents dataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Private WithEvents button6 As System.Windows.Forms.Button
+    Private WithEvents button3 As System.Windows.Forms.Button
+    Private WithEvents button4 As System.Windows.Forms.Button
+    Private WithEvents Label27 As System.Windows.Forms.Label
+    Private WithEvents Label28 As System.Windows.Forms.Label
+    Private WithEvents Label29 As System.Windows.Forms.Label
+    Private WithEvents label24 As System.Windows.Forms.Label
+    Private WithEvents label25 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class PurchaseInvoice
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents label23 As System.Windows.Forms.Label
+    Private WithEvents label22 As System.Windows.Forms.Label
+    Private WithEvents label21 As System.Windows.Forms.Label
+    Private WithEvents textBox21 As System.Windows.Forms.TextBox
+    Private WithEvents Button8 As System.Windows.Forms.Button
+    Private WithEvents textBox19 As System.Windows.Forms.TextBox
+    Private WithEvents label19 As System.Windows.Forms.Label
+    Private WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Private WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Private WithEvents Label26 As System.Windows.Forms.Label
+    Private WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Private WithEvents Label30 As System.Windows.Forms.Label
+    Private WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Private WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Private WithEvents Label20 As System.Windows.Forms.Label
+    Private WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Private WithEvents Button10 As System.Windows.Forms.Button
+    Private WithEvents Label39 As System.Windows.Forms.Label
+    Private WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Private WithEvents Label40 As System.Windows.Forms.Label
+    Private WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Private WithEvents Label41 As System.Windows.Forms.Label
+    Private WithEvents TextBox32 As System.Windows.Forms.TextBox
+    Private WithEvents Label42 As System.Windows.Forms.Label
+    Private WithEvents Label43 As System.Windows.Forms.Label
+    Private WithEvents TextBox34 As System.Windows.Forms.TextBox
+    Private WithEvents Label44 As System.Windows.Forms.Label
+    Private WithEvents TextBox35 As System.Windows.Forms.TextBox
+    Private WithEvents Label45 As System.Windows.Forms.Label
+    Private WithEvents TextBox36 As System.Windows.Forms.TextBox
+    Private WithEvents Button7 As System.Windows.Forms.Button
+    Private WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Private WithEvents Label47 As System.Windows.Forms.Label
+    Private WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
+    Private WithEvents Label46 As System.Windows.Forms.Label
+    Private WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Private WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView4 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Private WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Private WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Private WithEvents TextBox39 As System.Windows.Forms.TextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Private WithEvents TextBox40 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,251 @@
+Imports MySql.Data.MySqlClient
+Imports System.Configuration
+
+Partial Public Class PurchaseReturn
+    Inherits System.Windows.Forms.Form
+
+    Dim con As MySqlConnection
+    Dim cmd As MySqlCommand
+    Dim dr As MySqlDataReader
+
+    Private WithEvents TextBox37 As TextBox
+
+    Private Sub button1_Click(sender As Object, e As EventArgs) Handles button1.Click
+
+        If TextBox18.Text = "" Then
+            TextBox18.BackColor = Color.Red
+            TextBox18.Focus()
+            Exit Sub
+        End If
+
+        Dim tradedisc, billrate, cgst, sgst, igst, cess As Double
+        tradedisc = 0 : billrate = 0 : cgst = 0 : sgst = 0 : igst = 0 : cess = 0
+
+        If comboBox2.Text = "LOCAL" Then
+            ' LOCAL splits each input in half: textBox15 feeds cells 16 and 18, and textBox14
+            ' feeds cells 17 and 19. For example, 12 and 60.5 give 6, 6, 30.25 and 30.25. CENTRAL
+            ' puts the whole values into igst and cess. Any other combo text leaves all six at
+            ' zero.
+            tradedisc = Math.Round(textBox15.Text / 2, 2)
+            cgst = Math.Round(textBox15.Text / 2, 2)
+            billrate = Math.Round(textBox14.Text / 2, 2)
+            sgst = Math.Round(textBox14.Text / 2, 2)
+        ElseIf comboBox2.Text = "CENTRAL" Then
+            igst = textBox15.Text
+            cess = textBox14.Text
+        End If
+
+
+        ' The already-returned check runs only when an invoice number is entered. Answering No
+        ' drops the item without touching the grid. A database error is shown and the item is
+        ' still added.
+        If Not TextBox2.Text = "" Then
+            Try
+                con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+                con.Open()
+                cmd.CommandText = "select Item_Code from purchasereturn Where Barcode=@Barcode AND Invoice_No=@InvoiceNo"
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@Barcode", Trim(TextBox18.Text))
+                cmd.Parameters.AddWithValue("@InvoiceNo", Trim(TextBox2.Text))
+                cmd.Connection = con
+                dr = cmd.ExecuteReader
+                If dr.Read Then
+                    Dim ans As Integer = MsgBox("Some Quantity of this item has already been returned against this bill. Do you want to return more : ", MsgBoxStyle.YesNo)
+                    If ans = MsgBoxResult.No Then
+                        ClearItem()
+                        con.Close()
+                        TextBox18.Focus()
+                        Exit Sub
+                    End If
+                End If
+                con.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                con.Close()
+            End Try
+        End If
+
+        Dim myval As Boolean = False : Dim indx As Integer = 0
+        For k As Integer = 0 To dataGridView1.RowCount - 1
+            ' A row merges only when both cell 1 and cell 14 match. If several rows match, the
+            ' last one wins because indx is overwritten.
+            If dataGridView1.Rows(k).Cells(1).Value = TextBox5.Text And dataGridView1.Rows(k).Cells(14).Value = textBox15.Text Then
+                myval = True
+                indx = k
+            End If
+        Next
+
+        Dim totalminsdisc As Double = (TextBox34.Text * TextBox35.Text + textBox8.Text) * (TextBox16.Text / TextBox34.Text)
+        If myval = True Then
+            dataGridView1.Item(1, indx).Value = TextBox18.Text
+            dataGridView1.Item(2, indx).Value = textBox6.Text
+            dataGridView1.Item(3, indx).Value = textBox7.Text
+            dataGridView1.Item(4, indx).Value = textBox9.Text
+            ' Cells 5, 6, 9 to 12, 17, 19 and 21 add up across merges. Cells 16, 18 and 20 come
+            ' from textBox15 and are replaced, the same way cell 13 is.
+            dataGridView1.Item(5, indx).Value = Val(TextBox34.Text * TextBox35.Text + textBox8.Text) + Val(dataGridView1.Item(5, indx).Value)
+            dataGridView1.Item(6, indx).Value = Val(TextBox17.Text) + Val(dataGridView1.Item(6, indx).Value)
+            dataGridView1.Item(7, indx).Value = textBox10.Text
+            dataGridView1.Item(8, indx).Value = TextBox16.Text
+            dataGridView1.Item(9, indx).Value = Val(textBox12.Text) + Val(dataGridView1.Item(9, indx).Value)
+            dataGridView1.Item(10, indx).Value = Val(TextBox25.Text) + Val(dataGridView1.Item(10, indx).Value)
+            dataGridView1.Item(11, indx).Value = Val(textBox14.Text) + Val(dataGridView1.Item(11, indx).Value)
+            dataGridView1.Item(12, indx).Value = Val(textBox11.Text) + Val(dataGridView1.Item(12, indx).Value)
+            dataGridView1.Item(13, indx).Value = textBox15.Text
+            ' This is recomputed from the merged totals rather than copied. For example, cell 10 =
+            ' 50 and cell 11 = 500 gives 10.
+            dataGridView1.Item(14, indx).Value = Math.Round(Val(dataGridView1.Item(10, indx).Value) / Val(dataGridView1.Item(11, indx).Value) * 100, 2)
+            dataGridView1.Item(15, indx).Value = TextBox37.Text
+            dataGridView1.Item(16, indx).Value = tradedisc
+            dataGridView1.Item(17, indx).Value = billrate + Val(dataGridView1.Item(17, indx).Value)
+            dataGridView1.Item(18, indx).Value = cgst
+            dataGridView1.Item(19, indx).Value = sgst + Val(dataGridView1.Item(19, indx).Value)
+            dataGridView1.Item(20, indx).Value = igst
+            dataGridView1.Item(21, indx).Value = cess + Val(dataGridView1.Item(21, indx).Value)
+        Else
+            Try
+                ' The last grid row is the empty new-row line, so the added row lands at index j,
+                ' just before it.
+                Dim j As Integer = dataGridView1.RowCount - 1
+                dataGridView1.Rows.Add(1)
+                ' The serial number is 1-based.
+                dataGridView1.Item(0, j).Value = Convert.ToString(j + 1)
+                dataGridView1.Item(1, j).Value = TextBox18.Text
+                dataGridView1.Item(2, j).Value = textBox6.Text
+                dataGridView1.Item(3, j).Value = textBox7.Text
+                dataGridView1.Item(4, j).Value = textBox9.Text
+                ' If a conversion throws, the message is shown and the row added above keeps only
+                ' the cells set so far.
+                dataGridView1.Item(5, j).Value = Convert.ToDouble(TextBox34.Text) * Convert.ToDouble(TextBox35.Text) + Convert.ToDouble(textBox8.Text)
+                dataGridView1.Item(6, j).Value = TextBox17.Text
+                dataGridView1.Item(7, j).Value = textBox10.Text
+                dataGridView1.Item(8, j).Value = TextBox16.Text
+                dataGridView1.Item(9, j).Value = textBox12.Text
+                dataGridView1.Item(10, j).Value = TextBox25.Text
+                dataGridView1.Item(11, j).Value = textBox14.Text
+                dataGridView1.Item(12, j).Value = textBox11.Text
+                dataGridView1.Item(13, j).Value = textBox15.Text
+                dataGridView1.Item(14, j).Value = textBox13.Text
+                dataGridView1.Item(15, j).Value = TextBox37.Text
+                dataGridView1.Item(16, j).Value = tradedisc
+                dataGridView1.Item(17, j).Value = billrate
+                dataGridView1.Item(18, j).Value = cgst
+                dataGridView1.Item(19, j).Value = sgst
+                dataGridView1.Item(20, j).Value = igst
+                dataGridView1.Item(21, j).Value = cess
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+
+        End If
+
+        ' Both procedures rebuild their results from the whole grid, so running them after every
+        ' add never counts a row twice.
+        TotalCal()
+        AcntEntry()
+
+        ClearItem()
+        TextBox18.Focus()
+    End Sub
+
+    Private Sub AcntEntry()
+
+        Dim i As Integer = 0
+        ' The summary is rebuilt from scratch each time. It has one row per distinct cell 13
+        ' value.
+        DataGridView4.Rows.Clear()
+        While i < dataGridView1.Rows.Count - 1
+            Dim j As Integer = 0
+            Dim ans As Boolean = True
+            While j < DataGridView4.Rows.Count - 1
+                If DataGridView4.Item(0, j).Value = dataGridView1.Item(13, i).Value Then
+                    DataGridView4.Item(0, j).Value = dataGridView1.Item(13, i).Value
+                    ' Column 1 sums cell 10 minus cell 9, and column 2 sums cell 11, for every
+                    ' grid row sharing this group's cell 13.
+                    DataGridView4.Item(1, j).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(1, j).Value) + (CDbl(dataGridView1.Item(10, i).Value) - CDbl(dataGridView1.Item(9, i).Value)), 2))
+                    DataGridView4.Item(2, j).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(2, j).Value) + CDbl(dataGridView1.Item(11, i).Value), 2))
+                    ans = False
+                End If
+                j = j + 1
+            End While
+
+            If ans = True Then
+                DataGridView4.Rows.Add(1)
+                ' When no group matched, j equals the summary's data-row count, so the new group
+                ' goes just before its empty new-row line.
+                DataGridView4.Item(0, j).Value = dataGridView1.Item(13, i).Value
+                DataGridView4.Item(1, j).Value = Convert.ToString(Math.Round(CDbl(dataGridView1.Item(10, i).Value) - CDbl(dataGridView1.Item(9, i).Value), 2))
+                DataGridView4.Item(2, j).Value = Convert.ToString(Math.Round(CDbl(dataGridView1.Item(11, i).Value), 2))
+            End If
+            i = i + 1
+        End While
+
+
+        Dim loop1, Count As Integer
+        loop1 = 0
+        Count = DataGridView4.Rows.Count - 1
+        While (loop1 < Count)
+            ' The discount percent is applied after grouping, so every group shrinks by the same
+            ' share. For example, 1000 at 5 becomes 950.
+            DataGridView4.Item(1, loop1).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(1, loop1).Value) - (CDbl(DataGridView4.Item(1, loop1).Value) * (CDbl(TextBox22.Text) / 100)), 2))
+            DataGridView4.Item(2, loop1).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(2, loop1).Value) - (CDbl(DataGridView4.Item(2, loop1).Value) * (CDbl(TextBox22.Text) / 100)), 2))
+            loop1 = loop1 + 1
+
+
+        End While
+
+    End Sub
+
+    Private Sub TotalCal()
+        Dim totalamt1, totalfreeqty, totalfreegrossamt, totalcess As Double
+        Dim freeqty As Integer
+        label22.Text = ""
+        TextBox23.Text = 0
+        textBox19.Text = 0
+        totalamt1 = 0 : totalfreeqty = 0 : totalfreegrossamt = 0 : totalcess = 0
+        freeqty = 0
+
+        For index As Integer = 0 To dataGridView1.RowCount - 1
+            ' Cells that are Nothing or zero convert to False and are skipped. This covers the
+            ' empty new-row line.
+            If dataGridView1.Rows.Item(index).Cells(10).Value Then totalamt1 += dataGridView1.Rows.Item(index).Cells(10).Value
+            If dataGridView1.Rows.Item(index).Cells(9).Value Then totalfreeqty += dataGridView1.Rows.Item(index).Cells(9).Value
+            If dataGridView1.Rows.Item(index).Cells(11).Value Then totalfreegrossamt += dataGridView1.Rows.Item(index).Cells(11).Value
+            If dataGridView1.Rows.Item(index).Cells(12).Value Then totalcess += dataGridView1.Rows.Item(index).Cells(12).Value
+            ' freeqty is an Integer, so each row's cell 5 is rounded to a whole number as it is
+            ' added.
+            If dataGridView1.Rows.Item(index).Cells(5).Value Then freeqty += dataGridView1.Rows.Item(index).Cells(5).Value
+        Next
+
+        TextBox23.Text = totalcess
+        ' For example, TextBox22 = 10 and a cell 12 total of 1250 give 125.
+        TextBox5.Text = Math.Round(TextBox22.Text * TextBox23.Text / 100, 2)
+        ' CInt rounds the net to a whole number using banker's rounding, so 1124.5 becomes 1124.
+        textBox19.Text = CInt(totalcess - Val(TextBox5.Text))
+        ' This holds the round-off: the rounded net minus the exact net. For example, 1125 minus
+        ' 1124.6 gives 0.4.
+        TextBox40.Text = Math.Round(Val(textBox19.Text) - (Val(TextBox23.Text) - Val(TextBox5.Text)), 2)
+        label22.Text = Convert.ToString(totalamt1)
+        label23.Text = Math.Round(totalfreeqty + (TextBox5.Text - totalfreegrossamt * (TextBox22.Text / 100)), 2).ToString
+        label25.Text = Math.Round(totalfreegrossamt - totalfreegrossamt * (TextBox22.Text / 100), 2).ToString
+        ' The count excludes the empty new-row line.
+        Label55.Text = "Total Items : " & (dataGridView1.RowCount - 1).ToString
+        Label57.Text = "Total Qty : " & freeqty.ToString
+    End Sub
+
+    Private Sub TextBox22_TextChanged(sender As Object, e As EventArgs) Handles TextBox22.TextChanged
+        ' Assigning "0" raises this handler again before the check below runs.
+        If TextBox22.Text = "" Then TextBox22.Text = "0"
+        ' A negative percent leaves the totals and summary as they were.
+        If Val(TextBox22.Text) >= 0 Then TotalCal() : AcntEntry()
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        ClearAll()
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Close()
+    End Sub
+
+End Class

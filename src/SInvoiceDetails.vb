@@ -1,0 +1,210 @@
+Imports MySql.Data.MySqlClient
+Imports System.Data.OleDb
+Imports System.Configuration
+Imports Microsoft.Reporting.WinForms
+Public Class SInvoiceDetails
+    Private m_currentPageIndex As Integer
+    Private m_streams As IList(Of System.IO.Stream)
+    Private Sub SInvoiceDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ReportViewer1.RefreshReport()
+        ' The viewer stays hidden until a search has bound data to it.
+        ReportViewer1.Visible = False
+        LoadInvoice()
+        TextBox1.Focus()
+    End Sub
+
+    Private Sub LoadInvoice()
+        Dim pubCon As New MySqlConnection
+        Try
+
+            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            ' Grouping gives one suggestion per bill even though a bill has several rows.
+            ' Cancelled bills are not offered.
+            Dim com As New MySqlCommand("SELECT Bill_No FROM salesinvoice Where Status<>'Cancel' GROUP BY Bill_No", pubCon)
+            Dim ds As New DataSet
+            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter(com)
+            da.Fill(ds, "salesinvoice")
+            Dim acsc As New AutoCompleteStringCollection()
+            For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
+                acsc.Add(ds.Tables(0).Rows(i)("Bill_No").ToString)
+            Next
+            With TextBox1
+                .AutoCompleteCustomSource = acsc
+                .AutoCompleteMode = AutoCompleteMode.SuggestAppend
+                .AutoCompleteSource = AutoCompleteSource.CustomSource
+                .Visible = True
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Function Print() As DataTable
+        Dim pubCon As New MySql.Data.MySqlClient.MySqlConnection
+        Dim dt As New DataTable
+        Try
+            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            pubCon.Open()
+            Dim vtblAccountHead As New MySql.Data.MySqlClient.MySqlDataAdapter
+            ' Only the settings row with ID 1 feeds the report header.
+            vtblAccountHead = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from printsetting Where ID='1'", pubCon)
+            vtblAccountHead.Fill(dt)
+            pubCon.Close()
+        Catch ex As Exception
+            ' On failure the caller still gets an empty table, so the report renders without these
+            ' rows.
+            MsgBox(ex.Message)
+            pubCon.Close()
+        End Try
+        Return dt
+    End Function
+    Private Function LoadSI() As DataTable
+        Dim pubCon As New MySql.Data.MySqlClient.MySqlConnection
+
+        Dim dt As New DataTable
+        Try
+            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            pubCon.Open()
+            Dim vtblAccountHead As New MySql.Data.MySqlClient.MySqlDataAdapter
+            vtblAccountHead = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from salesinvoice Where Bill_No = @billNo AND Status<>'Cancel'", pubCon)
+            vtblAccountHead.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
+            vtblAccountHead.Fill(dt)
+            pubCon.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            pubCon.Close()
+        End Try
+        Return dt
+    End Function
+    Private Function LoadSR() As DataTable
+        Dim pubCon As New MySql.Data.MySqlClient.MySqlConnection
+
+        Dim dt As New DataTable
+        Try
+            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            pubCon.Open()
+            Dim vtblAccountHead As New MySql.Data.MySqlClient.MySqlDataAdapter
+            vtblAccountHead = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from salesreturn Where Bill_No = @billNo", pubCon)
+            vtblAccountHead.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
+            vtblAccountHead.Fill(dt)
+            pubCon.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            pubCon.Close()
+        End Try
+        Return dt
+    End Function
+
+    Private Function LoadReceipt() As DataTable
+        Dim pubCon As New MySql.Data.MySqlClient.MySqlConnection
+        Dim dt As New DataTable
+        Dim com As New MySqlCommand
+        Try
+            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            pubCon.Open()
+            Dim vtblAccountHead As New MySqlDataAdapter
+            vtblAccountHead = New MySqlDataAdapter("select * from creditreceipt Where Bill_No = @billNo AND Status<>'Cancel'", pubCon)
+            vtblAccountHead.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
+            vtblAccountHead.Fill(dt)
+            pubCon.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            pubCon.Close()
+        End Try
+        Try
+            Dim str As String
+            str = ""
+            Dim firstTime As Boolean = True
+            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            pubCon.Open()
+            com.CommandText = "select CN_No from salesreturn Where Bill_No=@billNo"
+            com.Parameters.AddWithValue("@billNo", Trim(TextBox1.Text))
+            ' Every number read here is taken as a bill number for receipts. They are joined with
+            ' commas and split again, so a number that itself contains a comma would be split into
+            ' separate lookups.
+            com.Connection = pubCon
+            Dim rev As MySqlDataReader = com.ExecuteReader()
+            Do While rev.Read()
+                If firstTime Then
+                    str = rev(0).ToString
+                    firstTime = False
+                Else
+                    str = str & "," & rev(0).ToString
+                End If
+            Loop
+            ' The reader must be closed before the adapters below can run queries on this same
+            ' open connection.
+            rev.Dispose()
+            Dim parts() As String = str.Split(","c)
+            For Each part As String In parts
+                ' With no returns the joined text is empty and Split yields one empty part, which
+                ' this test skips.
+                If part <> "" Then
+                    Dim vtblAccountHead As New MySqlDataAdapter
+                    vtblAccountHead = New MySqlDataAdapter("select * from creditreceipt Where Bill_No = @billNo AND Status<>'Cancel'", pubCon)
+                    vtblAccountHead.SelectCommand.Parameters.AddWithValue("@billNo", part)
+                    ' Filling the same table appends these rows after the receipts for the bill
+                    ' itself, so the report gets both sets.
+                    vtblAccountHead.Fill(dt)
+                End If
+            Next
+            pubCon.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            pubCon.Close()
+        End Try
+        Return dt
+    End Function
+    Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
+        ' Moving focus to Search lets a second Enter run the search.
+        If e.KeyCode = Keys.Enter Then
+            Button1.Focus()
+        End If
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If TextBox1.Text = "" Then
+            TextBox1.BackColor = Color.Red
+            TextBox1.Focus()
+            Exit Sub
+        Else
+            Me.ReportViewer1.Visible = True
+            ' Reset drops the data sources and path from the previous search; otherwise each
+            ' search would add four more sources.
+            Me.ReportViewer1.Reset()
+            ' These names must match the dataset names inside the rdlc file, or the report cannot
+            ' bind them.
+            Dim rds As New ReportDataSource("Print", Print)
+            Dim rds1 As New ReportDataSource("SalesInvoice", LoadSI)
+            Dim rds2 As New ReportDataSource("SalesReturn", LoadSR)
+            Dim rds5 As New ReportDataSource("Receipt", LoadReceipt)
+            ' From here the unqualified name means this new local viewer. The form's visible
+            ' viewer is reached only through Me.ReportViewer1.
+            Dim ReportViewer1 As New ReportViewer()
+            ReportViewer1.ProcessingMode = ProcessingMode.Local
+            ' A 32-bit install lands under Program Files (x86) on 64-bit Windows, hence two paths.
+            If Environment.Is64BitOperatingSystem Then
+                Me.ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\SInvoiceDetails.rdlc"
+            Else
+                Me.ReportViewer1.LocalReport.ReportPath = "C:\Program Files\Galravan\BeltaVan\SInvoiceDetails.rdlc"
+            End If
+            Me.ReportViewer1.LocalReport.DataSources.Add(rds)
+            Me.ReportViewer1.LocalReport.DataSources.Add(rds1)
+            Me.ReportViewer1.LocalReport.DataSources.Add(rds2)
+            Me.ReportViewer1.LocalReport.DataSources.Add(rds5)
+            Me.ReportViewer1.RefreshReport()
+        End If
+
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ReportViewer1.RefreshReport()
+        ReportViewer1.Visible = False
+        ' Reloading picks up bills saved since the screen opened.
+        LoadInvoice()
+        TextBox1.Text = ""
+        TextBox1.Focus()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
+End Class
