@@ -45,4 +45,9 @@ Partial Class BeltaVan
     Friend WithEvents ToolStripStatusLabel14 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents EmployeeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RewardzPointToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmailSettingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProfitReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BillWiseProfitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CombinedReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SCompanyWiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

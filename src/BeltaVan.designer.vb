@@ -87,6 +87,11 @@ Partial Class BeltaVan
         Me.TaxReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InputCreditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TaxPayableToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SCompanyWiseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CombinedReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BillWiseProfitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProfitReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EmailSettingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -496,7 +501,7 @@ Partial Class BeltaVan
         '
         'SalesToolStripMenuItem1
         '
-        Me.SalesToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CounterReportToolStripMenuItem, Me.InvoiceReportToolStripMenuItem1, Me.ReturnReportToolStripMenuItem1, Me.InvoiceDetailsToolStripMenuItem1, Me.PendingInvoicesToolStripMenuItem1, Me.CustomerDueReportToolStripMenuItem, Me.CombinedReportToolStripMenuItem1, Me.EmployeeWiseReportToolStripMenuItem, Me.CustomerDetailsToolStripMenuItem})
+        Me.SalesToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CounterReportToolStripMenuItem, Me.InvoiceReportToolStripMenuItem1, Me.ReturnReportToolStripMenuItem1, Me.InvoiceDetailsToolStripMenuItem1, Me.PendingInvoicesToolStripMenuItem1, Me.CustomerDueReportToolStripMenuItem, Me.CombinedReportToolStripMenuItem1, Me.EmployeeWiseReportToolStripMenuItem, Me.CustomerDetailsToolStripMenuItem, Me.SCompanyWiseToolStripMenuItem})
         Me.SalesToolStripMenuItem1.Name = "SalesToolStripMenuItem1"
         Me.SalesToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
         Me.SalesToolStripMenuItem1.Text = "Sales Reports"
@@ -555,9 +560,15 @@ Partial Class BeltaVan
         Me.CustomerDetailsToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
         Me.CustomerDetailsToolStripMenuItem.Text = "Customer Details"
         '
+        'SCompanyWiseToolStripMenuItem
+        '
+        Me.SCompanyWiseToolStripMenuItem.Name = "SCompanyWiseToolStripMenuItem"
+        Me.SCompanyWiseToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.SCompanyWiseToolStripMenuItem.Text = "Company Wise Report"
+        '
         'CombinedPurchaseSalesToolStripMenuItem
         '
-        Me.CombinedPurchaseSalesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CompanyWiseToolStripMenuItem})
+        Me.CombinedPurchaseSalesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CompanyWiseToolStripMenuItem, Me.CombinedReportToolStripMenuItem})
         Me.CombinedPurchaseSalesToolStripMenuItem.Name = "CombinedPurchaseSalesToolStripMenuItem"
         Me.CombinedPurchaseSalesToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
         Me.CombinedPurchaseSalesToolStripMenuItem.Text = "Combined Reports"
@@ -568,9 +579,15 @@ Partial Class BeltaVan
         Me.CompanyWiseToolStripMenuItem.Size = New System.Drawing.Size(156, 22)
         Me.CompanyWiseToolStripMenuItem.Text = "Company Wise"
         '
+        'CombinedReportToolStripMenuItem
+        '
+        Me.CombinedReportToolStripMenuItem.Name = "CombinedReportToolStripMenuItem"
+        Me.CombinedReportToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.CombinedReportToolStripMenuItem.Text = "Sales-Purchase"
+        '
         'ProfitReportsToolStripMenuItem
         '
-        Me.ProfitReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BillWiseToolStripMenuItem})
+        Me.ProfitReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BillWiseToolStripMenuItem, Me.ProfitReportToolStripMenuItem, Me.BillWiseProfitToolStripMenuItem})
         Me.ProfitReportsToolStripMenuItem.Name = "ProfitReportsToolStripMenuItem"
         Me.ProfitReportsToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
         Me.ProfitReportsToolStripMenuItem.Text = "Profit Reports"
@@ -580,6 +597,18 @@ Partial Class BeltaVan
         Me.BillWiseToolStripMenuItem.Name = "BillWiseToolStripMenuItem"
         Me.BillWiseToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
         Me.BillWiseToolStripMenuItem.Text = "Bill Wise"
+        '
+        'BillWiseProfitToolStripMenuItem
+        '
+        Me.BillWiseProfitToolStripMenuItem.Name = "BillWiseProfitToolStripMenuItem"
+        Me.BillWiseProfitToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.BillWiseProfitToolStripMenuItem.Text = "Item Wise"
+        '
+        'ProfitReportToolStripMenuItem
+        '
+        Me.ProfitReportToolStripMenuItem.Name = "ProfitReportToolStripMenuItem"
+        Me.ProfitReportToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.ProfitReportToolStripMenuItem.Text = "Date Wise"
         '
         'StockToolStripMenuItem
         '
@@ -645,7 +674,7 @@ Partial Class BeltaVan
         '
         'HelpMenu
         '
-        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContentsToolStripMenuItem, Me.BarcodeSettingToolStripMenuItem, Me.PrintSettingToolStripMenuItem, Me.DatabaseManagerToolStripMenuItem, Me.CloudTransferToolStripMenuItem, Me.CloudSyncToolStripMenuItem})
+        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContentsToolStripMenuItem, Me.BarcodeSettingToolStripMenuItem, Me.PrintSettingToolStripMenuItem, Me.DatabaseManagerToolStripMenuItem, Me.CloudTransferToolStripMenuItem, Me.CloudSyncToolStripMenuItem, Me.EmailSettingToolStripMenuItem})
         Me.HelpMenu.Name = "HelpMenu"
         Me.HelpMenu.Size = New System.Drawing.Size(55, 20)
         Me.HelpMenu.Text = "Setting"
@@ -685,6 +714,12 @@ Partial Class BeltaVan
         Me.CloudSyncToolStripMenuItem.Name = "CloudSyncToolStripMenuItem"
         Me.CloudSyncToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
         Me.CloudSyncToolStripMenuItem.Text = "Code Setting"
+        '
+        'EmailSettingToolStripMenuItem
+        '
+        Me.EmailSettingToolStripMenuItem.Name = "EmailSettingToolStripMenuItem"
+        Me.EmailSettingToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.EmailSettingToolStripMenuItem.Text = "Email Setting"
         '
         'ToolsToolStripMenuItem
         '

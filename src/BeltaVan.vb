@@ -82,6 +82,165 @@ Partial Public Class BeltaVan
     End Sub
 
 
+    Private Sub BeltaVan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd = New MySqlCommand("select Login_Name, Login_Type, Email, Exp_Date, Last_Login from login where Login_Name=@LoginName", con)
+            cmd.Parameters.AddWithValue("@LoginName", Login.Username)
+            dr = cmd.ExecuteReader
+            If dr.Read Then
+                ToolStripStatusLabel3.Text = dr("Login_Name").ToString
+                ToolStripStatusLabel5.Text = dr("Login_Type").ToString
+                ToolStripStatusLabel1.Text = dr("Email").ToString
+                ToolStripStatusLabel10.Text = dr("Exp_Date").ToString
+                ToolStripStatusLabel9.Text = dr("Last_Login").ToString
+            End If
+            dr.Close()
+            con.Close()
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens a screen inside the main window, where the Windows menu lists it.
+    ''' </summary>
+    Private Sub ShowChild(ByVal child As Form)
+        child.MdiParent = Me
+        child.Show()
+        child.Activate()
+    End Sub
+
+    Private Sub AddOfferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddOfferToolStripMenuItem.Click
+        ShowChild(Offer)
+    End Sub
+
+    Private Sub AddAccountGroupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddAccountGroupToolStripMenuItem.Click
+        ShowChild(AccountGroup)
+    End Sub
+
+    Private Sub EntryBookToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryBookToolStripMenuItem.Click
+        ShowChild(EntryBook)
+    End Sub
+
+    Private Sub InvoiceReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceReportToolStripMenuItem.Click
+        ShowChild(PDateWise)
+    End Sub
+
+    Private Sub InvoiceDetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceDetailsToolStripMenuItem.Click
+        ShowChild(PInvoiceDetails)
+    End Sub
+
+    Private Sub PaymentDetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentDetailsToolStripMenuItem.Click
+        ShowChild(PPaymentDetails)
+    End Sub
+
+    Private Sub VendorWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorWiseToolStripMenuItem.Click
+        ShowChild(PVendorWise)
+    End Sub
+
+    Private Sub CounterReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CounterReportToolStripMenuItem.Click
+        ShowChild(SCounter)
+    End Sub
+
+    Private Sub InvoiceDetailsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceDetailsToolStripMenuItem1.Click
+        ShowChild(SInvoiceDetails)
+    End Sub
+
+    Private Sub PendingInvoicesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PendingInvoicesToolStripMenuItem1.Click
+        ShowChild(SPendingInvoices)
+    End Sub
+
+    Private Sub CustomerDueReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerDueReportToolStripMenuItem.Click
+        ShowChild(SDues)
+    End Sub
+
+    Private Sub CombinedReportToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CombinedReportToolStripMenuItem1.Click
+        ShowChild(SCustomerWise)
+    End Sub
+
+    Private Sub CustomerDetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerDetailsToolStripMenuItem.Click
+        ShowChild(SCustomerDues)
+    End Sub
+
+    Private Sub SCompanyWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SCompanyWiseToolStripMenuItem.Click
+        ShowChild(SCompanyWise)
+    End Sub
+
+    Private Sub CompanyWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompanyWiseToolStripMenuItem.Click
+        ShowChild(CombinedCompanyWise)
+    End Sub
+
+    Private Sub CombinedReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CombinedReportToolStripMenuItem.Click
+        ShowChild(CombinedReport)
+    End Sub
+
+    Private Sub BillWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillWiseToolStripMenuItem.Click
+        ShowChild(PBillWise)
+    End Sub
+
+    Private Sub BillWiseProfitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillWiseProfitToolStripMenuItem.Click
+        ShowChild(BillWiseProfit)
+    End Sub
+
+    Private Sub ProfitReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfitReportToolStripMenuItem.Click
+        ShowChild(ProfitReport)
+    End Sub
+
+    Private Sub AvailableStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvailableStockToolStripMenuItem.Click
+        ShowChild(AvailableStock)
+    End Sub
+
+    Private Sub DamageStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageStockToolStripMenuItem.Click
+        ShowChild(DamageReport)
+    End Sub
+
+    Private Sub ReorderStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReorderStockToolStripMenuItem.Click
+        ShowChild(ReorderReport)
+    End Sub
+
+    Private Sub ItemTransactionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemTransactionToolStripMenuItem.Click
+        ShowChild(ItemTransaction)
+    End Sub
+
+    Private Sub InputCreditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputCreditToolStripMenuItem.Click
+        ShowChild(InputCredit)
+    End Sub
+
+    Private Sub TaxPayableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxPayableToolStripMenuItem.Click
+        ShowChild(TaxPayable)
+    End Sub
+
+    Private Sub EmailSettingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailSettingToolStripMenuItem.Click
+        ShowChild(EmailSetting)
+    End Sub
+
+    Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
+        For Each child As Form In Me.MdiChildren
+            child.Close()
+        Next
+    End Sub
+
+    Private Sub ArrangeIconsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArrangeIconsToolStripMenuItem.Click
+        Me.LayoutMdi(MdiLayout.ArrangeIcons)
+    End Sub
+
+    Private Sub LogoutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoutToolStripMenuItem1.Click
+        Login.Show()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The login window stays hidden while the main window is open; closing the main window
+    ''' other than by Logout closes the program.
+    ''' </summary>
+    Private Sub BeltaVan_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not Login.Visible Then Login.Close()
+    End Sub
+
+
 #End Region
 
 #Region " Windows Form Designer generated code "
