@@ -137,6 +137,10 @@ Partial Public Class BeltaVan
         ShowChild(PPaymentDetails)
     End Sub
 
+    Private Sub PurchaseReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseReturnToolStripMenuItem.Click
+        ShowChild(PurchaseReturn)
+    End Sub
+
     Private Sub VendorWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorWiseToolStripMenuItem.Click
         ShowChild(PVendorWise)
     End Sub

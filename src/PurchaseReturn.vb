@@ -4,8 +4,8 @@ Imports System.Configuration
 Partial Public Class PurchaseReturn
     Inherits System.Windows.Forms.Form
 
-    Dim con As MySqlConnection
-    Dim cmd As MySqlCommand
+    Dim con As New MySqlConnection
+    Dim cmd As New MySqlCommand
     Dim dr As MySqlDataReader
 
     Private WithEvents TextBox37 As TextBox
@@ -67,9 +67,9 @@ Partial Public Class PurchaseReturn
 
         Dim myval As Boolean = False : Dim indx As Integer = 0
         For k As Integer = 0 To dataGridView1.RowCount - 1
-            ' A row merges only when both cell 1 and cell 14 match. If several rows match, the
-            ' last one wins because indx is overwritten.
-            If dataGridView1.Rows(k).Cells(1).Value = TextBox5.Text And dataGridView1.Rows(k).Cells(14).Value = textBox15.Text Then
+            ' A row merges only when both the barcode (cell 1) and the tax % (cell 13) match. If
+            ' several rows match, the last one wins because indx is overwritten.
+            If dataGridView1.Rows(k).Cells(1).Value = TextBox18.Text And dataGridView1.Rows(k).Cells(13).Value = textBox15.Text Then
                 myval = True
                 indx = k
             End If
@@ -92,9 +92,9 @@ Partial Public Class PurchaseReturn
             dataGridView1.Item(11, indx).Value = Val(textBox14.Text) + Val(dataGridView1.Item(11, indx).Value)
             dataGridView1.Item(12, indx).Value = Val(textBox11.Text) + Val(dataGridView1.Item(12, indx).Value)
             dataGridView1.Item(13, indx).Value = textBox15.Text
-            ' This is recomputed from the merged totals rather than copied. For example, cell 10 =
-            ' 50 and cell 11 = 500 gives 10.
-            dataGridView1.Item(14, indx).Value = Math.Round(Val(dataGridView1.Item(10, indx).Value) / Val(dataGridView1.Item(11, indx).Value) * 100, 2)
+            ' The deduction % is recomputed from the merged totals rather than copied. For example,
+            ' cell 9 = 50 and cell 10 = 500 gives 10.
+            dataGridView1.Item(14, indx).Value = Math.Round(Val(dataGridView1.Item(9, indx).Value) / Val(dataGridView1.Item(10, indx).Value) * 100, 2)
             dataGridView1.Item(15, indx).Value = TextBox37.Text
             dataGridView1.Item(16, indx).Value = tradedisc
             dataGridView1.Item(17, indx).Value = billrate + Val(dataGridView1.Item(17, indx).Value)
