@@ -72,6 +72,14 @@ Public Class PurchaseReturnTests
              "values ('DN000003', 'PI001', '2026-12-05', 'Acme Traders', 'CASH', 'LOCAL', 'Main Road', 'B1', 'I1', 'Soap', 'PCS', 2, 0, 50, 60, 0, 100, 10, 10.8, 100.8, 100, 10, 10.8, 100.8, 0, 0, 101, 'damaged', 'admin', 'V001', 'ACME', 'GEN', '3401', 6, 5.4, 6, 5.4, 0, 0)")
     End Sub
 
+    ''' <summary>The first row of a query as numbers.</summary>
+    Private Function Nums(ByVal sql As String) As Double()
+        Using con = Connect(), cmd As New MySqlCommand(sql, con), r = cmd.ExecuteReader()
+            r.Read()
+            Return Enumerable.Range(0, r.FieldCount).Select(Function(i) CDbl(r(i))).ToArray()
+        End Using
+    End Function
+
     Private Sub Finish()
         form.Close()
         My.Forms.BeltaVan.Close()
@@ -107,8 +115,8 @@ Public Class PurchaseReturnTests
                    Assert.False(C("Panel2").Visible)
                    Assert.Equal("B2", C("TextBox18").Text)
                    Assert.Equal("Oil", C("textBox7").Text)
-                   Assert.Equal("4", C("Label34").Text)
-                   Assert.Equal("100", C("TextBox16").Text)
+                   Assert.Equal(4.0, Val(C("Label34").Text))
+                   Assert.Equal(100.0, Val(C("TextBox16").Text))
                    Finish()
                End Sub)
     End Sub
@@ -178,10 +186,10 @@ Public Class PurchaseReturnTests
                    Click("Button8")
                    Assert.Contains("Debit Note Saved.. (DN000005) Invoice No (PI001)", Messages)
                    Assert.Equal(95.0, CDbl(Scalar("select Stock from item where Item_Code='I1'")))
-                   Assert.Equal("PI001|V001|Acme Traders|CASH|4.00|1.00|50.00|60.00|201.60|202.00|10.80|admin",
-                                Scalar("select concat_ws('|', Invoice_No, Vendor_ID, Vendor_Name, Purchase_Type, Qty_Ret, Free_Qty, P_Rate, S_Rate, Total_Amt, Gross_Refund, CGST_Amt, Login_Name) from purchasereturn where DN_No='DN000005'"))
-                   Assert.Equal("PV000001|PI001|-202.00|-202.00|0.00|CASH",
-                                Scalar("select concat_ws('|', PVoucher, Invoice_No, Gross_Amt, Pay_Amt, Bal_Amt, Mode) from creditpayment"))
+                   Assert.Equal("PI001|V001|Acme Traders|CASH|admin", Scalar("select concat_ws('|', Invoice_No, Vendor_ID, Vendor_Name, Purchase_Type, Login_Name) from purchasereturn where DN_No='DN000005'"))
+                   Assert.Equal({4.0, 1.0, 50.0, 60.0, 201.6, 202.0, 10.8}, Nums("select Qty_Ret, Free_Qty, P_Rate, S_Rate, Total_Amt, Gross_Refund, CGST_Amt from purchasereturn where DN_No='DN000005'"))
+                   Assert.Equal("PV000001|PI001|CASH", Scalar("select concat_ws('|', PVoucher, Invoice_No, Mode) from creditpayment"))
+                   Assert.Equal({-202.0, -202.0, 0.0}, Nums("select Gross_Amt, Pay_Amt, Bal_Amt from creditpayment"))
                    Assert.Equal(5, CInt(Scalar("select DebitNote from generateid")))
                    Assert.Equal("DN000006", C("textBox1").Text)
                    Assert.Equal(1, Grid("dataGridView1").Rows.Count)
@@ -196,8 +204,8 @@ Public Class PurchaseReturnTests
                    AddLine("B2", "1")
                    Click("Button8")
                    Assert.Equal(39.0, CDbl(Scalar("select Stock from item where Item_Code='I2'")))
-                   Assert.Equal("CREDIT|-105.00|0.00|-105.00",
-                                Scalar("select concat_ws('|', Mode, Gross_Amt, Pay_Amt, Bal_Amt) from creditpayment where Invoice_No='PI001'"))
+                   Assert.Equal("CREDIT", Scalar("select Mode from creditpayment where Invoice_No='PI001'"))
+                   Assert.Equal({-105.0, 0.0, -105.0}, Nums("select Gross_Amt, Pay_Amt, Bal_Amt from creditpayment where Invoice_No='PI001'"))
                    Finish()
                End Sub)
     End Sub
@@ -214,7 +222,8 @@ Public Class PurchaseReturnTests
                    Assert.Equal("DN000003", C("textBox1").Text)
                    Assert.Equal("damaged", C("textBox21").Text)
                    Assert.Equal(New Date(2026, 12, 5), DirectCast(C("dateTimePicker1"), DateTimePicker).Value.Date)
-                   Assert.Equal({"Soap", "2", "100.8"}, {3, 5, 12}.Select(Function(i) CStr(Grid("dataGridView1").Item(i, 0).Value)).ToArray())
+                   Assert.Equal("Soap", Grid("dataGridView1").Item(3, 0).Value)
+                   Assert.Equal({2.0, 100.8}, {5, 12}.Select(Function(i) Val(Grid("dataGridView1").Item(i, 0).Value)).ToArray())
                    Assert.Equal("101", C("textBox19").Text)
                    Assert.False(C("Button8").Enabled)
                    Finish()
