@@ -185,6 +185,7 @@ Public Class AvailableStock
 
             ' Clearing keeps the old columns, so a new query replaces the rows instead of adding
             ' to them.
+            DataGridView1.DataSource = Nothing ' Mono's grid keeps stale rows when its bound table is cleared and refilled
             Dtab.Clear()
             ds = New DataSet
             If LoginType = "Admin" Then

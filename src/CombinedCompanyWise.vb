@@ -8,8 +8,8 @@ Public Class CombinedCompanyWise
         ' The viewer stays hidden until a search fills it.
         Me.ReportViewer1.Visible = False
         ' Both pickers start at today, so the first search covers a single day.
-        Me.dateTimePicker1.Text = Date.Now
-        Me.DateTimePicker2.Text = Date.Now
+        Me.dateTimePicker1.Value = Date.Now
+        Me.DateTimePicker2.Value = Date.Now
         Me.dateTimePicker1.Focus()
     End Sub
     Private Function Print() As DataTable
@@ -199,8 +199,8 @@ Public Class CombinedCompanyWise
         Me.ReportViewer1.RefreshReport()
         Me.ReportViewer1.Visible = False
         ' Reset puts the form back to its load state: viewer hidden and both dates set to today.
-        Me.dateTimePicker1.Text = Date.Now
-        Me.DateTimePicker2.Text = Date.Now
+        Me.dateTimePicker1.Value = Date.Now
+        Me.DateTimePicker2.Value = Date.Now
         Me.dateTimePicker1.Focus()
     End Sub
 

@@ -193,8 +193,8 @@ Public Class CombinedReport
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Reset only returns both pickers to today and disables Print. The grid keeps its rows
         ' until Show runs again.
-        DateTimePicker1.Text = Date.Today
-        DateTimePicker2.Text = Date.Today
+        DateTimePicker1.Value = Date.Today
+        DateTimePicker2.Value = Date.Today
         Button2.Enabled = False
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

@@ -43,6 +43,7 @@ Public Class DamageReport
             con.Open()
             ' Dtab is a form field reused by every search, so it is emptied first or rows from
             ' earlier searches would stay in the grid.
+            DataGridView1.DataSource = Nothing ' Mono's grid keeps stale rows when its bound table is cleared and refilled
             Dtab.Clear()
             ds = New DataSet()
             Da = New MySqlDataAdapter("select Date, Barcode, Item_Code, Item_Name, P_Rate, No_Damage, Loss_Amt, Remarks from damage Where Date >= @FromDate AND Date <= @ToDate", con)
@@ -175,8 +176,8 @@ Public Class DamageReport
     End Sub
 
     Public Sub Clear()
-        dateTimePicker1.Text = Date.Now
-        DateTimePicker2.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         Label8.Text = "0"
         DataGridView1.DataSource = Nothing
         Button2.Enabled = False

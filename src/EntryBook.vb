@@ -631,8 +631,8 @@ Public Class EntryBook
         ' Clearing the text leaves no branch of the Show handler matching until a book is chosen
         ' again. The total labels are not cleared here.
         ComboBox1.Text = ""
-        DateTimePicker1.Text = Date.Today
-        DateTimePicker2.Text = Date.Today
+        DateTimePicker1.Value = Date.Today
+        DateTimePicker2.Value = Date.Today
         GroupBox1.Enabled = False
         Me.ReportViewer1.RefreshReport()
         ' Hiding the report brings the grid back into view at the same position.

@@ -111,8 +111,8 @@ Public Class InputCredit
         Return Dt
     End Function
     Public Sub Clear()
-        dateTimePicker1.Text = Date.Now
-        DateTimePicker2.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         ReportViewer1.Visible = False
         Panel1.Hide()
     End Sub

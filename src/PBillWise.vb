@@ -8,8 +8,8 @@ Public Class PBillWise
     Private Sub PBillWise_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ReportViewer1.RefreshReport()
         Me.ReportViewer1.Visible = False
-        dateTimePicker1.Text = Date.Now
-        DateTimePicker2.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         dateTimePicker1.Focus()
     End Sub
     ''' <summary>
@@ -105,8 +105,8 @@ Public Class PBillWise
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.ReportViewer1.RefreshReport()
         Me.ReportViewer1.Visible = False
-        dateTimePicker1.Text = Date.Now
-        DateTimePicker2.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         dateTimePicker1.Focus()
     End Sub
 

@@ -495,8 +495,8 @@ Public Class PDateWise
         ReportViewer1.RefreshReport()
     End Sub
     Sub Clear()
-        dateTimePicker1.Text = Date.Now
-        DateTimePicker2.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         textBox3.Text = ""
         TextBox1.Text = ""
         Label5.Text = "0"

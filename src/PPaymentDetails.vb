@@ -101,8 +101,8 @@ Public Class PPaymentDetails
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Me.ReportViewer1.RefreshReport()
         Me.ReportViewer1.Visible = False
-        dateTimePicker1.Text = Date.Now
-        DateTimePicker2.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         dateTimePicker1.Focus()
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

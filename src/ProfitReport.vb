@@ -144,8 +144,8 @@ Public Class ProfitReport
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Button2.Enabled = False
         DataGridView1.Rows.Clear()
-        dateTimePicker1.Text = Date.Today
-        DateTimePicker2.Text = Date.Today
+        dateTimePicker1.Value = Date.Today
+        DateTimePicker2.Value = Date.Today
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

@@ -44,6 +44,7 @@ Public Class ReorderReport
         con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
         ' Fill appends rows, so the table is cleared first to keep a reset from duplicating the
         ' list.
+        DataGridView1.DataSource = Nothing ' Mono's grid keeps stale rows when its bound table is cleared and refilled
         Dtab.Clear()
         ds = New DataSet
         ' Items exactly at their reorder level are included.
@@ -62,6 +63,7 @@ Public Class ReorderReport
 
         Query = "select Barcode, Item_Code, Item_Name, Stock, Reorder from item Where Stock<=Reorder AND Item_Name like @ItemName"
         ' Cleared because each keystroke refills the same table.
+        DataGridView1.DataSource = Nothing ' Mono's grid keeps stale rows when its bound table is cleared and refilled
         Dtab2.Clear()
 
         ds = New DataSet
@@ -110,6 +112,7 @@ Public Class ReorderReport
             ReportViewer1.LocalReport.ReportPath = "C:\Program Files\Galravan\BeltaVan\ReorderReport.rdlc"
         End If
 
+        ReportViewer1.LocalReport.DataSources.Clear()
         ReportViewer1.LocalReport.DataSources.Add(rptds)
         ReportViewer1.LocalReport.DataSources.Add(rptds1)
         ReportViewer1.RefreshReport()

@@ -101,7 +101,7 @@ Public Class SCompanyWise
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         Me.ReportViewer1.RefreshReport()
         Me.ReportViewer1.Visible = False
-        dateTimePicker1.Text = Date.Now()
+        dateTimePicker1.Value = Date.Now()
         dateTimePicker1.Focus()
     End Sub
 

@@ -234,8 +234,8 @@ Public Class SCounter
     End Function
     Sub Clear()
         ' Reset puts both pickers back to today.
-        dateTimePicker1.Text = Date.Now
-        DateTimePicker2.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         ComboBox1.Focus()
         Login()
         ReportViewer1.Visible = False

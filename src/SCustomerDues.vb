@@ -91,7 +91,7 @@ Public Class SCustomerDues
     End Function
 
     Sub Clear()
-        dateTimePicker1.Text = DateTime.Now
+        dateTimePicker1.Value = DateTime.Now
         Me.ReportViewer1.RefreshReport()
         ReportViewer1.Visible = False
         dateTimePicker1.Focus()

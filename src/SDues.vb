@@ -100,7 +100,7 @@ Public Class SDues
 
     Sub Clear()
 
-        dateTimePicker1.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
 
         Me.ReportViewer1.RefreshReport()
         ReportViewer1.Visible = False

@@ -1,0 +1,93 @@
+Imports System.Reflection
+Imports Microsoft.Reporting.WinForms
+
+''' <summary>
+''' Shared helpers of the report tests: rows with only the columns a test names (the other
+''' NOT NULL columns get 0, '' or a date), login and menu opening, keys raised on a box, and the
+''' report stand-in's data sources and parameters.
+''' </summary>
+Public Module ReportsData
+    ''' <summary>Inserts one row: pairs of column name and value.</summary>
+    Public Sub Row(ByVal table As String, ParamArray pairs() As Object)
+        Dim cols As New List(Of String), vals As New List(Of Object)
+        For i = 0 To pairs.Length - 1 Step 2
+            cols.Add(CStr(pairs(i)))
+            vals.Add(pairs(i + 1))
+        Next
+        Using con = Connect(), cmd As New MySqlCommand("select COLUMN_NAME, DATA_TYPE from information_schema.COLUMNS where TABLE_SCHEMA=database() and TABLE_NAME=@p0 and IS_NULLABLE='NO' and COLUMN_DEFAULT is null and EXTRA not like '%auto_increment%'", con)
+            cmd.Parameters.AddWithValue("@p0", table)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    Dim c = r.GetString(0), t = r.GetString(1).ToLower()
+                    If cols.Exists(Function(x) String.Equals(x, c, StringComparison.OrdinalIgnoreCase)) Then Continue While
+                    cols.Add(c)
+                    vals.Add(If(t.Contains("date") OrElse t = "timestamp", CObj(New Date(2026, 1, 1)), If(t = "time", CObj(TimeSpan.Zero), If(t.Contains("char") OrElse t.Contains("text") OrElse t.Contains("blob"), CObj(""), CObj(0)))))
+                End While
+            End Using
+        End Using
+        Dim names = String.Join(",", cols.Select(Function(c) "`" & c & "`"))
+        Dim ps = String.Join(",", Enumerable.Range(0, cols.Count).Select(Function(i) "@p" & i))
+        Exec("insert into `" & table & "` (" & names & ") values (" & ps & ")", vals.ToArray())
+    End Sub
+
+    ''' <summary>Empties the report tables, adds the logins admin (Admin) and clerk (User) and logs in as one.</summary>
+    Public Sub Start(Optional ByVal user As String = "admin")
+        Clean("login", "item", "itemgroup", "company", "printsetting", "salesinvoice", "salesreturn", "purchaseinvoice", "purchasereturn",
+              "creditpayment", "creditreceipt", "customer", "vendor", "pointstrans", "damage", "expense", "entry")
+        Row("login", "Login_ID", "L1", "Login_Name", "admin", "Login_Type", "Admin", "Password", "admin", "Login_Status", "Active", "Account_Status", "Active", "Exp_Date", "2030-12-31")
+        Row("login", "Login_ID", "L2", "Login_Name", "clerk", "Login_Type", "User", "Password", "clerk", "Login_Status", "Active", "Account_Status", "Active", "Exp_Date", "2030-12-31")
+        Row("printsetting", "ID", 1, "Print_Format", "A4", "Header_Line_1", "Shop")
+        LoginAs(user, user)
+    End Sub
+
+    ''' <summary>Clicks the main window's menu item and returns the screen it opened.</summary>
+    Public Function Open(Of T As Form)(ByVal item As ToolStripMenuItem) As T
+        item.PerformClick()
+        DoEvents()
+        Return My.Forms.BeltaVan.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>Closes the screen and the main window.</summary>
+    Public Sub Finish(ByVal form As Form)
+        form.Close()
+        My.Forms.BeltaVan.Close()
+        DoEvents()
+    End Sub
+
+    ''' <summary>Raises KeyDown, KeyPress (for a character key) and KeyUp on the control, as a key press does.</summary>
+    Public Sub Key(ByVal c As Control, ByVal k As Keys)
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
+        Dim args As New KeyEventArgs(k)
+        GetType(Control).GetMethod("OnKeyDown", flags).Invoke(c, {args})
+        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", flags).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
+        GetType(Control).GetMethod("OnKeyUp", flags).Invoke(c, {args})
+    End Sub
+
+    ''' <summary>A control of the form found by its name (for controls the designer made Private).</summary>
+    Public Function C(ByVal f As Form, ByVal name As String) As Object
+        Return f.Controls.Find(name, True).Single()
+    End Function
+
+    ''' <summary>Raises CellClick on a grid cell, as a mouse click does.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
+    ''' <summary>The table handed to the report stand-in under that name.</summary>
+    Public Function Source(ByVal viewer As ReportViewer, ByVal name As String) As DataTable
+        Return CType(viewer.LocalReport.DataSources.Single(Function(s) s.Name = name).Value, DataTable)
+    End Function
+
+    Public Function Param(ByVal viewer As ReportViewer, ByVal name As String) As String
+        Return viewer.LocalReport.Parameters.Single(Function(p) p.Name = name).Value
+    End Function
+
+    Public Function Names(ByVal viewer As ReportViewer) As String
+        Return String.Join(",", viewer.LocalReport.DataSources.Select(Function(s) s.Name))
+    End Function
+
+    ''' <summary>The values of one grid column, the new-row line left out.</summary>
+    Public Function Column(ByVal grid As DataGridView, ByVal col As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(col).Value)).ToArray()
+    End Function
+End Module

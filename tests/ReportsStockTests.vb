@@ -1,0 +1,128 @@
+Public Class ReportsStockTests
+    Private Shared Sub Items()
+        Row("item", "Barcode", "A1", "Item_Code", "I1", "Item_Name", "Shirt", "Company_Name", "C1", "Group_Name", "G1", "Stock", 3, "P_Rate", 10.5, "S_Rate", 20, "MRP", 25, "Reorder", 5, "Rack", "R1", "Custom3", "Slim", "PCode", "XY")
+        Row("item", "Barcode", "A2", "Item_Code", "I2", "Item_Name", "Belt", "Company_Name", "C2", "Group_Name", "G2", "Stock", 2, "P_Rate", 4.25, "S_Rate", 8, "MRP", 9, "Reorder", 1)
+        Row("item", "Barcode", "A3", "Item_Code", "I3", "Item_Name", "Socks", "Company_Name", "C1", "Group_Name", "G1", "Stock", 0, "P_Rate", 1, "S_Rate", 2, "MRP", 2, "Reorder", 0)
+    End Sub
+
+    <Fact>
+    Public Sub AvailableStockAdminFiltersTotalsAndPrints()
+        Ui.Run(Sub()
+                   Start()
+                   Items()
+                   Dim f = Open(Of AvailableStock)(My.Forms.BeltaVan.AvailableStockToolStripMenuItem)
+                   Assert.Equal({"A1", "A2"}, Column(f.DataGridView1, 0))
+                   Assert.Equal("Total Stock Value : 40", f.Label4.Text)
+                   f.TextBox4.Text = "C1"
+                   Key(f.TextBox4, Keys.D1)
+                   Assert.Equal({"A1"}, Column(f.DataGridView1, 0))
+                   Assert.Equal("Total Stock Value : 31.5", f.Label4.Text)
+                   f.Button1.PerformClick()
+                   Assert.Equal("Item,Print", Names(f.ReportViewer1))
+                   Assert.Equal(1, Source(f.ReportViewer1, "Item").Rows.Count)
+                   Assert.Equal(" ( COMPANY : C1 )", Param(f.ReportViewer1, "filter"))
+                   f.Button2.PerformClick()
+                   Assert.Equal(2, Column(f.DataGridView1, 0).Length)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AvailableStockOtherUserSeesNoPricesNorPrint()
+        Ui.Run(Sub()
+                   Start("clerk")
+                   Items()
+                   Dim f = Open(Of AvailableStock)(My.Forms.BeltaVan.AvailableStockToolStripMenuItem)
+                   Assert.Equal({"A1", "A2"}, Column(f.DataGridView1, 0))
+                   Assert.False(f.DataGridView1.Columns.Contains("PRate"))
+                   Assert.False(f.Button1.Visible)
+                   Assert.False(f.Label4.Visible)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReorderReportListsLowStockFiltersAndPrintsOnce()
+        Ui.Run(Sub()
+                   Start()
+                   Items()
+                   Dim f = Open(Of ReorderReport)(My.Forms.BeltaVan.ReorderStockToolStripMenuItem)
+                   Assert.Equal({"A1", "A3"}, Column(f.DataGridView1, 0))
+                   f.TextBox1.Text = "sock"
+                   Key(f.TextBox1, Keys.K)
+                   Assert.Equal({"A3"}, Column(f.DataGridView1, 0))
+                   f.Button2.PerformClick()
+                   f.Button2.PerformClick()
+                   Assert.Equal("Item,Print", Names(f.ReportViewer1))
+                   Assert.Equal(2, Source(f.ReportViewer1, "Item").Rows.Count)
+                   f.Button3.PerformClick()
+                   Assert.Equal(2, Column(f.DataGridView1, 0).Length)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DamageReportTotalsLossInRangeAndPrints()
+        Ui.Run(Sub()
+                   Start()
+                   Row("damage", "Damage_ID", "D1", "Date", New Date(2026, 3, 2), "Barcode", "A1", "Item_Name", "Shirt", "P_Rate", 10, "No_Damage", 2, "Loss_Amt", 20)
+                   Row("damage", "Damage_ID", "D2", "Date", New Date(2026, 3, 5), "Barcode", "A2", "Item_Name", "Belt", "P_Rate", 2.5, "No_Damage", 1, "Loss_Amt", 2.5)
+                   Row("damage", "Damage_ID", "D3", "Date", New Date(2026, 4, 1), "Barcode", "A2", "Item_Name", "Belt", "P_Rate", 4, "No_Damage", 1, "Loss_Amt", 4)
+                   Dim f = Open(Of DamageReport)(My.Forms.BeltaVan.DamageStockToolStripMenuItem)
+                   C(f, "dateTimePicker1").Value = New Date(2026, 3, 1)
+                   C(f, "DateTimePicker2").Value = New Date(2026, 3, 31)
+                   f.Button1.PerformClick()
+                   Assert.Equal({"A1", "A2"}, Column(f.DataGridView1, 1))
+                   Assert.Equal("22.5", C(f, "Label8").Text)
+                   f.Button2.PerformClick()
+                   Assert.Equal(2, Source(f.ReportViewer1, "Damage").Rows.Count)
+                   Assert.Equal("22.5", Param(f.ReportViewer1, "TotalBill"))
+                   Assert.Equal("01/03/2026", Param(f.ReportViewer1, "DateFrom"))
+                   f.Button3.PerformClick()
+                   Assert.Equal("0", C(f, "Label8").Text)
+                   Assert.False(f.Button2.Enabled)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DamageReportEmptyRangeGivesNoRows()
+        Ui.Run(Sub()
+                   Start()
+                   Row("damage", "Damage_ID", "D1", "Date", New Date(2026, 3, 2), "Barcode", "A1", "Item_Name", "Shirt", "P_Rate", 10, "No_Damage", 2, "Loss_Amt", 20)
+                   Dim f = Open(Of DamageReport)(My.Forms.BeltaVan.DamageStockToolStripMenuItem)
+                   C(f, "dateTimePicker1").Value = New Date(2026, 5, 1)
+                   C(f, "DateTimePicker2").Value = New Date(2026, 5, 31)
+                   f.Button1.PerformClick()
+                   Assert.Empty(Column(f.DataGridView1, 1))
+                   Assert.Equal("0", C(f, "Label8").Text)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemTransactionListsEveryMovementOfOneBarcode()
+        Ui.Run(Sub()
+                   Start()
+                   Items()
+                   Row("purchaseinvoice", "Invoice_No", "P1", "Invoice_Date", New Date(2026, 2, 1), "Vendor_Name", "Ven", "Barcode", "A1", "Item_Name", "Shirt", "Qty", 5, "Free_Qty", 1, "Status", "Paid")
+                   Row("purchaseinvoice", "Invoice_No", "P2", "Invoice_Date", New Date(2026, 2, 2), "Vendor_Name", "Ven", "Barcode", "A1", "Item_Name", "Shirt", "Qty", 9, "Free_Qty", 0, "Status", "Cancel")
+                   Row("purchasereturn", "DN_No", "DN1", "Return_Date", New Date(2026, 2, 3), "Vendor_Name", "Ven", "Barcode", "A1", "Qty_Ret", 1, "Free_Qty", 0)
+                   Row("salesinvoice", "Bill_No", "B1", "Bill_Date", New Date(2026, 2, 4), "Party_Name", "Cus", "Barcode", "A1", "Qty", 2, "Status", "Paid")
+                   Row("salesreturn", "CN_No", "CN1", "Return_Date", New Date(2026, 2, 5), "Party_Name", "Cus", "Barcode", "A1", "Qty_Ret", 1)
+                   Row("salesinvoice", "Bill_No", "B2", "Bill_Date", New Date(2026, 2, 4), "Party_Name", "Cus", "Barcode", "A2", "Qty", 7, "Status", "Paid")
+                   Dim f = Open(Of ItemTransaction)(My.Forms.BeltaVan.ItemTransactionToolStripMenuItem)
+                   C(f, "TextBox47").Text = "A1"
+                   C(f, "Button21").PerformClick()
+                   Assert.Equal({"P1", "DN1", "B1", "CN1"}, Column(f.DataGridView6, 1))
+                   Assert.Equal({"6", "1", "2", "1"}, Column(f.DataGridView6, 3))
+                   Assert.Equal({"Purchase", "Purchase Return", "Sale", "Sale Return"}, Column(f.DataGridView6, 4))
+                   Assert.Equal("01/02/2026", Column(f.DataGridView6, 0)(0))
+                   Assert.Equal({"Shirt", "R1", "3", "G1", "25", "Slim", "XY"}, {f.Label94.Text, f.Label104.Text, f.Label103.Text, f.Label102.Text, f.Label101.Text, f.Label100.Text, f.Label105.Text})
+                   C(f, "Button20").PerformClick()
+                   Assert.Empty(Column(f.DataGridView6, 1))
+                   Assert.Equal("--", f.Label103.Text)
+                   Finish(f)
+               End Sub)
+    End Sub
+End Class
