@@ -123,6 +123,7 @@ Public Class PDateWise
 
             ' Dtab is a form field reused by every search; clearing it first keeps earlier results
             ' from stacking under the new ones.
+            DataGridView1.DataSource = Nothing ' Mono's grid keeps stale rows when its bound table is cleared and refilled
             Dtab.Clear()
             ds = New DataSet
             ds1 = New DataSet
@@ -542,6 +543,7 @@ Public Class PDateWise
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
+            DataGridView2.DataSource = Nothing ' Mono's grid keeps stale rows when its bound table is cleared and refilled
             If DataGridView1.Item(12, i).Value = "Purchase" Then
                 ' Dtab1 and Dtab2 are form fields; clearing them before Fill stops lines from the
                 ' previous selection from accumulating.
@@ -581,6 +583,7 @@ Public Class PDateWise
         Dim searchText As String = ""
         i = DataGridView1.CurrentRow.Index
         searchText = searchText + "%" + TextBox2.Text + "%"
+        DataGridView2.DataSource = Nothing ' Mono's grid keeps stale rows when its bound table is cleared and refilled
         Dtab1.Clear()
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim

@@ -40,6 +40,37 @@ Public Module ReportsData
         LoginAs(user, user)
     End Sub
 
+    ''' <summary>Two vendors; March purchases P1 (2 lines, Ven1) and P2 (no bill, Ven2), P3 cancelled, P4 in April; return DN1 of P1; payments on P1.</summary>
+    Public Sub Purchases()
+        Row("vendor", "Vendor_ID", "V1", "Vendor_Name", "Ven1", "Mobile", "9001", "TIN", "TIN1")
+        Row("vendor", "Vendor_ID", "V2", "Vendor_Name", "Ven2", "Mobile", "9002", "TIN", "TIN2")
+        Dim lines = {({"P1", "2026-03-02", "V1", "Ven1", "A1", "Shirt", "C1", "G1", 2, 10, 20, 100, "Paid"}),
+                     ({"P1", "2026-03-02", "V1", "Ven1", "A2", "Belt", "C2", "G2", 1, 4, 4, 100, "Paid"}),
+                     ({"P2", "2026-03-10", "V2", "Ven2", "A1", "Shirt", "C1", "NOBILL", 5, 10, 50, 50, "Credit"}),
+                     ({"P3", "2026-03-11", "V1", "Ven1", "A1", "Shirt", "C1", "G1", 9, 10, 90, 999, "Cancel"}),
+                     ({"P4", "2026-04-01", "V1", "Ven1", "A2", "Belt", "C2", "G2", 1, 4, 4, 7, "Paid"})}
+        For Each l In lines
+            Row("purchaseinvoice", "Invoice_No", l(0), "Invoice_Date", l(1), "Vendor_ID", l(2), "Vendor_Name", l(3), "Barcode", l(4), "Item_Code", l(4), "Item_Name", l(5),
+                "Company_Name", l(6), "Group_Name", l(7), "Qty", l(8), "P_Rate", l(9), "Item_Amt", l(10), "Total_Amt", l(10), "Gross_Bill", l(11), "Status", l(12), "CGST_Amt", 0.5, "SGST_Amt", 0.5)
+        Next
+        Row("purchasereturn", "DN_No", "DN1", "Invoice_No", "P1", "Return_Date", "2026-03-05", "Vendor_ID", "V1", "Vendor_Name", "Ven1", "Barcode", "A1", "Item_Code", "A1", "Item_Name", "Shirt",
+            "Company_Name", "C1", "Group_Name", "G1", "Qty_Ret", 1, "P_Rate", 10, "Item_Amt", 10, "Total_Amt", 10, "Gross_Refund", 20)
+        Row("creditpayment", "Invoice_No", "P1", "Vendor_ID", "V1", "Vendor_Name", "Ven1", "Pay_Amt", 60, "Pay_Date", "2026-03-03", "Status", "Paid")
+        Row("creditpayment", "Invoice_No", "P1", "Vendor_ID", "V1", "Vendor_Name", "Ven1", "Pay_Amt", -20, "Pay_Date", "2026-03-05", "Status", "Paid")
+        Row("creditpayment", "Invoice_No", "P3", "Vendor_ID", "V1", "Vendor_Name", "Ven1", "Pay_Amt", 5, "Pay_Date", "2026-03-11", "Status", "Cancel")
+    End Sub
+
+    ''' <summary>Sets a screen's two date pickers.</summary>
+    Public Sub Dates(ByVal f As Form, ByVal from As Date, ByVal till As Date)
+        C(f, "dateTimePicker1").Value = from
+        C(f, "DateTimePicker2").Value = till
+    End Sub
+
+    ''' <summary>The single row of the table handed to the report stand-in under that name.</summary>
+    Public Function One(ByVal viewer As ReportViewer, ByVal name As String) As DataRow
+        Return Source(viewer, name).Rows.Cast(Of DataRow).Single()
+    End Function
+
     ''' <summary>Clicks the main window's menu item and returns the screen it opened.</summary>
     Public Function Open(Of T As Form)(ByVal item As ToolStripMenuItem) As T
         item.PerformClick()
@@ -70,6 +101,7 @@ Public Module ReportsData
 
     ''' <summary>Raises CellClick on a grid cell, as a mouse click does.</summary>
     Public Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
+        grid.CurrentCell = grid(col, row)
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
     End Sub
 

@@ -1,0 +1,138 @@
+Public Class ReportsPurchaseTests
+    <Fact>
+    Public Sub PDateWiseListsTotalsFiltersAndShowsLines()
+        Ui.Run(Sub()
+                   Start()
+                   Purchases()
+                   Dim f = Open(Of PDateWise)(My.Forms.BeltaVan.InvoiceReportToolStripMenuItem)
+                   Dates(f, New Date(2026, 3, 1), New Date(2026, 3, 31))
+                   f.Button1.PerformClick()
+                   Dim g = CType(C(f, "DataGridView1"), DataGridView)
+                   Assert.Equal({"P1", "P2", "P1"}, Column(g, 0))
+                   Assert.Equal({"Purchase", "Purchase", "Return"}, Column(g, 12))
+                   Assert.Equal({"60", "", "-20"}, Column(g, 11))
+                   Assert.Equal({"150", "20", "40", "110"}, {C(f, "Label8").Text, C(f, "Label5").Text, C(f, "Label11").Text, C(f, "Label13").Text})
+                   ClickCell(g, 0, 0)
+                   Dim lines = CType(C(f, "DataGridView2"), DataGridView)
+                   Assert.True(C(f, "Panel1").Visible)
+                   Assert.Equal({"Shirt", "Belt"}, Column(lines, 1))
+                   C(f, "TextBox2").Text = "bel"
+                   Key(C(f, "TextBox2"), Keys.L)
+                   Assert.Equal({"Belt"}, Column(lines, 1))
+                   ClickCell(g, 0, 2)
+                   Assert.Equal({"1"}, Column(lines, 3))
+                   C(f, "Button5").PerformClick()
+                   Assert.False(C(f, "Panel1").Visible)
+                   C(f, "TextBox1").Text = "Ven2"
+                   Key(C(f, "TextBox1"), Keys.D2)
+                   Assert.Equal({"P2"}, Column(g, 0))
+                   Assert.Equal({"50", "0", "0", "50"}, {C(f, "Label8").Text, C(f, "Label5").Text, C(f, "Label11").Text, C(f, "Label13").Text})
+                   f.Button3.PerformClick()
+                   Assert.Equal("0", C(f, "Label8").Text)
+                   Assert.Empty(Column(g, 0))
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PDateWisePrintsBillsWithTotals()
+        Ui.Run(Sub()
+                   Start()
+                   Purchases()
+                   Dim f = Open(Of PDateWise)(My.Forms.BeltaVan.InvoiceReportToolStripMenuItem)
+                   Dates(f, New Date(2026, 3, 1), New Date(2026, 3, 31))
+                   C(f, "textBox3").Text = "P1"
+                   f.Button2.PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.EndsWith("\PDateWise.rdlc", v.LocalReport.ReportPath)
+                   Assert.Equal("PurchaseInvoice,PurchaseReturn,Print", Names(v))
+                   Assert.Equal("40", One(v, "PurchaseInvoice")("Total_Amt").ToString)
+                   Assert.Equal("-20", One(v, "PurchaseReturn")("Total_Amt").ToString)
+                   Assert.Equal("31/03/2026 ( INVOICE : P1 )", Param(v, "DateTo"))
+                   Assert.Equal({"100", "20", "40"}, {Param(v, "TotalPurchase"), Param(v, "TotalRefund"), Param(v, "TotalPaid")})
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PDateWisePrintsNoBillOrBilledOnly()
+        Ui.Run(Sub()
+                   Start()
+                   Purchases()
+                   Dim f = Open(Of PDateWise)(My.Forms.BeltaVan.InvoiceReportToolStripMenuItem)
+                   Dates(f, New Date(2026, 3, 1), New Date(2026, 3, 31))
+                   C(f, "RadioButton1").Checked = True
+                   C(f, "ComboBox1").Text = "NOBILL"
+                   f.Button2.PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.EndsWith("\NOPDateWise.rdlc", v.LocalReport.ReportPath)
+                   Assert.Equal("P2", One(v, "PurchaseInvoice")("Invoice_No"))
+                   Assert.Equal(0, Source(v, "PurchaseReturn").Rows.Count)
+                   C(f, "ComboBox1").Text = ""
+                   f.Button2.PerformClick()
+                   Assert.Equal("P1", One(v, "PurchaseInvoice")("Invoice_No"))
+                   Assert.Equal("DN1", One(v, "PurchaseReturn")("DN_No"))
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PInvoiceDetailsReportsInvoiceReturnsAndPayments()
+        Ui.Run(Sub()
+                   Start()
+                   Purchases()
+                   Dim f = Open(Of PInvoiceDetails)(My.Forms.BeltaVan.InvoiceDetailsToolStripMenuItem)
+                   C(f, "TextBox1").Text = "P1"
+                   f.Button1.PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal("Print,PurchaseInvoice,PurchaseReturn,Payment", Names(v))
+                   Assert.Equal(2, Source(v, "PurchaseInvoice").Rows.Count)
+                   Assert.Equal(1, Source(v, "PurchaseReturn").Rows.Count)
+                   Assert.Equal(2, Source(v, "Payment").Rows.Count)
+                   f.Button3.PerformClick()
+                   Assert.False(v.Visible)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PPaymentDetailsReportsPaymentsInRange()
+        Ui.Run(Sub()
+                   Start()
+                   Purchases()
+                   Dim f = Open(Of PPaymentDetails)(My.Forms.BeltaVan.PaymentDetailsToolStripMenuItem)
+                   Dates(f, New Date(2026, 3, 4), New Date(2026, 3, 31))
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal("-20", One(v, "CreditPayment")("Pay_Amt").ToString)
+                   Assert.Equal({"04/03/2026", "31/03/2026"}, {Param(v, "FromDate"), Param(v, "ToDate")})
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PVendorWiseFindsVendorByNameOrMobileAndReports()
+        Ui.Run(Sub()
+                   Start()
+                   Purchases()
+                   Dim f = Open(Of PVendorWise)(My.Forms.BeltaVan.VendorWiseToolStripMenuItem)
+                   C(f, "TextBox2").Text = "9002"
+                   Key(C(f, "TextBox2"), Keys.D2)
+                   Assert.Equal({"Ven2", "V2"}, {C(f, "textBox3").Text, C(f, "TextBox1").Text})
+                   C(f, "textBox3").Text = "Ven1"
+                   Assert.Equal({"V1", "9001"}, {C(f, "TextBox1").Text, C(f, "TextBox2").Text})
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal("PurchaseInvoice,PurchaseReturn,CreditPayment,Vendor,Print", Names(v))
+                   Dim inv = Source(v, "PurchaseInvoice")
+                   Assert.Equal({"P1", "P4"}, inv.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Invoice_No"))).ToArray())
+                   Assert.Equal({"2", "40"}, {inv.Rows(0)("Qty").ToString, inv.Rows(0)("Ex_Dis_Amt").ToString})
+                   Assert.Equal(1, Source(v, "PurchaseReturn").Rows.Count)
+                   Assert.Equal(2, Source(v, "CreditPayment").Rows.Count)
+                   Assert.Equal("TIN1", One(v, "Vendor")("TIN"))
+                   C(f, "Button3").PerformClick()
+                   Assert.Equal("", C(f, "TextBox1").Text)
+                   Finish(f)
+               End Sub)
+    End Sub
+End Class
