@@ -42,6 +42,7 @@ Public Class SCounter
             cmd.CommandText = "select Distinct(Login_Name) from login"
             cmd.Connection = con
             dr = cmd.ExecuteReader
+            Me.ComboBox1.Items.Clear()
             While dr.Read
                 Me.ComboBox1.Items.Add(dr.Item(0).ToString)
             End While

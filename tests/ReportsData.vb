@@ -40,6 +40,42 @@ Public Module ReportsData
         LoginAs(user, user)
     End Sub
 
+    ''' <summary>Items A1 (3 in stock, C1), A2 (2 in stock, C2) and A3 (none in stock, C1).</summary>
+    Public Sub Items()
+        Row("item", "Barcode", "A1", "Item_Code", "I1", "Item_Name", "Shirt", "Company_Name", "C1", "Group_Name", "G1", "Stock", 3, "P_Rate", 10.5, "S_Rate", 20, "MRP", 25, "Reorder", 5, "Rack", "R1", "Custom3", "Slim", "PCode", "XY")
+        Row("item", "Barcode", "A2", "Item_Code", "I2", "Item_Name", "Belt", "Company_Name", "C2", "Group_Name", "G2", "Stock", 2, "P_Rate", 4.25, "S_Rate", 8, "MRP", 9, "Reorder", 1)
+        Row("item", "Barcode", "A3", "Item_Code", "I3", "Item_Name", "Socks", "Company_Name", "C1", "Group_Name", "G1", "Stock", 0, "P_Rate", 1, "S_Rate", 2, "MRP", 2, "Reorder", 0)
+    End Sub
+
+    ''' <summary>Customers Ann (CU1) and Bob (CU2); March bills B1 (Ann, paid, 2 lines, by admin), B2 (Bob, unpaid 13, by clerk),
+    ''' B3 cancelled, B4 in April (Bob, unpaid 20); return CN1 of B1 (balance 5); receipts R0 (card 10, admin), R1 (card 3, clerk), R2 (on CN1).</summary>
+    Public Sub Sales()
+        Items()
+        Row("customer", "Customer_ID", "CU1", "Customer_Name", "Ann", "Mobile", "8001", "TIN", "CT1")
+        Row("customer", "Customer_ID", "CU2", "Customer_Name", "Bob", "Mobile", "8002", "TIN", "CT2")
+        Dim lines = {({"B1", "2026-03-02", "CU1", "Ann", "A1", "Shirt", "C1", 2, 10.5, 40, 0, 48, 48, "admin", "Paid", 18}),
+                     ({"B1", "2026-03-02", "CU1", "Ann", "A2", "Belt", "C2", 1, 4.25, 8, 0, 48, 48, "admin", "Paid", 18}),
+                     ({"B2", "2026-03-06", "CU2", "Bob", "A1", "Shirt", "C1", 1, 10.5, 20, 2, 18, 5, "clerk", "Unpaid", 5}),
+                     ({"B3", "2026-03-07", "CU1", "Ann", "A2", "Belt", "C2", 1, 4.25, 8, 0, 8, 8, "admin", "Cancel", 0}),
+                     ({"B4", "2026-04-02", "CU2", "Bob", "A1", "Shirt", "C1", 1, 10.5, 20, 0, 20, 0, "clerk", "Unpaid", 5})}
+        For Each l In lines
+            Row("salesinvoice", "Bill_No", l(0), "Bill_Date", l(1), "Customer_ID", l(2), "Party_Name", l(3), "Barcode", l(4), "Item_Code", l(4), "Item_Name", l(5), "Company_Name", l(6),
+                "Qty", l(7), "P_Rate", l(8), "Item_Amt", l(9), "Dis_Amt", l(10), "Total_Amt", l(9) - l(10), "Gross_Bill", l(11), "Cash_Received", l(12), "Login_Name", l(13), "Status", l(14),
+                "CGST_Amt", 1, "SGST_Amt", 1, "Total_Tax", l(15))
+        Next
+        Row("salesreturn", "CN_No", "CN1", "Bill_No", "B1", "Return_Date", "2026-03-04", "Customer_ID", "CU1", "Party_Name", "Ann", "Barcode", "A1", "Item_Code", "A1", "Item_Name", "Shirt",
+            "Company_Name", "C1", "Qty_Ret", 1, "P_Rate", 10.5, "Item_Amt", 20, "Total_Amt", 20, "Gross_Refund", 20, "Refund_Amt", 15, "Bal_Amt", 5)
+        Row("creditreceipt", "Recpt_No", "R0", "Recpt_Date", "2026-03-02", "Bill_No", "B1", "Cust_ID", "CU1", "Recpt_Amt", 48, "Bank_Amt", 10, "Mode", "CASH + CARD", "Login_Name", "admin", "Status", "Paid")
+        Row("creditreceipt", "Recpt_No", "R1", "Recpt_Date", "2026-03-08", "Bill_No", "B2", "Cust_ID", "CU2", "Recpt_Amt", 3, "Bank_Amt", 3, "Mode", "CARD", "Login_Name", "clerk", "Status", "Paid")
+        Row("creditreceipt", "Recpt_No", "R2", "Recpt_Date", "2026-03-09", "Bill_No", "CN1", "Cust_ID", "CU1", "Recpt_Amt", 5, "Bank_Amt", 0, "Mode", "CASH", "Login_Name", "admin", "Status", "Paid")
+        Row("pointstrans", "Bill_No", "B1", "Bill_Date", "2026-03-02", "Cust_ID", "CU1", "Cust_Name", "Ann", "Rewardz_Pt", 4)
+    End Sub
+
+    ''' <summary>The values of one column of a table handed to the report stand-in.</summary>
+    Public Function Values(ByVal viewer As ReportViewer, ByVal name As String, ByVal col As String) As String()
+        Return Source(viewer, name).Rows.Cast(Of DataRow).Select(Function(r) r(col).ToString).ToArray()
+    End Function
+
     ''' <summary>Two vendors; March purchases P1 (2 lines, Ven1) and P2 (no bill, Ven2), P3 cancelled, P4 in April; return DN1 of P1; payments on P1.</summary>
     Public Sub Purchases()
         Row("vendor", "Vendor_ID", "V1", "Vendor_Name", "Ven1", "Mobile", "9001", "TIN", "TIN1")

@@ -1,10 +1,4 @@
 Public Class ReportsStockTests
-    Private Shared Sub Items()
-        Row("item", "Barcode", "A1", "Item_Code", "I1", "Item_Name", "Shirt", "Company_Name", "C1", "Group_Name", "G1", "Stock", 3, "P_Rate", 10.5, "S_Rate", 20, "MRP", 25, "Reorder", 5, "Rack", "R1", "Custom3", "Slim", "PCode", "XY")
-        Row("item", "Barcode", "A2", "Item_Code", "I2", "Item_Name", "Belt", "Company_Name", "C2", "Group_Name", "G2", "Stock", 2, "P_Rate", 4.25, "S_Rate", 8, "MRP", 9, "Reorder", 1)
-        Row("item", "Barcode", "A3", "Item_Code", "I3", "Item_Name", "Socks", "Company_Name", "C1", "Group_Name", "G1", "Stock", 0, "P_Rate", 1, "S_Rate", 2, "MRP", 2, "Reorder", 0)
-    End Sub
-
     <Fact>
     Public Sub AvailableStockAdminFiltersTotalsAndPrints()
         Ui.Run(Sub()

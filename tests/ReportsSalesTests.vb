@@ -1,0 +1,153 @@
+Public Class ReportsSalesTests
+    <Fact>
+    Public Sub SCounterReportsOneLoginsBillsReceiptsAndCard()
+        Ui.Run(Sub()
+                   Start()
+                   Sales()
+                   Dim f = Open(Of SCounter)(My.Forms.BeltaVan.CounterReportToolStripMenuItem)
+                   Dim login = CType(C(f, "ComboBox1"), ComboBox)
+                   Assert.True(login.Enabled)
+                   Assert.Equal("admin", login.Text)
+                   Dates(f, New Date(2026, 3, 1), New Date(2026, 3, 31))
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal("SalesInvoice,Print,CreditReceipt", Names(v))
+                   Assert.Equal({"B1"}, Values(v, "SalesInvoice", "Bill_No"))
+                   Assert.Equal({"R0", "R2"}, Values(v, "CreditReceipt", "Recpt_No"))
+                   Assert.Equal({"10", "admin"}, {Param(v, "Card"), Param(v, "LoginName")})
+                   login.Text = "clerk"
+                   C(f, "Button1").PerformClick()
+                   Assert.Equal({"B2"}, Values(v, "SalesInvoice", "Bill_No"))
+                   Assert.Equal("3", Param(v, "Card"))
+                   C(f, "Button3").PerformClick()
+                   Assert.Equal({"admin", "clerk"}, login.Items.Cast(Of Object).Select(Function(o) o.ToString).ToArray())
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SCounterLocksTheLoginListForOtherUsers()
+        Ui.Run(Sub()
+                   Start("clerk")
+                   Dim f = Open(Of SCounter)(My.Forms.BeltaVan.CounterReportToolStripMenuItem)
+                   Assert.False(C(f, "ComboBox1").Enabled)
+                   Assert.Equal("clerk", C(f, "ComboBox1").Text)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SInvoiceDetailsReportsBillReturnsAndReceiptsOfItsCreditNotes()
+        Ui.Run(Sub()
+                   Start()
+                   Sales()
+                   Dim f = Open(Of SInvoiceDetails)(My.Forms.BeltaVan.InvoiceDetailsToolStripMenuItem1)
+                   C(f, "TextBox1").Text = "B1"
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal("Print,SalesInvoice,SalesReturn,Receipt", Names(v))
+                   Assert.Equal(2, Source(v, "SalesInvoice").Rows.Count)
+                   Assert.Equal({"CN1"}, Values(v, "SalesReturn", "CN_No"))
+                   Assert.Equal({"R0", "R2"}, Values(v, "Receipt", "Recpt_No"))
+                   C(f, "Button3").PerformClick()
+                   Assert.Equal("", C(f, "TextBox1").Text)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SPendingInvoicesListsUnpaidBillsTillDate()
+        Ui.Run(Sub()
+                   Start()
+                   Sales()
+                   Dim f = Open(Of SPendingInvoices)(My.Forms.BeltaVan.PendingInvoicesToolStripMenuItem1)
+                   C(f, "dateTimePicker1").Value = New Date(2026, 3, 31)
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal({"B2"}, Values(v, "SalesInvoice", "Bill_No"))
+                   Assert.Equal(New Date(2026, 3, 31), CDate(Param(v, "TillDate")))
+                   C(f, "dateTimePicker1").Value = New Date(2026, 4, 30)
+                   C(f, "Button1").PerformClick()
+                   Assert.Equal({"B2", "B4"}, Values(v, "SalesInvoice", "Bill_No"))
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SDuesReportsCustomerDuesAndRefundBalances()
+        Ui.Run(Sub()
+                   Start()
+                   Sales()
+                   Dim f = Open(Of SDues)(My.Forms.BeltaVan.CustomerDueReportToolStripMenuItem)
+                   C(f, "dateTimePicker1").Value = New Date(2026, 3, 31)
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal("Customer,Print,Refund", Names(v))
+                   Assert.Equal({"CU2"}, Values(v, "Customer", "Customer_ID"))
+                   Assert.Equal({"13"}, Values(v, "Customer", "Gross_Bill"))
+                   Assert.Equal({"CU1"}, Values(v, "Refund", "Customer_ID"))
+                   Assert.Equal({"5"}, Values(v, "Refund", "Gross_Refund"))
+                   Assert.Equal(New Date(2026, 3, 31), CDate(Param(v, "TillDate")))
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SCustomerDuesReportsEachCustomersDuesAndReturnBalance()
+        Ui.Run(Sub()
+                   Start()
+                   Sales()
+                   Dim f = Open(Of SCustomerDues)(My.Forms.BeltaVan.CustomerDetailsToolStripMenuItem)
+                   C(f, "dateTimePicker1").Value = New Date(2026, 4, 30)
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal({"CU1", "CU2"}, Values(v, "Customer", "Customer_ID"))
+                   Assert.Equal({"0", "33"}, Values(v, "Customer", "TIN"))
+                   Assert.Equal({"5", ""}, Values(v, "Customer", "Stax"))
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SCustomerWiseFindsCustomerByNameOrMobileAndReports()
+        Ui.Run(Sub()
+                   Start()
+                   Sales()
+                   Dim f = Open(Of SCustomerWise)(My.Forms.BeltaVan.CombinedReportToolStripMenuItem1)
+                   C(f, "TextBox2").Text = "8002"
+                   Key(C(f, "TextBox2"), Keys.D2)
+                   Assert.Equal({"Bob", "CU2"}, {C(f, "textBox3").Text, C(f, "TextBox1").Text})
+                   C(f, "textBox3").Text = "Ann"
+                   Assert.Equal({"CU1", "8001"}, {C(f, "TextBox1").Text, C(f, "TextBox2").Text})
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal("SalesInvoice,SalesReturn,CreditReceipt,Customer,Print,Points", Names(v))
+                   Assert.Equal({"B1"}, Values(v, "SalesInvoice", "Bill_No"))
+                   Assert.Equal({"2"}, Values(v, "SalesInvoice", "Qty"))
+                   Assert.Equal({"CN1"}, Values(v, "SalesReturn", "CN_No"))
+                   Assert.Equal({"R0", "R2"}, Values(v, "CreditReceipt", "Recpt_No"))
+                   Assert.Equal({"Ann"}, Values(v, "Customer", "Customer_Name"))
+                   Assert.Equal({"4"}, Values(v, "Points", "Rewardz_Pt"))
+                   C(f, "Button3").PerformClick()
+                   Assert.Equal("", C(f, "TextBox1").Text)
+                   Finish(f)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SCompanyWiseListsCompaniesSoldTillDate()
+        Ui.Run(Sub()
+                   Start()
+                   Sales()
+                   Dim f = Open(Of SCompanyWise)(My.Forms.BeltaVan.SCompanyWiseToolStripMenuItem)
+                   C(f, "dateTimePicker1").Value = New Date(2026, 3, 31)
+                   C(f, "Button1").PerformClick()
+                   Dim v = f.ReportViewer1
+                   Assert.Equal({"C1", "C2"}, Values(v, "SalesInvoice", "PartyName"))
+                   C(f, "dateTimePicker1").Value = New Date(2026, 3, 1)
+                   C(f, "Button1").PerformClick()
+                   Assert.Empty(Values(v, "SalesInvoice", "PartyName"))
+                   Finish(f)
+               End Sub)
+    End Sub
+End Class
