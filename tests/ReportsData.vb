@@ -36,8 +36,13 @@ Public Module ReportsData
               "creditpayment", "creditreceipt", "customer", "vendor", "pointstrans", "damage", "expense", "entry")
         Row("login", "Login_ID", "L1", "Login_Name", "admin", "Login_Type", "Admin", "Password", "admin", "Login_Status", "Active", "Account_Status", "Active", "Exp_Date", "2030-12-31")
         Row("login", "Login_ID", "L2", "Login_Name", "clerk", "Login_Type", "User", "Password", "clerk", "Login_Status", "Active", "Account_Status", "Active", "Exp_Date", "2030-12-31")
-        Row("printsetting", "ID", 1, "Print_Format", "A4", "Header_Line_1", "Shop")
+        Dim logo As New IO.MemoryStream
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(logo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Row("printsetting", "ID", 1, "Print_Format", "A4", "Header_Line_1", "Shop", "Header_Line_2", "Main Road", "Footer_Line", "Thanks", "Logo", logo.ToArray())
         LoginAs(user, user)
+        Messages.Clear()
     End Sub
 
     ''' <summary>Items A1 (3 in stock, C1), A2 (2 in stock, C2) and A3 (none in stock, C1).</summary>
@@ -59,7 +64,7 @@ Public Module ReportsData
                      ({"B3", "2026-03-07", "CU1", "Ann", "A2", "Belt", "C2", 1, 4.25, 8, 0, 8, 8, "admin", "Cancel", 0}),
                      ({"B4", "2026-04-02", "CU2", "Bob", "A1", "Shirt", "C1", 1, 10.5, 20, 0, 20, 0, "clerk", "Unpaid", 5})}
         For Each l In lines
-            Row("salesinvoice", "Bill_No", l(0), "Bill_Date", l(1), "Customer_ID", l(2), "Party_Name", l(3), "Barcode", l(4), "Item_Code", l(4), "Item_Name", l(5), "Company_Name", l(6),
+            Row("salesinvoice", "Bill_No", l(0), "Bill_Date", l(1), "Customer_ID", l(2), "Party_Name", l(3), "Barcode", l(4), "Item_Code", "I" & l(4).Substring(1), "Item_Name", l(5), "Company_Name", l(6),
                 "Qty", l(7), "P_Rate", l(8), "Item_Amt", l(9), "Dis_Amt", l(10), "Total_Amt", l(9) - l(10), "Gross_Bill", l(11), "Cash_Received", l(12), "Login_Name", l(13), "Status", l(14),
                 "CGST_Amt", 1, "SGST_Amt", 1, "Total_Tax", l(15))
         Next
@@ -101,6 +106,20 @@ Public Module ReportsData
         C(f, "dateTimePicker1").Value = from
         C(f, "DateTimePicker2").Value = till
     End Sub
+
+    ''' <summary>Runs the document's PrintPage on a bitmap page by page (no printer is installed here) and returns the number of pages.</summary>
+    Public Function Pages(ByVal doc As Drawing.Printing.PrintDocument) As Integer
+        Dim n = 0
+        Using bmp As New Drawing.Bitmap(850, 1100), g = Drawing.Graphics.FromImage(bmp)
+            Dim args As Drawing.Printing.PrintPageEventArgs
+            Do
+                args = New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 50, 750, 1000), New Drawing.Rectangle(0, 0, 850, 1100), Nothing)
+                GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(doc, {args})
+                n += 1
+            Loop While args.HasMorePages
+        End Using
+        Return n
+    End Function
 
     ''' <summary>The single row of the table handed to the report stand-in under that name.</summary>
     Public Function One(ByVal viewer As ReportViewer, ByVal name As String) As DataRow
