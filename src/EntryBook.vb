@@ -674,8 +674,8 @@ Public Class EntryBook
             Return dt
         Else
             If ComboBox1.Text = "SELECTED BOOK" Then
-                Da = New MySqlDataAdapter("select * from entry Where Voucher_Type=@type AND Voucher_Date >= @fd AND Voucher_Date <= @td", con)
-                Da.SelectCommand.Parameters.AddWithValue("@type", Trim(ComboBox1.Text))
+                Da = New MySqlDataAdapter("select * from entry Where FIND_IN_SET(Voucher_Type, @type) AND Voucher_Date >= @fd AND Voucher_Date <= @td", con)
+                Da.SelectCommand.Parameters.AddWithValue("@type", String.Join(",", GroupBox1.Controls.OfType(Of CheckBox)().Where(Function(c) c.Checked).Select(Function(c) c.Text.ToUpper())))
                 Da.SelectCommand.Parameters.AddWithValue("@fd", fd)
                 Da.SelectCommand.Parameters.AddWithValue("@td", td)
                 Da.Fill(dt)
@@ -732,7 +732,7 @@ Public Class EntryBook
         Else
             Me.ReportViewer1.LocalReport.ReportPath = "C:\Program Files\Galravan\BeltaVan\EntryBook.rdlc"
         End If
-        ' The data sources are added on every click, on top of whatever is already in DataSources.
+        Me.ReportViewer1.LocalReport.DataSources.Clear()
         Me.ReportViewer1.LocalReport.DataSources.Add(datasource)
         Me.ReportViewer1.LocalReport.DataSources.Add(datasource2)
         Me.ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {pm1, pm2, pm3})

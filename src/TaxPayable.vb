@@ -109,8 +109,8 @@ Public Class TaxPayable
         Return dt
     End Function
     Public Sub Clear()
-        dateTimePicker1.Text = CStr(Date.Now)
-        DateTimePicker2.Text = CStr(Date.Now)
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         ReportViewer1.Visible = False
         Panel1.Hide()
     End Sub
