@@ -133,9 +133,10 @@ Public Module ReportsData
         Return My.Forms.BeltaVan.MdiChildren.OfType(Of T)().Single()
     End Function
 
-    ''' <summary>Closes the screen and the main window.</summary>
+    ''' <summary>Closes the screen with its Close button, then the main window.</summary>
     Public Sub Finish(ByVal form As Form)
-        form.Close()
+        AllControls(form).OfType(Of Button)().Single(Function(b) b.Text.Replace("&", "") = "Close").PerformClick()
+        Assert.True(form.IsDisposed)
         My.Forms.BeltaVan.Close()
         DoEvents()
     End Sub
