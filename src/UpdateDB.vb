@@ -35,9 +35,8 @@ Public Class UpdateDB
             cmd_item.CommandText = "select * FROM item"
             cmd_item.Connection = connect
             dr_item = cmd_item.ExecuteReader
-            ' Column names are read only when the table has at least one row. On an empty table
-            ' chk_item stays True and the ALTER below runs even if the column already exists.
-            If dr_item.Read = True Then
+            ' The reader gives the column names even when the table has no rows.
+            If dr_item.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_item.FieldCount - 1
@@ -67,9 +66,9 @@ Public Class UpdateDB
             cmd_setting.CommandText = "select * FROM setting"
             cmd_setting.Connection = connect
             dr_setting = cmd_setting.ExecuteReader
-            ' The same empty-table rule applies here. If setting has no rows, the Version ALTER
-            ' runs regardless, and the UPDATE below changes no rows.
-            If dr_setting.Read = True Then
+            ' The same column check applies here. If setting has no rows, the UPDATE below changes
+            ' no rows.
+            If dr_setting.FieldCount > 0 Then
 
                 Dim str1 As String
                 For j As Integer = 0 To dr_setting.FieldCount - 1
@@ -135,7 +134,7 @@ Public Class UpdateDB
             cmd_salesreturn.CommandText = "select * FROM salesreturn"
             cmd_salesreturn.Connection = connect
             dr_salesreturn = cmd_salesreturn.ExecuteReader
-            If dr_salesreturn.Read = True Then
+            If dr_salesreturn.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_salesreturn.FieldCount - 1
@@ -268,7 +267,7 @@ Public Class UpdateDB
             cmd_printsetting.CommandText = "select * FROM printsetting"
             cmd_printsetting.Connection = connect
             dr_printsetting = cmd_printsetting.ExecuteReader
-            If dr_printsetting.Read = True Then
+            If dr_printsetting.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_printsetting.FieldCount - 1
@@ -291,7 +290,7 @@ Public Class UpdateDB
             cmd_salesinvoice.CommandText = "select * FROM salesinvoice"
             cmd_salesinvoice.Connection = connect
             dr_salesinvoice = cmd_salesinvoice.ExecuteReader
-            If dr_salesinvoice.Read = True Then
+            If dr_salesinvoice.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_salesinvoice.FieldCount - 1
@@ -391,7 +390,7 @@ Public Class UpdateDB
             cmd_salesinvoice.CommandText = "select * FROM salesinvoice"
             cmd_salesinvoice.Connection = connect
             dr_salesinvoice = cmd_salesinvoice.ExecuteReader
-            If dr_salesinvoice.Read = True Then
+            If dr_salesinvoice.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_salesinvoice.FieldCount - 1
@@ -414,7 +413,7 @@ Public Class UpdateDB
             cmd_salesreturn.CommandText = "select * FROM salesreturn"
             cmd_salesreturn.Connection = connect
             dr_salesreturn = cmd_salesreturn.ExecuteReader
-            If dr_salesreturn.Read = True Then
+            If dr_salesreturn.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_salesreturn.FieldCount - 1
@@ -436,7 +435,7 @@ Public Class UpdateDB
             cmd_setting.CommandText = "select * FROM setting"
             cmd_setting.Connection = connect
             dr_setting = cmd_setting.ExecuteReader
-            If dr_setting.Read = True Then
+            If dr_setting.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_setting.FieldCount - 1
@@ -489,7 +488,7 @@ Public Class UpdateDB
             cmd_setting.CommandText = "select * FROM setting"
             cmd_setting.Connection = connect
             dr_setting = cmd_setting.ExecuteReader
-            If dr_setting.Read = True Then
+            If dr_setting.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_setting.FieldCount - 1
@@ -510,7 +509,7 @@ Public Class UpdateDB
             cmd_itemgroup.CommandText = "select * FROM itemgroup"
             cmd_itemgroup.Connection = connect
             dr_itemgroup = cmd_itemgroup.ExecuteReader
-            If dr_itemgroup.Read = True Then
+            If dr_itemgroup.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_itemgroup.FieldCount - 1
@@ -532,7 +531,7 @@ Public Class UpdateDB
             cmd_item.CommandText = "select * FROM item"
             cmd_item.Connection = connect
             dr_item = cmd_item.ExecuteReader
-            If dr_item.Read = True Then
+            If dr_item.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_item.FieldCount - 1
@@ -588,7 +587,7 @@ Public Class UpdateDB
             cmd_purchaseinvoice.CommandText = "select * FROM purchaseinvoice"
             cmd_purchaseinvoice.Connection = connect
             dr_purchaseinvoice = cmd_purchaseinvoice.ExecuteReader
-            If dr_purchaseinvoice.Read = True Then
+            If dr_purchaseinvoice.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_purchaseinvoice.FieldCount - 1
@@ -611,7 +610,7 @@ Public Class UpdateDB
             cmd_purchasereturn.CommandText = "select * FROM purchasereturn"
             cmd_purchasereturn.Connection = connect
             dr_purchasereturn = cmd_purchasereturn.ExecuteReader
-            If dr_purchasereturn.Read = True Then
+            If dr_purchasereturn.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_purchasereturn.FieldCount - 1
@@ -632,7 +631,7 @@ Public Class UpdateDB
             cmd_salesinvoice.CommandText = "select * FROM salesinvoice"
             cmd_salesinvoice.Connection = connect
             dr_salesinvoice = cmd_salesinvoice.ExecuteReader
-            If dr_salesinvoice.Read = True Then
+            If dr_salesinvoice.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_salesinvoice.FieldCount - 1
@@ -655,7 +654,7 @@ Public Class UpdateDB
             cmd_salesreturn.CommandText = "select * FROM salesreturn"
             cmd_salesreturn.Connection = connect
             dr_salesreturn = cmd_salesreturn.ExecuteReader
-            If dr_salesreturn.Read = True Then
+            If dr_salesreturn.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_salesreturn.FieldCount - 1
@@ -698,7 +697,7 @@ Public Class UpdateDB
             cmd_setting.CommandText = "select * FROM setting"
             cmd_setting.Connection = connect
             dr_setting = cmd_setting.ExecuteReader
-            If dr_setting.Read = True Then
+            If dr_setting.FieldCount > 0 Then
 
                 Dim str As String
                 For i As Integer = 0 To dr_setting.FieldCount - 1
