@@ -29,6 +29,8 @@ Public Class AccountGroup
     Sub AGData()
         con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
         ' Empties the bound table before refilling, so earlier rows don't stay in the grid.
+        ' Mono's grid mislays rows refilled into the table it shows, so it is unbound first.
+        DataGridView1.DataSource = Nothing
         Dtab.Clear()
         ds = New DataSet
         Da = New MySqlDataAdapter("select Group_ID, Group_Name, Under_Group, Remarks from accountgroup", con)
@@ -88,6 +90,8 @@ Public Class AccountGroup
         ' group with a name.
         SearchText = "%" & TextBox3.Text & "%"
         Query = "select Group_ID, Group_Name, Under_Group, Remarks from accountgroup where Group_Name like @SearchText"
+        ' Mono's grid mislays rows refilled into the table it shows, so it is unbound first.
+        DataGridView1.DataSource = Nothing
         Dtab.Clear()
         ds = New DataSet
         ' Fill opens the closed shared connection itself and closes it again.

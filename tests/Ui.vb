@@ -70,6 +70,25 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Raises a control's event as the user would, through its protected On... method,
+    ''' e.g. Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(0, 1)).</summary>
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+        Dim m = target.GetType().GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).
+            First(Function(x) x.Name = method AndAlso x.GetParameters().Length = 1 AndAlso x.GetParameters()(0).ParameterType.IsInstanceOfType(args))
+        m.Invoke(target, New Object() {args})
+    End Sub
+
+    ''' <summary>Clicks a grid cell: makes it current, then raises CellClick.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        grid.CurrentCell = grid.Item(column, row)
+        Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(column, row))
+    End Sub
+
+    ''' <summary>A control of the form by its Name, for controls the form keeps Private.</summary>
+    Public Function Find(Of T As Control)(ByVal form As Control, ByVal name As String) As T
+        Return CType(form.Controls.Find(name, True).Single(), T)
+    End Function
+
     Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         Dim list As New List(Of Control)
         For Each c As Control In parent.Controls
