@@ -141,6 +141,10 @@ Partial Public Class BeltaVan
         ShowChild(PVendorWise)
     End Sub
 
+    Private Sub ReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReturnToolStripMenuItem.Click
+        ShowChild(SalesReturn)
+    End Sub
+
     Private Sub CounterReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CounterReportToolStripMenuItem.Click
         ShowChild(SCounter)
     End Sub

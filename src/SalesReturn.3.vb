@@ -5,7 +5,7 @@ Partial Public Class SalesReturn
     Friend WithEvents TextBox24 As TextBox
     Friend WithEvents Panel1 As Panel
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Panel2.Show()
         Panel1.Hide()
         Panel3.Hide()

@@ -9,12 +9,12 @@ Imports System.Configuration
 Partial Public Class SalesReturn
     Inherits System.Windows.Forms.Form
 
-    Dim con As MySqlConnection
+    Dim con As New MySqlConnection
     ''' <summary>
     ''' The same command objects serve every grid row, so each use clears its parameters first.
     ''' Without that, AddWithValue would add a second parameter with the same name.
     ''' </summary>
-    Dim cmd, cmd1, cmd2, cmd3 As MySqlCommand
+    Dim cmd As New MySqlCommand, cmd1 As New MySqlCommand, cmd2 As New MySqlCommand, cmd3 As New MySqlCommand
     Dim dr As MySqlDataReader
     Dim gbvar1 As Integer
 
