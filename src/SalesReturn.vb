@@ -467,7 +467,7 @@ Partial Public Class SalesReturn
                                         ' fields with the encoded number and message. The stored
                                         ' values must therefore carry every separator the address
                                         ' needs, and only the number and message are encoded here.
-                                        Dim myurl As String = senderid & pass & HttpUtility.UrlEncode(textBox4.Text) & apiid & HttpUtility.UrlEncode(fnstr)
+                                        Dim myurl As String = senderid & pass & WebUtility.UrlEncode(textBox4.Text) & apiid & WebUtility.UrlEncode(fnstr)
                                         webReq = System.Net.WebRequest.Create(myurl)
                                         webResp = webReq.GetResponse()
                                     Catch ex As Exception

@@ -41,12 +41,20 @@ Public Class SalesReturnTests
         Raise(box, "OnKeyUp", New KeyEventArgs(Keys.D0))
     End Sub
 
-    Private Shared Function Open() As SalesReturn
-        LoginAs("admin", "admin")
-        My.Forms.BeltaVan.ReturnToolStripMenuItem.PerformClick()
-        Ui.DoEvents()
-        Return My.Forms.SalesReturn
-    End Function
+    ''' <summary>Opens the screen from the main window's menu, runs the body, then closes both windows.</summary>
+    Private Shared Sub OnScreen(body As Action(Of SalesReturn))
+        Ui.Run(Sub()
+                   LoginAs("admin", "admin")
+                   My.Forms.BeltaVan.ReturnToolStripMenuItem.PerformClick()
+                   Ui.DoEvents()
+                   Try
+                       body(My.Forms.SalesReturn)
+                   Finally
+                       My.Forms.SalesReturn.Close()
+                       My.Forms.BeltaVan.Close()
+                   End Try
+               End Sub)
+    End Sub
 
     ''' <summary>Loads bill no and returns qty of its line B1 (pack 1, rate 100, 10% off, 12% GST).</summary>
     Private Shared Sub PickLine(f As SalesReturn, no As String, qty As Integer)
@@ -58,8 +66,7 @@ Public Class SalesReturnTests
 
     <Fact>
     Public Sub PicksBillAndLineAndComputesRefund()
-        Ui.Run(Sub()
-                   Dim f = Open()
+        OnScreen(Sub(f)
                    Assert.Equal("CN00005", C(Of TextBox)(f, "textBox1").Text)
                    Raise(C(Of TextBox)(f, "TextBox2"), "OnKeyDown", New KeyEventArgs(Keys.ControlKey))
                    Dim bills = C(Of DataGridView)(f, "DataGridView2")
@@ -104,7 +111,141 @@ Public Class SalesReturnTests
                    Assert.Equal("302", C(Of TextBox)(f, "textBox19").Text)
                    C(Of TextBox)(f, "TextBox27").Text = "200"
                    Assert.Equal("102", C(Of TextBox)(f, "TextBox28").Text)
-                   f.Close()
                End Sub)
+    End Sub
+    <Fact>
+    Public Sub SavesCashReturnInOneTransaction()
+        OnScreen(Sub(f)
+                   PickLine(f, "S001", 3)
+                   C(Of DateTimePicker)(f, "dateTimePicker1").Value = New Date(2026, 12, 10)
+                   C(Of TextBox)(f, "TextBox27").Text = "302"
+                   C(Of Button)(f, "Button8").PerformClick()
+                   Assert.Contains("Bill Returned.. (S001) CN No (CN00005)", Messages)
+                   Assert.Equal(13.0, CDbl(Scalar("select Stock from item where Item_Code='I1'")))
+                   Assert.Equal("2026-12-10 3 180.00 302 302 0 Acme", Scalar("select concat(Return_Date, ' ', Qty_Ret, ' ', P_Rate, ' ', Gross_Refund, ' ', Refund_Amt, ' ', Bal_Amt, ' ', Company_Name) from salesreturn where CN_No='CN00005'"))
+                   Assert.Equal("R000001 -302 -302 0 CASH", Scalar("select concat(Recpt_No, ' ', Gross_Amt, ' ', Recpt_Amt, ' ', Bal_Amt, ' ', Mode) from creditreceipt where Bill_No='CN00005'"))
+                   Assert.Equal("E1 Anu -3 -302 -302", Scalar("select concat(Emp_ID, ' ', Emp_Name, ' ', Tot_Item, ' ', Tot_Amt, ' ', Recvd_Amt) from salescomm where Type='Return'"))
+                   ' 302 holds 3 whole hundreds; at 2 points each 6 points come off the 20.
+                   Assert.Equal("20 -6 14", Scalar("select concat(Open_Pt, ' ', Rewardz_Pt, ' ', Close_Pt) from pointstrans where Bill_No='S001'"))
+                   Assert.Equal(14, CInt(Scalar("select RW_Points from customer where Customer_ID='C1'")))
+                   Assert.Equal(5, CInt(Scalar("select CreditNote from generateid where ID=1")))
+                   Assert.Equal("CN00006", C(Of TextBox)(f, "textBox1").Text)
+                   Assert.Equal(1, C(Of DataGridView)(f, "dataGridView1").RowCount)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CreditReturnNeedsCustomerAndLeavesBalance()
+        OnScreen(Sub(f)
+                   PickLine(f, "S002", 2)
+                   Assert.Equal("CREDIT", C(Of ComboBox)(f, "comboBox1").Text)
+                   C(Of Button)(f, "Button8").PerformClick()
+                   Assert.Equal(Drawing.Color.Red, C(Of TextBox)(f, "TextBox30").BackColor)
+                   Assert.Equal(0L, CLng(Scalar("select count(*) from salesreturn")))
+                   C(Of TextBox)(f, "TextBox30").Text = "C1"
+                   C(Of Button)(f, "Button8").PerformClick()
+                   ' 2 x 100 less 10% plus 12% tax = 201.6, kept as 202 owed to the customer.
+                   Assert.Equal("202 0 202 C1", Scalar("select concat(Gross_Refund, ' ', Refund_Amt, ' ', Bal_Amt, ' ', Customer_ID) from salesreturn where CN_No='CN00005'"))
+                   Assert.Equal(0L, CLng(Scalar("select count(*) from creditreceipt")))
+                   Assert.Equal(12.0, CDbl(Scalar("select Stock from item where Item_Code='I1'")))
+               End Sub)
+    End Sub
+
+    Private Shared Sub SavedNote(cn As String, login As String)
+        Exec("insert into salesreturn (CN_No, Bill_No, Party_Name, Return_Date, Sales_Type, Tax_Type, Barcode, Item_Code, Item_Name, MRP, Qty_Ret, S_Rate, Item_Amt, Ded_Amt, Tax_Amt, Total_Amt, Total_Value, Total_Ded, Total_Tax, Total_Refund, Ex_Ded_Per, Ex_Ded_Amt, Gross_Refund, Remark, Login_Name, Customer_ID, Refund_Amt, Bal_Amt, P_Rate, Return_Time, HSNCode, CGST_Per, CGST_Amt, SGST_Per, SGST_Amt, IGST_Per, IGST_Amt) " &
+             "values (@p0, 'S001', 'Ravi', '2026-12-05', 'CARD', 'LOCAL', 'B1', 'I1', 'Soap', 110, 2, 100, 200, 20, 21.6, 201.6, 200, 20, 21.6, 201.6, 0, 0, 202, 'torn', @p1, 'C1', 150, 52, 120, '11:00:00', '3401', 6, 10.8, 6, 10.8, 0, 0)", cn, login)
+        Exec("insert into creditreceipt (Recpt_No, Recpt_Date, Bill_No, Cust_ID, Customer_Name, Gross_Amt, Recpt_Amt, Bal_Amt, Mode, Mode_No, Mode_Date, Bank_Name, Remarks, Status, Login_Name, Cash_Amt, Bank_Amt) values ('R000001', '2026-12-05', @p0, 'C1', 'Ravi', -202, -150, -52, 'CARD', '4321', '2026-12-05', 'City Bank', '', 'Paid', @p1, -150, 0)", cn, login)
+    End Sub
+
+    <Fact>
+    Public Sub FindsAndReloadsCreditNote()
+        Ui.Run(Sub() SavedNote("CN00003", "clerk"))
+        OnScreen(Sub(f)
+                   C(Of Button)(f, "Button15").PerformClick()
+                   Assert.True(C(Of Panel)(f, "Panel3").Visible)
+                   Type(C(Of TextBox)(f, "TextBox26"), "S00")
+                   Dim list = C(Of DataGridView)(f, "DataGridView5")
+                   Assert.Equal(1, list.RowCount)
+                   list.CurrentCell = list.Item(0, 0)
+                   Raise(list, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                   Assert.False(C(Of Panel)(f, "Panel3").Visible)
+                   Assert.Equal("CN00003", C(Of TextBox)(f, "textBox1").Text)
+                   Assert.Equal("S001", C(Of TextBox)(f, "TextBox2").Text)
+                   Assert.Equal(New Date(2026, 12, 5), C(Of DateTimePicker)(f, "dateTimePicker1").Value.Date)
+                   Dim grid = C(Of DataGridView)(f, "dataGridView1")
+                   Assert.Equal("Soap", grid.Item(3, 0).Value)
+                   Assert.Equal("2", grid.Item(5, 0).Value)
+                   Assert.Equal("202", C(Of TextBox)(f, "textBox19").Text)
+                   Assert.Equal("52", C(Of TextBox)(f, "TextBox28").Text)
+                   Assert.Equal("Total Items : 1", C(Of Label)(f, "Label47").Text)
+                   Assert.Equal("9000000001", C(Of TextBox)(f, "TextBox32").Text)
+                   Assert.Equal("4321", C(Of TextBox)(f, "TextBox33").Text)
+                   Assert.Equal("City Bank", C(Of ComboBox)(f, "ComboBox3").Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrintsCreditNote()
+        Ui.Run(Sub() SavedNote("CN00003", "admin"))
+        OnScreen(Sub(f)
+                   Dim print = C(Of CheckBox)(f, "CheckBox1")
+                   Raise(print, "OnClick", EventArgs.Empty)
+                   Assert.True(print.Checked)
+                   Assert.True(CBool(Scalar("select psr from setting where ID=1")))
+                   C(Of Button)(f, "Button15").PerformClick()
+                   Type(C(Of TextBox)(f, "TextBox29"), "0003")
+                   Dim list = C(Of DataGridView)(f, "DataGridView5")
+                   list.CurrentCell = list.Item(0, 0)
+                   Raise(list, "OnKeyDown", New KeyEventArgs(Keys.S Or Keys.Control))
+                   C(Of Button)(f, "Button12").PerformClick()
+                   Dim report = Application.OpenForms.Cast(Of Form).First(Function(w) w.Text = "Credit Note CN00003")
+                   Dim viewer = report.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer).First()
+                   Dim rows = DirectCast(viewer.LocalReport.DataSources.First(Function(d) d.Name = "SalesReturn").Value, DataTable)
+                   Assert.Equal(1, rows.Rows.Count)
+                   Assert.Equal("Soap", rows.Rows(0)("Item_Name"))
+                   Assert.Equal(1, DirectCast(viewer.LocalReport.DataSources.First(Function(d) d.Name = "Print").Value, DataTable).Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SendsSmsOnlyWhenAsked()
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = DirectCast(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Dim got As New List(Of String)
+        Dim listener As New HttpListener
+        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Start()
+        Dim worker As New Thread(Sub()
+                                     Try
+                                         Do
+                                             Dim ctx = listener.GetContext()
+                                             SyncLock got
+                                                 got.Add(Uri.UnescapeDataString(ctx.Request.RawUrl.Replace("+", " ")))
+                                             End SyncLock
+                                             ctx.Response.Close()
+                                         Loop
+                                     Catch
+                                     End Try
+                                 End Sub) With {.IsBackground = True}
+        worker.Start()
+        Try
+            Ui.Run(Sub() Exec("insert into smsconfig (ID, Def, Host, Mobile, Message) values (1, 1, @p0, 'shop&to=', '&text=')", "http://127.0.0.1:" & port & "/sms?user="))
+            OnScreen(Sub(f)
+                       PickLine(f, "S001", 1)
+                       C(Of Button)(f, "Button8").PerformClick()
+                       Assert.Empty(got)
+                       PickLine(f, "S001", 1)
+                       C(Of CheckBox)(f, "CheckBox2").Checked = True
+                       C(Of Button)(f, "Button8").PerformClick()
+                   End Sub)
+            SyncLock got
+                Assert.Equal(1, got.Count)
+                Assert.StartsWith("/sms?user=shop&to=9000000001&text=Hi Ravi, You Returned Soap Worth Rs. 101 from us. Available Points 16 ", got(0))
+            End SyncLock
+        Finally
+            listener.Stop()
+        End Try
     End Sub
 End Class
