@@ -2762,7 +2762,11 @@ Partial Public Class beltavanDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Chapter() As String
             Get
-                Return CType(Me(Me.tablehsn.ChapterColumn),String)
+                Try 
+                    Return CType(Me(Me.tablehsn.ChapterColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Chapter' in table 'hsn' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tablehsn.ChapterColumn) = value
@@ -2794,6 +2798,18 @@ Partial Public Class beltavanDataSet
                 Me(Me.tablehsn.DescriptionColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChapterNull() As Boolean
+            Return Me.IsNull(Me.tablehsn.ChapterColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChapterNull()
+            Me(Me.tablehsn.ChapterColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

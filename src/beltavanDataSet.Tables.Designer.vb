@@ -857,7 +857,6 @@ Partial Public Class beltavanDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
-            Me.columnChapter.AllowDBNull = false
             Me.columnChapter.MaxLength = 100
             Me.columnHSNCode.AllowDBNull = false
             Me.columnHSNCode.MaxLength = 20
@@ -1424,12 +1423,12 @@ Partial Public Class beltavanDataSet
             Me.columnItem_Code.MaxLength = 100
             Me.columnItem_Name.AllowDBNull = false
             Me.columnItem_Name.MaxLength = 300
-            Me.columnCompany_Name.MaxLength = 100
+            Me.columnCompany_Name.MaxLength = 200
             Me.columnUnit.MaxLength = 100
             Me.columnStock.AllowDBNull = false
             Me.columnRack.MaxLength = 100
             Me.columnGroup_Name.AllowDBNull = false
-            Me.columnGroup_Name.MaxLength = 100
+            Me.columnGroup_Name.MaxLength = 200
             Me.columnP_Rate.AllowDBNull = false
             Me.columnS_Rate.AllowDBNull = false
             Me.columnMRP.AllowDBNull = false
