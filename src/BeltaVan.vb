@@ -125,6 +125,10 @@ Partial Public Class BeltaVan
         ShowChild(EntryBook)
     End Sub
 
+    Private Sub PurchaseInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseInvoiceToolStripMenuItem.Click
+        ShowChild(PurchaseInvoice)
+    End Sub
+
     Private Sub InvoiceReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceReportToolStripMenuItem.Click
         ShowChild(PDateWise)
     End Sub

@@ -171,13 +171,16 @@ Partial Public Class PurchaseInvoice
                 Try
                     con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                     con.Open()
-                    cmd.CommandText = "select Tax_Per from item Where Item_Code=@Item_Code"
+                    cmd.CommandText = "select Tax_Per, PCode, SCode from item Where Item_Code=@Item_Code"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@Item_Code", Trim(CStr(dataGridView1.Item(2, i).Value)))
                     cmd.Connection = con
                     dr = cmd.ExecuteReader
                     While dr.Read
                         dataGridView1.Item(14, i).Value = dr(0).ToString()
+                        ' The price codes are not stored on the invoice rows, so they come from the item.
+                        dataGridView1.Item(16, i).Value = dr(1).ToString()
+                        dataGridView1.Item(17, i).Value = dr(2).ToString()
                         ' Column 15 is column 10 as a percentage of columns 10 and 13 together, to
                         ' two places. Example: 10 and 40 give 10 * 100 / 50 = 20.
                         dataGridView1.Item(15, i).Value = Convert.ToString(Math.Round(CDbl(dataGridView1.Item(10, i).Value) * 100 / (CDbl(dataGridView1.Item(10, i).Value) + CDbl(dataGridView1.Item(13, i).Value)), 2))

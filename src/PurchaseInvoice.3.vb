@@ -303,7 +303,7 @@ Partial Public Class PurchaseInvoice
             e.KeyChar = ChrW(0)
         End If
     End Sub
-    Private Sub TextBox20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox20.KeyPress
         Dim TBox As TextBox
         TBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
@@ -313,7 +313,7 @@ Partial Public Class PurchaseInvoice
             End If
         End If
     End Sub
-    Private Sub TextBox24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox24.KeyPress
         Dim TBox As TextBox
         TBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
@@ -323,7 +323,7 @@ Partial Public Class PurchaseInvoice
             End If
         End If
     End Sub
-    Private Sub TextBox25_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox25_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox25.KeyPress
         Dim TBox As TextBox
         TBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
@@ -333,7 +333,7 @@ Partial Public Class PurchaseInvoice
             End If
         End If
     End Sub
-    Private Sub TextBox26_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox26_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox26.KeyPress
         Dim TBox As TextBox
         TBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
@@ -343,7 +343,7 @@ Partial Public Class PurchaseInvoice
             End If
         End If
     End Sub
-    Private Sub TextBox27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox27.KeyPress
         Dim TBox As TextBox
         TBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
@@ -353,7 +353,7 @@ Partial Public Class PurchaseInvoice
             End If
         End If
     End Sub
-    Private Sub TextBox28_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox28_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox28.KeyPress
         Dim TBox As TextBox
         TBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
@@ -363,7 +363,7 @@ Partial Public Class PurchaseInvoice
             End If
         End If
     End Sub
-    Private Sub TextBox29_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox29_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox29.KeyPress
         Dim TBox As TextBox
         TBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then

@@ -16,7 +16,7 @@ Partial Public Class PurchaseInvoice
     ''' Saves the edited invoice. The checks run in order and only the first empty field is marked
     ''' red and focused. Nothing is written until all of them pass.
     ''' </summary>
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         If textBox1.Text = "" Then
             textBox1.BackColor = Color.Red
             textBox1.Focus()
@@ -371,7 +371,7 @@ Partial Public Class PurchaseInvoice
     ''' Enter moves focus to the next control. Any key other than a digit, '.' or Backspace is
     ''' replaced with a null character, so it never reaches the box.
     ''' </summary>
-    Private Sub TextBox57_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox57_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox57.KeyPress
         Dim t As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) AndAlso e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(Keys.Return)) Then
             SelectNextControl(t, True, True, True, True)
@@ -383,7 +383,7 @@ Partial Public Class PurchaseInvoice
         End If
     End Sub
 
-    Private Sub TextBox58_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox58_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox58.KeyPress
         Dim t As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) AndAlso e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(Keys.Return)) Then
             SelectNextControl(t, True, True, True, True)
@@ -395,7 +395,7 @@ Partial Public Class PurchaseInvoice
         End If
     End Sub
 
-    Private Sub TextBox57_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox57_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox57.KeyUp
         ' Val reads only the leading number, so partial text such as "." gives 0 and still
         ' triggers a recalculation.
         If Val(TextBox57.Text) >= 0 Then
@@ -403,13 +403,13 @@ Partial Public Class PurchaseInvoice
         End If
     End Sub
 
-    Private Sub TextBox58_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox58_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox58.KeyUp
         If Val(TextBox58.Text) >= 0 Then
             TotalCal()
         End If
     End Sub
 
-    Private Sub TextBox57_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox57_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox57.TextChanged
         ' The box is never left empty because its value is saved as Freight. Setting "0" raises
         ' TextChanged once more, but the text is no longer empty so it stops there.
         If TextBox57.Text = "" Then
@@ -417,7 +417,7 @@ Partial Public Class PurchaseInvoice
         End If
     End Sub
 
-    Private Sub TextBox58_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox58_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox58.TextChanged
         ' The box is never left empty because its value is saved as Other_Charges.
         If TextBox58.Text = "" Then
             TextBox58.Text = "0"
@@ -432,7 +432,7 @@ Partial Public Class PurchaseInvoice
 
     ''' <summary>
     ''' Fills TextBox59 with the HSN code of the chosen group. If no row matches, the previous value
-    ''' stays; if several match, the last one wins. BarcodeSetting runs even when the lookup fails.
+    ''' stays; if several match, the last one wins. LabelPreview runs even when the lookup fails.
     ''' </summary>
     Private Sub ComboBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox5.SelectedIndexChanged
         Try
@@ -452,14 +452,14 @@ Partial Public Class PurchaseInvoice
             MsgBox(ex.Message)
             con.Close()
         End Try
-        BarcodeSetting()
+        LabelPreview()
     End Sub
 
     Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
-        BarcodeSetting()
+        LabelPreview()
     End Sub
 
-    Private Sub TextBox59_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox59_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox59.KeyPress
         Dim t As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) AndAlso e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(Keys.Return)) Then
             SelectNextControl(t, True, True, True, True)
@@ -467,7 +467,7 @@ Partial Public Class PurchaseInvoice
         End If
     End Sub
 
-    Private Sub TextBox61_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox61_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox61.KeyUp
         ' CDbl needs both boxes to hold numeric text.
         Dim p As Double = CDbl(TextBox49.Text)
         Dim r As Double = CDbl(TextBox61.Text)
@@ -479,7 +479,7 @@ Partial Public Class PurchaseInvoice
         TextBox47.Text = it.ToString
     End Sub
 
-    Private Sub TextBox61_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox61_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox61.KeyPress
         Dim t As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) AndAlso e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(Keys.Return)) Then
             SelectNextControl(t, True, True, True, True)
