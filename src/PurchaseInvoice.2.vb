@@ -97,7 +97,7 @@ Partial Public Class PurchaseInvoice
                 ' the values of the last one.
                 While dr.Read
                     textBox1.Text = dr(1).ToString()
-                    dateTimePicker1.Text = Convert.ToDateTime(dr(2))
+                    dateTimePicker1.Value = Convert.ToDateTime(dr(2))
                     ' VSts is False only while ComboBox3 is being set from the record.
                     VSts = False
                     ComboBox3.Text = dr(3).ToString()

@@ -1,0 +1,291 @@
+Imports System.Reflection
+Imports Microsoft.Reporting.WinForms
+
+''' <summary>Purchase > Invoice: every job through the screen's own controls.</summary>
+Public Class PurchaseInvoiceTests
+    Public Sub New()
+        Ui.Run(Sub()
+                   Clean("login", "item", "purchaseinvoice", "creditpayment", "purchasereturn", "vendor", "generateid", "setting", "itemgroup", "company", "currency", "barcodesetting", "printsetting")
+                   Exec("insert into login (ID, Reg_Date, Login_ID, Login_Name, Login_Type, Email, Password, Login_Status, Phone, Mobile, Country, State, City, Address, Account_Status, Last_Login, Serial_Key, Exp_Date, CPUID) values (1, now(), 'L1', 'admin', 'Admin', 'a@shop.test', 'admin', 'Active', '', '', '', '', '', '', 'Active', now(), '', '2030-12-31', ''), (2, now(), 'L2', 'clerk', 'User', 'c@shop.test', 'clerk', 'Active', '', '', '', '', '', '', 'Active', now(), '', '2030-12-31', '')")
+                   Exec("insert into generateid (ID, Item, Vendor) values (1, 5, 7)")
+                   Exec("insert into setting (ID, iname, pc, pc0, pc1, pc2, pc3, pc4, pc5, pc6, pc7, pc8, pc9, sc0, sc1, sc2, sc3, sc4, sc5, sc6, sc7, sc8, sc9) values (1, 1, 1, 'A','B','C','D','E','F','G','H','I','J', 'K','L','M','N','O','P','Q','R','S','T')")
+                   Exec("insert into vendor (Vendor_ID, Vendor_Name, Mobile, Email, Address) values ('000007', 'Acme Traders', '9000000001', 'acme@shop.test', 'Market Road')")
+                   Exec("insert into item (Barcode, Item_Code, Item_Name, Company_Name, Unit, Stock, Group_Name, P_Rate, S_Rate, MRP, Tax_Type, Tax_Per, Tax_Included, Box_Pack, PCode, SCode, HSNCode) values ('B100', '000001', 'Soap', 'Sunco', 'PCS', 5, 'Soaps', 10, 12, 15, 'GST', 18, 'Excluded', 1, 'XA', 'XB', '3401'), ('B200', '000002', 'Hair Oil', 'Sunco', 'BTL', 0, 'Oils', 100, 120, 130, 'GST', 5, 'Included', 1, 'YA', 'YB', '1515')")
+                   Exec("insert into itemgroup (Group_ID, Group_Name, HSNCode) values ('G1', 'Soaps', '3401')")
+                   Exec("insert into company (Company_ID, Company_Name) values ('C9', 'Sunco')")
+                   Exec("insert into barcodesetting (ID, Apply_Key, Barcode_Type, Border_Type, Fore_Color, Font_Family, Font_Size, Bar_Width, Bar_Height, Show_Text, Show_Border, Show_Checksum, Top_Text, Unit, Label_Width, Label_Height, Columns, `Rows`, Left_Gap, Top_Gap, V_Pitch, H_Pitch, DPI) values (1, '', 'Code128', 'Solid', 'Black', 'Arial', 8, 1, 10, 1, 0, 0, 'SHOP', 'INCH', 2, 1, 1, 1, 0, 0, 0, 0, 200)")
+               End Sub)
+    End Sub
+
+    Private Shared Function C(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Raises an event of a control as user input does, through its own On... method.</summary>
+    Private Shared Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(target, New Object() {e})
+    End Sub
+
+    Private Shared Sub KeyUp(ByVal f As Form, ByVal name As String, ByVal text As String)
+        Dim t = C(Of Control)(f, name)
+        t.Text = text
+        Raise(t, "OnKeyUp", New KeyEventArgs(Keys.D0))
+    End Sub
+
+    Private Shared Function Open(Optional ByVal user As String = "admin") As PurchaseInvoice
+        LoginAs(user, user)
+        My.Forms.BeltaVan.PurchaseInvoiceToolStripMenuItem.PerformClick()
+        Ui.DoEvents()
+        Return My.Forms.PurchaseInvoice
+    End Function
+
+    Private Shared Sub Header(ByVal f As Form, ByVal invoice As String, ByVal type As String, ByVal tax As String)
+        C(Of TextBox)(f, "textBox1").Text = invoice
+        Dim vendor = C(Of ComboBox)(f, "ComboBox3")
+        vendor.SelectedIndex = vendor.FindStringExact("Acme Traders")
+        C(Of ComboBox)(f, "comboBox1").Text = type
+        C(Of ComboBox)(f, "comboBox2").Text = tax
+    End Sub
+
+    Private Shared Sub AddLine(ByVal f As Form, ByVal barcode As String, ByVal qty As String)
+        C(Of TextBox)(f, "textBox5").Text = barcode
+        KeyUp(f, "TextBox35", qty)
+        C(Of Button)(f, "button1").PerformClick()
+    End Sub
+
+    Private Shared Function Grid(ByVal f As Form) As DataGridView
+        Return C(Of DataGridView)(f, "dataGridView1")
+    End Function
+
+    ''' <summary>Stores invoice INV-F (10 Soap at 10 + 18% local tax, cash) as a save leaves it.</summary>
+    Private Shared Sub StoredInvoice(ByVal login As String)
+        Exec("insert into purchaseinvoice (Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Barcode, Item_Code, Item_Name, Unit, Qty, Free_Qty, P_Rate, S_Rate, MRP, Item_Amt, Dis_Amt, Tax_Amt, Total_Amt, Total_Value, Total_Dis, Total_Tax, Total_Bill, Ex_Dis_Per, Ex_Dis_Amt, Gross_Bill, Remark, Vendor_ID, Login_Name, Status, Freight, Other_Charges, Company_Name, Group_Name, HSNCode, CGST_Per, CGST_Amt, SGST_Per, SGST_Amt, IGST_Per, IGST_Amt) values ('INV-F', '2026-03-04', 'Acme Traders', 'CASH', 'LOCAL', 'Market Road', 'B100', '000001', 'Soap', 'PCS', 10, 0, 10, 12, 15, 100, 0, 18, 118, 100, 0, 18, 118, 0, 0, 118, '', '000007', @p0, 'Paid', 0, 0, 'Sunco', 'Soaps', '3401', 9, 9, 9, 9, 0, 0)", login)
+        Exec("insert into creditpayment (PVoucher, Pay_Date, Invoice_No, Vendor_ID, Vendor_Name, Gross_Amt, Pay_Amt, Bal_Amt, Mode, Mode_Date, Status, Login_Name) values ('PV000001', '2026-03-04', 'INV-F', '000007', 'Acme Traders', 118, 118, 0, 'CASH', '2026-03-04', 'Paid', @p0)", login)
+        Exec("update item set Stock=15 where Barcode='B100'")
+    End Sub
+
+    ''' <summary>Finds INV-F in the search panel and loads it by clicking its row.</summary>
+    Private Shared Sub Load(ByVal f As Form)
+        C(Of Button)(f, "Button7").PerformClick()
+        KeyUp(f, "TextBox37", "INV-F")
+        Dim found = C(Of DataGridView)(f, "DataGridView3")
+        Assert.Equal(1, found.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        found.CurrentCell = found(0, 0)
+        Raise(found, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+    End Sub
+
+    <Fact>
+    Public Sub SaveCashInvoiceWithLocalTaxAndFreight()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   Header(f, "INV-1", "CASH", "LOCAL")
+                   AddLine(f, "B100", "10")
+                   Assert.Equal("Soap", Grid(f)(3, 0).Value)
+                   KeyUp(f, "TextBox57", "5")
+                   Assert.Equal("123", C(Of TextBox)(f, "textBox19").Text)
+                   C(Of Button)(f, "Button8").PerformClick()
+                   Assert.Contains("Purchase Invoice Saved..", Messages)
+                   Dim r = Table("select Qty, Item_Amt, Tax_Amt, Total_Amt, CGST_Per, CGST_Amt, SGST_Amt, IGST_Amt, Freight, Gross_Bill, Status, Vendor_ID, Login_Name from purchaseinvoice where Invoice_No='INV-1'")
+                   Assert.Equal(1, r.Rows.Count)
+                   Assert.Equal(New Object() {10.0, 100.0, 18.0, 118.0, 9.0, 9.0, 9.0, 0.0, 5.0, 123.0, "Paid", "000007", "admin"}, r.Rows(0).ItemArray)
+                   Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
+                   Assert.Equal(123.0, CDbl(Scalar("select Pay_Amt from creditpayment where Invoice_No='INV-1' and PVoucher='PV000001'")))
+                   Assert.Equal(0, Grid(f).Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveCreditInvoiceWithCentralTaxFoundByName()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   Header(f, "INV-2", "CREDIT", "CENTRAL")
+                   KeyUp(f, "textBox7", "Hair")
+                   Dim items = C(Of DataGridView)(f, "DataGridView2")
+                   Assert.True(C(Of Panel)(f, "Panel1").Visible)
+                   items.CurrentCell = items(0, 0)
+                   Raise(items, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                   Assert.Equal("B200", C(Of TextBox)(f, "textBox5").Text)
+                   KeyUp(f, "TextBox35", "2")
+                   C(Of TextBox)(f, "TextBox17").Text = "1"
+                   C(Of Button)(f, "button1").PerformClick()
+                   KeyUp(f, "TextBox22", "10")
+                   C(Of Button)(f, "Button8").PerformClick()
+                   Dim r = Table("select Qty, Free_Qty, Item_Amt, Tax_Amt, Total_Amt, CGST_Amt, IGST_Per, IGST_Amt, Total_Bill, Ex_Dis_Amt, Gross_Bill, Status from purchaseinvoice where Invoice_No='INV-2'")
+                   Assert.Equal(New Object() {2.0, 1.0, 190.0, 10.0, 200.0, 0.0, 5.0, 10.0, 200.0, 20.0, 180.0, "Unpaid"}, r.Rows(0).ItemArray)
+                   Assert.Equal(3.0, CDbl(Scalar("select Stock from item where Barcode='B200'")))
+                   Assert.Equal(0L, CLng(Scalar("select count(*) from creditpayment")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicateInvoiceNumberIsRefused()
+        Ui.Run(Sub()
+                   StoredInvoice("admin")
+                   Dim f = Open()
+                   Header(f, "INV-F", "CASH", "LOCAL")
+                   AddLine(f, "B100", "3")
+                   C(Of Button)(f, "Button8").PerformClick()
+                   Assert.Contains("Invoice No (INV-F) already exists..", Messages)
+                   Assert.Equal(1L, CLng(Scalar("select count(*) from purchaseinvoice")))
+                   Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FindAndLoadInvoice()
+        Ui.Run(Sub()
+                   StoredInvoice("admin")
+                   Dim f = Open()
+                   Load(f)
+                   Assert.Equal("INV-F", C(Of TextBox)(f, "textBox1").Text)
+                   Assert.Equal(New Date(2026, 3, 4), C(Of DateTimePicker)(f, "dateTimePicker1").Value.Date)
+                   Assert.Equal("10", Grid(f)(5, 0).Value)
+                   Assert.Equal("XA", Grid(f)(16, 0).Value)
+                   Assert.Equal("XB", Grid(f)(17, 0).Value)
+                   Assert.Equal("118", C(Of TextBox)(f, "textBox19").Text)
+                   Assert.True(C(Of Button)(f, "Button24").Enabled)
+                   Assert.False(C(Of Button)(f, "Button8").Enabled)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AdminUpdatesInvoiceKeepingPriceCodes()
+        Ui.Run(Sub()
+                   StoredInvoice("admin")
+                   Dim f = Open()
+                   Load(f)
+                   AddLine(f, "B200", "1")
+                   C(Of Button)(f, "Button24").PerformClick()
+                   Assert.Contains("Purchase Invoice Updated..", Messages)
+                   Assert.Equal(2L, CLng(Scalar("select count(*) from purchaseinvoice where Invoice_No='INV-F'")))
+                   Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
+                   Assert.Equal(1.0, CDbl(Scalar("select Stock from item where Barcode='B200'")))
+                   Assert.Equal("XA", Scalar("select PCode from item where Barcode='B100'"))
+                   Assert.Equal("XB", Scalar("select SCode from item where Barcode='B100'"))
+                   Assert.Equal(218.0, CDbl(Scalar("select Pay_Amt from creditpayment where Invoice_No='INV-F'")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateByNonAdminIsRefused()
+        Ui.Run(Sub()
+                   StoredInvoice("clerk")
+                   Dim f = Open("clerk")
+                   Load(f)
+                   AddLine(f, "B200", "1")
+                   C(Of Button)(f, "Button24").PerformClick()
+                   Assert.Contains("Only Admin can update...", Messages)
+                   Assert.Equal(1L, CLng(Scalar("select count(*) from purchaseinvoice where Invoice_No='INV-F'")))
+                   Assert.Equal(0.0, CDbl(Scalar("select Stock from item where Barcode='B200'")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AdminCancelsInvoice()
+        Ui.Run(Sub()
+                   StoredInvoice("admin")
+                   Dim f = Open()
+                   Load(f)
+                   C(Of Button)(f, "Button15").PerformClick()
+                   Assert.Contains("Invoice No (INV-F) Deleted..", Messages)
+                   Assert.Equal("Cancel", Scalar("select Status from purchaseinvoice where Invoice_No='INV-F'"))
+                   Assert.Equal("Cancel", Scalar("select Status from creditpayment where Invoice_No='INV-F'"))
+                   Assert.Equal(5.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancelIsRefusedWhenInvoiceHasReturns()
+        Ui.Run(Sub()
+                   StoredInvoice("admin")
+                   Exec("insert into purchasereturn (DN_No, Invoice_No, Barcode, Item_Code) values ('DN1', 'INV-F', 'B100', '000001')")
+                   Dim f = Open()
+                   Load(f)
+                   Assert.Contains("Inovice has some returned items...You can't update or delete this invoice!", Messages)
+                   C(Of Button)(f, "Button15").PerformClick()
+                   Assert.False(C(Of Button)(f, "Button15").Enabled)
+                   Assert.Equal("Paid", Scalar("select Status from purchaseinvoice where Invoice_No='INV-F'"))
+                   Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrintLoadedInvoice()
+        Ui.Run(Sub()
+                   StoredInvoice("admin")
+                   Dim f = Open()
+                   Load(f)
+                   C(Of Button)(f, "Button17").PerformClick()
+                   Dim preview = Application.OpenForms.Cast(Of Form).Single(Function(x) x.Text = "Purchase Invoice INV-F")
+                   Dim viewer = preview.Controls.OfType(Of ReportViewer).Single()
+                   Dim lines = CType(viewer.LocalReport.DataSources.Single(Function(d) d.Name = "PurchaseInvoice").Value, DataTable)
+                   Assert.Equal(118.0, CDbl(lines.Rows(0)("Gross_Bill")))
+                   Assert.Equal(1, CType(viewer.LocalReport.DataSources.Single(Function(d) d.Name = "Payment").Value, DataTable).Rows.Count)
+                   preview.Close()
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuickAddVendor()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   C(Of Button)(f, "Button10").PerformClick()
+                   C(Of TextBox)(f, "TextBox20").Text = "Bright Supplies"
+                   C(Of TextBox)(f, "TextBox24").Text = "Ravi"
+                   C(Of TextBox)(f, "TextBox26").Text = "9000000002"
+                   C(Of Button)(f, "Button12").PerformClick()
+                   Assert.Equal("Bright Supplies", Scalar("select Vendor_Name from vendor where Vendor_ID='000008'"))
+                   Assert.Equal(8, CInt(Scalar("select Vendor from generateid")))
+                   Assert.Equal("Bright Supplies", C(Of ComboBox)(f, "ComboBox3").Text)
+                   Assert.Equal("000008", C(Of TextBox)(f, "TextBox30").Text)
+                   Assert.Equal("9000000002", C(Of TextBox)(f, "TextBox32").Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuickAddItemWithLabelPreview()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   C(Of Button)(f, "Button20").PerformClick()
+                   C(Of TextBox)(f, "TextBox33").Text = "B300"
+                   Dim group = C(Of ComboBox)(f, "ComboBox5")
+                   group.SelectedIndex = group.FindStringExact("Soaps")
+                   Dim company = C(Of ComboBox)(f, "ComboBox6")
+                   company.SelectedIndex = company.FindStringExact("Sunco")
+                   C(Of TextBox)(f, "TextBox49").Text = "40"
+                   C(Of TextBox)(f, "TextBox48").Text = "50"
+                   C(Of TextBox)(f, "TextBox47").Text = "60"
+                   C(Of ComboBox)(f, "ComboBox7").Text = "GST"
+                   C(Of TextBox)(f, "TextBox53").Text = "12"
+                   C(Of CheckBox)(f, "CheckBox3").Checked = True
+                   KeyUp(f, "TextBox43", "Lemon Soap")
+                   Assert.Equal("3401", C(Of TextBox)(f, "TextBox59").Text)
+                   Assert.Equal("EA", C(Of TextBox)(f, "TextBox51").Text)
+                   Assert.Equal("B300", f.BarCodeControl1.Data)
+                   Assert.Equal("SHOP" & Environment.NewLine & "Lemon Soap  EA ", f.BarCodeControl1.TopText)
+                   C(Of Button)(f, "Button18").PerformClick()
+                   Dim r = Table("select Item_Code, Item_Name, Group_Name, Company_Name, P_Rate, PCode, SCode, Tax_Included, HSNCode, Stock from item where Barcode='B300'")
+                   Assert.Equal(New Object() {"000006", "Lemon Soap", "Soaps", "Sunco", 40.0, "EA", "PK", "Included", "3401", 0.0}, r.Rows(0).ItemArray)
+                   Assert.Equal("Lemon Soap", C(Of TextBox)(f, "textBox7").Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    Private Shared Function Table(ByVal sql As String) As DataTable
+        Dim dt As New DataTable
+        Using con = Connect(), a As New MySqlDataAdapter(sql, con)
+            a.Fill(dt)
+        End Using
+        Return dt
+    End Function
+End Class
