@@ -17,7 +17,8 @@ Public Class MenuTests
                        {main.ProfitReportToolStripMenuItem, "ProfitReport"}, {main.AvailableStockToolStripMenuItem, "AvailableStock"},
                        {main.DamageStockToolStripMenuItem, "DamageReport"}, {main.ReorderStockToolStripMenuItem, "ReorderReport"},
                        {main.ItemTransactionToolStripMenuItem, "ItemTransaction"}, {main.InputCreditToolStripMenuItem, "InputCredit"},
-                       {main.TaxPayableToolStripMenuItem, "TaxPayable"}, {main.EmailSettingToolStripMenuItem, "EmailSetting"}}
+                       {main.TaxPayableToolStripMenuItem, "TaxPayable"}, {main.EmailSettingToolStripMenuItem, "EmailSetting"},
+                       {main.PurchaseInvoiceToolStripMenuItem, "PurchaseInvoice"}}
                    For Each pair In joined
                        pair.Key.PerformClick()
                        DoEvents()
