@@ -283,6 +283,46 @@ Public Class PurchaseInvoiceTests
                End Sub)
     End Sub
 
+    ''' <summary>Presses the named button of the file dialog the next action opens.</summary>
+    Private Shared Sub OnDialogPress(ByVal button As String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().FullName.StartsWith("System.Windows.Forms.CommonDialog"))
+                               If d Is Nothing Then Exit Sub
+                               t.Stop()
+                               AllControls(d).OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub ExportLinesResetAndImportThem()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   Header(f, "INV-X", "CASH", "LOCAL")
+                   AddLine(f, "B100", "10")
+                   AddLine(f, "B200", "2")
+                   Assert.Equal("318", C(Of TextBox)(f, "textBox19").Text)
+                   Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "pinv-export")
+                   IO.Directory.CreateDirectory(dir)
+                   f.FolderBrowserDialog1.SelectedPath = dir
+                   OnDialogPress("OK")
+                   f.Button21.PerformClick()
+                   Assert.Contains("Export Completed..", Messages)
+                   C(Of Button)(f, "button3").PerformClick()
+                   Assert.Equal(0, Grid(f).Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
+                   Assert.Equal("0", C(Of TextBox)(f, "textBox19").Text)
+                   f.OpenFileDialog1.FileName = IO.Path.Combine(dir, "purchaseitems.xml")
+                   OnDialogPress("Open")
+                   f.Button22.PerformClick()
+                   Assert.Contains("Import Completed..", Messages)
+                   Assert.Equal("Hair Oil", Grid(f)(3, 1).Value)
+                   Assert.Equal("2", Grid(f)(0, 1).Value)
+                   Assert.Equal("318", C(Of TextBox)(f, "textBox19").Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
     Private Shared Function Table(ByVal sql As String) As DataTable
         Dim dt As New DataTable
         Using con = Connect(), a As New MySqlDataAdapter(sql, con)
