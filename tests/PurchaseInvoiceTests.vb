@@ -6,7 +6,7 @@ Public Class PurchaseInvoiceTests
     Public Sub New()
         Ui.Run(Sub()
                    Clean("login", "item", "purchaseinvoice", "creditpayment", "purchasereturn", "vendor", "itemgroup", "company")
-                   Exec("insert into login (ID, Reg_Date, Login_ID, Login_Name, Login_Type, Email, Password, Login_Status, Phone, Mobile, Country, State, City, Address, Account_Status, Last_Login, Serial_Key, Exp_Date, CPUID) values (1, now(), 'L1', 'admin', 'Admin', 'a@shop.test', 'admin', 'Active', '', '', '', '', '', '', 'Active', now(), '', '2030-12-31', ''), (2, now(), 'L2', 'clerk', 'User', 'c@shop.test', 'clerk', 'Active', '', '', '', '', '', '', 'Active', now(), '', '2030-12-31', '')")
+                   Exec("insert into login (ID, Reg_Date, Login_ID, Login_Name, Login_Type, Email, Password, Login_Status, Phone, Mobile, Country, State, City, Address, Account_Status, Last_Login, Serial_Key, Exp_Date, CPUID) values (1, now(), 'L1', 'admin', 'Admin', 'admin@shop.test', 'admin', 'Active', '', '', '', '', '', '', 'Active', now(), '', '2030-12-31', ''), (2, now(), 'L2', 'clerk', 'User', 'c@shop.test', 'clerk', 'Active', '', '', '', '', '', '', 'Active', now(), '', '2030-12-31', '')")
                    Exec("update generateid set Item=5, Vendor=7 where ID=1")
                    Exec("update setting set iname=1, pc=0, sc=0, sr=1, mrp=1, c1=0, c2=0, c3=0, gname=0, ccode=0 where ID=1")
                    Exec("insert into vendor (Vendor_ID, Vendor_Name, Mobile, Email, Address) values ('000007', 'Acme Traders', '9000000001', 'acme@shop.test', 'Market Road')")
@@ -37,6 +37,13 @@ Public Class PurchaseInvoiceTests
         Ui.DoEvents()
         Return My.Forms.PurchaseInvoice
     End Function
+
+    ''' <summary>Closes the screen and logs out, as the other tests expect to find the program.</summary>
+    Private Shared Sub Done(ByVal f As Form)
+        f.Close()
+        My.Forms.BeltaVan.LogoutToolStripMenuItem1.PerformClick()
+        Ui.DoEvents()
+    End Sub
 
     Private Shared Sub Header(ByVal f As Form, ByVal invoice As String, ByVal type As String, ByVal tax As String)
         C(Of TextBox)(f, "textBox1").Text = invoice
@@ -91,7 +98,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
                    Assert.Equal(123.0, CDbl(Scalar("select Pay_Amt from creditpayment where Invoice_No='INV-1' and PVoucher='PV000001'")))
                    Assert.Equal(0, Grid(f).Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -115,7 +122,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal(New Object() {2.0, 1.0, 190.0, 10.0, 200.0, 0.0, 5.0, 10.0, 200.0, 20.0, 180.0, "Unpaid"}, r.Rows(0).ItemArray)
                    Assert.Equal(3.0, CDbl(Scalar("select Stock from item where Barcode='B200'")))
                    Assert.Equal(0L, CLng(Scalar("select count(*) from creditpayment")))
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -130,7 +137,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Contains("Invoice No (INV-F) already exists..", Messages)
                    Assert.Equal(1L, CLng(Scalar("select count(*) from purchaseinvoice")))
                    Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -148,7 +155,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal("118", C(Of TextBox)(f, "textBox19").Text)
                    Assert.True(C(Of Button)(f, "Button24").Enabled)
                    Assert.False(C(Of Button)(f, "Button8").Enabled)
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -167,7 +174,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal("XA", Scalar("select PCode from item where Barcode='B100'"))
                    Assert.Equal("XB", Scalar("select SCode from item where Barcode='B100'"))
                    Assert.Equal(218.0, CDbl(Scalar("select Pay_Amt from creditpayment where Invoice_No='INV-F'")))
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -182,7 +189,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Contains("Only Admin can update...", Messages)
                    Assert.Equal(1L, CLng(Scalar("select count(*) from purchaseinvoice where Invoice_No='INV-F'")))
                    Assert.Equal(0.0, CDbl(Scalar("select Stock from item where Barcode='B200'")))
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -197,7 +204,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal("Cancel", Scalar("select Status from purchaseinvoice where Invoice_No='INV-F'"))
                    Assert.Equal("Cancel", Scalar("select Status from creditpayment where Invoice_No='INV-F'"))
                    Assert.Equal(5.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -213,7 +220,7 @@ Public Class PurchaseInvoiceTests
                    Assert.False(C(Of Button)(f, "Button15").Enabled)
                    Assert.Equal("Paid", Scalar("select Status from purchaseinvoice where Invoice_No='INV-F'"))
                    Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -230,7 +237,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal(118.0, CDbl(lines.Rows(0)("Gross_Bill")))
                    Assert.Equal(1, CType(viewer.LocalReport.DataSources.Single(Function(d) d.Name = "Payment").Value, DataTable).Rows.Count)
                    preview.Close()
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -248,7 +255,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal("Bright Supplies", C(Of ComboBox)(f, "ComboBox3").Text)
                    Assert.Equal("000008", C(Of TextBox)(f, "TextBox30").Text)
                    Assert.Equal("9000000002", C(Of TextBox)(f, "TextBox32").Text)
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -280,7 +287,7 @@ Public Class PurchaseInvoiceTests
                    Dim r = Table("select Item_Code, Item_Name, Group_Name, Company_Name, P_Rate, PCode, SCode, Tax_Included, HSNCode, Stock from item where Barcode='B300'")
                    Assert.Equal(New Object() {"000006", "Lemon Soap", "Soaps", "Sunco", 40.0, "EA", "PK", "Included", "3401", 0.0}, r.Rows(0).ItemArray)
                    Assert.Equal("Lemon Soap", C(Of TextBox)(f, "textBox7").Text)
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
@@ -320,7 +327,7 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal("Hair Oil", Grid(f)(3, 1).Value)
                    Assert.Equal("2", Grid(f)(0, 1).Value)
                    Assert.Equal("318", C(Of TextBox)(f, "textBox19").Text)
-                   f.Close()
+                   Done(f)
                End Sub)
     End Sub
 
