@@ -18,7 +18,7 @@ Public Class MenuTests
                        {main.DamageStockToolStripMenuItem, "DamageReport"}, {main.ReorderStockToolStripMenuItem, "ReorderReport"},
                        {main.ItemTransactionToolStripMenuItem, "ItemTransaction"}, {main.InputCreditToolStripMenuItem, "InputCredit"},
                        {main.TaxPayableToolStripMenuItem, "TaxPayable"}, {main.EmailSettingToolStripMenuItem, "EmailSetting"},
-                       {main.PurchaseInvoiceToolStripMenuItem, "PurchaseInvoice"}}
+                       {main.ReturnToolStripMenuItem, "SalesReturn"}, {main.PurchaseInvoiceToolStripMenuItem, "PurchaseInvoice"}}
                    For Each pair In joined
                        pair.Key.PerformClick()
                        DoEvents()
