@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Microsoft.Reporting.WinForms
 
 ''' <summary>
@@ -114,7 +113,7 @@ Public Module ReportsData
             Dim args As Drawing.Printing.PrintPageEventArgs
             Do
                 args = New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 50, 750, 1000), New Drawing.Rectangle(0, 0, 850, 1100), Nothing)
-                GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(doc, {args})
+                Raise(doc, "OnPrintPage", args)
                 n += 1
             Loop While args.HasMorePages
         End Using
@@ -141,25 +140,16 @@ Public Module ReportsData
         DoEvents()
     End Sub
 
-    ''' <summary>Raises KeyDown, KeyPress (for a character key) and KeyUp on the control, as a key press does.</summary>
+    ''' <summary>Raises KeyDown and KeyUp on the control, as a key press does.</summary>
     Public Sub Key(ByVal c As Control, ByVal k As Keys)
-        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
-        Dim args As New KeyEventArgs(k)
-        GetType(Control).GetMethod("OnKeyDown", flags).Invoke(c, {args})
-        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", flags).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
-        GetType(Control).GetMethod("OnKeyUp", flags).Invoke(c, {args})
+        Raise(c, "OnKeyDown", New KeyEventArgs(k))
+        Raise(c, "OnKeyUp", New KeyEventArgs(k))
     End Sub
 
     ''' <summary>A control of the form found by its name (for controls the designer made Private).</summary>
     Public Function C(ByVal f As Form, ByVal name As String) As Object
         Return f.Controls.Find(name, True).Single()
     End Function
-
-    ''' <summary>Raises CellClick on a grid cell, as a mouse click does.</summary>
-    Public Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
-        grid.CurrentCell = grid(col, row)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
 
     ''' <summary>The table handed to the report stand-in under that name.</summary>
     Public Function Source(ByVal viewer As ReportViewer, ByVal name As String) As DataTable
