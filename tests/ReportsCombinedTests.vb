@@ -40,7 +40,6 @@ Public Class ReportsCombinedTests
             Assert.Equal({"20", "0"}, Column(g, 10))
             Assert.Equal({"3", "2"}, Column(g, 11))
             Assert.Equal(1, Pages(f.PrintDocument1))
-            Assert.Empty(Messages)
             Click(f, "Button3")
             Assert.False(C(f, "Button2").Enabled)
             Finish(f)
@@ -84,7 +83,6 @@ Public Class ReportsCombinedTests
             Assert.Equal({"19", "3.75", "7.5", "3.75"}, Column(g, 7))
             Assert.Equal("02/03/2026", Column(g, 0)(0))
             Assert.Equal(1, Pages(f.PrintDocument1))
-            Assert.Empty(Messages)
             Click(f, "Button3")
             Assert.Empty(Column(g, 1))
             Finish(f)
@@ -109,7 +107,6 @@ Public Class ReportsCombinedTests
             Assert.Equal({"0", "23.25", "5"}, Column(g, 4))
             Assert.Equal({"33.25", "15", "18.25"}, {C(f, "Label6").Text, C(f, "Label7").Text, C(f, "Label8").Text})
             Assert.Equal(1, Pages(f.PrintDocument1))
-            Assert.Empty(Messages)
             Finish(f)
         End Sub)
     End Sub

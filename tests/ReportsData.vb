@@ -127,8 +127,9 @@ Public Module ReportsData
         Return My.Forms.BeltaVan.MdiChildren.OfType(Of T)().Single()
     End Function
 
-    ''' <summary>Closes the screen with its Close button, then the main window.</summary>
+    ''' <summary>Checks no message box came up, closes the screen with its Close button, then the main window.</summary>
     Public Sub Finish(ByVal form As Form)
+        Assert.Empty(Messages)
         AllControls(form).OfType(Of Button)().Single(Function(b) b.Text.Replace("&", "") = "Close").PerformClick()
         Assert.True(form.IsDisposed)
         My.Forms.BeltaVan.Close()
