@@ -113,6 +113,18 @@ Partial Public Class BeltaVan
         child.Activate()
     End Sub
 
+    Private Sub AddItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddItemToolStripMenuItem.Click
+        ShowChild(Item)
+    End Sub
+
+    Private Sub AddCompanyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddCompanyToolStripMenuItem.Click
+        ShowChild(Company)
+    End Sub
+
+    Private Sub PrintBarcodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintBarcodeToolStripMenuItem.Click
+        ShowChild(BarcodePrint)
+    End Sub
+
     Private Sub AddOfferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddOfferToolStripMenuItem.Click
         ShowChild(Offer)
     End Sub

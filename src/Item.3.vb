@@ -129,6 +129,7 @@ Partial Public Class Item
             End Try
         End If
     End Sub
+    Dim LedgerID As String
     ''' <summary>
     ''' Builds the next ledger code into LedgerID, then saves the raised counter.
     ''' </summary>
@@ -300,7 +301,7 @@ Partial Public Class Item
         Dim clickedRow As Integer
         ' Cells are read by position and must match the grid's column layout. Columns 0 to 13
         ' follow the insert's order up to the tax rate, 14 and 15 are the two Included flags, 16
-        ' is box packing, and 17 to 21 are the two codes and the custom fields.
+        ' is box packing, 17 to 21 are the two codes and the custom fields, and 22 is the HSN code.
         clickedRow = DataGridView1.CurrentRow.Index
         ' A row whose first cell is empty is ignored.
         If DataGridView1.Item(0, clickedRow).Value.ToString <> "" Then
@@ -334,6 +335,8 @@ Partial Public Class Item
             TextBox19.Text = DataGridView1.Item(19, clickedRow).Value.ToString
             TextBox18.Text = DataGridView1.Item(20, clickedRow).Value.ToString
             TextBox22.Text = DataGridView1.Item(21, clickedRow).Value.ToString
+            ' After ComboBox1, whose change fills in the group's HSN code.
+            TextBox23.Text = DataGridView1.Item(22, clickedRow).Value.ToString
             ' Box count is stock divided by box packing; for example, 24 / 6 = 4. Both strings are
             ' converted to numbers implicitly.
             TextBox14.Text = Convert.ToString(TextBox4.Text / TextBox15.Text)

@@ -63,8 +63,8 @@ Partial Public Class Item
 
             For i As Integer = 0 To DataGridView1.RowCount - 2 Step 1
                 Dim dr As DataRow = dt.NewRow()
-                ' Grid cells are read by index, so the grid's column order must match these 21
-                ' columns.
+                ' Grid cells are read by index from the Itemdata layout. Cell 15, the sale-tax flag,
+                ' is not written, so box packing and the fields after it come from cells 16 to 21.
                 dr("Barcode") = DataGridView1.Rows(i).Cells(0).Value
                 dr("Itemcode") = DataGridView1.Rows(i).Cells(1).Value
                 dr("Itemname") = DataGridView1.Rows(i).Cells(2).Value
@@ -80,12 +80,12 @@ Partial Public Class Item
                 dr("TaxType") = DataGridView1.Rows(i).Cells(12).Value
                 dr("TaxPer") = DataGridView1.Rows(i).Cells(13).Value
                 dr("TaxInc") = DataGridView1.Rows(i).Cells(14).Value
-                dr("BoxPack") = DataGridView1.Rows(i).Cells(15).Value
-                dr("PCode") = DataGridView1.Rows(i).Cells(16).Value
-                dr("SCode") = DataGridView1.Rows(i).Cells(17).Value
-                dr("Custom1") = DataGridView1.Rows(i).Cells(18).Value
-                dr("Custom2") = DataGridView1.Rows(i).Cells(19).Value
-                dr("Custom3") = DataGridView1.Rows(i).Cells(20).Value
+                dr("BoxPack") = DataGridView1.Rows(i).Cells(16).Value
+                dr("PCode") = DataGridView1.Rows(i).Cells(17).Value
+                dr("SCode") = DataGridView1.Rows(i).Cells(18).Value
+                dr("Custom1") = DataGridView1.Rows(i).Cells(19).Value
+                dr("Custom2") = DataGridView1.Rows(i).Cells(20).Value
+                dr("Custom3") = DataGridView1.Rows(i).Cells(21).Value
                 dt.Rows.Add(dr)
                 Label28.UseMnemonic = False
                 ' Shows the count from before this row is added, so it trails the bar by one.
@@ -93,7 +93,7 @@ Partial Public Class Item
                 Label28.Refresh()
                 ProgressBar1.Value = i + 1
             Next
-            dt.WriteXml(FolderBrowserDialog1.SelectedPath + "\itemmaster.xml", XmlWriteMode.WriteSchema, False)
+            dt.WriteXml(IO.Path.Combine(FolderBrowserDialog1.SelectedPath, "itemmaster.xml"), XmlWriteMode.WriteSchema, False)
             MsgBox("Export Completed..")
             Panel2.Hide()
         End If

@@ -4,9 +4,9 @@ Partial Public Class Item
     Inherits System.Windows.Forms.Form
 
     Dim ds As DataSet
-    Dim Dtab As DataTable
-    Dim Dtab2 As DataTable
-    Dim Dtab3 As DataTable
+    Dim Dtab As New DataTable
+    Dim Dtab2 As New DataTable
+    Dim Dtab3 As New DataTable
     Dim gbvar1 As Integer
     Dim Query1 As String
     Dim Query As String
@@ -370,7 +370,7 @@ Partial Public Class Item
             con.Open()
             ' Custom columns take the current label text as their header. An empty label keeps
             ' Custom1, Custom2 or Custom3.
-            Da = (New MySqlDataAdapter("select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & " from item", con))
+            Da = (New MySqlDataAdapter("select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & ", HSNCode from item", con))
             Da.Fill(ds, "item")
             Da.Fill(Dtab)
             DataGridView1.DataSource = Dtab
@@ -398,7 +398,7 @@ Partial Public Class Item
         ' runs on every key release.
         Key = "%" & TextBox6.Text & "%"
 
-        Query1 = "select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & " from item where Item_Code like @Key"
+        Query1 = "select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & ", HSNCode from item where Item_Code like @Key"
 
         ' The code search fills Dtab3 and the name search fills Dtab2, so each grid source keeps
         ' its own rows when the other search runs.
@@ -435,7 +435,7 @@ Partial Public Class Item
         Dim Key As String
         Key = "%" & TextBox13.Text & "%"
 
-        Query = "select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & " from item where Item_Name like @Key"
+        Query = "select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & ", HSNCode from item where Item_Name like @Key"
 
         Dtab2.Clear()
         ds = New DataSet
