@@ -352,6 +352,7 @@ Partial Class Item
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(150, 23)
         Me.TextBox15.TabIndex = 19
+        Me.TextBox15.Text = "1"
         '
         'Label10
         '
@@ -367,6 +368,7 @@ Partial Class Item
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(150, 23)
         Me.TextBox14.TabIndex = 21
+        Me.TextBox14.Text = "0"
         '
         'Label11
         '
@@ -382,6 +384,7 @@ Partial Class Item
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(150, 23)
         Me.TextBox4.TabIndex = 23
+        Me.TextBox4.Text = "0"
         '
         'Label12
         '
@@ -397,6 +400,7 @@ Partial Class Item
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(150, 23)
         Me.TextBox7.TabIndex = 25
+        Me.TextBox7.Text = "0"
         '
         'Label13
         '
@@ -434,6 +438,7 @@ Partial Class Item
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(100, 23)
         Me.TextBox11.TabIndex = 30
+        Me.TextBox11.Text = "0"
         '
         'Label15
         '
@@ -464,6 +469,7 @@ Partial Class Item
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(150, 23)
         Me.TextBox10.TabIndex = 34
+        Me.TextBox10.Text = "0"
         '
         'Label18
         '
@@ -479,6 +485,7 @@ Partial Class Item
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(150, 23)
         Me.TextBox8.TabIndex = 36
+        Me.TextBox8.Text = "1"
         '
         'Label19
         '
@@ -510,6 +517,7 @@ Partial Class Item
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(150, 23)
         Me.TextBox12.TabIndex = 40
+        Me.TextBox12.Text = "0"
         '
         'Label31
         '
