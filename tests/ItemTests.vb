@@ -256,8 +256,11 @@ Public Class ItemTests
                    f.CheckBox3.Checked = False
                    Fire(f.LinkLabel4, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel4.Links(0)))
                    Assert.Equal("0|1", Scalar("select concat_ws('|', iname, sr) from setting where ID=1"))
+                   Fire(f.LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel2.Links(0)))
+                   DoEvents()
+                   Dim s = Application.OpenForms.OfType(Of BarcodeSetting)().Single()
                    Assert.Empty(Messages)
-                   Done(f)
+                   Done(s, f)
                End Sub)
     End Sub
 
@@ -381,7 +384,11 @@ Public Class ItemTests
                    p.TextBox1.Text = "NOPE"
                    p.Button1.PerformClick()
                    Assert.Contains("Item not found", Messages)
-                   Done(p, f)
+                   p.Close()
+                   My.Forms.BeltaVan.PrintBarcodeToolStripMenuItem.PerformClick()
+                   DoEvents()
+                   Assert.IsType(Of BarcodePrint)(My.Forms.BeltaVan.ActiveMdiChild)
+                   Done(My.Forms.BarcodePrint, f)
                End Sub)
     End Sub
 End Class
