@@ -137,6 +137,10 @@ Partial Public Class BeltaVan
         ShowChild(EntryBook)
     End Sub
 
+    Private Sub PurchaseInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseInvoiceToolStripMenuItem.Click
+        ShowChild(PurchaseInvoice)
+    End Sub
+
     Private Sub InvoiceReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceReportToolStripMenuItem.Click
         ShowChild(PDateWise)
     End Sub
@@ -151,6 +155,10 @@ Partial Public Class BeltaVan
 
     Private Sub VendorWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorWiseToolStripMenuItem.Click
         ShowChild(PVendorWise)
+    End Sub
+
+    Private Sub ReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReturnToolStripMenuItem.Click
+        ShowChild(SalesReturn)
     End Sub
 
     Private Sub CounterReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CounterReportToolStripMenuItem.Click
