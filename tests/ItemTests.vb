@@ -41,7 +41,7 @@ Public Class ItemTests
         For Each f In forms
             f.Close()
         Next
-        My.Forms.BeltaVan.Close()
+        My.Forms.BeltaVan.LogoutToolStripMenuItem1.PerformClick()
         DoEvents()
     End Sub
 
