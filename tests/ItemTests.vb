@@ -108,13 +108,13 @@ Public Class ItemTests
                    FillNew(f)
                    Dim required As Control() = {Box(f, "textBox1"), Box(f, "textBox2"), Box(f, "TextBox3"), f.TextBox4, f.ComboBox1, f.ComboBox3,
                                                 Box(f, "TextBox7"), Box(f, "TextBox11"), Box(f, "TextBox10"), f.ComboBox2, f.TextBox12}
-                   For Each c In required
-                       Dim keep = c.Text
-                       c.Text = ""
+                   For Each field In required
+                       Dim keep = field.Text
+                       field.Text = ""
                        f.button4.PerformClick()
-                       Assert.Equal(System.Drawing.Color.Red, c.BackColor)
+                       Assert.Equal(System.Drawing.Color.Red, field.BackColor)
                        Assert.Equal(0L, CLng(Scalar("select count(*) from item")))
-                       c.Text = keep
+                       field.Text = keep
                    Next
                    Assert.Empty(Messages)
                    Done(f)
