@@ -217,6 +217,10 @@ Partial Public Class BeltaVan
         ShowChild(EmailSetting)
     End Sub
 
+    Private Sub BarcodeSettingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarcodeSettingToolStripMenuItem.Click
+        ShowChild(BarcodeSetting)
+    End Sub
+
     Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
         For Each child As Form In Me.MdiChildren
             child.Close()
