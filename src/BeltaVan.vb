@@ -221,6 +221,14 @@ Partial Public Class BeltaVan
         ShowChild(BarcodeSetting)
     End Sub
 
+    Private Sub DatabaseManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatabaseManagerToolStripMenuItem.Click
+        ShowChild(DatabaseManager)
+    End Sub
+
+    Private Sub CloudTransferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudTransferToolStripMenuItem.Click
+        ShowChild(TransferCloud)
+    End Sub
+
     Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
         For Each child As Form In Me.MdiChildren
             child.Close()

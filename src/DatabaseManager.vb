@@ -78,7 +78,7 @@ Public Class DatabaseManager
                 Dim _constr As String = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                 ' The file name is fixed, so each backup to the same folder overwrites the
                 ' previous beltavan.sql.
-                Dim _path As String = TextBox2.Text + "\beltavan.sql"
+                Dim _path As String = Path.Combine(TextBox2.Text, "beltavan.sql")
 
                 Using con As New MySqlConnection(_constr)
                     Using cmd As New MySqlCommand()
@@ -162,7 +162,7 @@ Public Class DatabaseManager
                 Dim _constr As String = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                 ' The dump is written to the chosen local folder first, and then that copy is what
                 ' gets uploaded.
-                Dim path1 As String = TextBox3.Text + "\beltavan.sql"
+                Dim path1 As String = Path.Combine(TextBox3.Text, "beltavan.sql")
 
                 Using con As New MySqlConnection(_constr)
                     Using cmd As New MySqlCommand()

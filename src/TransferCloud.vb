@@ -58,7 +58,7 @@ Public Class TransferCloud
         End Try
     End Sub
 
-    Private Sub SaveData()
+    Private Sub SaveData(Optional update As Boolean = False)
         Dim sync As Integer = 0
         If CheckBox1.Checked = True Then
             sync = 1
@@ -68,6 +68,7 @@ Public Class TransferCloud
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
             cmd1.CommandText = "INSERT INTO cloudsetting(DataSource, Username, Password, DBName, Sync, syncsts) VALUES (@DataSource,@Username,@Password,@DBName,@Sync,'0')"
+            If update Then cmd1.CommandText = "UPDATE cloudsetting SET DataSource=@DataSource, Username=@Username, Password=@Password, DBName=@DBName, Sync=@Sync WHERE ID='1'"
             cmd1.Parameters.Clear()
             cmd1.Parameters.AddWithValue("@DataSource", TextBox1.Text)
             cmd1.Parameters.AddWithValue("@Username", TextBox2.Text)
@@ -104,6 +105,8 @@ Public Class TransferCloud
 
         If retval = True Then
             SaveData()
+        Else
+            SaveData(True)
         End If
 
     End Sub
