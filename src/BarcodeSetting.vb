@@ -439,7 +439,7 @@ Public Class BarcodeSetting
                 con.Open()
 
                 ' The update does not touch Apply_Key. Only the insert writes it.
-                cmd1.CommandText = "UPDATE barcodesetting SET Barcode_Type=@Barcode_Type,Border_Type=@Border_Type,Fore_Color=@Fore_Color,Font_Family=@Font_Family,Font_Size=@Font_Size,Bar_Width=@Bar_Width,Bar_Height=@Bar_Height,Show_Text=@Show_Text,Show_Border=@Show_Border,Show_Checksum=@Show_Checksum, Top_Text=@Top_Text, Unit=@Unit, Label_Width=@Label_Width, Label_Height=@Label_Height, Columns=@Columns, Rows=@Rows, Left_Gap=@Left_Gap, Top_Gap=@Top_Gap, V_Pitch=@V_Pitch, H_Pitch=@H_Pitch, DPI=@DPI, Type=@Type, Width=@Width, Height=@Height WHERE ID='1'"
+                cmd1.CommandText = "UPDATE barcodesetting SET Barcode_Type=@Barcode_Type,Border_Type=@Border_Type,Fore_Color=@Fore_Color,Font_Family=@Font_Family,Font_Size=@Font_Size,Bar_Width=@Bar_Width,Bar_Height=@Bar_Height,Show_Text=@Show_Text,Show_Border=@Show_Border,Show_Checksum=@Show_Checksum, Top_Text=@Top_Text, Unit=@Unit, Label_Width=@Label_Width, Label_Height=@Label_Height, Columns=@Columns, `Rows`=@Rows, Left_Gap=@Left_Gap, Top_Gap=@Top_Gap, V_Pitch=@V_Pitch, H_Pitch=@H_Pitch, DPI=@DPI, Type=@Type, Width=@Width, Height=@Height WHERE ID='1'"
                 cmd1.Parameters.Clear()
                 cmd1.Parameters.AddWithValue("@Barcode_Type", ComboBox1.Text)
                 cmd1.Parameters.AddWithValue("@Border_Type", ComboBox2.Text)
@@ -480,7 +480,7 @@ Public Class BarcodeSetting
 
                 ' The insert supplies no ID. Both reading and updating look only at ID 1, so the
                 ' new row is found later only if the table gives it that ID.
-                cmd1.CommandText = "INSERT INTO barcodesetting(Apply_Key, Barcode_Type, Border_Type, Fore_Color, Font_Family, Font_Size, Bar_Width, Bar_Height, Show_Text, Show_Border, Show_Checksum, Top_Text, Unit, Label_Width, Label_Height, Columns, Rows, Left_Gap, Top_Gap, V_Pitch, H_Pitch, DPI, Type, Width, Height) VALUES (@Apply_Key,@Barcode_Type,@Border_Type,@Fore_Color,@Font_Family,@Font_Size,@Bar_Width,@Bar_Height,@Show_Text,@Show_Border,@Show_Checksum,@Top_Text,@Unit,@Label_Width,@Label_Height,@Columns,@Rows,@Left_Gap,@Top_Gap,@V_Pitch,@H_Pitch,@DPI,@Type,@Width,@Height)"
+                cmd1.CommandText = "INSERT INTO barcodesetting(Apply_Key, Barcode_Type, Border_Type, Fore_Color, Font_Family, Font_Size, Bar_Width, Bar_Height, Show_Text, Show_Border, Show_Checksum, Top_Text, Unit, Label_Width, Label_Height, Columns, `Rows`, Left_Gap, Top_Gap, V_Pitch, H_Pitch, DPI, Type, Width, Height) VALUES (@Apply_Key,@Barcode_Type,@Border_Type,@Fore_Color,@Font_Family,@Font_Size,@Bar_Width,@Bar_Height,@Show_Text,@Show_Border,@Show_Checksum,@Top_Text,@Unit,@Label_Width,@Label_Height,@Columns,@Rows,@Left_Gap,@Top_Gap,@V_Pitch,@H_Pitch,@DPI,@Type,@Width,@Height)"
                 cmd1.Parameters.Clear()
                 cmd1.Parameters.AddWithValue("@Apply_Key", TextBox6.Text)
                 cmd1.Parameters.AddWithValue("@Barcode_Type", ComboBox1.Text)
