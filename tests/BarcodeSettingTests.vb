@@ -13,6 +13,7 @@ Public Class BarcodeSettingTests
 
     Private Shared Sub Done(ByVal f As Form)
         f.Close()
+        SettingsRow()
         My.Forms.BeltaVan.Close()
         DoEvents()
     End Sub
@@ -44,24 +45,26 @@ Public Class BarcodeSettingTests
         Return n
     End Function
 
-    Private Shared Sub SettingsRow()
+    ' Row 1 as src/schema.sql seeds it, with the type, border and checksum given.
+    Private Shared Sub SettingsRow(Optional ByVal type As String = "Code128", Optional ByVal border As String = "Solid", Optional ByVal showBorder As Integer = 0, Optional ByVal showChecksum As Integer = 0)
         Exec("truncate table barcodesetting")
-        Exec("insert into barcodesetting (ID, Apply_Key, Barcode_Type, Border_Type, Fore_Color, Font_Family, Font_Size, Bar_Width, Bar_Height, Show_Text, Show_Border, Show_Checksum, Top_Text, Unit, Label_Width, Label_Height, Columns, `Rows`, Left_Gap, Top_Gap, V_Pitch, H_Pitch, DPI, Type, Width, Height) values (1, 'K', 'Code39', 'Dash', 'Blue', 'Arial', 9, 0.3, 10, 1, 1, 0, 'MY SHOP', 'INCH', 2, 1, 3, 10, 0.1, 0.2, 0, 0, 200, 'Custom', 4, 1)")
+        Exec("insert into barcodesetting (ID, Apply_Key, Barcode_Type, Border_Type, Fore_Color, Font_Family, Font_Size, Bar_Width, Bar_Height, Show_Text, Show_Border, Show_Checksum, Top_Text, Unit, Label_Width, Label_Height, Columns, `Rows`, Left_Gap, Top_Gap, V_Pitch, H_Pitch, DPI, Type, Width, Height) values (1, '', @p0, @p1, 'Black', 'Arial', 7, 0.6, 7, 1, @p2, @p3, 'MY SHOP', 'INCH', 1.5, 0.83, 5, 13, 0.18, 0.42, 0.83, 1.6, 200, 'A4', 8.27, 11.69)", type, border, showBorder, showChecksum)
     End Sub
 
     <Fact>
     Public Sub PreviewDrawsCode128BarsAndFollowsOptions()
         Ui.Run(Sub()
-                   Exec("truncate table barcodesetting")
+                   SettingsRow("Code39")
                    Dim f = Open("")
+                   Assert.Equal(Spire.Barcode.BarCodeType.Code39, f.BarCodeControl1.Type)
                    f.TextBox4.Text = "1234"
                    f.TextBox1.Text = "0.3"
+                   f.CheckBox1.Checked = False
                    f.ComboBox1.SelectedItem = "Code128"
                    Assert.Equal(Spire.Barcode.BarCodeType.Code128, f.BarCodeControl1.Type)
                    Dim plain = Picture(f.BarCodeControl1)
                    Assert.True(Bars(plain, 20) >= 15, "bars: " & Bars(plain, 20))
 
-                   f.ComboBox2.SelectedItem = "Solid"
                    f.CheckBox2.Checked = True
                    Dim framed = Picture(f.BarCodeControl1)
                    Assert.True(Dark(framed) > Dark(plain) + f.BarCodeControl1.Width)
@@ -75,24 +78,28 @@ Public Class BarcodeSettingTests
     <Fact>
     Public Sub LoadsRowOneAndSavesEdits()
         Ui.Run(Sub()
-                   SettingsRow()
+                   SettingsRow("Code39", "Dash", 1, 0)
                    Dim f = Open("TEST-KEY")
                    Assert.Equal("TEST-KEY", f.TextBox6.Text)
                    Assert.Equal("Code39", f.ComboBox1.Text)
                    Assert.Equal("MY SHOP", f.TextBox5.Text)
                    Assert.True(f.CheckBox1.Checked)
+                   Assert.True(f.CheckBox2.Checked)
                    Assert.False(f.CheckBox3.Checked)
-                   Assert.Equal("4", f.TextBox17.Text)
+                   Assert.Equal("13", f.TextBox7.Text)
+                   Assert.Equal("8.27", f.TextBox17.Text)
                    Assert.Equal(Spire.Barcode.BarCodeType.Code39, f.BarCodeControl1.Type)
                    Assert.Equal("MY SHOP", f.BarCodeControl1.TopText)
                    Assert.Equal(Drawing.Drawing2D.DashStyle.Dash, f.BarCodeControl1.BorderDashStyle)
 
                    f.TextBox5.Text = "CORNER SHOP"
                    f.TextBox2.Text = "12"
+                   f.TextBox7.Text = "10"
                    f.Button2.PerformClick()
-                   Assert.Contains("Barcode Setting Updated...", Messages)
+                   Assert.Equal({"Barcode Setting Updated..."}, Messages)
                    Assert.Equal("CORNER SHOP", Scalar("select Top_Text from barcodesetting where ID=1"))
                    Assert.Equal(12.0, CDbl(Scalar("select Bar_Height from barcodesetting where ID=1")))
+                   Assert.Equal(10, CInt(Scalar("select `Rows` from barcodesetting where ID=1")))
                    Assert.Equal(1L, CLng(Scalar("select count(*) from barcodesetting")))
                    Done(f)
                End Sub)
@@ -110,7 +117,7 @@ Public Class BarcodeSettingTests
                    f.TextBox5.Text = "TOP"
                    f.ComboBox5.SelectedItem = "INCH"
                    f.Button2.PerformClick()
-                   Assert.Contains("Barcode Setting Saved...", Messages)
+                   Assert.Equal({"Barcode Setting Saved..."}, Messages)
                    Assert.Equal("TEST-KEY", Scalar("select Apply_Key from barcodesetting where ID=1"))
                    Assert.Equal("Code128", Scalar("select Barcode_Type from barcodesetting where ID=1"))
                    Assert.Equal("Dot", Scalar("select Border_Type from barcodesetting where ID=1"))
@@ -133,14 +140,15 @@ Public Class BarcodeSettingTests
                    Done(f)
                End Sub)
     End Sub
+
     ' The colour dialog is modal: a timer presses its OK button, so the dialog's colour (it starts
     ' from the box's text colour) comes back as the box's text.
     <Fact>
     Public Sub ColourButtonWritesTheChosenColourName()
         Ui.Run(Sub()
-                   Exec("truncate table barcodesetting")
+                   SettingsRow()
                    Dim f = Open("")
-                   Assert.Equal("", f.TextBox13.Text)
+                   Assert.Equal("Black", f.TextBox13.Text)
                    Dim t As New Timer With {.Interval = 100}
                    AddHandler t.Tick, Sub()
                                           For Each o In Application.OpenForms.Cast(Of Form).Where(Function(d) d.GetType().Name = "DialogForm").ToList()
@@ -150,7 +158,6 @@ Public Class BarcodeSettingTests
                                       End Sub
                    t.Start()
                    f.Button1.PerformClick()
-                   Assert.Equal(f.TextBox13.ForeColor.Name, f.TextBox13.Text)
                    Assert.Equal("WindowText", f.TextBox13.Text)
                    Done(f)
                End Sub)

@@ -1,8 +1,8 @@
 Public Class DatabaseManagerTests
     Private Shared Function Open() As DatabaseManager
-        Clean("login", "setting")
+        Clean("login")
         Exec("insert into login (ID, Reg_Date, Login_ID, Login_Name, Login_Type, Email, Password, Login_Status, Phone, Mobile, Country, State, City, Address, Account_Status, Last_Login, Serial_Key, Exp_Date, CPUID) values (1, now(), 'L1', 'admin', 'Admin', 'admin@shop.test', 'admin', 'Active', '', '', '', '', '', '', 'Active', now(), '', '2030-12-31', '')")
-        Exec("insert into setting (ID, Backup_Path) values (1, '')")
+        Exec("update setting set Backup_Path=NULL where ID=1")
         LoginAs("admin", "admin")
         My.Forms.BeltaVan.DatabaseManagerToolStripMenuItem.PerformClick()
         DoEvents()
@@ -12,6 +12,7 @@ Public Class DatabaseManagerTests
 
     Private Shared Sub Done(ByVal f As Form)
         f.Close()
+        Exec("update setting set Backup_Path=NULL where ID=1")
         My.Forms.BeltaVan.Close()
         DoEvents()
     End Sub
@@ -52,7 +53,7 @@ Public Class DatabaseManagerTests
                    f.Button3.PerformClick()
                    f.Button2.PerformClick()
                    Assert.Equal({"Please select path...", "Please select location..."}, Messages)
-                   Assert.Equal("", Scalar("select Backup_Path from setting where ID=1"))
+                   Assert.IsType(Of DBNull)(Scalar("select Backup_Path from setting where ID=1"))
                    Done(f)
                End Sub)
     End Sub
