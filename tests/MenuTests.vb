@@ -18,7 +18,9 @@ Public Class MenuTests
                        {main.DamageStockToolStripMenuItem, "DamageReport"}, {main.ReorderStockToolStripMenuItem, "ReorderReport"},
                        {main.ItemTransactionToolStripMenuItem, "ItemTransaction"}, {main.InputCreditToolStripMenuItem, "InputCredit"},
                        {main.TaxPayableToolStripMenuItem, "TaxPayable"}, {main.EmailSettingToolStripMenuItem, "EmailSetting"},
-                       {main.ReturnToolStripMenuItem, "SalesReturn"}}
+                       {main.ReturnToolStripMenuItem, "SalesReturn"},
+                       {main.BarcodeSettingToolStripMenuItem, "BarcodeSetting"}, {main.DatabaseManagerToolStripMenuItem, "DatabaseManager"},
+                       {main.CloudTransferToolStripMenuItem, "TransferCloud"}}
                    For Each pair In joined
                        pair.Key.PerformClick()
                        DoEvents()
