@@ -237,6 +237,18 @@ Partial Public Class BeltaVan
         ShowChild(EmailSetting)
     End Sub
 
+    Private Sub BarcodeSettingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarcodeSettingToolStripMenuItem.Click
+        ShowChild(BarcodeSetting)
+    End Sub
+
+    Private Sub DatabaseManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatabaseManagerToolStripMenuItem.Click
+        ShowChild(DatabaseManager)
+    End Sub
+
+    Private Sub CloudTransferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudTransferToolStripMenuItem.Click
+        ShowChild(TransferCloud)
+    End Sub
+
     Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
         For Each child As Form In Me.MdiChildren
             child.Close()
