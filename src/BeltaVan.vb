@@ -113,6 +113,18 @@ Partial Public Class BeltaVan
         child.Activate()
     End Sub
 
+    Private Sub AddItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddItemToolStripMenuItem.Click
+        ShowChild(Item)
+    End Sub
+
+    Private Sub AddCompanyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddCompanyToolStripMenuItem.Click
+        ShowChild(Company)
+    End Sub
+
+    Private Sub PrintBarcodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintBarcodeToolStripMenuItem.Click
+        ShowChild(BarcodePrint)
+    End Sub
+
     Private Sub AddOfferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddOfferToolStripMenuItem.Click
         ShowChild(Offer)
     End Sub
@@ -123,6 +135,10 @@ Partial Public Class BeltaVan
 
     Private Sub EntryBookToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryBookToolStripMenuItem.Click
         ShowChild(EntryBook)
+    End Sub
+
+    Private Sub PurchaseInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseInvoiceToolStripMenuItem.Click
+        ShowChild(PurchaseInvoice)
     End Sub
 
     Private Sub InvoiceReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceReportToolStripMenuItem.Click
@@ -143,6 +159,10 @@ Partial Public Class BeltaVan
 
     Private Sub VendorWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorWiseToolStripMenuItem.Click
         ShowChild(PVendorWise)
+    End Sub
+
+    Private Sub ReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReturnToolStripMenuItem.Click
+        ShowChild(SalesReturn)
     End Sub
 
     Private Sub CounterReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CounterReportToolStripMenuItem.Click
@@ -219,6 +239,18 @@ Partial Public Class BeltaVan
 
     Private Sub EmailSettingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailSettingToolStripMenuItem.Click
         ShowChild(EmailSetting)
+    End Sub
+
+    Private Sub BarcodeSettingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarcodeSettingToolStripMenuItem.Click
+        ShowChild(BarcodeSetting)
+    End Sub
+
+    Private Sub DatabaseManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatabaseManagerToolStripMenuItem.Click
+        ShowChild(DatabaseManager)
+    End Sub
+
+    Private Sub CloudTransferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudTransferToolStripMenuItem.Click
+        ShowChild(TransferCloud)
     End Sub
 
     Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllToolStripMenuItem.Click

@@ -42,6 +42,7 @@ Public Class SCounter
             cmd.CommandText = "select Distinct(Login_Name) from login"
             cmd.Connection = con
             dr = cmd.ExecuteReader
+            Me.ComboBox1.Items.Clear()
             While dr.Read
                 Me.ComboBox1.Items.Add(dr.Item(0).ToString)
             End While
@@ -234,8 +235,8 @@ Public Class SCounter
     End Function
     Sub Clear()
         ' Reset puts both pickers back to today.
-        dateTimePicker1.Text = Date.Now
-        DateTimePicker2.Text = Date.Now
+        dateTimePicker1.Value = Date.Now
+        DateTimePicker2.Value = Date.Now
         ComboBox1.Focus()
         Login()
         ReportViewer1.Visible = False
