@@ -3,12 +3,11 @@ Public Class PurchaseReturnTests
 
     Public Sub New()
         Ui.Run(Sub()
-                   Clean("login", "generateid", "item", "vendor", "purchaseinvoice", "purchasereturn", "creditpayment", "printsetting")
+                   Clean("login", "item", "vendor", "purchaseinvoice", "purchasereturn", "creditpayment")
                    Exec("insert into login (ID, Reg_Date, Login_ID, Login_Name, Login_Type, Email, Password, Login_Status, Phone, Mobile, Country, State, City, Address, Account_Status, Last_Login, Serial_Key, Exp_Date, CPUID) values (1, now(), 'L1', 'admin', 'Admin', 'admin@shop.test', 'admin', 'Active', '', '', '', '', '', '', 'Active', now(), '', '2030-12-31', '')")
-                   Exec("insert into generateid (ID, DebitNote) values (1, 4)")
-                   Exec("insert into printsetting (ID, Print_Format, Header_Line_1) values (1, 'A4', 'Shop Header')")
+                   Exec("update generateid set DebitNote=4 where ID=1")
                    Exec("insert into vendor (Vendor_ID, Vendor_Name, Mobile, Email) values ('V001', 'Acme Traders', '9876543210', 'acme@test')")
-                   Exec("insert into item (Barcode, Item_Code, Item_Name, Unit, Stock, Group_Name, Company_Name, P_Rate, S_Rate, MRP, Tax_Per, Tax_Included, Box_Pack) values ('B1', 'I1', 'Soap', 'PCS', 100, 'GEN', 'ACME', 50, 60, 70, 12, 'Excluded', 1), ('B2', 'I2', 'Oil', 'LTR', 40, 'GEN', 'ACME', 100, 120, 130, 5, 'Excluded', 1)")
+                   Exec("insert into item (Barcode, Item_Code, Item_Name, Unit, Stock, Group_Name, Company_Name, P_Rate, S_Rate, MRP, Reorder, Tax_Type, Tax_Per, Tax_Included, Box_Pack) values ('B1', 'I1', 'Soap', 'PCS', 100, 'GEN', 'ACME', 50, 60, 70, 0, 'GST', 12, 'Excluded', 1), ('B2', 'I2', 'Oil', 'LTR', 40, 'GEN', 'ACME', 100, 120, 130, 0, 'GST', 5, 'Excluded', 1)")
                    For Each l In {New Object() {"B1", "I1", "Soap", 10, 2, 50, 500, 50, 12}, New Object() {"B2", "I2", "Oil", 4, 0, 100, 400, 0, 5}}
                        Exec("insert into purchaseinvoice (Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Barcode, Item_Code, Item_Name, Unit, Qty, Free_Qty, P_Rate, S_Rate, MRP, Item_Amt, Dis_Amt, Tax_Amt, Total_Amt, Total_Value, Total_Dis, Total_Tax, Total_Bill, Ex_Dis_Per, Ex_Dis_Amt, Gross_Bill, Remark, Vendor_ID, Login_Name, Status, Freight, Other_Charges, Company_Name, Group_Name, HSNCode, CGST_Per, CGST_Amt, SGST_Per, SGST_Amt, IGST_Per, IGST_Amt) " &
                             "values ('PI001', '2026-12-01', 'Acme Traders', 'CREDIT', 'LOCAL', 'Main Road', @p0, @p1, @p2, 'PCS', @p3, @p4, @p5, 0, 0, @p6, @p7, 0, 0, 900, 50, 0, 850, 0, 0, 850, '', 'V001', 'admin', 'Unpaid', 0, 0, 'ACME', 'GEN', '3401', @p8, 0, @p8, 0, 0, 0)", l)
@@ -17,7 +16,7 @@ Public Class PurchaseReturnTests
     End Sub
 
     Private Function C(ByVal name As String) As Control
-        Return Ui.AllControls(form).First(Function(x) x.Name = name)
+        Return Find(Of Control)(form, name)
     End Function
 
     ''' <summary>Logs in, opens Purchase > Return and picks invoice PI001 by its number.</summary>
@@ -30,10 +29,9 @@ Public Class PurchaseReturnTests
         KeyIn(C("TextBox2"), "PI001")
     End Sub
 
-    ''' <summary>Sends a key message to a control, as the keyboard does, so its key handlers run.</summary>
-    Private Sub Press(ByVal target As Control, ByVal key As Keys, Optional ByVal msg As Integer = &H101)
-        Dim m = Message.Create(target.Handle, msg, New IntPtr(CInt(key)), IntPtr.Zero)
-        target.WindowTarget.OnMessage(m)
+    ''' <summary>Presses a key on a control (KeyDown) or releases it (KeyUp).</summary>
+    Private Sub Press(ByVal target As Control, ByVal key As Keys, Optional ByVal method As String = "OnKeyUp")
+        Raise(target, method, New KeyEventArgs(key))
         DoEvents()
     End Sub
 
@@ -63,7 +61,7 @@ Public Class PurchaseReturnTests
     Private Sub Pick(ByVal name As String, ByVal row As Integer)
         Dim g = Grid(name)
         g.CurrentCell = g.Item(0, row)
-        Press(g, Keys.S Or Keys.Control, &H100)
+        Press(g, Keys.S Or Keys.Control, "OnKeyDown")
     End Sub
 
     ''' <summary>A saved debit note DN000003 of 2 boxes of Soap against PI001.</summary>
@@ -106,7 +104,7 @@ Public Class PurchaseReturnTests
                    C("TextBox2").Text = ""
                    Click("Button10")
                    Assert.True(C("Panel1").Visible)
-                   Pick("DataGridView2", 0)
+                   ClickCell(Grid("DataGridView2"), 0, 0)
                    Assert.Equal("PI001", C("TextBox2").Text)
                    Assert.Equal("Acme Traders", C("TextBox3").Text)
                    Click("Button6")
@@ -239,12 +237,12 @@ Public Class PurchaseReturnTests
                    Pick("DataGridView5", 0)
                    Click("Button12")
                    Dim preview = Application.OpenForms.Cast(Of Form).First(Function(f) f.Text = "Debit Note DN000003")
-                   Dim viewer = Ui.AllControls(preview).OfType(Of Microsoft.Reporting.WinForms.ReportViewer).First()
+                   Dim viewer = AllControls(preview).OfType(Of Microsoft.Reporting.WinForms.ReportViewer).First()
                    Assert.EndsWith("PurchaseReturn.rdlc", viewer.LocalReport.ReportPath)
                    Dim lines = DirectCast(viewer.LocalReport.DataSources.First(Function(d) d.Name = "PurchaseReturn").Value, DataTable)
                    Assert.Equal("Soap", lines.Rows.Cast(Of DataRow).Single()("Item_Name"))
                    Dim print = DirectCast(viewer.LocalReport.DataSources.First(Function(d) d.Name = "Print").Value, DataTable)
-                   Assert.Equal("Shop Header", print.Rows(0)("Header_Line_1"))
+                   Assert.Equal("MY SHOP", print.Rows(0)("Header_Line_1"))
                    preview.Close()
                    Finish()
                End Sub)
