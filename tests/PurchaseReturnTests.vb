@@ -21,6 +21,9 @@ Public Class PurchaseReturnTests
 
     ''' <summary>Logs in, opens Purchase > Return and picks invoice PI001 by its number.</summary>
     Private Sub Open()
+        For Each f In Application.OpenForms.OfType(Of PurchaseReturn)().ToList()
+            f.Close()
+        Next
         LoginAs("admin", "admin")
         My.Forms.BeltaVan.PurchaseReturnToolStripMenuItem.PerformClick()
         form = My.Forms.PurchaseReturn
@@ -242,7 +245,7 @@ Public Class PurchaseReturnTests
                    Dim lines = DirectCast(viewer.LocalReport.DataSources.First(Function(d) d.Name = "PurchaseReturn").Value, DataTable)
                    Assert.Equal("Soap", lines.Rows.Cast(Of DataRow).Single()("Item_Name"))
                    Dim print = DirectCast(viewer.LocalReport.DataSources.First(Function(d) d.Name = "Print").Value, DataTable)
-                   Assert.Equal("MY SHOP", print.Rows(0)("Header_Line_1"))
+                   Assert.Equal(Scalar("select Header_Line_1 from printsetting where ID=1"), print.Rows(0)("Header_Line_1"))
                    preview.Close()
                    Finish()
                End Sub)
