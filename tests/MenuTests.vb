@@ -20,7 +20,8 @@ Public Class MenuTests
                        {main.TaxPayableToolStripMenuItem, "TaxPayable"}, {main.EmailSettingToolStripMenuItem, "EmailSetting"},
                        {main.ReturnToolStripMenuItem, "SalesReturn"}, {main.PurchaseInvoiceToolStripMenuItem, "PurchaseInvoice"},
                        {main.BarcodeSettingToolStripMenuItem, "BarcodeSetting"}, {main.DatabaseManagerToolStripMenuItem, "DatabaseManager"},
-                       {main.CloudTransferToolStripMenuItem, "TransferCloud"}}
+                       {main.CloudTransferToolStripMenuItem, "TransferCloud"}, {main.PurchaseReturnToolStripMenuItem, "PurchaseReturn"},
+                       {main.AddItemToolStripMenuItem, "Item"}, {main.AddCompanyToolStripMenuItem, "Company"}, {main.PrintBarcodeToolStripMenuItem, "BarcodePrint"}}
                    For Each pair In joined
                        pair.Key.PerformClick()
                        DoEvents()
