@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 Public Class ItemTests
     Public Sub New()
@@ -11,22 +10,12 @@ Public Class ItemTests
                End Sub)
     End Sub
 
-    ''' <summary>A control of the form by name, Private ones included.</summary>
-    Private Shared Function Ctl(Of T As Control)(ByVal form As Form, ByVal name As String) As T
-        Return CType(form.Controls.Find(name, True)(0), T)
-    End Function
-
     Private Shared Function Box(ByVal form As Form, ByVal name As String) As TextBox
-        Return Ctl(Of TextBox)(form, name)
+        Return Find(Of TextBox)(form, name)
     End Function
-
-    ''' <summary>Raises a control's own event (KeyUp, CellClick, LinkClicked ...) through its On method.</summary>
-    Private Shared Sub Fire(ByVal c As Control, ByVal onMethod As String, ByVal args As EventArgs)
-        c.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(c, {args})
-    End Sub
 
     Private Shared Sub Click(ByVal form As Form, ByVal name As String)
-        Ctl(Of Button)(form, name).PerformClick()
+        Find(Of Button)(form, name).PerformClick()
         DoEvents()
     End Sub
 
@@ -128,7 +117,7 @@ Public Class ItemTests
                    Dim f = OpenItem()
                    Dim grid = f.DataGridView1
                    grid.CurrentCell = grid(1, 0)
-                   Fire(grid, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
+                   Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
                    Assert.Equal("RED SOAP", Box(f, "TextBox3").Text)
                    Assert.Equal("9999", Box(f, "TextBox23").Text)
                    Assert.Equal("4", f.TextBox14.Text)
@@ -152,7 +141,7 @@ Public Class ItemTests
                    Dim f = OpenItem()
                    Dim grid = f.DataGridView1
                    grid.CurrentCell = grid(0, 1)
-                   Fire(grid, "OnKeyDown", New KeyEventArgs(Keys.S Or Keys.Control))
+                   Raise(grid, "OnKeyDown", New KeyEventArgs(Keys.S Or Keys.Control))
                    Assert.Equal("GREEN SOAP", Box(f, "TextBox3").Text)
                    f.Button5.PerformClick()
                    DoEvents()
@@ -168,7 +157,7 @@ Public Class ItemTests
                    Insert("B100", "000100", "RED SOAP")
                    Dim f = OpenItem()
                    f.DataGridView1.CurrentCell = f.DataGridView1(0, 0)
-                   Fire(f.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                   Raise(f.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
                    Assert.Equal("RED SOAP", Box(f, "TextBox3").Text)
                    f.button2.PerformClick()
                    Assert.Equal("", Box(f, "TextBox3").Text)
@@ -188,11 +177,11 @@ Public Class ItemTests
                    Dim f = OpenItem()
                    Dim byName = Box(f, "TextBox13"), byCode = Box(f, "TextBox6")
                    byName.Text = "TEA"
-                   Fire(byName, "OnKeyUp", New KeyEventArgs(Keys.A))
+                   Raise(byName, "OnKeyUp", New KeyEventArgs(Keys.A))
                    Assert.Equal(1, CType(f.DataGridView1.DataSource, DataTable).Rows.Count)
                    Assert.Equal("GREEN TEA", CType(f.DataGridView1.DataSource, DataTable).Rows(0)("ItemName"))
                    byCode.Text = "0001"
-                   Fire(byCode, "OnKeyUp", New KeyEventArgs(Keys.D1))
+                   Raise(byCode, "OnKeyUp", New KeyEventArgs(Keys.D1))
                    Assert.Equal(1, CType(f.DataGridView1.DataSource, DataTable).Rows.Count)
                    Assert.Equal("RED SOAP", CType(f.DataGridView1.DataSource, DataTable).Rows(0)("ItemName"))
                    Done(f)
@@ -208,13 +197,13 @@ Public Class ItemTests
                    Assert.Equal("DAF", Box(f, "TextBox17").Text)
                    prate.Text = "200"
                    markup.Text = "12.5"
-                   Fire(markup, "OnKeyUp", New KeyEventArgs(Keys.D5))
+                   Raise(markup, "OnKeyUp", New KeyEventArgs(Keys.D5))
                    Assert.Equal("225", Box(f, "TextBox11").Text)
                    Assert.Equal("225", Box(f, "TextBox10").Text)
                    Assert.Equal("MMP", Box(f, "TextBox16").Text)
                    f.TextBox15.Text = "6"
                    f.TextBox14.Text = "4"
-                   Fire(f.TextBox14, "OnKeyUp", New KeyEventArgs(Keys.D4))
+                   Raise(f.TextBox14, "OnKeyUp", New KeyEventArgs(Keys.D4))
                    Assert.Equal("24", f.TextBox4.Text)
                    Assert.Empty(Messages)
                    Done(f)
@@ -250,13 +239,13 @@ Public Class ItemTests
                    f.CheckBox6.Checked = True
                    Dim code = Box(f, "textBox1")
                    code.Text = "B555"
-                   Fire(code, "OnKeyUp", New KeyEventArgs(Keys.D5))
+                   Raise(code, "OnKeyUp", New KeyEventArgs(Keys.D5))
                    Assert.Equal("B555", f.BarCodeControl1.Data)
                    Assert.Equal("MY SHOP" & vbCrLf & "BLUE SOAP WITH   " & vbCrLf & "RATE:" & New Globalization.RegionInfo("en-IN").CurrencySymbol & "150 ", f.BarCodeControl1.TopText.Replace(Environment.NewLine, vbCrLf))
                    f.CheckBox3.Checked = False
-                   Fire(f.LinkLabel4, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel4.Links(0)))
+                   Raise(f.LinkLabel4, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel4.Links(0)))
                    Assert.Equal("0|1", Scalar("select concat_ws('|', iname, sr) from setting where ID=1"))
-                   Fire(f.LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel2.Links(0)))
+                   Raise(f.LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel2.Links(0)))
                    DoEvents()
                    Dim s = Application.OpenForms.OfType(Of BarcodeSetting)().Single()
                    Assert.Empty(Messages)
@@ -339,12 +328,12 @@ Public Class ItemTests
                    My.Forms.BeltaVan.AddCompanyToolStripMenuItem.PerformClick()
                    DoEvents()
                    Dim c = My.Forms.Company
-                   Fire(c.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
+                   Raise(c.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
                    Assert.Equal("ACME", c.TextBox2.Text)
                    c.TextBox4.Text = "555"
                    c.Button2.PerformClick()
                    Assert.Equal("555", Scalar("select Phone from company where Company_ID='CM000009'"))
-                   Fire(c.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
+                   Raise(c.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
                    c.Button3.PerformClick()
                    Assert.Equal(0L, CLng(Scalar("select count(*) from company")))
                    Assert.Equal({"Record Updated", "Record Deleted"}, Messages.ToArray())
@@ -359,10 +348,10 @@ Public Class ItemTests
                    Exec("update setting set mrp=1 where ID=1")
                    Dim f = OpenItem()
                    Box(f, "textBox1").Text = ""
-                   Fire(f.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0)))
+                   Raise(f.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0)))
                    Assert.Equal(System.Drawing.Color.Red, Box(f, "textBox1").BackColor)
                    Box(f, "textBox1").Text = "B100"
-                   Fire(f.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0)))
+                   Raise(f.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0)))
                    DoEvents()
                    Dim p = Application.OpenForms.OfType(Of BarcodePrint)().Single()
                    p.TextBox1.Text = "B100"

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Microsoft.Reporting.WinForms
 
 ''' <summary>Purchase > Invoice: every job through the screen's own controls.</summary>
@@ -16,17 +15,8 @@ Public Class PurchaseInvoiceTests
                End Sub)
     End Sub
 
-    Private Shared Function C(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
-    ''' <summary>Raises an event of a control as user input does, through its own On... method.</summary>
-    Private Shared Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(target, New Object() {e})
-    End Sub
-
     Private Shared Sub KeyUp(ByVal f As Form, ByVal name As String, ByVal text As String)
-        Dim t = C(Of Control)(f, name)
+        Dim t = Find(Of Control)(f, name)
         t.Text = text
         Raise(t, "OnKeyUp", New KeyEventArgs(Keys.D0))
     End Sub
@@ -46,21 +36,21 @@ Public Class PurchaseInvoiceTests
     End Sub
 
     Private Shared Sub Header(ByVal f As Form, ByVal invoice As String, ByVal type As String, ByVal tax As String)
-        C(Of TextBox)(f, "textBox1").Text = invoice
-        Dim vendor = C(Of ComboBox)(f, "ComboBox3")
+        Find(Of TextBox)(f, "textBox1").Text = invoice
+        Dim vendor = Find(Of ComboBox)(f, "ComboBox3")
         vendor.SelectedIndex = vendor.FindStringExact("Acme Traders")
-        C(Of ComboBox)(f, "comboBox1").Text = type
-        C(Of ComboBox)(f, "comboBox2").Text = tax
+        Find(Of ComboBox)(f, "comboBox1").Text = type
+        Find(Of ComboBox)(f, "comboBox2").Text = tax
     End Sub
 
     Private Shared Sub AddLine(ByVal f As Form, ByVal barcode As String, ByVal qty As String)
-        C(Of TextBox)(f, "textBox5").Text = barcode
+        Find(Of TextBox)(f, "textBox5").Text = barcode
         KeyUp(f, "TextBox35", qty)
-        C(Of Button)(f, "button1").PerformClick()
+        Find(Of Button)(f, "button1").PerformClick()
     End Sub
 
     Private Shared Function Grid(ByVal f As Form) As DataGridView
-        Return C(Of DataGridView)(f, "dataGridView1")
+        Return Find(Of DataGridView)(f, "dataGridView1")
     End Function
 
     ''' <summary>Stores invoice INV-F (10 Soap at 10 + 18% local tax, cash) as a save leaves it.</summary>
@@ -72,9 +62,9 @@ Public Class PurchaseInvoiceTests
 
     ''' <summary>Finds INV-F in the search panel and loads it by clicking its row.</summary>
     Private Shared Sub Load(ByVal f As Form)
-        C(Of Button)(f, "Button7").PerformClick()
+        Find(Of Button)(f, "Button7").PerformClick()
         KeyUp(f, "TextBox37", "INV-F")
-        Dim found = C(Of DataGridView)(f, "DataGridView3")
+        Dim found = Find(Of DataGridView)(f, "DataGridView3")
         Assert.Equal(1, found.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         found.CurrentCell = found(0, 0)
         Raise(found, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
@@ -88,9 +78,9 @@ Public Class PurchaseInvoiceTests
                    AddLine(f, "B100", "10")
                    Assert.Equal("Soap", Grid(f)(3, 0).Value)
                    KeyUp(f, "TextBox57", "5.4")
-                   Assert.Equal("123", C(Of TextBox)(f, "textBox19").Text)
-                   Assert.Equal("-0.4", C(Of TextBox)(f, "TextBox40").Text)
-                   C(Of Button)(f, "Button8").PerformClick()
+                   Assert.Equal("123", Find(Of TextBox)(f, "textBox19").Text)
+                   Assert.Equal("-0.4", Find(Of TextBox)(f, "TextBox40").Text)
+                   Find(Of Button)(f, "Button8").PerformClick()
                    Assert.Contains("Purchase Invoice Saved..", Messages)
                    Dim r = Table("select Qty, Item_Amt, Tax_Amt, Total_Amt, CGST_Per, CGST_Amt, SGST_Amt, IGST_Amt, Freight, Gross_Bill, Status, Vendor_ID, Login_Name from purchaseinvoice where Invoice_No='INV-1'")
                    Assert.Equal(1, r.Rows.Count)
@@ -108,16 +98,16 @@ Public Class PurchaseInvoiceTests
                    Dim f = Open()
                    Header(f, "INV-2", "CREDIT", "CENTRAL")
                    KeyUp(f, "textBox7", "Hair")
-                   Dim items = C(Of DataGridView)(f, "DataGridView2")
-                   Assert.True(C(Of Panel)(f, "Panel1").Visible)
+                   Dim items = Find(Of DataGridView)(f, "DataGridView2")
+                   Assert.True(Find(Of Panel)(f, "Panel1").Visible)
                    items.CurrentCell = items(0, 0)
                    Raise(items, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
-                   Assert.Equal("B200", C(Of TextBox)(f, "textBox5").Text)
+                   Assert.Equal("B200", Find(Of TextBox)(f, "textBox5").Text)
                    KeyUp(f, "TextBox35", "2")
-                   C(Of TextBox)(f, "TextBox17").Text = "1"
-                   C(Of Button)(f, "button1").PerformClick()
+                   Find(Of TextBox)(f, "TextBox17").Text = "1"
+                   Find(Of Button)(f, "button1").PerformClick()
                    KeyUp(f, "TextBox22", "10")
-                   C(Of Button)(f, "Button8").PerformClick()
+                   Find(Of Button)(f, "Button8").PerformClick()
                    Dim r = Table("select Qty, Free_Qty, Item_Amt, Tax_Amt, Total_Amt, CGST_Amt, IGST_Per, IGST_Amt, Total_Bill, Ex_Dis_Amt, Gross_Bill, Status from purchaseinvoice where Invoice_No='INV-2'")
                    Assert.Equal(New Object() {2.0, 1.0, 190.0, 10.0, 200.0, 0.0, 5.0, 10.0, 200.0, 20.0, 180.0, "Unpaid"}, r.Rows(0).ItemArray)
                    Assert.Equal(3.0, CDbl(Scalar("select Stock from item where Barcode='B200'")))
@@ -133,7 +123,7 @@ Public Class PurchaseInvoiceTests
                    Dim f = Open()
                    Header(f, "INV-F", "CASH", "LOCAL")
                    AddLine(f, "B100", "3")
-                   C(Of Button)(f, "Button8").PerformClick()
+                   Find(Of Button)(f, "Button8").PerformClick()
                    Assert.Contains("Invoice No (INV-F) already exists..", Messages)
                    Assert.Equal(1L, CLng(Scalar("select count(*) from purchaseinvoice")))
                    Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
@@ -147,14 +137,14 @@ Public Class PurchaseInvoiceTests
                    StoredInvoice("admin")
                    Dim f = Open()
                    Load(f)
-                   Assert.Equal("INV-F", C(Of TextBox)(f, "textBox1").Text)
-                   Assert.Equal(New Date(2026, 3, 4), C(Of DateTimePicker)(f, "dateTimePicker1").Value.Date)
+                   Assert.Equal("INV-F", Find(Of TextBox)(f, "textBox1").Text)
+                   Assert.Equal(New Date(2026, 3, 4), Find(Of DateTimePicker)(f, "dateTimePicker1").Value.Date)
                    Assert.Equal("10", Grid(f)(5, 0).Value)
                    Assert.Equal("XA", Grid(f)(16, 0).Value)
                    Assert.Equal("XB", Grid(f)(17, 0).Value)
-                   Assert.Equal("118", C(Of TextBox)(f, "textBox19").Text)
-                   Assert.True(C(Of Button)(f, "Button24").Enabled)
-                   Assert.False(C(Of Button)(f, "Button8").Enabled)
+                   Assert.Equal("118", Find(Of TextBox)(f, "textBox19").Text)
+                   Assert.True(Find(Of Button)(f, "Button24").Enabled)
+                   Assert.False(Find(Of Button)(f, "Button8").Enabled)
                    Done(f)
                End Sub)
     End Sub
@@ -166,7 +156,7 @@ Public Class PurchaseInvoiceTests
                    Dim f = Open()
                    Load(f)
                    AddLine(f, "B200", "1")
-                   C(Of Button)(f, "Button24").PerformClick()
+                   Find(Of Button)(f, "Button24").PerformClick()
                    Assert.Contains("Purchase Invoice Updated..", Messages)
                    Assert.Equal(2L, CLng(Scalar("select count(*) from purchaseinvoice where Invoice_No='INV-F'")))
                    Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
@@ -185,7 +175,7 @@ Public Class PurchaseInvoiceTests
                    Dim f = Open("clerk")
                    Load(f)
                    AddLine(f, "B200", "1")
-                   C(Of Button)(f, "Button24").PerformClick()
+                   Find(Of Button)(f, "Button24").PerformClick()
                    Assert.Contains("Only Admin can update...", Messages)
                    Assert.Equal(1L, CLng(Scalar("select count(*) from purchaseinvoice where Invoice_No='INV-F'")))
                    Assert.Equal(0.0, CDbl(Scalar("select Stock from item where Barcode='B200'")))
@@ -199,7 +189,7 @@ Public Class PurchaseInvoiceTests
                    StoredInvoice("admin")
                    Dim f = Open()
                    Load(f)
-                   C(Of Button)(f, "Button15").PerformClick()
+                   Find(Of Button)(f, "Button15").PerformClick()
                    Assert.Contains("Invoice No (INV-F) Deleted..", Messages)
                    Assert.Equal("Cancel", Scalar("select Status from purchaseinvoice where Invoice_No='INV-F'"))
                    Assert.Equal("Cancel", Scalar("select Status from creditpayment where Invoice_No='INV-F'"))
@@ -216,8 +206,8 @@ Public Class PurchaseInvoiceTests
                    Dim f = Open()
                    Load(f)
                    Assert.Contains("Inovice has some returned items...You can't update or delete this invoice!", Messages)
-                   C(Of Button)(f, "Button15").PerformClick()
-                   Assert.False(C(Of Button)(f, "Button15").Enabled)
+                   Find(Of Button)(f, "Button15").PerformClick()
+                   Assert.False(Find(Of Button)(f, "Button15").Enabled)
                    Assert.Equal("Paid", Scalar("select Status from purchaseinvoice where Invoice_No='INV-F'"))
                    Assert.Equal(15.0, CDbl(Scalar("select Stock from item where Barcode='B100'")))
                    Done(f)
@@ -230,7 +220,7 @@ Public Class PurchaseInvoiceTests
                    StoredInvoice("admin")
                    Dim f = Open()
                    Load(f)
-                   C(Of Button)(f, "Button17").PerformClick()
+                   Find(Of Button)(f, "Button17").PerformClick()
                    Dim preview = Application.OpenForms.Cast(Of Form).Single(Function(x) x.Text = "Purchase Invoice INV-F")
                    Dim viewer = preview.Controls.OfType(Of ReportViewer).Single()
                    Dim lines = CType(viewer.LocalReport.DataSources.Single(Function(d) d.Name = "PurchaseInvoice").Value, DataTable)
@@ -245,16 +235,16 @@ Public Class PurchaseInvoiceTests
     Public Sub QuickAddVendor()
         Ui.Run(Sub()
                    Dim f = Open()
-                   C(Of Button)(f, "Button10").PerformClick()
-                   C(Of TextBox)(f, "TextBox20").Text = "Bright Supplies"
-                   C(Of TextBox)(f, "TextBox24").Text = "Ravi"
-                   C(Of TextBox)(f, "TextBox26").Text = "9000000002"
-                   C(Of Button)(f, "Button12").PerformClick()
+                   Find(Of Button)(f, "Button10").PerformClick()
+                   Find(Of TextBox)(f, "TextBox20").Text = "Bright Supplies"
+                   Find(Of TextBox)(f, "TextBox24").Text = "Ravi"
+                   Find(Of TextBox)(f, "TextBox26").Text = "9000000002"
+                   Find(Of Button)(f, "Button12").PerformClick()
                    Assert.Equal("Bright Supplies", Scalar("select Vendor_Name from vendor where Vendor_ID='000008'"))
                    Assert.Equal(8, CInt(Scalar("select Vendor from generateid")))
-                   Assert.Equal("Bright Supplies", C(Of ComboBox)(f, "ComboBox3").Text)
-                   Assert.Equal("000008", C(Of TextBox)(f, "TextBox30").Text)
-                   Assert.Equal("9000000002", C(Of TextBox)(f, "TextBox32").Text)
+                   Assert.Equal("Bright Supplies", Find(Of ComboBox)(f, "ComboBox3").Text)
+                   Assert.Equal("000008", Find(Of TextBox)(f, "TextBox30").Text)
+                   Assert.Equal("9000000002", Find(Of TextBox)(f, "TextBox32").Text)
                    Done(f)
                End Sub)
     End Sub
@@ -263,30 +253,30 @@ Public Class PurchaseInvoiceTests
     Public Sub QuickAddItemWithLabelPreview()
         Ui.Run(Sub()
                    Dim f = Open()
-                   C(Of Button)(f, "Button20").PerformClick()
-                   C(Of TextBox)(f, "TextBox33").Text = "B300"
-                   Dim group = C(Of ComboBox)(f, "ComboBox5")
+                   Find(Of Button)(f, "Button20").PerformClick()
+                   Find(Of TextBox)(f, "TextBox33").Text = "B300"
+                   Dim group = Find(Of ComboBox)(f, "ComboBox5")
                    group.SelectedIndex = group.FindStringExact("Soaps")
-                   Dim company = C(Of ComboBox)(f, "ComboBox6")
+                   Dim company = Find(Of ComboBox)(f, "ComboBox6")
                    company.SelectedIndex = company.FindStringExact("Sunco")
-                   C(Of TextBox)(f, "TextBox49").Text = "40"
-                   C(Of TextBox)(f, "TextBox48").Text = "50"
-                   C(Of TextBox)(f, "TextBox47").Text = "60"
-                   C(Of ComboBox)(f, "ComboBox7").Text = "GST"
-                   C(Of TextBox)(f, "TextBox53").Text = "12"
-                   C(Of CheckBox)(f, "CheckBox3").Checked = True
+                   Find(Of TextBox)(f, "TextBox49").Text = "40"
+                   Find(Of TextBox)(f, "TextBox48").Text = "50"
+                   Find(Of TextBox)(f, "TextBox47").Text = "60"
+                   Find(Of ComboBox)(f, "ComboBox7").Text = "GST"
+                   Find(Of TextBox)(f, "TextBox53").Text = "12"
+                   Find(Of CheckBox)(f, "CheckBox3").Checked = True
                    KeyUp(f, "TextBox43", "Lemon Soap")
-                   Assert.Equal("3401", C(Of TextBox)(f, "TextBox59").Text)
-                   Assert.Equal("EA", C(Of TextBox)(f, "TextBox51").Text)
+                   Assert.Equal("3401", Find(Of TextBox)(f, "TextBox59").Text)
+                   Assert.Equal("EA", Find(Of TextBox)(f, "TextBox51").Text)
                    Assert.Equal("B300", f.BarCodeControl1.Data)
                    Dim label = f.BarCodeControl1.TopText.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
                    Assert.Equal("MY SHOP", label(0))
                    Assert.Equal("Lemon Soap  ", label(1))
                    Assert.Matches("^RATE:.*50 MRP:.*60 $", label(2))
-                   C(Of Button)(f, "Button18").PerformClick()
+                   Find(Of Button)(f, "Button18").PerformClick()
                    Dim r = Table("select Item_Code, Item_Name, Group_Name, Company_Name, P_Rate, PCode, SCode, Tax_Included, HSNCode, Stock from item where Barcode='B300'")
                    Assert.Equal(New Object() {"000006", "Lemon Soap", "Soaps", "Sunco", 40.0, "EA", "PK", "Included", "3401", 0.0}, r.Rows(0).ItemArray)
-                   Assert.Equal("Lemon Soap", C(Of TextBox)(f, "textBox7").Text)
+                   Assert.Equal("Lemon Soap", Find(Of TextBox)(f, "textBox7").Text)
                    Done(f)
                End Sub)
     End Sub
@@ -310,23 +300,23 @@ Public Class PurchaseInvoiceTests
                    Header(f, "INV-X", "CASH", "LOCAL")
                    AddLine(f, "B100", "10")
                    AddLine(f, "B200", "2")
-                   Assert.Equal("318", C(Of TextBox)(f, "textBox19").Text)
+                   Assert.Equal("318", Find(Of TextBox)(f, "textBox19").Text)
                    Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "pinv-export")
                    IO.Directory.CreateDirectory(dir)
                    f.FolderBrowserDialog1.SelectedPath = dir
                    OnDialogPress("OK")
                    f.Button21.PerformClick()
                    Assert.Contains("Export Completed..", Messages)
-                   C(Of Button)(f, "button3").PerformClick()
+                   Find(Of Button)(f, "button3").PerformClick()
                    Assert.Equal(0, Grid(f).Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
-                   Assert.Equal("0", C(Of TextBox)(f, "textBox19").Text)
+                   Assert.Equal("0", Find(Of TextBox)(f, "textBox19").Text)
                    f.OpenFileDialog1.FileName = IO.Path.Combine(dir, "purchaseitems.xml")
                    OnDialogPress("Open")
                    f.Button22.PerformClick()
                    Assert.Contains("Import Completed..", Messages)
                    Assert.Equal("Hair Oil", Grid(f)(3, 1).Value)
                    Assert.Equal("2", Grid(f)(0, 1).Value)
-                   Assert.Equal("318", C(Of TextBox)(f, "textBox19").Text)
+                   Assert.Equal("318", Find(Of TextBox)(f, "textBox19").Text)
                    Done(f)
                End Sub)
     End Sub

@@ -144,7 +144,7 @@ Public Module ReportsData
 
     ''' <summary>A control of the form found by its name (for controls the designer made Private).</summary>
     Public Function C(ByVal f As Form, ByVal name As String) As Object
-        Return f.Controls.Find(name, True).Single()
+        Return Find(Of Control)(f, name)
     End Function
 
     ''' <summary>The table handed to the report stand-in under that name.</summary>

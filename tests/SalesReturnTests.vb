@@ -22,16 +22,12 @@ Public Class SalesReturnTests
              "values (@p0, 'Ravi', @p1, '2026-12-01', 'ravi@shop.test', '9000000001', 'LOCAL', 'B1', 'I1', 'Soap', 110, 5, 100, 500, 50, 54, 504, 500, 50, 54, 504, 0, 0, 504, 504, 'admin', @p2, 60, 'Active', 0, 0, 0, '10:00:00', '3401', 6, 27, 6, 27, 0, 0)", no, type, cust)
     End Sub
 
-    Private Shared Function C(Of T As Control)(f As Form, name As String) As T
-        Return DirectCast(f.Controls.Find(name, True)(0), T)
-    End Function
-
     ''' <summary>
     ''' Raises a control's event through its own On... method, as a key press or click would (no window
     ''' manager under Xvfb gives the form the keyboard).
     ''' </summary>
     Private Shared Sub Raise(ctl As Control, method As String, args As EventArgs)
-        ctl.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(ctl, {args})
+        Ui.Raise(ctl, method, args)
         Ui.DoEvents()
     End Sub
 
@@ -58,68 +54,68 @@ Public Class SalesReturnTests
 
     ''' <summary>Loads bill no and returns qty of its line B1 (pack 1, rate 100, 10% off, 12% GST).</summary>
     Private Shared Sub PickLine(f As SalesReturn, no As String, qty As Integer)
-        C(Of TextBox)(f, "TextBox2").Text = no
-        C(Of TextBox)(f, "TextBox18").Text = "B1"
-        Type(C(Of TextBox)(f, "TextBox35"), qty.ToString)
-        C(Of Button)(f, "Button1").PerformClick()
+        Find(Of TextBox)(f, "TextBox2").Text = no
+        Find(Of TextBox)(f, "TextBox18").Text = "B1"
+        Type(Find(Of TextBox)(f, "TextBox35"), qty.ToString)
+        Find(Of Button)(f, "Button1").PerformClick()
     End Sub
 
     <Fact>
     Public Sub PicksBillAndLineAndComputesRefund()
         OnScreen(Sub(f)
-                      Assert.Equal("CN00005", C(Of TextBox)(f, "textBox1").Text)
-                      Raise(C(Of TextBox)(f, "TextBox2"), "OnKeyDown", New KeyEventArgs(Keys.ControlKey))
-                      Dim bills = C(Of DataGridView)(f, "DataGridView2")
-                      Assert.True(C(Of Panel)(f, "Panel1").Visible)
+                      Assert.Equal("CN00005", Find(Of TextBox)(f, "textBox1").Text)
+                      Raise(Find(Of TextBox)(f, "TextBox2"), "OnKeyDown", New KeyEventArgs(Keys.ControlKey))
+                      Dim bills = Find(Of DataGridView)(f, "DataGridView2")
+                      Assert.True(Find(Of Panel)(f, "Panel1").Visible)
                       Assert.Equal(2, bills.RowCount)
-                      Type(C(Of TextBox)(f, "TextBox20"), "002")
+                      Type(Find(Of TextBox)(f, "TextBox20"), "002")
                       Assert.Equal(1, bills.RowCount)
-                      Type(C(Of TextBox)(f, "TextBox20"), "001")
+                      Type(Find(Of TextBox)(f, "TextBox20"), "001")
                       Raise(bills, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
-                      Assert.False(C(Of Panel)(f, "Panel1").Visible)
-                      Assert.Equal("S001", C(Of TextBox)(f, "TextBox2").Text)
-                      Assert.Equal("Ravi", C(Of TextBox)(f, "TextBox3").Text)
-                      Assert.Equal("CASH", C(Of ComboBox)(f, "comboBox1").Text)
-                      Assert.Equal("9000000001", C(Of TextBox)(f, "textBox4").Text)
+                      Assert.False(Find(Of Panel)(f, "Panel1").Visible)
+                      Assert.Equal("S001", Find(Of TextBox)(f, "TextBox2").Text)
+                      Assert.Equal("Ravi", Find(Of TextBox)(f, "TextBox3").Text)
+                      Assert.Equal("CASH", Find(Of ComboBox)(f, "comboBox1").Text)
+                      Assert.Equal("9000000001", Find(Of TextBox)(f, "textBox4").Text)
 
-                      Raise(C(Of TextBox)(f, "TextBox18"), "OnKeyDown", New KeyEventArgs(Keys.ControlKey))
-                      Dim items = C(Of DataGridView)(f, "DataGridView3")
+                      Raise(Find(Of TextBox)(f, "TextBox18"), "OnKeyDown", New KeyEventArgs(Keys.ControlKey))
+                      Dim items = Find(Of DataGridView)(f, "DataGridView3")
                       Assert.Equal(1, items.RowCount)
                       items.CurrentCell = items.Item(0, 0)
                       Raise(items, "OnKeyDown", New KeyEventArgs(Keys.S Or Keys.Control))
-                      Assert.Equal("B1", C(Of TextBox)(f, "TextBox18").Text)
-                      Assert.Equal("5", C(Of Label)(f, "Label34").Text)
-                      Assert.Equal("10", C(Of TextBox)(f, "textBox13").Text)
-                      Assert.Equal("12", C(Of TextBox)(f, "textBox15").Text)
+                      Assert.Equal("B1", Find(Of TextBox)(f, "TextBox18").Text)
+                      Assert.Equal("5", Find(Of Label)(f, "Label34").Text)
+                      Assert.Equal("10", Find(Of TextBox)(f, "textBox13").Text)
+                      Assert.Equal("12", Find(Of TextBox)(f, "textBox15").Text)
 
                       ' More than the 5 sold is refused and reset.
-                      Type(C(Of TextBox)(f, "TextBox35"), "6")
+                      Type(Find(Of TextBox)(f, "TextBox35"), "6")
                       Assert.Contains("Returned Quantity Should Not Be Greater Than Purchased Quantity", Messages)
-                      Assert.Equal("0", C(Of TextBox)(f, "TextBox35").Text)
+                      Assert.Equal("0", Find(Of TextBox)(f, "TextBox35").Text)
 
                       ' 3 x 100 = 300, less 10% = 270, 12% tax 32.4: line total 302.4.
-                      Type(C(Of TextBox)(f, "TextBox35"), "3")
-                      Assert.Equal("302.4", C(Of TextBox)(f, "textBox11").Text)
-                      C(Of Button)(f, "Button1").PerformClick()
-                      Dim grid = C(Of DataGridView)(f, "dataGridView1")
+                      Type(Find(Of TextBox)(f, "TextBox35"), "3")
+                      Assert.Equal("302.4", Find(Of TextBox)(f, "textBox11").Text)
+                      Find(Of Button)(f, "Button1").PerformClick()
+                      Dim grid = Find(Of DataGridView)(f, "dataGridView1")
                       Assert.Equal(2, grid.RowCount)
                       Assert.Equal("3", grid.Item(5, 0).Value.ToString)
                       Assert.Equal("6", grid.Item(15, 0).Value.ToString)
-                      Assert.Equal("300", C(Of Label)(f, "label22").Text)
-                      Assert.Equal("30", C(Of Label)(f, "label23").Text)
-                      Assert.Equal("32.4", C(Of Label)(f, "label25").Text)
-                      Assert.Equal("302", C(Of TextBox)(f, "textBox19").Text)
-                      C(Of TextBox)(f, "TextBox27").Text = "200"
-                      Assert.Equal("102", C(Of TextBox)(f, "TextBox28").Text)
+                      Assert.Equal("300", Find(Of Label)(f, "label22").Text)
+                      Assert.Equal("30", Find(Of Label)(f, "label23").Text)
+                      Assert.Equal("32.4", Find(Of Label)(f, "label25").Text)
+                      Assert.Equal("302", Find(Of TextBox)(f, "textBox19").Text)
+                      Find(Of TextBox)(f, "TextBox27").Text = "200"
+                      Assert.Equal("102", Find(Of TextBox)(f, "TextBox28").Text)
                  End Sub)
     End Sub
     <Fact>
     Public Sub SavesCashReturnInOneTransaction()
         OnScreen(Sub(f)
                       PickLine(f, "S001", 3)
-                      C(Of DateTimePicker)(f, "dateTimePicker1").Value = New Date(2026, 12, 10)
-                      C(Of TextBox)(f, "TextBox27").Text = "302"
-                      C(Of Button)(f, "Button8").PerformClick()
+                      Find(Of DateTimePicker)(f, "dateTimePicker1").Value = New Date(2026, 12, 10)
+                      Find(Of TextBox)(f, "TextBox27").Text = "302"
+                      Find(Of Button)(f, "Button8").PerformClick()
                       Assert.Contains("Bill Returned.. (S001) CN No (CN00005)", Messages)
                       Assert.Equal(13.0, CDbl(Scalar("select Stock from item where Item_Code='I1'")))
                       Assert.Equal("2026-12-10 3 180.00 302 302 0 Acme", Scalar("select concat(Return_Date, ' ', Qty_Ret, ' ', P_Rate, ' ', Gross_Refund, ' ', Refund_Amt, ' ', Bal_Amt, ' ', Company_Name) from salesreturn where CN_No='CN00005'"))
@@ -129,8 +125,8 @@ Public Class SalesReturnTests
                       Assert.Equal("20 -6 14", Scalar("select concat(Open_Pt, ' ', Rewardz_Pt, ' ', Close_Pt) from pointstrans where Bill_No='S001'"))
                       Assert.Equal(14, CInt(Scalar("select RW_Points from customer where Customer_ID='C1'")))
                       Assert.Equal(5, CInt(Scalar("select CreditNote from generateid where ID=1")))
-                      Assert.Equal("CN00006", C(Of TextBox)(f, "textBox1").Text)
-                      Assert.Equal(1, C(Of DataGridView)(f, "dataGridView1").RowCount)
+                      Assert.Equal("CN00006", Find(Of TextBox)(f, "textBox1").Text)
+                      Assert.Equal(1, Find(Of DataGridView)(f, "dataGridView1").RowCount)
                  End Sub)
     End Sub
 
@@ -138,12 +134,12 @@ Public Class SalesReturnTests
     Public Sub CreditReturnNeedsCustomerAndLeavesBalance()
         OnScreen(Sub(f)
                       PickLine(f, "S002", 2)
-                      Assert.Equal("CREDIT", C(Of ComboBox)(f, "comboBox1").Text)
-                      C(Of Button)(f, "Button8").PerformClick()
-                      Assert.Equal(Drawing.Color.Red, C(Of TextBox)(f, "TextBox30").BackColor)
+                      Assert.Equal("CREDIT", Find(Of ComboBox)(f, "comboBox1").Text)
+                      Find(Of Button)(f, "Button8").PerformClick()
+                      Assert.Equal(Drawing.Color.Red, Find(Of TextBox)(f, "TextBox30").BackColor)
                       Assert.Equal(0L, CLng(Scalar("select count(*) from salesreturn")))
-                      C(Of TextBox)(f, "TextBox30").Text = "C1"
-                      C(Of Button)(f, "Button8").PerformClick()
+                      Find(Of TextBox)(f, "TextBox30").Text = "C1"
+                      Find(Of Button)(f, "Button8").PerformClick()
                       ' 2 x 100 less 10% plus 12% tax = 201.6, kept as 202 owed to the customer.
                       Assert.Equal("202 0 202 C1", Scalar("select concat(Gross_Refund, ' ', Refund_Amt, ' ', Bal_Amt, ' ', Customer_ID) from salesreturn where CN_No='CN00005'"))
                       Assert.Equal(0L, CLng(Scalar("select count(*) from creditreceipt")))
@@ -161,26 +157,26 @@ Public Class SalesReturnTests
     Public Sub FindsAndReloadsCreditNote()
         Ui.Run(Sub() SavedNote("CN00003", "clerk"))
         OnScreen(Sub(f)
-                      C(Of Button)(f, "Button15").PerformClick()
-                      Assert.True(C(Of Panel)(f, "Panel3").Visible)
-                      Type(C(Of TextBox)(f, "TextBox26"), "S00")
-                      Dim list = C(Of DataGridView)(f, "DataGridView5")
+                      Find(Of Button)(f, "Button15").PerformClick()
+                      Assert.True(Find(Of Panel)(f, "Panel3").Visible)
+                      Type(Find(Of TextBox)(f, "TextBox26"), "S00")
+                      Dim list = Find(Of DataGridView)(f, "DataGridView5")
                       Assert.Equal(1, list.RowCount)
                       list.CurrentCell = list.Item(0, 0)
                       Raise(list, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
-                      Assert.False(C(Of Panel)(f, "Panel3").Visible)
-                      Assert.Equal("CN00003", C(Of TextBox)(f, "textBox1").Text)
-                      Assert.Equal("S001", C(Of TextBox)(f, "TextBox2").Text)
-                      Assert.Equal(New Date(2026, 12, 5), C(Of DateTimePicker)(f, "dateTimePicker1").Value.Date)
-                      Dim grid = C(Of DataGridView)(f, "dataGridView1")
+                      Assert.False(Find(Of Panel)(f, "Panel3").Visible)
+                      Assert.Equal("CN00003", Find(Of TextBox)(f, "textBox1").Text)
+                      Assert.Equal("S001", Find(Of TextBox)(f, "TextBox2").Text)
+                      Assert.Equal(New Date(2026, 12, 5), Find(Of DateTimePicker)(f, "dateTimePicker1").Value.Date)
+                      Dim grid = Find(Of DataGridView)(f, "dataGridView1")
                       Assert.Equal("Soap", grid.Item(3, 0).Value)
                       Assert.Equal("2", grid.Item(5, 0).Value)
-                      Assert.Equal("202", C(Of TextBox)(f, "textBox19").Text)
-                      Assert.Equal("52", C(Of TextBox)(f, "TextBox28").Text)
-                      Assert.Equal("Total Items : 1", C(Of Label)(f, "Label47").Text)
-                      Assert.Equal("9000000001", C(Of TextBox)(f, "TextBox32").Text)
-                      Assert.Equal("4321", C(Of TextBox)(f, "TextBox33").Text)
-                      Assert.Equal("City Bank", C(Of ComboBox)(f, "ComboBox3").Text)
+                      Assert.Equal("202", Find(Of TextBox)(f, "textBox19").Text)
+                      Assert.Equal("52", Find(Of TextBox)(f, "TextBox28").Text)
+                      Assert.Equal("Total Items : 1", Find(Of Label)(f, "Label47").Text)
+                      Assert.Equal("9000000001", Find(Of TextBox)(f, "TextBox32").Text)
+                      Assert.Equal("4321", Find(Of TextBox)(f, "TextBox33").Text)
+                      Assert.Equal("City Bank", Find(Of ComboBox)(f, "ComboBox3").Text)
                  End Sub)
     End Sub
 
@@ -188,16 +184,16 @@ Public Class SalesReturnTests
     Public Sub PrintsCreditNote()
         Ui.Run(Sub() SavedNote("CN00003", "admin"))
         OnScreen(Sub(f)
-                      Dim print = C(Of CheckBox)(f, "CheckBox1")
+                      Dim print = Find(Of CheckBox)(f, "CheckBox1")
                       Raise(print, "OnClick", EventArgs.Empty)
                       Assert.True(print.Checked)
                       Assert.True(CBool(Scalar("select psr from setting where ID=1")))
-                      C(Of Button)(f, "Button15").PerformClick()
-                      Type(C(Of TextBox)(f, "TextBox29"), "0003")
-                      Dim list = C(Of DataGridView)(f, "DataGridView5")
+                      Find(Of Button)(f, "Button15").PerformClick()
+                      Type(Find(Of TextBox)(f, "TextBox29"), "0003")
+                      Dim list = Find(Of DataGridView)(f, "DataGridView5")
                       list.CurrentCell = list.Item(0, 0)
                       Raise(list, "OnKeyDown", New KeyEventArgs(Keys.S Or Keys.Control))
-                      C(Of Button)(f, "Button12").PerformClick()
+                      Find(Of Button)(f, "Button12").PerformClick()
                       Dim report = Application.OpenForms.Cast(Of Form).First(Function(w) w.Text = "Credit Note CN00003")
                       Dim viewer = report.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer).First()
                       Dim rows = DirectCast(viewer.LocalReport.DataSources.First(Function(d) d.Name = "SalesReturn").Value, DataTable)
@@ -234,11 +230,11 @@ Public Class SalesReturnTests
             Ui.Run(Sub() Exec("insert into smsconfig (ID, Def, Host, Mobile, Message) values (1, 1, @p0, 'shop&to=', '&text=')", "http://127.0.0.1:" & port & "/sms?user="))
             OnScreen(Sub(f)
                           PickLine(f, "S001", 1)
-                          C(Of Button)(f, "Button8").PerformClick()
+                          Find(Of Button)(f, "Button8").PerformClick()
                           Assert.Empty(got)
                           PickLine(f, "S001", 1)
-                          C(Of CheckBox)(f, "CheckBox2").Checked = True
-                          C(Of Button)(f, "Button8").PerformClick()
+                          Find(Of CheckBox)(f, "CheckBox2").Checked = True
+                          Find(Of Button)(f, "Button8").PerformClick()
                      End Sub)
             SyncLock got
                 Assert.Equal(1, got.Count)
