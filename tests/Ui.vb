@@ -106,20 +106,19 @@ Public Module Ui
 
     ''' <summary>Runs SQL with @p0, @p1 ... taken from args.</summary>
     Public Function Exec(ByVal sql As String, ParamArray args() As Object) As Integer
-        Using con = Connect(), cmd As New MySqlCommand(sql, con)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            Return cmd.ExecuteNonQuery()
-        End Using
+        Return CInt(Run(sql, args, Function(cmd) cmd.ExecuteNonQuery()))
     End Function
 
     Public Function Scalar(ByVal sql As String, ParamArray args() As Object) As Object
+        Return Run(sql, args, Function(cmd) cmd.ExecuteScalar())
+    End Function
+
+    Private Function Run(ByVal sql As String, ByVal args() As Object, ByVal execute As Func(Of MySqlCommand, Object)) As Object
         Using con = Connect(), cmd As New MySqlCommand(sql, con)
             For i = 0 To args.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, args(i))
             Next
-            Return cmd.ExecuteScalar()
+            Return execute(cmd)
         End Using
     End Function
 
