@@ -31,6 +31,8 @@ Public Class Offer
 
         con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
         ' Clearing first stops rows from accumulating each time Clear reloads the grid.
+        ' Mono's grid mislays rows refilled into the table it shows, so it is unbound first.
+        DataGridView1.DataSource = Nothing
         Dtab.Clear()
         ds = New DataSet
         Try
@@ -56,6 +58,8 @@ Public Class Offer
         Query = "select Offer_ID OfferID, Offer_Name OfferName, Lower_Value Lower, Upper_Value Upper, Free_Value Free from offer" & " where Offer_Name like @search"
 
         ' Dtab2 is reused for each search, so it is emptied before each refill.
+        ' Mono's grid mislays rows refilled into the table it shows, so it is unbound first.
+        DataGridView1.DataSource = Nothing
         Dtab2.Clear()
         ds = New DataSet
         Try

@@ -364,6 +364,8 @@ Partial Public Class Item
 
         ' Clearing first stops the refill from appending to old rows. The select runs twice, once
         ' into ds and once into Dtab, and the grid shows Dtab.
+        ' Mono's grid mislays rows refilled into the table it shows, so it is unbound first.
+        DataGridView1.DataSource = Nothing
         Dtab.Clear()
         ds = New DataSet
         Try
@@ -402,6 +404,8 @@ Partial Public Class Item
 
         ' The code search fills Dtab3 and the name search fills Dtab2, so each grid source keeps
         ' its own rows when the other search runs.
+        ' Mono's grid mislays rows refilled into the table it shows, so it is unbound first.
+        DataGridView1.DataSource = Nothing
         Dtab3.Clear()
         ds = New DataSet
 
@@ -437,6 +441,8 @@ Partial Public Class Item
 
         Query = "select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & ", HSNCode from item where Item_Name like @Key"
 
+        ' Mono's grid mislays rows refilled into the table it shows, so it is unbound first.
+        DataGridView1.DataSource = Nothing
         Dtab2.Clear()
         ds = New DataSet
 

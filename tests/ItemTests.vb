@@ -65,6 +65,7 @@ Public Class ItemTests
                    Assert.Equal("BLUE SOAP|ACME|SOAPS|10|120|150|160|18|Included|Excluded|BCA|LPK|000001",
                                 Scalar("select concat_ws('|', Item_Name, Company_Name, Group_Name, Stock, P_Rate, S_Rate, MRP, Tax_Per, Tax_Included, STax_Included, PCode, SCode, Barcode) from item where Item_Code='000001'"))
                    Assert.Equal(1, CInt(Scalar("select Item from generateid where ID=1")))
+                   Assert.Equal({"BLUE SOAP"}, Column(f.DataGridView1, 2))
                    ' The form is back in add mode with the next code, and the tax flags of the newest item.
                    Assert.Equal("000002", Box(f, "textBox2").Text)
                    Assert.True(f.CheckBox1.Checked)
@@ -176,14 +177,19 @@ Public Class ItemTests
                    Insert("B101", "000201", "GREEN TEA")
                    Dim f = OpenItem()
                    Dim byName = Box(f, "TextBox13"), byCode = Box(f, "TextBox6")
+                   ' Each box is typed into twice, so the second search refills the table the grid shows.
                    byName.Text = "TEA"
                    Raise(byName, "OnKeyUp", New KeyEventArgs(Keys.A))
-                   Assert.Equal(1, CType(f.DataGridView1.DataSource, DataTable).Rows.Count)
-                   Assert.Equal("GREEN TEA", CType(f.DataGridView1.DataSource, DataTable).Rows(0)("ItemName"))
+                   Assert.Equal({"GREEN TEA"}, Column(f.DataGridView1, 2))
+                   byName.Text = "SOAP"
+                   Raise(byName, "OnKeyUp", New KeyEventArgs(Keys.P))
+                   Assert.Equal({"RED SOAP"}, Column(f.DataGridView1, 2))
+                   byCode.Text = "0002"
+                   Raise(byCode, "OnKeyUp", New KeyEventArgs(Keys.D2))
+                   Assert.Equal({"GREEN TEA"}, Column(f.DataGridView1, 2))
                    byCode.Text = "0001"
                    Raise(byCode, "OnKeyUp", New KeyEventArgs(Keys.D1))
-                   Assert.Equal(1, CType(f.DataGridView1.DataSource, DataTable).Rows.Count)
-                   Assert.Equal("RED SOAP", CType(f.DataGridView1.DataSource, DataTable).Rows(0)("ItemName"))
+                   Assert.Equal({"RED SOAP"}, Column(f.DataGridView1, 2))
                    Done(f)
                End Sub)
     End Sub
@@ -268,10 +274,17 @@ Public Class ItemTests
                                                Next
                                            End Sub
                    answer.Start()
+                   ' An item saved on the screen is exported with the others.
+                   FillNew(f)
+                   f.button4.PerformClick()
+                   DoEvents()
                    f.FolderBrowserDialog1.SelectedPath = dir
                    Click(f, "Button21")
                    Dim file = IO.Path.Combine(dir, "itemmaster.xml")
                    Assert.Contains("Export Completed..", Messages)
+                   Dim exported As New DataSet
+                   exported.ReadXml(file)
+                   Assert.Equal({"RED SOAP", "GREEN SOAP", "BLUE SOAP"}, exported.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Itemname"))).ToArray())
                    ' Change one item and drop the other, then import: the first is restored by barcode, the
                    ' second comes back with a new code and no stock.
                    Exec("update item set Item_Name='CHANGED', Box_Pack=1, SCode='' where Barcode='B100'")
@@ -281,7 +294,7 @@ Public Class ItemTests
                    answer.Stop()
                    Assert.Contains("Import Completed..", Messages)
                    Assert.Equal("RED SOAP|6|LMK|24|000100", Scalar("select concat_ws('|', Item_Name, Box_Pack, SCode, Stock, Item_Code) from item where Barcode='B101' or Barcode='B100' order by Barcode limit 1"))
-                   Assert.Equal("GREEN SOAP|6|BAA|0|000001|Included", Scalar("select concat_ws('|', Item_Name, Box_Pack, PCode, Stock, Item_Code, Tax_Included) from item where Barcode='B101'"))
+                   Assert.Equal("GREEN SOAP|6|BAA|0|000002|Included", Scalar("select concat_ws('|', Item_Name, Box_Pack, PCode, Stock, Item_Code, Tax_Included) from item where Barcode='B101'"))
                    Done(f)
                End Sub)
     End Sub

@@ -70,14 +70,18 @@ Public Class MasterTests
                    Assert.Contains("Offer Added!", Messages)
                    Assert.Equal(5000.0, CDbl(Scalar("select Upper_Value from offer where Offer_ID='OF000001'")))
                    Assert.Equal(1, CInt(Scalar("select Offer from generateid where ID=1")))
+                   Assert.Equal({"DIWALI"}, Column(f.DataGridView1, 1))
 
                    Exec("insert into offer (Offer_ID, Offer_Name, Lower_Value, Upper_Value, Free_Value) values ('OF000009', 'SUMMER', 1, 2, 3)")
                    Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F))
                    Dim search = Find(Of TextBox)(f, "TextBox13")
                    Assert.Same(search, f.ActiveControl)
+                   search.Text = "SUM"
+                   Raise(search, "OnKeyUp", New KeyEventArgs(Keys.M))
+                   Assert.Equal({"SUMMER"}, Column(f.DataGridView1, 1))
                    search.Text = "DIW"
                    Raise(search, "OnKeyUp", New KeyEventArgs(Keys.W))
-                   Assert.Equal(1, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                   Assert.Equal({"DIWALI"}, Column(f.DataGridView1, 1))
                    f.DataGridView1.CurrentCell = f.DataGridView1.Item(0, 0)
                    Raise(f.DataGridView1, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.S))
                    Assert.Equal("OF000001", f.TextBox5.Text)
@@ -85,10 +89,12 @@ Public Class MasterTests
                    f.TextBox4.Text = "150"
                    Find(Of Button)(f, "button6").PerformClick()
                    Assert.Equal(150.0, CDbl(Scalar("select Free_Value from offer where Offer_ID='OF000001'")))
+                   Assert.Equal({"OF000001", "OF000009"}, Column(f.DataGridView1, 0))
 
                    ClickCell(f.DataGridView1, 0, 0)
                    Find(Of Button)(f, "Button5").PerformClick()
                    Assert.Equal(0L, Scalar("select count(*) from offer where Offer_ID='OF000001'"))
+                   Assert.Equal({"OF000009"}, Column(f.DataGridView1, 0))
                    f.Close()
                End Sub)
     End Sub
