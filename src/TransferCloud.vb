@@ -67,8 +67,11 @@ Public Class TransferCloud
 
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            cmd1.CommandText = "INSERT INTO cloudsetting(DataSource, Username, Password, DBName, Sync, syncsts) VALUES (@DataSource,@Username,@Password,@DBName,@Sync,'0')"
-            If update Then cmd1.CommandText = "UPDATE cloudsetting SET DataSource=@DataSource, Username=@Username, Password=@Password, DBName=@DBName, Sync=@Sync WHERE ID='1'"
+            If update = True Then
+                cmd1.CommandText = "UPDATE cloudsetting SET DataSource=@DataSource, Username=@Username, Password=@Password, DBName=@DBName, Sync=@Sync WHERE ID='1'"
+            Else
+                cmd1.CommandText = "INSERT INTO cloudsetting(DataSource, Username, Password, DBName, Sync, syncsts) VALUES (@DataSource,@Username,@Password,@DBName,@Sync,'0')"
+            End If
             cmd1.Parameters.Clear()
             cmd1.Parameters.AddWithValue("@DataSource", TextBox1.Text)
             cmd1.Parameters.AddWithValue("@Username", TextBox2.Text)
