@@ -60,10 +60,20 @@ Partial Public Class SalesReturn
         TextBox2.Text = ""
         VSts = True
         dateTimePicker1.Value = Date.Now
-        For Each t As TextBox In {TextBox3, TextBox30, TextBox32, TextBox31, textBox4, TextBox33, textBox21}
-            t.Text = ""
-            t.BackColor = SystemColors.Window
-        Next
+        TextBox3.Text = ""
+        TextBox3.BackColor = SystemColors.Window
+        TextBox30.Text = ""
+        TextBox30.BackColor = SystemColors.Window
+        TextBox32.Text = ""
+        TextBox32.BackColor = SystemColors.Window
+        TextBox31.Text = ""
+        TextBox31.BackColor = SystemColors.Window
+        textBox4.Text = ""
+        textBox4.BackColor = SystemColors.Window
+        TextBox33.Text = ""
+        TextBox33.BackColor = SystemColors.Window
+        textBox21.Text = ""
+        textBox21.BackColor = SystemColors.Window
         TextBox2.BackColor = SystemColors.Window
         textBox1.BackColor = SystemColors.Window
         comboBox1.Text = ""
@@ -87,14 +97,23 @@ Partial Public Class SalesReturn
     End Sub
 
     Private Sub ClearItem()
-        For Each t As TextBox In {TextBox18, textBox6, textBox7, textBox9, textBox10, TextBox16, textBox12, textBox14, TextBox25, textBox11}
-            t.Text = ""
-        Next
+        TextBox18.Text = ""
+        textBox6.Text = ""
+        textBox7.Text = ""
+        textBox9.Text = ""
+        textBox10.Text = ""
+        TextBox16.Text = ""
+        textBox12.Text = ""
+        textBox14.Text = ""
+        TextBox25.Text = ""
+        textBox11.Text = ""
         TextBox18.BackColor = SystemColors.Window
         TextBox34.Text = "1"
-        For Each t As TextBox In {TextBox35, textBox8, TextBox17, textBox13, textBox15}
-            t.Text = "0"
-        Next
+        TextBox35.Text = "0"
+        textBox8.Text = "0"
+        TextBox17.Text = "0"
+        textBox13.Text = "0"
+        textBox15.Text = "0"
         Label34.Text = "0"
         Label35.Text = "0"
         TI = ""
@@ -296,7 +315,9 @@ Partial Public Class SalesReturn
                 dr = cmd.ExecuteReader
                 If dr.Read Then
                     Dim pack As Double = Val(dr(8).ToString)
-                    If pack <= 0 Then pack = 1
+                    If pack <= 0 Then
+                        pack = 1
+                    End If
                     Dim qty As Double = Val(dr(3).ToString)
                     textBox6.Text = dr(0).ToString
                     textBox7.Text = dr(1).ToString
