@@ -40,9 +40,18 @@ Partial Public Class PurchaseReturn
         textBox7.Text = ""
         textBox9.Text = ""
         TextBox37.Text = ""
-        For Each t As TextBox In New TextBox() {TextBox34, TextBox35, textBox8, TextBox17, textBox10, TextBox16, textBox12, textBox13, textBox15, textBox14, textBox11, TextBox25}
-            t.Text = "0"
-        Next
+        TextBox34.Text = "0"
+        TextBox35.Text = "0"
+        textBox8.Text = "0"
+        TextBox17.Text = "0"
+        textBox10.Text = "0"
+        TextBox16.Text = "0"
+        textBox12.Text = "0"
+        textBox13.Text = "0"
+        textBox15.Text = "0"
+        textBox14.Text = "0"
+        textBox11.Text = "0"
+        TextBox25.Text = "0"
         Label34.Text = "0"
         Label35.Text = "0"
         TI = ""
@@ -156,7 +165,11 @@ Partial Public Class PurchaseReturn
                 textBox10.Text = dr(6).ToString
                 TextBox37.Text = dr(7).ToString
                 If Val(dr(8).ToString) > 0 Then textBox13.Text = Math.Round(Val(dr(9).ToString) * 100 / Val(dr(8).ToString), 2)
-                TextBox34.Text = If(Val(dr(10).ToString) > 0, dr(10).ToString, "1")
+                If Val(dr(10).ToString) > 0 Then
+                    TextBox34.Text = dr(10).ToString
+                Else
+                    TextBox34.Text = "1"
+                End If
                 textBox15.Text = Val(dr(11).ToString)
                 TI = dr(12).ToString
                 TextBox18.BackColor = SystemColors.Window
@@ -239,13 +252,32 @@ Partial Public Class PurchaseReturn
                 textBox21.Text = dr("Remark").ToString
                 TextBox22.Text = dr("Ex_Ded_Per").ToString
                 dataGridView1.Rows.Add(1)
-                Dim cols() As String = {"", "Barcode", "Item_Code", "Item_Name", "Unit", "Qty_Ret", "Free_Qty", "MRP", "P_Rate", "Ded_Amt", "Item_Amt", "Tax_Amt", "Total_Amt", "", "", "HSNCode", "CGST_Per", "CGST_Amt", "SGST_Per", "SGST_Amt", "IGST_Per", "IGST_Amt"}
-                For c As Integer = 1 To 21
-                    If cols(c) <> "" Then dataGridView1.Item(c, Y).Value = dr(cols(c)).ToString
-                Next
+                dataGridView1.Item(1, Y).Value = dr("Barcode").ToString
+                dataGridView1.Item(2, Y).Value = dr("Item_Code").ToString
+                dataGridView1.Item(3, Y).Value = dr("Item_Name").ToString
+                dataGridView1.Item(4, Y).Value = dr("Unit").ToString
+                dataGridView1.Item(5, Y).Value = dr("Qty_Ret").ToString
+                dataGridView1.Item(6, Y).Value = dr("Free_Qty").ToString
+                dataGridView1.Item(7, Y).Value = dr("MRP").ToString
+                dataGridView1.Item(8, Y).Value = dr("P_Rate").ToString
+                dataGridView1.Item(9, Y).Value = dr("Ded_Amt").ToString
+                dataGridView1.Item(10, Y).Value = dr("Item_Amt").ToString
+                dataGridView1.Item(11, Y).Value = dr("Tax_Amt").ToString
+                dataGridView1.Item(12, Y).Value = dr("Total_Amt").ToString
+                dataGridView1.Item(15, Y).Value = dr("HSNCode").ToString
+                dataGridView1.Item(16, Y).Value = dr("CGST_Per").ToString
+                dataGridView1.Item(17, Y).Value = dr("CGST_Amt").ToString
+                dataGridView1.Item(18, Y).Value = dr("SGST_Per").ToString
+                dataGridView1.Item(19, Y).Value = dr("SGST_Amt").ToString
+                dataGridView1.Item(20, Y).Value = dr("IGST_Per").ToString
+                dataGridView1.Item(21, Y).Value = dr("IGST_Amt").ToString
                 dataGridView1.Item(0, Y).Value = Convert.ToString(Y + 1)
                 dataGridView1.Item(13, Y).Value = Convert.ToString(CDbl(dr("CGST_Per")) + CDbl(dr("SGST_Per")) + CDbl(dr("IGST_Per")))
-                dataGridView1.Item(14, Y).Value = Convert.ToString(If(CDbl(dr("Item_Amt")) = 0, 0, Math.Round(CDbl(dr("Ded_Amt")) * 100 / CDbl(dr("Item_Amt")), 2)))
+                If CDbl(dr("Item_Amt")) = 0 Then
+                    dataGridView1.Item(14, Y).Value = "0"
+                Else
+                    dataGridView1.Item(14, Y).Value = Convert.ToString(Math.Round(CDbl(dr("Ded_Amt")) * 100 / CDbl(dr("Item_Amt")), 2))
+                End If
                 N += CDbl(dr("Qty_Ret"))
                 Y += 1
             End While
@@ -317,7 +349,7 @@ Partial Public Class PurchaseReturn
             ComboBox4.BackColor = Color.Red
             ComboBox4.Focus()
         Else
-            Dim words() As String = dateTimePicker1.Text.Split(New Char() {"/"c})
+            Dim words() As String = dateTimePicker1.Text.Split("/")
             Dim rdate As String = words(2) + "-" + words(1) + "-" + words(0)
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
@@ -356,10 +388,18 @@ Partial Public Class PurchaseReturn
                     cmd.Parameters.AddWithValue("@Purchase_Type", Trim(comboBox1.Text))
                     cmd.Parameters.AddWithValue("@Tax_Type", Trim(comboBox2.Text))
                     cmd.Parameters.AddWithValue("@Address", Trim(textBox4.Text))
-                    Dim cells() As String = {"@Barcode", "@Item_Code", "@Item_Name", "@Unit", "@Qty_Ret", "@Free_Qty", "@MRP", "@P_Rate", "@Ded_Amt", "@Item_Amt", "@Tax_Amt", "@Total_Amt"}
-                    For c As Integer = 0 To cells.Length - 1
-                        cmd.Parameters.AddWithValue(cells(c), Trim(dataGridView1.Item(c + 1, q).Value))
-                    Next
+                    cmd.Parameters.AddWithValue("@Barcode", Trim(dataGridView1.Item(1, q).Value))
+                    cmd.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, q).Value))
+                    cmd.Parameters.AddWithValue("@Item_Name", Trim(dataGridView1.Item(3, q).Value))
+                    cmd.Parameters.AddWithValue("@Unit", Trim(dataGridView1.Item(4, q).Value))
+                    cmd.Parameters.AddWithValue("@Qty_Ret", Trim(dataGridView1.Item(5, q).Value))
+                    cmd.Parameters.AddWithValue("@Free_Qty", Trim(dataGridView1.Item(6, q).Value))
+                    cmd.Parameters.AddWithValue("@MRP", Trim(dataGridView1.Item(7, q).Value))
+                    cmd.Parameters.AddWithValue("@P_Rate", Trim(dataGridView1.Item(8, q).Value))
+                    cmd.Parameters.AddWithValue("@Ded_Amt", Trim(dataGridView1.Item(9, q).Value))
+                    cmd.Parameters.AddWithValue("@Item_Amt", Trim(dataGridView1.Item(10, q).Value))
+                    cmd.Parameters.AddWithValue("@Tax_Amt", Trim(dataGridView1.Item(11, q).Value))
+                    cmd.Parameters.AddWithValue("@Total_Amt", Trim(dataGridView1.Item(12, q).Value))
                     cmd.Parameters.AddWithValue("@S_Rate", srate)
                     cmd.Parameters.AddWithValue("@Total_Value", Trim(label22.Text))
                     cmd.Parameters.AddWithValue("@Total_Ded", Trim(label23.Text))
@@ -373,10 +413,13 @@ Partial Public Class PurchaseReturn
                     cmd.Parameters.AddWithValue("@Vendor_ID", Trim(TextBox30.Text))
                     cmd.Parameters.AddWithValue("@Company_Name", company)
                     cmd.Parameters.AddWithValue("@Group_Name", group)
-                    Dim gstCells() As String = {"@HSNCode", "@CGST_Per", "@CGST_Amt", "@SGST_Per", "@SGST_Amt", "@IGST_Per", "@IGST_Amt"}
-                    For c As Integer = 0 To gstCells.Length - 1
-                        cmd.Parameters.AddWithValue(gstCells(c), Trim(dataGridView1.Item(c + 15, q).Value))
-                    Next
+                    cmd.Parameters.AddWithValue("@HSNCode", Trim(dataGridView1.Item(15, q).Value))
+                    cmd.Parameters.AddWithValue("@CGST_Per", Trim(dataGridView1.Item(16, q).Value))
+                    cmd.Parameters.AddWithValue("@CGST_Amt", Trim(dataGridView1.Item(17, q).Value))
+                    cmd.Parameters.AddWithValue("@SGST_Per", Trim(dataGridView1.Item(18, q).Value))
+                    cmd.Parameters.AddWithValue("@SGST_Amt", Trim(dataGridView1.Item(19, q).Value))
+                    cmd.Parameters.AddWithValue("@IGST_Per", Trim(dataGridView1.Item(20, q).Value))
+                    cmd.Parameters.AddWithValue("@IGST_Amt", Trim(dataGridView1.Item(21, q).Value))
                     cmd.ExecuteNonQuery()
                 Next
 
