@@ -83,18 +83,6 @@ Public Class Company
         End Try
     End Sub
 
-    Private Sub AddValues()
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@CompanyID", TextBox1.Text)
-        cmd.Parameters.AddWithValue("@CompanyName", TextBox2.Text)
-        cmd.Parameters.AddWithValue("@ContactPerson", TextBox3.Text)
-        cmd.Parameters.AddWithValue("@Phone", TextBox4.Text)
-        cmd.Parameters.AddWithValue("@Mobile", TextBox5.Text)
-        cmd.Parameters.AddWithValue("@Email", TextBox6.Text)
-        cmd.Parameters.AddWithValue("@Address", TextBox7.Text)
-        cmd.Parameters.AddWithValue("@Remark", TextBox8.Text)
-    End Sub
-
     ''' <summary>
     ''' Code and name are required. Open item screens reload their company lists.
     ''' </summary>
@@ -110,15 +98,25 @@ Public Class Company
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                 con.Open()
                 cmd.CommandText = "INSERT INTO company(Company_ID, Company_Name, Contact_Person, Phone, Mobile, Email, Address, Remark) VALUES (@CompanyID, @CompanyName, @ContactPerson, @Phone, @Mobile, @Email, @Address, @Remark)"
-                AddValues()
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@CompanyID", TextBox1.Text)
+                cmd.Parameters.AddWithValue("@CompanyName", TextBox2.Text)
+                cmd.Parameters.AddWithValue("@ContactPerson", TextBox3.Text)
+                cmd.Parameters.AddWithValue("@Phone", TextBox4.Text)
+                cmd.Parameters.AddWithValue("@Mobile", TextBox5.Text)
+                cmd.Parameters.AddWithValue("@Email", TextBox6.Text)
+                cmd.Parameters.AddWithValue("@Address", TextBox7.Text)
+                cmd.Parameters.AddWithValue("@Remark", TextBox8.Text)
                 cmd.Connection = con
                 cmd.ExecuteNonQuery()
                 con.Close()
                 cmd.Parameters.Clear()
                 UpdateID()
                 Clear()
-                For Each f As Item In Application.OpenForms.OfType(Of Item)().ToList()
-                    f.AutoLoad()
+                For Each f As Form In Application.OpenForms
+                    If TypeOf f Is Item Then
+                        CType(f, Item).AutoLoad()
+                    End If
                 Next
                 MsgBox("Record Submitted")
             Catch ex As Exception
@@ -155,7 +153,15 @@ Public Class Company
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                 con.Open()
                 cmd.CommandText = "UPDATE company SET Company_Name=@CompanyName, Contact_Person=@ContactPerson, Phone=@Phone, Mobile=@Mobile, Email=@Email, Address=@Address, Remark=@Remark WHERE Company_ID=@CompanyID"
-                AddValues()
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@CompanyID", TextBox1.Text)
+                cmd.Parameters.AddWithValue("@CompanyName", TextBox2.Text)
+                cmd.Parameters.AddWithValue("@ContactPerson", TextBox3.Text)
+                cmd.Parameters.AddWithValue("@Phone", TextBox4.Text)
+                cmd.Parameters.AddWithValue("@Mobile", TextBox5.Text)
+                cmd.Parameters.AddWithValue("@Email", TextBox6.Text)
+                cmd.Parameters.AddWithValue("@Address", TextBox7.Text)
+                cmd.Parameters.AddWithValue("@Remark", TextBox8.Text)
                 cmd.Connection = con
                 cmd.ExecuteNonQuery()
                 con.Close()
