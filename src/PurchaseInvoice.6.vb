@@ -1,3 +1,6 @@
+Imports MySql.Data.MySqlClient
+Imports System.Configuration
+
 Partial Public Class PurchaseInvoice
     Inherits System.Windows.Forms.Form
 
@@ -67,47 +70,48 @@ Partial Public Class PurchaseInvoice
 
     Dim ds As DataSet
 
-    Private Function OpenCon() As MySqlConnection
-        Dim c As New MySqlConnection(System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim())
-        c.Open()
-        Return c
-    End Function
-
-    ''' <summary>Runs a select with @p0, @p1 ... and returns its rows.</summary>
-    Private Function Table(ByVal sql As String, ParamArray args() As Object) As DataTable
-        Dim dt As New DataTable
-        Using c = OpenCon(), q As New MySqlCommand(sql, c)
-            For i = 0 To args.Length - 1
-                q.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            Using a As New MySqlDataAdapter(q)
-                a.Fill(dt)
-            End Using
-        End Using
-        Return dt
-    End Function
-
+    ''' <summary>
+    ''' Fills the vendor, group and company lists on one connection; a failure in any of them shows
+    ''' its message and leaves the lists after it empty.
+    ''' </summary>
     Private Sub PurchaseInvoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadCustom()
+        ComboBox3.Items.Clear()
         Try
-            LoadVendors()
-            For Each r As DataRow In Table("select Group_Name from itemgroup").Rows
-                ComboBox5.Items.Add(r(0).ToString)
-            Next
-            For Each r As DataRow In Table("select Company_Name from company").Rows
-                ComboBox6.Items.Add(r(0).ToString)
-            Next
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "select Vendor_Name from vendor"
+            cmd.Parameters.Clear()
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            While dr.Read
+                ComboBox3.Items.Add(dr(0).ToString)
+            End While
+            dr.Close()
+
+            cmd.CommandText = "select Group_Name from itemgroup"
+            cmd.Parameters.Clear()
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            While dr.Read
+                ComboBox5.Items.Add(dr(0).ToString)
+            End While
+            dr.Close()
+
+            cmd.CommandText = "select Company_Name from company"
+            cmd.Parameters.Clear()
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            While dr.Read
+                ComboBox6.Items.Add(dr(0).ToString)
+            End While
+            dr.Close()
+            con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
         Clear()
-    End Sub
-
-    Private Sub LoadVendors()
-        ComboBox3.Items.Clear()
-        For Each r As DataRow In Table("select Vendor_Name from vendor").Rows
-            ComboBox3.Items.Add(r(0).ToString)
-        Next
     End Sub
 
     ''' <summary>Empties the whole invoice and returns the screen to entering a new one.</summary>
@@ -166,14 +170,34 @@ Partial Public Class PurchaseInvoice
         Else
             viewer.LocalReport.ReportPath = "C:\Program Files\Galravan\BeltaVan\PurchaseInvoice.rdlc"
         End If
+        ' Each preview keeps its own three tables, so a later print does not change an open one.
+        Dim PrintTable As New DataTable
+        Dim InvoiceTable As New DataTable
+        Dim PaymentTable As New DataTable
         Try
-            viewer.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("Print", Table("select * from printsetting Where ID='1'")))
-            viewer.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("PurchaseInvoice", Table("select * from purchaseinvoice Where Invoice_No=@p0 AND Status<>'Cancel'", textBox1.Text)))
-            viewer.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("Payment", Table("select * from creditpayment Where Invoice_No=@p0 AND Status<>'Cancel'", textBox1.Text)))
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            Da = New MySqlDataAdapter("select * from printsetting Where ID='1'", con)
+            Da.Fill(PrintTable)
+            viewer.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("Print", PrintTable))
+
+            Da = New MySqlDataAdapter("select * from purchaseinvoice Where Invoice_No=@Invoice_No AND Status<>'Cancel'", con)
+            Da.SelectCommand.Parameters.AddWithValue("@Invoice_No", textBox1.Text)
+            Da.Fill(InvoiceTable)
+            viewer.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("PurchaseInvoice", InvoiceTable))
+
+            Da = New MySqlDataAdapter("select * from creditpayment Where Invoice_No=@Invoice_No AND Status<>'Cancel'", con)
+            Da.SelectCommand.Parameters.AddWithValue("@Invoice_No", textBox1.Text)
+            Da.Fill(PaymentTable)
+            viewer.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("Payment", PaymentTable))
+            con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
-        Dim preview As New Form With {.Text = "Purchase Invoice " & textBox1.Text, .Size = New Size(900, 600)}
+        Dim preview As New Form
+        preview.Text = "Purchase Invoice " & textBox1.Text
+        preview.Size = New Size(900, 600)
         viewer.Dock = DockStyle.Fill
         preview.Controls.Add(viewer)
         preview.Show()
@@ -264,9 +288,26 @@ Partial Public Class PurchaseInvoice
         Next
         If row Is Nothing Then
             row = dataGridView1.Rows(dataGridView1.Rows.Add())
-            For c = 5 To 24
-                row.Cells(c).Value = 0
-            Next
+            row.Cells(5).Value = 0
+            row.Cells(6).Value = 0
+            row.Cells(7).Value = 0
+            row.Cells(8).Value = 0
+            row.Cells(9).Value = 0
+            row.Cells(10).Value = 0
+            row.Cells(11).Value = 0
+            row.Cells(12).Value = 0
+            row.Cells(13).Value = 0
+            row.Cells(14).Value = 0
+            row.Cells(15).Value = 0
+            row.Cells(16).Value = 0
+            row.Cells(17).Value = 0
+            row.Cells(18).Value = 0
+            row.Cells(19).Value = 0
+            row.Cells(20).Value = 0
+            row.Cells(21).Value = 0
+            row.Cells(22).Value = 0
+            row.Cells(23).Value = 0
+            row.Cells(24).Value = 0
         End If
         row.Cells(1).Value = textBox5.Text
         row.Cells(2).Value = textBox6.Text
@@ -320,9 +361,19 @@ Partial Public Class PurchaseInvoice
         TextBox38.Text = ""
         TextBox39.Text = ""
         TextBox60.Text = ""
-        For Each t In New TextBox() {TextBox34, TextBox35, textBox8, TextBox17, textBox10, TextBox16, TextBox3, textBox12, textBox13, textBox11, textBox15, textBox14, TextBox36}
-            t.Text = "0"
-        Next
+        TextBox34.Text = "0"
+        TextBox35.Text = "0"
+        textBox8.Text = "0"
+        TextBox17.Text = "0"
+        textBox10.Text = "0"
+        TextBox16.Text = "0"
+        TextBox3.Text = "0"
+        textBox12.Text = "0"
+        textBox13.Text = "0"
+        textBox11.Text = "0"
+        textBox15.Text = "0"
+        textBox14.Text = "0"
+        TextBox36.Text = "0"
         TI = ""
     End Sub
 
@@ -337,7 +388,9 @@ Partial Public Class PurchaseInvoice
             End Try
         End If
         If dt.Rows.Count = 0 Then
-            If textBox6.Text <> "" Then ClearItem()
+            If textBox6.Text <> "" Then
+                ClearItem()
+            End If
             Exit Sub
         End If
         Dim r As DataRow = dt.Rows(0)
@@ -367,11 +420,21 @@ Partial Public Class PurchaseInvoice
         End If
     End Sub
 
+    ''' <summary>Lists the items whose name holds the text of TextBox2.</summary>
     Private Sub LoadItems()
         Try
-            DataGridView2.DataSource = Table("select Barcode, Item_Code, Item_Name, Company_Name, Group_Name, Stock, P_Rate, S_Rate, MRP from item Where Item_Name LIKE @p0", "%" & TextBox2.Text & "%")
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            ' Mono's grid mislays rows refilled into the table it shows, so it is unbound first.
+            DataGridView2.DataSource = Nothing
+            Dtab.Clear()
+            ' Fill opens the closed shared connection itself and closes it again.
+            Da = New MySqlDataAdapter("select Barcode, Item_Code, Item_Name, Company_Name, Group_Name, Stock, P_Rate, S_Rate, MRP from item Where Item_Name LIKE @Item_Name", con)
+            Da.SelectCommand.Parameters.AddWithValue("@Item_Name", "%" & TextBox2.Text & "%")
+            Da.Fill(Dtab)
+            DataGridView2.DataSource = Dtab
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
     End Sub
 
@@ -481,15 +544,25 @@ Partial Public Class PurchaseInvoice
     Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
         If Not VSts Then Exit Sub
         Try
-            Dim dt As DataTable = Table("select Vendor_ID, Email, Mobile, Address from vendor Where Vendor_Name=@p0", ComboBox3.Text)
-            If dt.Rows.Count > 0 Then
-                TextBox30.Text = dt.Rows(0)(0).ToString
-                TextBox31.Text = dt.Rows(0)(1).ToString
-                TextBox32.Text = dt.Rows(0)(2).ToString
-                textBox4.Text = dt.Rows(0)(3).ToString
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "select Vendor_ID, Email, Mobile, Address from vendor Where Vendor_Name=@Vendor_Name"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@Vendor_Name", ComboBox3.Text)
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            ' Only the first vendor of that name fills the boxes.
+            If dr.Read Then
+                TextBox30.Text = dr(0).ToString
+                TextBox31.Text = dr(1).ToString
+                TextBox32.Text = dr(2).ToString
+                textBox4.Text = dr(3).ToString
             End If
+            dr.Close()
+            con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
     End Sub
 
@@ -541,127 +614,167 @@ Partial Public Class PurchaseInvoice
         ElseIf dataGridView1.Rows.Count = 0 OrElse dataGridView1.Rows(0).IsNewRow Then
             MsgBox("Select any item")
         Else
+            Dim found As Boolean = False
             Try
-                If Table("select Invoice_No from purchaseinvoice Where Invoice_No=@p0", Trim(textBox1.Text)).Rows.Count > 0 Then
-                    MsgBox("Invoice No (" & textBox1.Text & ") already exists..")
-                    textBox1.BackColor = Color.Red
-                    textBox1.Focus()
-                    Exit Sub
+                con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+                con.Open()
+                cmd.CommandText = "select Invoice_No from purchaseinvoice Where Invoice_No=@Invoice_No"
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@Invoice_No", Trim(textBox1.Text))
+                cmd.Connection = con
+                dr = cmd.ExecuteReader
+                If dr.Read Then
+                    found = True
                 End If
+                dr.Close()
+                con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                con.Close()
                 Exit Sub
             End Try
+            If found = True Then
+                MsgBox("Invoice No (" & textBox1.Text & ") already exists..")
+                textBox1.BackColor = Color.Red
+                textBox1.Focus()
+                Exit Sub
+            End If
             textBox1.BackColor = SystemColors.Window
             Dim PurchaseDate As String = dateTimePicker1.Value.ToString("yyyy-MM-dd")
-            Dim Par_Status As String = If(comboBox1.Text = "CREDIT", "Unpaid", "Paid")
-            Using c = OpenCon()
-                Dim trans As MySqlTransaction = c.BeginTransaction
-                Try
-                    For Each row As DataGridViewRow In dataGridView1.Rows
-                        If row.IsNewRow Then Continue For
-                        Dim code As String = Trim(CStr(row.Cells(2).Value))
-                        Dim Company_Name As String = ""
-                        Dim Group_Name As String = ""
-                        Dim q1 As New MySqlCommand("select Company_Name, Group_Name from item Where Item_Code=@Item_Code", c, trans)
-                        q1.Parameters.AddWithValue("@Item_Code", code)
-                        Using r = q1.ExecuteReader
-                            If r.Read Then
-                                Company_Name = r(0).ToString
-                                Group_Name = r(1).ToString
-                            End If
-                        End Using
-                        Dim q2 As New MySqlCommand("update item set Stock=Stock+@Qty, Unit=@Unit, MRP=@MRP, P_Rate=@P_Rate, S_Rate=@S_Rate, PCode=@PCode, SCode=@SCode where Item_Code=@Item_Code", c, trans)
-                        q2.Parameters.AddWithValue("@Qty", Val(row.Cells(5).Value) + Val(row.Cells(6).Value))
-                        q2.Parameters.AddWithValue("@Unit", Trim(CStr(row.Cells(4).Value)))
-                        q2.Parameters.AddWithValue("@MRP", Trim(CStr(row.Cells(7).Value)))
-                        q2.Parameters.AddWithValue("@P_Rate", Trim(CStr(row.Cells(8).Value)))
-                        q2.Parameters.AddWithValue("@S_Rate", Trim(CStr(row.Cells(9).Value)))
-                        q2.Parameters.AddWithValue("@PCode", Trim(CStr(row.Cells(16).Value)))
-                        q2.Parameters.AddWithValue("@SCode", Trim(CStr(row.Cells(17).Value)))
-                        q2.Parameters.AddWithValue("@Item_Code", code)
-                        q2.ExecuteNonQuery()
+            Dim Par_Status As String = "Paid"
+            ' Only the CREDIT purchase type is stored as Unpaid.
+            If comboBox1.Text = "CREDIT" Then
+                Par_Status = "Unpaid"
+            End If
 
-                        Dim q3 As New MySqlCommand("insert into purchaseinvoice(Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Barcode, Item_Code, Item_Name, Unit, Qty, Free_Qty, P_Rate, S_Rate, MRP, Item_Amt, Dis_Amt, Tax_Amt, Total_Amt, Total_Value, Total_Dis, Total_Tax, Total_Bill, Ex_Dis_Per, Ex_Dis_Amt, Gross_Bill, Remark, Vendor_ID, Login_Name, Status, Freight, Other_Charges, Company_Name, Group_Name, HSNCode, CGST_Per, CGST_Amt, SGST_Per, SGST_Amt, IGST_Per, IGST_Amt) values(@Invoice_No, @Invoice_Date, @Vendor_Name, @Purchase_Type, @Tax_Type, @Address, @Barcode, @Item_Code, @Item_Name, @Unit, @Qty, @Free_Qty, @P_Rate, @S_Rate, @MRP, @Item_Amt, @Dis_Amt, @Tax_Amt, @Total_Amt, @Total_Value, @Total_Dis, @Total_Tax, @Total_Bill, @Ex_Dis_Per, @Ex_Dis_Amt, @Gross_Bill, @Remark, @Vendor_ID, @Login_Name, @Status, @Freight, @Other_Charges, @Company_Name, @Group_Name, @HSNCode, @CGST_Per, @CGST_Amt, @SGST_Per, @SGST_Amt, @IGST_Per, @IGST_Amt)", c, trans)
-                        With q3.Parameters
-                            .AddWithValue("@Invoice_No", Trim(textBox1.Text))
-                            .AddWithValue("@Invoice_Date", PurchaseDate)
-                            .AddWithValue("@Vendor_Name", Trim(ComboBox3.Text))
-                            .AddWithValue("@Purchase_Type", Trim(comboBox1.Text))
-                            .AddWithValue("@Tax_Type", Trim(comboBox2.Text))
-                            .AddWithValue("@Address", Trim(textBox4.Text))
-                            .AddWithValue("@Barcode", Trim(CStr(row.Cells(1).Value)))
-                            .AddWithValue("@Item_Code", code)
-                            .AddWithValue("@Item_Name", Trim(CStr(row.Cells(3).Value)))
-                            .AddWithValue("@Unit", Trim(CStr(row.Cells(4).Value)))
-                            .AddWithValue("@Qty", Val(row.Cells(5).Value))
-                            .AddWithValue("@Free_Qty", Val(row.Cells(6).Value))
-                            .AddWithValue("@P_Rate", Val(row.Cells(8).Value))
-                            .AddWithValue("@S_Rate", Val(row.Cells(9).Value))
-                            .AddWithValue("@MRP", Val(row.Cells(7).Value))
-                            .AddWithValue("@Item_Amt", Val(row.Cells(11).Value))
-                            .AddWithValue("@Dis_Amt", Val(row.Cells(10).Value))
-                            .AddWithValue("@Tax_Amt", Val(row.Cells(12).Value))
-                            .AddWithValue("@Total_Amt", Val(row.Cells(13).Value))
-                            .AddWithValue("@Total_Value", Val(label22.Text))
-                            .AddWithValue("@Total_Dis", Val(label23.Text))
-                            .AddWithValue("@Total_Tax", Val(label25.Text))
-                            .AddWithValue("@Total_Bill", Val(TextBox23.Text))
-                            .AddWithValue("@Ex_Dis_Per", Val(TextBox22.Text))
-                            .AddWithValue("@Ex_Dis_Amt", Val(TextBox18.Text))
-                            .AddWithValue("@Gross_Bill", Val(textBox19.Text))
-                            .AddWithValue("@Remark", Trim(textBox21.Text))
-                            .AddWithValue("@Vendor_ID", Trim(TextBox30.Text))
-                            .AddWithValue("@Login_Name", Login.Username)
-                            .AddWithValue("@Status", Par_Status)
-                            .AddWithValue("@Freight", Val(TextBox57.Text))
-                            .AddWithValue("@Other_Charges", Val(TextBox58.Text))
-                            .AddWithValue("@Company_Name", Company_Name)
-                            .AddWithValue("@Group_Name", Group_Name)
-                            .AddWithValue("@HSNCode", Trim(CStr(row.Cells(18).Value)))
-                            .AddWithValue("@CGST_Per", Val(row.Cells(19).Value))
-                            .AddWithValue("@CGST_Amt", Val(row.Cells(20).Value))
-                            .AddWithValue("@SGST_Per", Val(row.Cells(21).Value))
-                            .AddWithValue("@SGST_Amt", Val(row.Cells(22).Value))
-                            .AddWithValue("@IGST_Per", Val(row.Cells(23).Value))
-                            .AddWithValue("@IGST_Amt", Val(row.Cells(24).Value))
-                        End With
-                        q3.ExecuteNonQuery()
-                    Next
-
-                    If Par_Status = "Paid" Then
-                        Dim q4 As New MySqlCommand("select Max(ID) from creditpayment", c, trans)
-                        Dim last As Object = q4.ExecuteScalar
-                        Dim ID As Integer = If(IsDBNull(last) OrElse last Is Nothing, 0, CInt(last)) + 1
-                        Dim q5 As New MySqlCommand("insert into creditpayment(PVoucher, Pay_Date, Invoice_No, Vendor_ID, Vendor_Name, Gross_Amt, Pay_Amt, Bal_Amt, Mode, Mode_No, Mode_Date, Bank_Name, Remarks, Status, Login_Name) VALUES (@PVoucher, @Pay_Date, @Invoice_No, @Vendor_ID, @Vendor_Name, @Gross_Amt, @Pay_Amt, '0', @Mode, @Mode_No, @Mode_Date, @Bank_Name, @Remarks, 'Paid', @Login_Name)", c, trans)
-                        With q5.Parameters
-                            .AddWithValue("@PVoucher", "PV" & ID.ToString("000000"))
-                            .AddWithValue("@Pay_Date", PurchaseDate)
-                            .AddWithValue("@Invoice_No", Trim(textBox1.Text))
-                            .AddWithValue("@Vendor_ID", Trim(TextBox30.Text))
-                            .AddWithValue("@Vendor_Name", Trim(ComboBox3.Text))
-                            .AddWithValue("@Gross_Amt", Val(textBox19.Text))
-                            .AddWithValue("@Pay_Amt", Val(textBox19.Text))
-                            .AddWithValue("@Mode", Trim(comboBox1.Text))
-                            .AddWithValue("@Mode_No", Trim(TextBox41.Text))
-                            .AddWithValue("@Mode_Date", PurchaseDate)
-                            .AddWithValue("@Bank_Name", Trim(ComboBox4.Text))
-                            .AddWithValue("@Remarks", Trim(textBox21.Text))
-                            .AddWithValue("@Login_Name", Login.Username)
-                        End With
-                        q5.ExecuteNonQuery()
+            ' Every write from here to the commit shares this one transaction.
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            Dim trans As MySqlTransaction
+            trans = con.BeginTransaction
+            Try
+                For Each row As DataGridViewRow In dataGridView1.Rows
+                    If row.IsNewRow Then Continue For
+                    Dim code As String = Trim(CStr(row.Cells(2).Value))
+                    Dim Company_Name As String = ""
+                    Dim Group_Name As String = ""
+                    cmd.Connection = con
+                    cmd.Transaction = trans
+                    cmd.CommandText = "select Company_Name, Group_Name from item Where Item_Code=@Item_Code"
+                    cmd.Parameters.Clear()
+                    cmd.Parameters.AddWithValue("@Item_Code", code)
+                    ' The reader is closed before the update and insert below run on the same
+                    ' connection.
+                    dr = cmd.ExecuteReader
+                    If dr.Read Then
+                        Company_Name = dr(0).ToString
+                        Group_Name = dr(1).ToString
                     End If
-                    trans.Commit()
-                Catch ex As Exception
-                    MsgBox("Commit Exception : " & ex.Message)
-                    Try
-                        trans.Rollback()
-                    Catch ex2 As Exception
-                        MsgBox("Rollback Exception : " & ex2.Message)
-                    End Try
-                    Exit Sub
+                    dr.Close()
+
+                    cmd1.Connection = con
+                    cmd1.Transaction = trans
+                    cmd1.CommandText = "update item set Stock=Stock+@Qty, Unit=@Unit, MRP=@MRP, P_Rate=@P_Rate, S_Rate=@S_Rate, PCode=@PCode, SCode=@SCode where Item_Code=@Item_Code"
+                    cmd1.Parameters.Clear()
+                    cmd1.Parameters.AddWithValue("@Qty", Val(row.Cells(5).Value) + Val(row.Cells(6).Value))
+                    cmd1.Parameters.AddWithValue("@Unit", Trim(CStr(row.Cells(4).Value)))
+                    cmd1.Parameters.AddWithValue("@MRP", Trim(CStr(row.Cells(7).Value)))
+                    cmd1.Parameters.AddWithValue("@P_Rate", Trim(CStr(row.Cells(8).Value)))
+                    cmd1.Parameters.AddWithValue("@S_Rate", Trim(CStr(row.Cells(9).Value)))
+                    cmd1.Parameters.AddWithValue("@PCode", Trim(CStr(row.Cells(16).Value)))
+                    cmd1.Parameters.AddWithValue("@SCode", Trim(CStr(row.Cells(17).Value)))
+                    cmd1.Parameters.AddWithValue("@Item_Code", code)
+                    cmd1.ExecuteNonQuery()
+
+                    cmd2.Connection = con
+                    cmd2.Transaction = trans
+                    cmd2.CommandText = "insert into purchaseinvoice(Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Barcode, Item_Code, Item_Name, Unit, Qty, Free_Qty, P_Rate, S_Rate, MRP, Item_Amt, Dis_Amt, Tax_Amt, Total_Amt, Total_Value, Total_Dis, Total_Tax, Total_Bill, Ex_Dis_Per, Ex_Dis_Amt, Gross_Bill, Remark, Vendor_ID, Login_Name, Status, Freight, Other_Charges, Company_Name, Group_Name, HSNCode, CGST_Per, CGST_Amt, SGST_Per, SGST_Amt, IGST_Per, IGST_Amt) values(@Invoice_No, @Invoice_Date, @Vendor_Name, @Purchase_Type, @Tax_Type, @Address, @Barcode, @Item_Code, @Item_Name, @Unit, @Qty, @Free_Qty, @P_Rate, @S_Rate, @MRP, @Item_Amt, @Dis_Amt, @Tax_Amt, @Total_Amt, @Total_Value, @Total_Dis, @Total_Tax, @Total_Bill, @Ex_Dis_Per, @Ex_Dis_Amt, @Gross_Bill, @Remark, @Vendor_ID, @Login_Name, @Status, @Freight, @Other_Charges, @Company_Name, @Group_Name, @HSNCode, @CGST_Per, @CGST_Amt, @SGST_Per, @SGST_Amt, @IGST_Per, @IGST_Amt)"
+                    cmd2.Parameters.Clear()
+                    cmd2.Parameters.AddWithValue("@Invoice_No", Trim(textBox1.Text))
+                    cmd2.Parameters.AddWithValue("@Invoice_Date", PurchaseDate)
+                    cmd2.Parameters.AddWithValue("@Vendor_Name", Trim(ComboBox3.Text))
+                    cmd2.Parameters.AddWithValue("@Purchase_Type", Trim(comboBox1.Text))
+                    cmd2.Parameters.AddWithValue("@Tax_Type", Trim(comboBox2.Text))
+                    cmd2.Parameters.AddWithValue("@Address", Trim(textBox4.Text))
+                    cmd2.Parameters.AddWithValue("@Barcode", Trim(CStr(row.Cells(1).Value)))
+                    cmd2.Parameters.AddWithValue("@Item_Code", code)
+                    cmd2.Parameters.AddWithValue("@Item_Name", Trim(CStr(row.Cells(3).Value)))
+                    cmd2.Parameters.AddWithValue("@Unit", Trim(CStr(row.Cells(4).Value)))
+                    cmd2.Parameters.AddWithValue("@Qty", Val(row.Cells(5).Value))
+                    cmd2.Parameters.AddWithValue("@Free_Qty", Val(row.Cells(6).Value))
+                    cmd2.Parameters.AddWithValue("@P_Rate", Val(row.Cells(8).Value))
+                    cmd2.Parameters.AddWithValue("@S_Rate", Val(row.Cells(9).Value))
+                    cmd2.Parameters.AddWithValue("@MRP", Val(row.Cells(7).Value))
+                    cmd2.Parameters.AddWithValue("@Item_Amt", Val(row.Cells(11).Value))
+                    cmd2.Parameters.AddWithValue("@Dis_Amt", Val(row.Cells(10).Value))
+                    cmd2.Parameters.AddWithValue("@Tax_Amt", Val(row.Cells(12).Value))
+                    cmd2.Parameters.AddWithValue("@Total_Amt", Val(row.Cells(13).Value))
+                    cmd2.Parameters.AddWithValue("@Total_Value", Val(label22.Text))
+                    cmd2.Parameters.AddWithValue("@Total_Dis", Val(label23.Text))
+                    cmd2.Parameters.AddWithValue("@Total_Tax", Val(label25.Text))
+                    cmd2.Parameters.AddWithValue("@Total_Bill", Val(TextBox23.Text))
+                    cmd2.Parameters.AddWithValue("@Ex_Dis_Per", Val(TextBox22.Text))
+                    cmd2.Parameters.AddWithValue("@Ex_Dis_Amt", Val(TextBox18.Text))
+                    cmd2.Parameters.AddWithValue("@Gross_Bill", Val(textBox19.Text))
+                    cmd2.Parameters.AddWithValue("@Remark", Trim(textBox21.Text))
+                    cmd2.Parameters.AddWithValue("@Vendor_ID", Trim(TextBox30.Text))
+                    cmd2.Parameters.AddWithValue("@Login_Name", Login.Username)
+                    cmd2.Parameters.AddWithValue("@Status", Par_Status)
+                    cmd2.Parameters.AddWithValue("@Freight", Val(TextBox57.Text))
+                    cmd2.Parameters.AddWithValue("@Other_Charges", Val(TextBox58.Text))
+                    cmd2.Parameters.AddWithValue("@Company_Name", Company_Name)
+                    cmd2.Parameters.AddWithValue("@Group_Name", Group_Name)
+                    cmd2.Parameters.AddWithValue("@HSNCode", Trim(CStr(row.Cells(18).Value)))
+                    cmd2.Parameters.AddWithValue("@CGST_Per", Val(row.Cells(19).Value))
+                    cmd2.Parameters.AddWithValue("@CGST_Amt", Val(row.Cells(20).Value))
+                    cmd2.Parameters.AddWithValue("@SGST_Per", Val(row.Cells(21).Value))
+                    cmd2.Parameters.AddWithValue("@SGST_Amt", Val(row.Cells(22).Value))
+                    cmd2.Parameters.AddWithValue("@IGST_Per", Val(row.Cells(23).Value))
+                    cmd2.Parameters.AddWithValue("@IGST_Amt", Val(row.Cells(24).Value))
+                    cmd2.ExecuteNonQuery()
+                Next
+
+                If Par_Status = "Paid" Then
+                    cmd3.Connection = con
+                    cmd3.Transaction = trans
+                    cmd3.CommandText = "select Max(ID) from creditpayment"
+                    cmd3.Parameters.Clear()
+                    Dim last As Object = cmd3.ExecuteScalar
+                    ' On an empty table Max gives NULL, so the first voucher is PV000001.
+                    Dim ID As Integer = 0
+                    If IsDBNull(last) = False And last IsNot Nothing Then
+                        ID = CInt(last)
+                    End If
+                    ID = ID + 1
+                    cmd3.CommandText = "insert into creditpayment(PVoucher, Pay_Date, Invoice_No, Vendor_ID, Vendor_Name, Gross_Amt, Pay_Amt, Bal_Amt, Mode, Mode_No, Mode_Date, Bank_Name, Remarks, Status, Login_Name) VALUES (@PVoucher, @Pay_Date, @Invoice_No, @Vendor_ID, @Vendor_Name, @Gross_Amt, @Pay_Amt, '0', @Mode, @Mode_No, @Mode_Date, @Bank_Name, @Remarks, 'Paid', @Login_Name)"
+                    cmd3.Parameters.Clear()
+                    cmd3.Parameters.AddWithValue("@PVoucher", "PV" & ID.ToString("000000"))
+                    cmd3.Parameters.AddWithValue("@Pay_Date", PurchaseDate)
+                    cmd3.Parameters.AddWithValue("@Invoice_No", Trim(textBox1.Text))
+                    cmd3.Parameters.AddWithValue("@Vendor_ID", Trim(TextBox30.Text))
+                    cmd3.Parameters.AddWithValue("@Vendor_Name", Trim(ComboBox3.Text))
+                    cmd3.Parameters.AddWithValue("@Gross_Amt", Val(textBox19.Text))
+                    cmd3.Parameters.AddWithValue("@Pay_Amt", Val(textBox19.Text))
+                    cmd3.Parameters.AddWithValue("@Mode", Trim(comboBox1.Text))
+                    cmd3.Parameters.AddWithValue("@Mode_No", Trim(TextBox41.Text))
+                    cmd3.Parameters.AddWithValue("@Mode_Date", PurchaseDate)
+                    cmd3.Parameters.AddWithValue("@Bank_Name", Trim(ComboBox4.Text))
+                    cmd3.Parameters.AddWithValue("@Remarks", Trim(textBox21.Text))
+                    cmd3.Parameters.AddWithValue("@Login_Name", Login.Username)
+                    cmd3.ExecuteNonQuery()
+                End If
+                trans.Commit()
+                con.Close()
+            Catch ex As Exception
+                MsgBox("Commit Exception : " & ex.Message)
+                Try
+                    trans.Rollback()
+                Catch ex2 As Exception
+                    MsgBox("Rollback Exception : " & ex2.Message)
                 End Try
-            End Using
+                con.Close()
+                Exit Sub
+            End Try
             MsgBox("Purchase Invoice Saved..")
             If CheckBox1.Checked = True Then
                 Run()
@@ -684,10 +797,20 @@ Partial Public Class PurchaseInvoice
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
-        For Each t In New TextBox() {TextBox20, TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29}
-            t.Text = ""
-            t.BackColor = SystemColors.Window
-        Next
+        TextBox20.Text = ""
+        TextBox20.BackColor = SystemColors.Window
+        TextBox24.Text = ""
+        TextBox24.BackColor = SystemColors.Window
+        TextBox25.Text = ""
+        TextBox25.BackColor = SystemColors.Window
+        TextBox26.Text = ""
+        TextBox26.BackColor = SystemColors.Window
+        TextBox27.Text = ""
+        TextBox27.BackColor = SystemColors.Window
+        TextBox28.Text = ""
+        TextBox28.BackColor = SystemColors.Window
+        TextBox29.Text = ""
+        TextBox29.BackColor = SystemColors.Window
         TextBox20.Focus()
     End Sub
 
@@ -703,31 +826,54 @@ Partial Public Class PurchaseInvoice
             Exit Sub
         End If
         Try
-            Using c = OpenCon()
-                Dim n As Integer = CInt(Val(New MySqlCommand("select Vendor from generateid Where ID='1'", c).ExecuteScalar & "")) + 1
-                Dim q As New MySqlCommand("insert into vendor(Vendor_ID, Vendor_Name, Contact_Person, Phone, Mobile, Email, Address, Remark) values(@Vendor_ID, @Vendor_Name, @Contact_Person, @Phone, @Mobile, @Email, @Address, @Remark)", c)
-                q.Parameters.AddWithValue("@Vendor_ID", n.ToString("000000"))
-                q.Parameters.AddWithValue("@Vendor_Name", Trim(TextBox20.Text))
-                q.Parameters.AddWithValue("@Contact_Person", Trim(TextBox24.Text))
-                q.Parameters.AddWithValue("@Phone", Trim(TextBox25.Text))
-                q.Parameters.AddWithValue("@Mobile", Trim(TextBox26.Text))
-                q.Parameters.AddWithValue("@Email", Trim(TextBox27.Text))
-                q.Parameters.AddWithValue("@Address", Trim(TextBox28.Text))
-                q.Parameters.AddWithValue("@Remark", Trim(TextBox29.Text))
-                q.ExecuteNonQuery()
-                Dim u As New MySqlCommand("update generateid set Vendor=@Vendor Where ID='1'", c)
-                u.Parameters.AddWithValue("@Vendor", n)
-                u.ExecuteNonQuery()
-            End Using
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "select Vendor from generateid Where ID='1'"
+            cmd.Parameters.Clear()
+            cmd.Connection = con
+            Dim n As Integer = CInt(Val(cmd.ExecuteScalar & "")) + 1
+
+            cmd.CommandText = "insert into vendor(Vendor_ID, Vendor_Name, Contact_Person, Phone, Mobile, Email, Address, Remark) values(@Vendor_ID, @Vendor_Name, @Contact_Person, @Phone, @Mobile, @Email, @Address, @Remark)"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@Vendor_ID", n.ToString("000000"))
+            cmd.Parameters.AddWithValue("@Vendor_Name", Trim(TextBox20.Text))
+            cmd.Parameters.AddWithValue("@Contact_Person", Trim(TextBox24.Text))
+            cmd.Parameters.AddWithValue("@Phone", Trim(TextBox25.Text))
+            cmd.Parameters.AddWithValue("@Mobile", Trim(TextBox26.Text))
+            cmd.Parameters.AddWithValue("@Email", Trim(TextBox27.Text))
+            cmd.Parameters.AddWithValue("@Address", Trim(TextBox28.Text))
+            cmd.Parameters.AddWithValue("@Remark", Trim(TextBox29.Text))
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = "update generateid set Vendor=@Vendor Where ID='1'"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@Vendor", n)
+            cmd.ExecuteNonQuery()
+            con.Close()
             MsgBox("New Vendor Added..")
             Dim name As String = Trim(TextBox20.Text)
-            LoadVendors()
+
+            ' The list is emptied while con is closed: emptying it can change the selection, and
+            ' ComboBox3_SelectedIndexChanged opens con itself.
+            ComboBox3.Items.Clear()
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "select Vendor_Name from vendor"
+            cmd.Parameters.Clear()
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            While dr.Read
+                ComboBox3.Items.Add(dr(0).ToString)
+            End While
+            dr.Close()
+            con.Close()
             ComboBox3.SelectedIndex = ComboBox3.FindStringExact(name)
             Button13_Click(sender, e)
             Panel2.Hide()
             comboBox1.Focus()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
     End Sub
 #End Region
@@ -740,13 +886,31 @@ Partial Public Class PurchaseInvoice
     End Sub
 
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
-        For Each t In New TextBox() {TextBox33, TextBox43, TextBox45, TextBox46, TextBox59, TextBox51, TextBox50, TextBox56, TextBox55, TextBox54}
-            t.Text = ""
-            t.BackColor = SystemColors.Window
-        Next
-        For Each t In New TextBox() {TextBox49, TextBox61, TextBox48, TextBox47, TextBox53}
-            t.Text = "0"
-        Next
+        TextBox33.Text = ""
+        TextBox33.BackColor = SystemColors.Window
+        TextBox43.Text = ""
+        TextBox43.BackColor = SystemColors.Window
+        TextBox45.Text = ""
+        TextBox45.BackColor = SystemColors.Window
+        TextBox46.Text = ""
+        TextBox46.BackColor = SystemColors.Window
+        TextBox59.Text = ""
+        TextBox59.BackColor = SystemColors.Window
+        TextBox51.Text = ""
+        TextBox51.BackColor = SystemColors.Window
+        TextBox50.Text = ""
+        TextBox50.BackColor = SystemColors.Window
+        TextBox56.Text = ""
+        TextBox56.BackColor = SystemColors.Window
+        TextBox55.Text = ""
+        TextBox55.BackColor = SystemColors.Window
+        TextBox54.Text = ""
+        TextBox54.BackColor = SystemColors.Window
+        TextBox49.Text = "0"
+        TextBox61.Text = "0"
+        TextBox48.Text = "0"
+        TextBox47.Text = "0"
+        TextBox53.Text = "0"
         TextBox44.Text = "1"
         TextBox52.Text = "1"
         ComboBox5.Text = ""
@@ -761,48 +925,110 @@ Partial Public Class PurchaseInvoice
 
     ''' <summary>Saves the new item under the next Item code and puts it on the entry row.</summary>
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
-        For Each c As Control In New Control() {TextBox33, ComboBox5, ComboBox6, TextBox43, TextBox44, TextBox49, TextBox48, TextBox47, ComboBox7, TextBox53}
-            If c.Text = "" Then
-                c.BackColor = Color.Red
-                c.Focus()
-                Exit Sub
-            End If
-        Next
+        If TextBox33.Text = "" Then
+            TextBox33.BackColor = Color.Red
+            TextBox33.Focus()
+            Exit Sub
+        End If
+        If ComboBox5.Text = "" Then
+            ComboBox5.BackColor = Color.Red
+            ComboBox5.Focus()
+            Exit Sub
+        End If
+        If ComboBox6.Text = "" Then
+            ComboBox6.BackColor = Color.Red
+            ComboBox6.Focus()
+            Exit Sub
+        End If
+        If TextBox43.Text = "" Then
+            TextBox43.BackColor = Color.Red
+            TextBox43.Focus()
+            Exit Sub
+        End If
+        If TextBox44.Text = "" Then
+            TextBox44.BackColor = Color.Red
+            TextBox44.Focus()
+            Exit Sub
+        End If
+        If TextBox49.Text = "" Then
+            TextBox49.BackColor = Color.Red
+            TextBox49.Focus()
+            Exit Sub
+        End If
+        If TextBox48.Text = "" Then
+            TextBox48.BackColor = Color.Red
+            TextBox48.Focus()
+            Exit Sub
+        End If
+        If TextBox47.Text = "" Then
+            TextBox47.BackColor = Color.Red
+            TextBox47.Focus()
+            Exit Sub
+        End If
+        If ComboBox7.Text = "" Then
+            ComboBox7.BackColor = Color.Red
+            ComboBox7.Focus()
+            Exit Sub
+        End If
+        If TextBox53.Text = "" Then
+            TextBox53.BackColor = Color.Red
+            TextBox53.Focus()
+            Exit Sub
+        End If
         Try
-            Using c = OpenCon()
-                Dim n As Integer = CInt(Val(New MySqlCommand("select Item from generateid Where ID='1'", c).ExecuteScalar & "")) + 1
-                Label76.Text = n.ToString("000000")
-                LabelPreview()
-                Dim q As New MySqlCommand("INSERT INTO item(Barcode, Item_Code, Item_Name, Company_Name, Unit, Stock, Rack, Group_Name, P_Rate, S_Rate, MRP, Reorder, Tax_Type, Tax_Per, Tax_Included, Box_Pack, PCode, SCode, Custom1, Custom2, Custom3, STax_Included, HSNCode) VALUES (@Barcode, @ItemCode, @ItemName, @CompanyName, @Unit, '0', @Rack, @GroupName, @PRate, @SRate, @MRP, @Reorder, @TaxType, @TaxPer, @TaxIncluded, @BoxPack, @PCode, @SCode, @Custom1, @Custom2, @Custom3, @STaxIncluded, @HSNCode)", c)
-                With q.Parameters
-                    .AddWithValue("@Barcode", Trim(TextBox33.Text))
-                    .AddWithValue("@ItemCode", Label76.Text)
-                    .AddWithValue("@ItemName", Trim(TextBox43.Text))
-                    .AddWithValue("@CompanyName", ComboBox6.Text)
-                    .AddWithValue("@Unit", TextBox46.Text)
-                    .AddWithValue("@Rack", TextBox45.Text)
-                    .AddWithValue("@GroupName", ComboBox5.Text)
-                    .AddWithValue("@PRate", TextBox49.Text)
-                    .AddWithValue("@SRate", TextBox48.Text)
-                    .AddWithValue("@MRP", TextBox47.Text)
-                    .AddWithValue("@Reorder", TextBox52.Text)
-                    .AddWithValue("@TaxType", ComboBox7.Text)
-                    .AddWithValue("@TaxPer", TextBox53.Text)
-                    .AddWithValue("@TaxIncluded", If(CheckBox3.Checked, "Included", "Excluded"))
-                    .AddWithValue("@BoxPack", TextBox44.Text)
-                    .AddWithValue("@PCode", TextBox51.Text)
-                    .AddWithValue("@SCode", TextBox50.Text)
-                    .AddWithValue("@Custom1", TextBox56.Text)
-                    .AddWithValue("@Custom2", TextBox55.Text)
-                    .AddWithValue("@Custom3", TextBox54.Text)
-                    .AddWithValue("@STaxIncluded", If(CheckBox2.Checked, "Included", "Excluded"))
-                    .AddWithValue("@HSNCode", TextBox59.Text)
-                End With
-                q.ExecuteNonQuery()
-                Dim u As New MySqlCommand("update generateid set Item=@Item Where ID='1'", c)
-                u.Parameters.AddWithValue("@Item", n)
-                u.ExecuteNonQuery()
-            End Using
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "select Item from generateid Where ID='1'"
+            cmd.Parameters.Clear()
+            cmd.Connection = con
+            Dim n As Integer = CInt(Val(cmd.ExecuteScalar & "")) + 1
+            con.Close()
+            Label76.Text = n.ToString("000000")
+            ' LabelPreview runs its own queries on con, so con is closed while it draws.
+            LabelPreview()
+
+            Dim TaxIncluded As String = "Excluded"
+            If CheckBox3.Checked = True Then
+                TaxIncluded = "Included"
+            End If
+            Dim STaxIncluded As String = "Excluded"
+            If CheckBox2.Checked = True Then
+                STaxIncluded = "Included"
+            End If
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "INSERT INTO item(Barcode, Item_Code, Item_Name, Company_Name, Unit, Stock, Rack, Group_Name, P_Rate, S_Rate, MRP, Reorder, Tax_Type, Tax_Per, Tax_Included, Box_Pack, PCode, SCode, Custom1, Custom2, Custom3, STax_Included, HSNCode) VALUES (@Barcode, @ItemCode, @ItemName, @CompanyName, @Unit, '0', @Rack, @GroupName, @PRate, @SRate, @MRP, @Reorder, @TaxType, @TaxPer, @TaxIncluded, @BoxPack, @PCode, @SCode, @Custom1, @Custom2, @Custom3, @STaxIncluded, @HSNCode)"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@Barcode", Trim(TextBox33.Text))
+            cmd.Parameters.AddWithValue("@ItemCode", Label76.Text)
+            cmd.Parameters.AddWithValue("@ItemName", Trim(TextBox43.Text))
+            cmd.Parameters.AddWithValue("@CompanyName", ComboBox6.Text)
+            cmd.Parameters.AddWithValue("@Unit", TextBox46.Text)
+            cmd.Parameters.AddWithValue("@Rack", TextBox45.Text)
+            cmd.Parameters.AddWithValue("@GroupName", ComboBox5.Text)
+            cmd.Parameters.AddWithValue("@PRate", TextBox49.Text)
+            cmd.Parameters.AddWithValue("@SRate", TextBox48.Text)
+            cmd.Parameters.AddWithValue("@MRP", TextBox47.Text)
+            cmd.Parameters.AddWithValue("@Reorder", TextBox52.Text)
+            cmd.Parameters.AddWithValue("@TaxType", ComboBox7.Text)
+            cmd.Parameters.AddWithValue("@TaxPer", TextBox53.Text)
+            cmd.Parameters.AddWithValue("@TaxIncluded", TaxIncluded)
+            cmd.Parameters.AddWithValue("@BoxPack", TextBox44.Text)
+            cmd.Parameters.AddWithValue("@PCode", TextBox51.Text)
+            cmd.Parameters.AddWithValue("@SCode", TextBox50.Text)
+            cmd.Parameters.AddWithValue("@Custom1", TextBox56.Text)
+            cmd.Parameters.AddWithValue("@Custom2", TextBox55.Text)
+            cmd.Parameters.AddWithValue("@Custom3", TextBox54.Text)
+            cmd.Parameters.AddWithValue("@STaxIncluded", STaxIncluded)
+            cmd.Parameters.AddWithValue("@HSNCode", TextBox59.Text)
+            cmd.Connection = con
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = "update generateid set Item=@Item Where ID='1'"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@Item", n)
+            cmd.ExecuteNonQuery()
+            con.Close()
             MsgBox("New Item Added..")
             Dim barcode As String = Trim(TextBox33.Text)
             Button19_Click(sender, e)
@@ -811,6 +1037,7 @@ Partial Public Class PurchaseInvoice
             TextBox35.Focus()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
     End Sub
 
@@ -820,48 +1047,142 @@ Partial Public Class PurchaseInvoice
     ''' </summary>
     Public Sub LabelPreview()
         If TextBox33.Text = "" Then Exit Sub
-        Dim result As String = New String(TextBox43.Text.Take(15).ToArray())
+        ' The label prints at most the first 15 characters of the item name.
+        Dim result As String = Microsoft.VisualBasic.Left(TextBox43.Text, 15)
         Dim currentcurrency As String = ""
-        Dim flags As DataRow = Nothing
+        Dim ShowName As Boolean = False
+        Dim ShowPCode As Boolean = False
+        Dim ShowSCode As Boolean = False
+        Dim ShowRate As Boolean = False
+        Dim ShowC1 As Boolean = False
+        Dim ShowC2 As Boolean = False
+        Dim ShowC3 As Boolean = False
+        Dim ShowMRP As Boolean = False
+        Dim ShowGroup As Boolean = False
+        Dim ShowCCode As Boolean = False
+        Dim companyCodes As String = ""
         Dim style As DataRow = Nothing
-        Dim companyIds As New List(Of String)
+        ' Emptied first, so a failed lookup leaves no style from an earlier preview.
+        Dtab1.Clear()
         Try
-            For Each r As DataRow In Table("select Code FROM currency").Rows
-                currentcurrency = r(0).ToString()
-            Next
-            Dim st As DataTable = Table("select iname,pc,sc,sr,c1,c2,c3,mrp,gname,ccode FROM setting")
-            If st.Rows.Count > 0 Then flags = st.Rows(st.Rows.Count - 1)
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+            con.Open()
+            cmd.CommandText = "select Code FROM currency"
+            cmd.Parameters.Clear()
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            While dr.Read
+                currentcurrency = dr(0).ToString()
+            End While
+            dr.Close()
+
+            cmd.CommandText = "select iname,pc,sc,sr,c1,c2,c3,mrp,gname,ccode FROM setting"
+            cmd.Parameters.Clear()
+            cmd.Connection = con
+            dr = cmd.ExecuteReader
+            ' Each row sets every flag again, so the last row read decides; an empty value is off.
+            While dr.Read
+                ShowName = False
+                If dr(0).ToString <> "" Then
+                    ShowName = CBool(dr(0))
+                End If
+                ShowPCode = False
+                If dr(1).ToString <> "" Then
+                    ShowPCode = CBool(dr(1))
+                End If
+                ShowSCode = False
+                If dr(2).ToString <> "" Then
+                    ShowSCode = CBool(dr(2))
+                End If
+                ShowRate = False
+                If dr(3).ToString <> "" Then
+                    ShowRate = CBool(dr(3))
+                End If
+                ShowC1 = False
+                If dr(4).ToString <> "" Then
+                    ShowC1 = CBool(dr(4))
+                End If
+                ShowC2 = False
+                If dr(5).ToString <> "" Then
+                    ShowC2 = CBool(dr(5))
+                End If
+                ShowC3 = False
+                If dr(6).ToString <> "" Then
+                    ShowC3 = CBool(dr(6))
+                End If
+                ShowMRP = False
+                If dr(7).ToString <> "" Then
+                    ShowMRP = CBool(dr(7))
+                End If
+                ShowGroup = False
+                If dr(8).ToString <> "" Then
+                    ShowGroup = CBool(dr(8))
+                End If
+                ShowCCode = False
+                If dr(9).ToString <> "" Then
+                    ShowCCode = CBool(dr(9))
+                End If
+            End While
+            dr.Close()
+
             If ComboBox6.Text <> "" Then
-                For Each r As DataRow In Table("select Company_ID FROM company where Company_Name=@p0", ComboBox6.Text).Rows
-                    companyIds.Add(r(0).ToString())
-                Next
+                cmd.CommandText = "select Company_ID FROM company where Company_Name=@Company_Name"
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@Company_Name", ComboBox6.Text)
+                cmd.Connection = con
+                dr = cmd.ExecuteReader
+                While dr.Read
+                    companyCodes = companyCodes & " " & dr(0).ToString() + " "
+                End While
+                dr.Close()
             End If
-            Dim bs As DataTable = Table("select * FROM barcodesetting Where ID='1'")
-            If bs.Rows.Count > 0 Then style = bs.Rows(0)
+
+            Da = New MySqlDataAdapter("select * FROM barcodesetting Where ID='1'", con)
+            Da.Fill(Dtab1)
+            If Dtab1.Rows.Count > 0 Then
+                style = Dtab1.Rows(0)
+            End If
+            con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
         If currentcurrency = "INR" Then
             currentcurrency = New System.Globalization.RegionInfo("en-IN").CurrencySymbol
         End If
-        Dim f = Function(name As String) flags IsNot Nothing AndAlso flags(name).ToString <> "" AndAlso CBool(flags(name))
         Dim barstring As String = ""
         Dim barstring2 As String = ""
         Dim barstring3 As String = ""
-        If f("iname") AndAlso result <> "" Then barstring = result + " " + " "
-        If f("pc") AndAlso TextBox51.Text <> "" Then barstring = barstring + TextBox51.Text + " "
-        If f("sc") AndAlso TextBox50.Text <> "" Then barstring = barstring + TextBox50.Text + " "
-        If f("sr") AndAlso TextBox48.Text <> "" Then barstring2 = barstring2 + "RATE:" & currentcurrency & TextBox48.Text + " "
-        If f("mrp") AndAlso TextBox47.Text <> "" Then barstring2 = barstring2 + "MRP:" & currentcurrency & TextBox47.Text + " "
-        If f("ccode") Then
-            For Each id In companyIds
-                barstring2 = barstring2 & " " & id + " "
-            Next
+        If ShowName = True And result <> "" Then
+            barstring = result + " " + " "
         End If
-        If f("gname") AndAlso ComboBox5.Text <> "" Then barstring = barstring & " " & ComboBox5.Text & " "
-        If f("c2") AndAlso TextBox55.Text <> "" Then barstring3 = barstring3 + Label74.Text.ToUpper + ":" + TextBox55.Text + " "
-        If f("c1") AndAlso TextBox56.Text <> "" Then barstring3 = barstring3 + Label75.Text.ToUpper + ":" + TextBox56.Text + " "
-        If f("c3") AndAlso TextBox54.Text <> "" Then barstring3 = barstring3 + Label73.Text.ToUpper + ":" + TextBox54.Text + " "
+        If ShowPCode = True And TextBox51.Text <> "" Then
+            barstring = barstring + TextBox51.Text + " "
+        End If
+        If ShowSCode = True And TextBox50.Text <> "" Then
+            barstring = barstring + TextBox50.Text + " "
+        End If
+        If ShowRate = True And TextBox48.Text <> "" Then
+            barstring2 = barstring2 + "RATE:" & currentcurrency & TextBox48.Text + " "
+        End If
+        If ShowMRP = True And TextBox47.Text <> "" Then
+            barstring2 = barstring2 + "MRP:" & currentcurrency & TextBox47.Text + " "
+        End If
+        If ShowCCode = True Then
+            barstring2 = barstring2 & companyCodes
+        End If
+        If ShowGroup = True And ComboBox5.Text <> "" Then
+            barstring = barstring & " " & ComboBox5.Text & " "
+        End If
+        If ShowC2 = True And TextBox55.Text <> "" Then
+            barstring3 = barstring3 + Label74.Text.ToUpper + ":" + TextBox55.Text + " "
+        End If
+        If ShowC1 = True And TextBox56.Text <> "" Then
+            barstring3 = barstring3 + Label75.Text.ToUpper + ":" + TextBox56.Text + " "
+        End If
+        If ShowC3 = True And TextBox54.Text <> "" Then
+            barstring3 = barstring3 + Label73.Text.ToUpper + ":" + TextBox54.Text + " "
+        End If
         If style IsNot Nothing Then
             Try
                 Spire.Barcode.BarcodeSettings.ApplyKey("YOUR-SPIRE-BARCODE-LICENSE-KEY")
@@ -879,13 +1200,21 @@ Partial Public Class PurchaseInvoice
                 If style(9).ToString() = "True" Then
                     BarCodeControl1.ShowTopText = True
                     Dim topText As String = style(12).ToString()
-                    If barstring <> "" Then topText = topText & Environment.NewLine & barstring
-                    If barstring2 <> "" Then topText = topText & Environment.NewLine & barstring2
-                    If barstring3 <> "" Then topText = topText & Environment.NewLine & barstring3
+                    If barstring <> "" Then
+                        topText = topText & Environment.NewLine & barstring
+                    End If
+                    If barstring2 <> "" Then
+                        topText = topText & Environment.NewLine & barstring2
+                    End If
+                    If barstring3 <> "" Then
+                        topText = topText & Environment.NewLine & barstring3
+                    End If
                     BarCodeControl1.TopText = topText
                     BarCodeControl1.TopTextAligment = StringAlignment.Center
                 End If
-                If style(11).ToString() = "True" Then BarCodeControl1.ShowCheckSumChar = True
+                If style(11).ToString() = "True" Then
+                    BarCodeControl1.ShowCheckSumChar = True
+                End If
                 BarCodeControl1.DpiX = CInt(style(22).ToString())
                 BarCodeControl1.DpiY = CInt(style(22).ToString())
             Catch ex As Exception
@@ -932,21 +1261,66 @@ Partial Public Class PurchaseInvoice
 #End Region
 
 #Region "Export / Import"
-    Private ReadOnly LineColumns As String() = {"SNo", "Barcode", "ItemCode", "ItemName", "Unit", "Qty", "Free", "MRP", "PRate", "SRate", "Dis", "Amt", "Tax", "Total", "TaxPer", "DisPer", "PCode", "SCode", "HSNCode", "CGSTPer", "CGST", "SGSTPer", "SGST", "IGSTPer", "IGST"}
-
-    ''' <summary>Writes the invoice lines to purchaseitems.xml in the chosen folder.</summary>
+    ''' <summary>
+    ''' Writes the invoice lines to purchaseitems.xml in the chosen folder, one column per grid
+    ''' column in grid order; Button22 reads the same column names back.
+    ''' </summary>
     Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
             Dim dt As New DataTable("Items")
-            For Each n In LineColumns
-                dt.Columns.Add(n, GetType(String))
-            Next
+            dt.Columns.Add("SNo", GetType(String))
+            dt.Columns.Add("Barcode", GetType(String))
+            dt.Columns.Add("ItemCode", GetType(String))
+            dt.Columns.Add("ItemName", GetType(String))
+            dt.Columns.Add("Unit", GetType(String))
+            dt.Columns.Add("Qty", GetType(String))
+            dt.Columns.Add("Free", GetType(String))
+            dt.Columns.Add("MRP", GetType(String))
+            dt.Columns.Add("PRate", GetType(String))
+            dt.Columns.Add("SRate", GetType(String))
+            dt.Columns.Add("Dis", GetType(String))
+            dt.Columns.Add("Amt", GetType(String))
+            dt.Columns.Add("Tax", GetType(String))
+            dt.Columns.Add("Total", GetType(String))
+            dt.Columns.Add("TaxPer", GetType(String))
+            dt.Columns.Add("DisPer", GetType(String))
+            dt.Columns.Add("PCode", GetType(String))
+            dt.Columns.Add("SCode", GetType(String))
+            dt.Columns.Add("HSNCode", GetType(String))
+            dt.Columns.Add("CGSTPer", GetType(String))
+            dt.Columns.Add("CGST", GetType(String))
+            dt.Columns.Add("SGSTPer", GetType(String))
+            dt.Columns.Add("SGST", GetType(String))
+            dt.Columns.Add("IGSTPer", GetType(String))
+            dt.Columns.Add("IGST", GetType(String))
             For Each row As DataGridViewRow In dataGridView1.Rows
                 If row.IsNewRow Then Continue For
                 Dim r As DataRow = dt.NewRow()
-                For c = 0 To LineColumns.Length - 1
-                    r(c) = CStr(row.Cells(c).Value)
-                Next
+                r("SNo") = CStr(row.Cells(0).Value)
+                r("Barcode") = CStr(row.Cells(1).Value)
+                r("ItemCode") = CStr(row.Cells(2).Value)
+                r("ItemName") = CStr(row.Cells(3).Value)
+                r("Unit") = CStr(row.Cells(4).Value)
+                r("Qty") = CStr(row.Cells(5).Value)
+                r("Free") = CStr(row.Cells(6).Value)
+                r("MRP") = CStr(row.Cells(7).Value)
+                r("PRate") = CStr(row.Cells(8).Value)
+                r("SRate") = CStr(row.Cells(9).Value)
+                r("Dis") = CStr(row.Cells(10).Value)
+                r("Amt") = CStr(row.Cells(11).Value)
+                r("Tax") = CStr(row.Cells(12).Value)
+                r("Total") = CStr(row.Cells(13).Value)
+                r("TaxPer") = CStr(row.Cells(14).Value)
+                r("DisPer") = CStr(row.Cells(15).Value)
+                r("PCode") = CStr(row.Cells(16).Value)
+                r("SCode") = CStr(row.Cells(17).Value)
+                r("HSNCode") = CStr(row.Cells(18).Value)
+                r("CGSTPer") = CStr(row.Cells(19).Value)
+                r("CGST") = CStr(row.Cells(20).Value)
+                r("SGSTPer") = CStr(row.Cells(21).Value)
+                r("SGST") = CStr(row.Cells(22).Value)
+                r("IGSTPer") = CStr(row.Cells(23).Value)
+                r("IGST") = CStr(row.Cells(24).Value)
                 dt.Rows.Add(r)
             Next
             dt.WriteXml(IO.Path.Combine(FolderBrowserDialog1.SelectedPath, "purchaseitems.xml"), XmlWriteMode.WriteSchema, False)
@@ -962,17 +1336,43 @@ Partial Public Class PurchaseInvoice
             Dim settings As New Xml.XmlReaderSettings()
             settings.DtdProcessing = Xml.DtdProcessing.Prohibit
             settings.XmlResolver = Nothing
+            Dim reader As Xml.XmlReader = Nothing
             Try
-                Using reader As Xml.XmlReader = Xml.XmlReader.Create(OpenFileDialog1.FileName, settings)
-                    dsx.ReadXml(reader)
-                End Using
+                reader = Xml.XmlReader.Create(OpenFileDialog1.FileName, settings)
+                dsx.ReadXml(reader)
+                reader.Close()
                 For Each r As DataRow In dsx.Tables(0).Rows
-                    Dim row As DataGridViewRow = dataGridView1.Rows(dataGridView1.Rows.Add())
-                    For c = 1 To LineColumns.Length - 1
-                        row.Cells(c).Value = r(LineColumns(c)).ToString
-                    Next
+                    Dim Y As Integer = dataGridView1.Rows.Add()
+                    dataGridView1.Item(1, Y).Value = r("Barcode").ToString
+                    dataGridView1.Item(2, Y).Value = r("ItemCode").ToString
+                    dataGridView1.Item(3, Y).Value = r("ItemName").ToString
+                    dataGridView1.Item(4, Y).Value = r("Unit").ToString
+                    dataGridView1.Item(5, Y).Value = r("Qty").ToString
+                    dataGridView1.Item(6, Y).Value = r("Free").ToString
+                    dataGridView1.Item(7, Y).Value = r("MRP").ToString
+                    dataGridView1.Item(8, Y).Value = r("PRate").ToString
+                    dataGridView1.Item(9, Y).Value = r("SRate").ToString
+                    dataGridView1.Item(10, Y).Value = r("Dis").ToString
+                    dataGridView1.Item(11, Y).Value = r("Amt").ToString
+                    dataGridView1.Item(12, Y).Value = r("Tax").ToString
+                    dataGridView1.Item(13, Y).Value = r("Total").ToString
+                    dataGridView1.Item(14, Y).Value = r("TaxPer").ToString
+                    dataGridView1.Item(15, Y).Value = r("DisPer").ToString
+                    dataGridView1.Item(16, Y).Value = r("PCode").ToString
+                    dataGridView1.Item(17, Y).Value = r("SCode").ToString
+                    dataGridView1.Item(18, Y).Value = r("HSNCode").ToString
+                    dataGridView1.Item(19, Y).Value = r("CGSTPer").ToString
+                    dataGridView1.Item(20, Y).Value = r("CGST").ToString
+                    dataGridView1.Item(21, Y).Value = r("SGSTPer").ToString
+                    dataGridView1.Item(22, Y).Value = r("SGST").ToString
+                    dataGridView1.Item(23, Y).Value = r("IGSTPer").ToString
+                    dataGridView1.Item(24, Y).Value = r("IGST").ToString
                 Next
             Catch ex As Exception
+                ' The file is closed before the message, so it is not held open while the box shows.
+                If reader IsNot Nothing Then
+                    reader.Close()
+                End If
                 MsgBox(ex.Message)
             End Try
             Renumber()
