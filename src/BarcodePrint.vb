@@ -14,6 +14,8 @@ Public Class BarcodePrint
     Dim Dtab As New DataTable
     Dim Dtab1 As New DataTable
     Dim Sett As DataRow
+    Dim PageWidth As Single
+    Dim PageHeight As Single
     Dim LabelImage As Bitmap
     Dim Total As Integer
     Dim Printed As Integer
@@ -51,6 +53,17 @@ Public Class BarcodePrint
             End If
             Dim it As DataRow = Dtab.Rows(0)
             Sett = Dtab1.Rows(0)
+            ' The sheet size in inches; without one an A4 sheet (8.27 x 11.69 in).
+            If IsDBNull(Sett.Item("Width")) Then
+                PageWidth = 8.27
+            Else
+                PageWidth = CSng(Sett.Item("Width"))
+            End If
+            If IsDBNull(Sett.Item("Height")) Then
+                PageHeight = 11.69
+            Else
+                PageHeight = CSng(Sett.Item("Height"))
+            End If
 
             ' The label options saved under Master > Item. Without a setting row every option stays off.
             Dim iname As Boolean = False
@@ -264,19 +277,6 @@ Public Class BarcodePrint
         If MakeLabel() = False Then
             Exit Sub
         End If
-        ' The sheet size in inches; without one an A4 sheet (8.27 x 11.69 in).
-        Dim PageWidth As Single
-        Dim PageHeight As Single
-        If IsDBNull(Sett.Item("Width")) Then
-            PageWidth = 8.27
-        Else
-            PageWidth = CSng(Sett.Item("Width"))
-        End If
-        If IsDBNull(Sett.Item("Height")) Then
-            PageHeight = 11.69
-        Else
-            PageHeight = CSng(Sett.Item("Height"))
-        End If
         Dim w As Integer = CInt(PageWidth * 50)
         Dim h As Integer = CInt(PageHeight * 50)
         Dim pages As New List(Of Bitmap)
@@ -306,19 +306,6 @@ Public Class BarcodePrint
             Exit Sub
         End If
         Try
-            ' The sheet size in inches; without one an A4 sheet (8.27 x 11.69 in).
-            Dim PageWidth As Single
-            Dim PageHeight As Single
-            If IsDBNull(Sett.Item("Width")) Then
-                PageWidth = 8.27
-            Else
-                PageWidth = CSng(Sett.Item("Width"))
-            End If
-            If IsDBNull(Sett.Item("Height")) Then
-                PageHeight = 11.69
-            Else
-                PageHeight = CSng(Sett.Item("Height"))
-            End If
             PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("Label", CInt(PageWidth * 100), CInt(PageHeight * 100))
             PrintDocument1.Print()
         Catch ex As Exception
