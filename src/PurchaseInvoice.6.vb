@@ -71,24 +71,15 @@ Partial Public Class PurchaseInvoice
     Dim ds As DataSet
 
     ''' <summary>
-    ''' Fills the vendor, group and company lists on one connection; a failure in any of them shows
-    ''' its message and leaves the lists after it empty.
+    ''' Fills the vendor, group and company lists; a failure in any of them shows its message and
+    ''' leaves the lists after it empty.
     ''' </summary>
     Private Sub PurchaseInvoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadCustom()
-        ComboBox3.Items.Clear()
         Try
+            LoadVendors()
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            cmd.CommandText = "select Vendor_Name from vendor"
-            cmd.Parameters.Clear()
-            cmd.Connection = con
-            dr = cmd.ExecuteReader
-            While dr.Read
-                ComboBox3.Items.Add(dr(0).ToString)
-            End While
-            dr.Close()
-
             cmd.CommandText = "select Group_Name from itemgroup"
             cmd.Parameters.Clear()
             cmd.Connection = con
@@ -112,6 +103,26 @@ Partial Public Class PurchaseInvoice
             con.Close()
         End Try
         Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Refills the vendor list. The list is emptied while con is closed: emptying it can change the
+    ''' selection, and ComboBox3_SelectedIndexChanged opens con itself. A failure is left to the
+    ''' caller's Catch, which closes con.
+    ''' </summary>
+    Private Sub LoadVendors()
+        ComboBox3.Items.Clear()
+        con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
+        con.Open()
+        cmd.CommandText = "select Vendor_Name from vendor"
+        cmd.Parameters.Clear()
+        cmd.Connection = con
+        dr = cmd.ExecuteReader
+        While dr.Read
+            ComboBox3.Items.Add(dr(0).ToString)
+        End While
+        dr.Close()
+        con.Close()
     End Sub
 
     ''' <summary>Empties the whole invoice and returns the screen to entering a new one.</summary>
@@ -852,21 +863,7 @@ Partial Public Class PurchaseInvoice
             con.Close()
             MsgBox("New Vendor Added..")
             Dim name As String = Trim(TextBox20.Text)
-
-            ' The list is emptied while con is closed: emptying it can change the selection, and
-            ' ComboBox3_SelectedIndexChanged opens con itself.
-            ComboBox3.Items.Clear()
-            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
-            con.Open()
-            cmd.CommandText = "select Vendor_Name from vendor"
-            cmd.Parameters.Clear()
-            cmd.Connection = con
-            dr = cmd.ExecuteReader
-            While dr.Read
-                ComboBox3.Items.Add(dr(0).ToString)
-            End While
-            dr.Close()
-            con.Close()
+            LoadVendors()
             ComboBox3.SelectedIndex = ComboBox3.FindStringExact(name)
             Button13_Click(sender, e)
             Panel2.Hide()
