@@ -17,6 +17,7 @@ Public Class AccountGroup
     Dim Dtab3 As New DataTable
     Dim gbvar1 As Integer
     Dim Query As String
+    Dim idSaved As Boolean
     Private Sub AccountGroup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Focus()
         AGData()
@@ -103,6 +104,7 @@ Public Class AccountGroup
     End Sub
 
     Sub UpdateID()
+        idSaved = False
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
@@ -110,6 +112,7 @@ Public Class AccountGroup
             cmd.CommandText = "UPDATE generateid SET AccGroup='" & Convert.ToString(gbvar1) & "' Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
+            idSaved = True
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -120,6 +123,7 @@ Public Class AccountGroup
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim BColor As New System.Drawing.Color
+        ResetColours()
         ' All four fields are required, Remarks included, though its label has no asterisk.
         If TextBox1.Text = "" Then
             TextBox1.BackColor = Color.Red
@@ -152,6 +156,18 @@ Public Class AccountGroup
                 ' Runs only after the insert succeeds. If the insert fails, the counter stays put
                 ' and the same ID is offered again.
                 UpdateID()
+                If Not idSaved Then
+                    ' The counter did not move, so the new row is taken back out and its ID stays free.
+                    con.Open()
+                    cmd.Parameters.Clear()
+                    cmd.CommandText = "DELETE FROM accountgroup WHERE Group_ID=@GroupID"
+                    cmd.Parameters.AddWithValue("@GroupID", TextBox4.Text)
+                    cmd.Connection = con
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                    cmd.Parameters.Clear()
+                    Return
+                End If
                 ' Must follow UpdateID, because Clear calls AutoGenID, which reads the counter
                 ' just written.
                 Clear()
@@ -172,12 +188,20 @@ Public Class AccountGroup
         TextBox2.Text = ""
         TextBox4.Text = ""
         ComboBox1.Text = ""
+        ResetColours()
         TextBox1.Focus()
         AGData()
         AutoGenID()
         Button1.Enabled = True
         Button2.Enabled = False
         Button3.Enabled = False
+    End Sub
+
+    Private Sub ResetColours()
+        TextBox1.BackColor = SystemColors.Window
+        TextBox2.BackColor = SystemColors.Window
+        TextBox4.BackColor = SystemColors.Window
+        ComboBox1.BackColor = SystemColors.Window
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
