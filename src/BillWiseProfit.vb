@@ -48,7 +48,7 @@ Public Class BillWiseProfit
             ' Grouping by bill and item code gives one row per item per bill. Purchase cost is the
             ' item's current P_Rate times the quantity, and the sale amount is the item amount
             ' less its discount.
-            cmd.CommandText = "select s.Bill_Date, s.Bill_No, s.Item_Name, s.Qty, ((Select P_Rate from item where Item_Code=s.Item_Code)*(s.Qty)), ((s.Item_Amt)-(s.Dis_Amt)) from salesinvoice s Where s.Bill_Date >= @d1 AND s.Bill_Date <= @d2 Group By Bill_No, Item_Code"
+            cmd.CommandText = "select s.Bill_Date, s.Bill_No, s.Item_Name, Sum(s.Qty), ((Select P_Rate from item where Item_Code=s.Item_Code)*Sum(s.Qty)), Sum((s.Item_Amt)-(s.Dis_Amt)) from salesinvoice s Where s.Bill_Date >= @d1 AND s.Bill_Date <= @d2 Group By s.Bill_No, s.Item_Code, s.Bill_Date, s.Item_Name"
             cmd.Parameters.Clear()
             ' Dates are sent as yyyy-MM-dd with no time, so both the from and to days are
             ' included.
@@ -68,7 +68,11 @@ Public Class BillWiseProfit
                 DataGridView1(5, i).Value = dr(5)
                 ' Profit percent is taken on the sale amount, not on cost. For example, a purchase
                 ' of 80 and a sale of 100 gives 20.
-                DataGridView1(6, i).Value = Math.Round((((DataGridView1(5, i).Value - DataGridView1(4, i).Value) * 100) / DataGridView1(5, i).Value), 2)
+                If DataGridView1(5, i).Value = 0 Then
+                    DataGridView1(6, i).Value = 0
+                Else
+                    DataGridView1(6, i).Value = Math.Round((((DataGridView1(5, i).Value - DataGridView1(4, i).Value) * 100) / DataGridView1(5, i).Value), 2)
+                End If
                 DataGridView1(7, i).Value = Math.Round((DataGridView1(5, i).Value - DataGridView1(4, i).Value), 2)
                 i = i + 1
 
@@ -135,6 +139,7 @@ Public Class BillWiseProfit
                     Dim logo As Image = Image.FromStream(mstream, True)
                     Dim p As New Point(10, 10)
                     e.Graphics.DrawImage(logo, p)
+                    logo.Dispose()
                 End Using
 
             End If
@@ -228,12 +233,24 @@ Public Class BillWiseProfit
                 ' Asks for another page and returns. The next PrintPage call resumes from CNT.
                 e.HasMorePages = True
                 i = top
+                f1.Dispose()
+                f2.Dispose()
+                f3.Dispose()
+                f4.Dispose()
+                f5.Dispose()
+                f6.Dispose()
                 Return
             End If
         End While
         e.HasMorePages = False
         ' Resets the cursor so the next preview or print starts again from the first row.
         CNT = 0
+        f1.Dispose()
+        f2.Dispose()
+        f3.Dispose()
+        f4.Dispose()
+        f5.Dispose()
+        f6.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
