@@ -227,7 +227,8 @@ Public Class CombinedReport
             ' This replaces the shared cmd with a new command. Later Show runs still work because
             ' each query sets cmd.Connection and cmd.Parameters again.
             cmd = New MySqlCommand("select Logo from printsetting", con)
-            Data = cmd.ExecuteScalar
+            ' A NULL Logo is not a Byte array, so TryCast gives Nothing for it.
+            Data = TryCast(cmd.ExecuteScalar, Byte())
             ' When no logo is stored, the logo is left out and the rest of the page still prints.
             If Not Data Is Nothing Then
                 Dim mstream As New System.IO.MemoryStream(Data, 0, Data.Length)
@@ -238,6 +239,7 @@ Public Class CombinedReport
                     ' The logo is drawn at its own size at the top-left corner. The header text
                     ' starts at x = 350 so it sits to the right of the logo.
                     e.Graphics.DrawImage(newImage, newloc)
+                    newImage.Dispose()
                 End Using
             End If
             con.Close()
@@ -271,9 +273,8 @@ Public Class CombinedReport
         ' is 0, the outer loop is skipped, and only the header and column titles are printed.
         Dim iRow As Int32 = DataGridView1.RowCount - 1
         ' These totals are locals, so they restart at zero on every PrintPage call and only cover
-        ' the rows drawn on the current page. They are Integers, so each Double added is rounded
-        ' back to a whole number.
-        Dim PQ1, PA2, PRQ3, PRA4, SQ5, SA6, SRQ7, SRA8 As Integer
+        ' the rows drawn on the current page. They are Doubles, so fractional amounts are kept.
+        Dim PQ1, PA2, PRQ3, PRA4, SQ5, SA6, SRQ7, SRA8 As Double
         PQ1 = 0
         PA2 = 0
         PRQ3 = 0
@@ -361,11 +362,23 @@ Public Class CombinedReport
             If Not CNT = iRow Then
                 e.HasMorePages = True
                 cprint = X
+                h.Dispose()
+                a.Dispose()
+                b.Dispose()
+                c.Dispose()
+                i.Dispose()
+                f.Dispose()
                 Return
             End If
         Loop
         e.HasMorePages = False
         CNT = 0
+        h.Dispose()
+        a.Dispose()
+        b.Dispose()
+        c.Dispose()
+        i.Dispose()
+        f.Dispose()
     End Sub
 
     Private Sub dateTimePicker1_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DateTimePicker1.KeyPress
