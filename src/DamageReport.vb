@@ -134,8 +134,8 @@ Public Class DamageReport
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
-            ' The rows are queried again with the pickers' current dates, while the total comes
-            ' from Label8 as set by the last search.
+            ' The rows are queried again with the pickers' current dates, and the total in Label8
+            ' is recomputed for the same dates before printing.
             Da = New MySqlDataAdapter("select * from damage Where Date >= @FromDate AND Date <= @ToDate", con)
             Da.SelectCommand.Parameters.AddWithValue("@FromDate", FromDate)
             Da.SelectCommand.Parameters.AddWithValue("@ToDate", ToDate)
@@ -154,6 +154,7 @@ Public Class DamageReport
             ' The data source and parameter names must match those defined in DamageReport.rdlc.
             Dim rds As New ReportDataSource("Damage", Me.Damage())
             Dim rds2 As New ReportDataSource("Print", Print())
+            Total()
             Dim rparam As New ReportParameter("DateFrom", dateTimePicker1.Text, False)
             Dim rparam1 As New ReportParameter("DateTo", DateTimePicker2.Text, False)
             Dim rparam2 As New ReportParameter("TotalBill", Label8.Text, False)
