@@ -97,6 +97,7 @@ Public Class DatabaseManager
                 Cursor = Cursors.Default
 
             Catch ex As Exception
+                Cursor = Cursors.Default
                 MsgBox(ex.Message)
             End Try
         Else
@@ -138,6 +139,7 @@ Public Class DatabaseManager
                 End Using
                 Cursor = Cursors.Default
             Catch ex As Exception
+                Cursor = Cursors.Default
                 MsgBox(ex.Message)
             End Try
         Else
@@ -185,6 +187,7 @@ Public Class DatabaseManager
                 Cursor = Cursors.Default
 
             Catch ex As Exception
+                Cursor = Cursors.Default
                 MsgBox(ex.Message)
             End Try
         Else
@@ -218,8 +221,8 @@ Public Class DatabaseManager
 
             Dim lst As IList(Of Google.Apis.Drive.v3.Data.File)
             Dim request As FilesResource.ListRequest = Service.Files.List()
-            ' Only this single page is read. The folder is found only if it is among the first
-            ' 1000 entries returned.
+            ' Only this single page is read, filtered to untrashed folders with the folder name.
+            request.Q = "name = 'BeltaVan' and mimeType = 'application/vnd.google-apps.folder' and trashed = false"
             request.PageSize = 1000
             request.Fields = "nextPageToken, files(id, name, mimeType, trashed)"
             lst = request.Execute().Files
@@ -274,10 +277,13 @@ Public Class DatabaseManager
                 Dim stream As New System.IO.MemoryStream(byteArray)
 
                 Dim uploadRequest As FilesResource.CreateMediaUpload = Service.Files.Create(body, stream, body.MimeType)
-                uploadRequest.Upload()
+                Dim uploadProgress = uploadRequest.Upload()
+                If uploadProgress.Exception IsNot Nothing Then
+                    Throw uploadProgress.Exception
+                End If
                 Dim uploadedFile = uploadRequest.ResponseBody
 
-                If uploadedFile.Id <> "" Then
+                If uploadedFile IsNot Nothing AndAlso uploadedFile.Id <> "" Then
                     MsgBox("Uploaded to Google Drive Finished..")
                 Else
                     MsgBox("Uploaded to Google Drive Failed..")
@@ -302,6 +308,7 @@ Public Class DatabaseManager
         ' 256 * 1024 gives 262144 bytes per request chunk.
         downloader.ChunkSize = 256 * 1024
 
+        Dim downloadOk As Boolean = False
         ' FileMode.Create replaces any temp file already present under the same name.
         Using stream = New FileStream(DownloadDir, FileMode.Create, FileAccess.Write)
             Dim progress = downloader.Download(url, stream)
@@ -312,6 +319,7 @@ Public Class DatabaseManager
             End While
 
             If progress.Status = Google.Apis.Download.DownloadStatus.Completed Then
+                downloadOk = True
                 MsgBox("File is downloaded... now restoring!")
             ElseIf progress.Status = Google.Apis.Download.DownloadStatus.Failed Then
                 MsgBox("File downloading failed!")
@@ -319,6 +327,9 @@ Public Class DatabaseManager
                 MsgBox("File downloading not started!")
             End If
         End Using
+        If Not downloadOk Then
+            System.IO.File.Delete(DownloadDir)
+        End If
     End Sub
 
     Private Sub LoadGoogleDriveFile()
@@ -332,6 +343,7 @@ Public Class DatabaseManager
 
         Dim lst As IList(Of Google.Apis.Drive.v3.Data.File)
         Dim request As FilesResource.ListRequest = Service.Files.List()
+        request.Q = "name = 'BeltaVan' and mimeType = 'application/vnd.google-apps.folder' and trashed = false"
         request.PageSize = 1000
         request.Fields = "nextPageToken, files(id, name, mimeType, trashed)"
         lst = request.Execute().Files
@@ -389,7 +401,12 @@ Public Class DatabaseManager
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        LoadGoogleDriveFile()
+        Try
+            LoadGoogleDriveFile()
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
@@ -432,6 +449,7 @@ Public Class DatabaseManager
 
                 Cursor = Cursors.Default
             Catch ex As Exception
+                Cursor = Cursors.Default
                 MsgBox(ex.Message)
             End Try
         End If
