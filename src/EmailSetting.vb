@@ -47,6 +47,10 @@ Public Class EmailSetting
 
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        TextBox1.BackColor = SystemColors.Window
+        TextBox2.BackColor = SystemColors.Window
+        TextBox3.BackColor = SystemColors.Window
+        TextBox4.BackColor = SystemColors.Window
         If TextBox1.Text = "" Then
             TextBox1.BackColor = Color.Red
             TextBox1.Focus()
