@@ -55,6 +55,7 @@ Public Class ItemTransaction
                 cmd.Parameters.AddWithValue("@Barcode", Trim(TextBox47.Text))
                 cmd.Connection = con
                 dr = cmd.ExecuteReader
+                Label94.Visible = False
                 While dr.Read
                     ' The item name is taken only from purchase rows, so it stays hidden when the
                     ' barcode has no purchase. With several rows, the last one read wins.
@@ -154,6 +155,13 @@ Public Class ItemTransaction
                     Label101.Text = dr4(3).ToString
                     Label100.Text = dr4(4).ToString
                     Label105.Text = dr4(5).ToString
+                Else
+                    Label104.Text = "--"
+                    Label103.Text = "--"
+                    Label102.Text = "--"
+                    Label101.Text = "--"
+                    Label100.Text = "--"
+                    Label105.Text = "--"
                 End If
                 dr4.Dispose()
                 con.Close()
