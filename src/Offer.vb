@@ -205,7 +205,7 @@ Public Class Offer
         Dim index As Integer
         index = DataGridView1.CurrentRow.Index
         ' A row whose first cell is blank is ignored and leaves the form unchanged.
-        If DataGridView1.Item(0, index).Value.ToString = "" Then
+        If Convert.ToString(DataGridView1.Item(0, index).Value) = "" Then
         Else
             TextBox5.Text = DataGridView1.Item(0, index).Value.ToString
             TextBox1.Text = DataGridView1.Item(1, index).Value.ToString
@@ -225,7 +225,7 @@ Public Class Offer
         If (e.KeyCode = Keys.S AndAlso e.Modifiers = Keys.Control) Then
             Dim index As Integer
             index = DataGridView1.CurrentRow.Index
-            If DataGridView1.Item(0, index).Value.ToString = "" Then
+            If Convert.ToString(DataGridView1.Item(0, index).Value) = "" Then
             Else
                 TextBox5.Text = DataGridView1.Item(0, index).Value.ToString
                 TextBox1.Text = DataGridView1.Item(1, index).Value.ToString
