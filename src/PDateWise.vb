@@ -537,6 +537,7 @@ Public Class PDateWise
     ''' against that invoice appears.
     ''' </summary>
     Sub LoadDetail()
+        If DataGridView1.CurrentRow Is Nothing Then Return
         Panel1.Show()
         Dim i As Integer
         i = DataGridView1.CurrentRow.Index
@@ -581,6 +582,7 @@ Public Class PDateWise
     Private Sub TextBox2_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox2.KeyUp
         Dim i As Integer
         Dim searchText As String = ""
+        If DataGridView1.CurrentRow Is Nothing Then Return
         i = DataGridView1.CurrentRow.Index
         searchText = searchText + "%" + TextBox2.Text + "%"
         DataGridView2.DataSource = Nothing ' Mono's grid keeps stale rows when its bound table is cleared and refilled
