@@ -188,6 +188,7 @@ Public Class PInvoiceDetails
             Exit Sub
         End If
 
+        TextBox1.BackColor = SystemColors.Window
         ReportViewer1.Visible = True
 
         ' Reset clears the previous report definition and data sources, so repeated searches don't
@@ -225,6 +226,7 @@ Public Class PInvoiceDetails
     ''' appear.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        TextBox1.BackColor = SystemColors.Window
         ReportViewer1.RefreshReport()
 
         ReportViewer1.Visible = False
