@@ -26,6 +26,7 @@ Public Class PVendorWise
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
     Dim gbvar1 As Integer
+    Dim skipNameLookup As Boolean
 
     Private Sub PVendorWise_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Me.ReportViewer1.RefreshReport()
@@ -223,7 +224,7 @@ Public Class PVendorWise
         ' Runs on every keystroke and matches the exact name only. When nothing matches, TextBox1
         ' and TextBox2 keep their previous values. When several vendors share a name, the first
         ' row read wins.
-        If textBox3.Text <> "" Then
+        If textBox3.Text <> "" AndAlso Not skipNameLookup Then
             Try
 
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -282,10 +283,12 @@ Public Class PVendorWise
                 MsgBox(ex.Message)
                 con.Close()
             End Try
-            ' The shared connection is closed before this assignment, because setting the name
-            ' fires textBox3_TextChanged, which reopens the same connection. When no vendor has
+            ' The shared connection is closed before this assignment. Setting the name fires
+            ' textBox3_TextChanged, which is told to skip its name lookup here. When no vendor has
             ' this mobile, the name box is cleared and TextBox1 keeps its previous ID.
+            skipNameLookup = True
             Me.textBox3.Text = str
+            skipNameLookup = False
         End If
     End Sub
 End Class
