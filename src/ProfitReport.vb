@@ -193,6 +193,7 @@ Public Class ProfitReport
                     Dim returnImage As Image = Image.FromStream(mstream, True)
                     Dim rePoint As New Point(10, 10)
                     e.Graphics.DrawImage(returnImage, rePoint)
+                    returnImage.Dispose()
                 End Using
             End If
             con.Close()
@@ -272,6 +273,12 @@ Public Class ProfitReport
             If CNT <> rowCnt Then
                 e.HasMorePages = True
                 Y = printFromY
+                Font1.Dispose()
+                Font2.Dispose()
+                Font3.Dispose()
+                Font4.Dispose()
+                Font5.Dispose()
+                Font6.Dispose()
                 Return
             End If
         End While
@@ -279,6 +286,12 @@ Public Class ProfitReport
         e.HasMorePages = False
         ' CNT is reset so that the next preview or print starts again from the first row.
         CNT = 0
+        Font1.Dispose()
+        Font2.Dispose()
+        Font3.Dispose()
+        Font4.Dispose()
+        Font5.Dispose()
+        Font6.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
