@@ -548,9 +548,11 @@ Partial Public Class PurchaseInvoice
         cp = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
 
         ' cpr is rounded to 2 places before it is used, so later amounts carry that rounding. If
-        ' TextBox34 is empty or 0, Val gives 0 and the Double division yields Infinity or NaN,
-        ' which then flows into every result below.
-        cpr = Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+        ' TextBox34 is empty or 0, the division is skipped and cpr stays 0, so every result below
+        ' is 0.
+        If Val(TextBox34.Text) <> 0 Then
+            cpr = Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+        End If
 
         ' Math.Round defaults to banker's rounding, so Round(0.125, 2) is 0.12, not 0.13.
         ' Continuing the example with TextBox16 = 4: cpr = 2 and cstp = 200.
