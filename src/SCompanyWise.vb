@@ -80,7 +80,7 @@ Public Class SCompanyWise
             Dim rptDataSourceSI As New Microsoft.Reporting.WinForms.ReportDataSource("SalesInvoice", LoadSI)
             ' The name must match the report parameter; False keeps it out of the viewer's
             ' parameter prompt area.
-            Dim p1 As New Microsoft.Reporting.WinForms.ReportParameter("TillDate", CStr(Convert.ToDateTime(datep)), False)
+            Dim p1 As New Microsoft.Reporting.WinForms.ReportParameter("TillDate", CStr(Convert.ToDateTime(datep, System.Globalization.CultureInfo.InvariantCulture)), False)
 
             Dim rep As New Microsoft.Reporting.WinForms.ReportViewer
             rep.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
