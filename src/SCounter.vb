@@ -123,6 +123,7 @@ Public Class SCounter
             Catch ex As Exception
                 MsgBox(ex.Message)
                 con.Close()
+                Exit Sub
             End Try
         Else
             MsgBox("Please Select Login Name..")
