@@ -24,6 +24,7 @@ Public Class SCustomerWise
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
     Dim gbvar1 As Integer
+    Dim settingName As Boolean
 
     ''' <summary>
     ''' The viewer stays hidden until the first search.
@@ -232,9 +233,11 @@ Public Class SCustomerWise
 
     ''' <summary>
     ''' Runs a query on every keystroke. It fills the ID and mobile only when the typed text exactly
-    ''' equals a stored name. Partial text leaves TextBox1 and TextBox2 as they were.
+    ''' equals a stored name. Other text clears TextBox1 and leaves TextBox2 as it was.
     ''' </summary>
     Private Sub textBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textBox3.TextChanged
+        If settingName Then Exit Sub
+        TextBox1.Text = ""
         If textBox3.Text <> "" Then
             Try
                 con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -293,11 +296,12 @@ Public Class SCustomerWise
                 MsgBox(ex.Message)
                 con.Close()
             End Try
-            ' This assignment fires textBox3_TextChanged, which opens the shared con again, so it
-            ' must stay after con.Close. That handler then reloads TextBox1 and TextBox2 from the
-            ' first customer with this name. When no mobile matches, name stays empty, the name
-            ' box is cleared, and TextBox1 keeps its earlier ID.
+            ' This assignment fires textBox3_TextChanged, which skips its lookup while settingName
+            ' is set, so TextBox1 and TextBox2 keep this customer's values. When no mobile matches,
+            ' name stays empty, the name box is cleared, and TextBox1 keeps its earlier ID.
+            settingName = True
             textBox3.Text = name
+            settingName = False
         End If
     End Sub
 End Class
