@@ -162,7 +162,7 @@ Public Class SDues
             Dim DataSource1 As New Microsoft.Reporting.WinForms.ReportDataSource("Print", Print)
 
 
-            Dim p1 As New ReportParameter("TillDate", Convert.ToDateTime(SelectedDate), False)
+            Dim p1 As New ReportParameter("TillDate", Convert.ToDateTime(SelectedDate, System.Globalization.CultureInfo.InvariantCulture), False)
 
             Dim rview As New ReportViewer()
 
