@@ -166,6 +166,7 @@ Public Class SInvoiceDetails
             TextBox1.Focus()
             Exit Sub
         Else
+            TextBox1.BackColor = SystemColors.Window
             Me.ReportViewer1.Visible = True
             ' Reset drops the data sources and path from the previous search; otherwise each
             ' search would add four more sources.
@@ -201,6 +202,7 @@ Public Class SInvoiceDetails
         ' Reloading picks up bills saved since the screen opened.
         LoadInvoice()
         TextBox1.Text = ""
+        TextBox1.BackColor = SystemColors.Window
         TextBox1.Focus()
     End Sub
 
