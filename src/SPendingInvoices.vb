@@ -78,7 +78,7 @@ Public Class SPendingInvoices
             ' "Print" and "SalesInvoice" must match the dataset names defined in the .rdlc file.
             Dim p1 As ReportDataSource = New ReportDataSource("Print", Print)
             Dim dataSource1 As ReportDataSource = New ReportDataSource("SalesInvoice", LoadSI)
-            Dim p As New ReportParameter("TillDate", CStr(Convert.ToDateTime(datefrom)), False)
+            Dim p As New ReportParameter("TillDate", CStr(Convert.ToDateTime(datefrom, System.Globalization.CultureInfo.InvariantCulture)), False)
             Dim viewer As New ReportViewer
 
             viewer.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
