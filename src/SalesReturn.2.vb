@@ -586,9 +586,9 @@ Partial Public Class SalesReturn
 
     Private Sub TextBox27_TextChanged(sender As Object, e As EventArgs) Handles TextBox27.TextChanged
         If TextBox27.Text <> "" Then
-            ' The implicit conversion of textBox19, unlike Val, throws on blank or non-numeric
-            ' text. Example: textBox19=500 and TextBox27=120.5 gives 379.5.
-            TextBox28.Text = Math.Round((textBox19.Text) - Val(TextBox27.Text), 2)
+            ' Val reads blank or non-numeric text in textBox19 as 0. Example: textBox19=500 and
+            ' TextBox27=120.5 gives 379.5.
+            TextBox28.Text = Math.Round(Val(textBox19.Text) - Val(TextBox27.Text), 2)
         End If
     End Sub
 
@@ -596,7 +596,7 @@ Partial Public Class SalesReturn
         ' KeyUp skips a zero value, while TextChanged above still recalculates for "0" because it
         ' only tests for empty text.
         If Val(TextBox27.Text) <> 0 Then
-            TextBox28.Text = Math.Round((textBox19.Text) - Val(TextBox27.Text), 2)
+            TextBox28.Text = Math.Round(Val(textBox19.Text) - Val(TextBox27.Text), 2)
         End If
     End Sub
 
