@@ -156,6 +156,7 @@ Partial Public Class SalesReturn
                         cmd2.Parameters.AddWithValue("@Bill_No", Trim(TextBox2.Text))
                         cmd2.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, q2).Value))
                         Dim drpr As MySqlDataReader = cmd2.ExecuteReader
+                        ptrate = 0
                         If drpr.Read Then
                             ' The cost of the returned line is the bill's purchase rate times the
                             ' returned quantity, for example 40 x 3 = 120. Only the first matching
@@ -470,6 +471,7 @@ Partial Public Class SalesReturn
                                         Dim myurl As String = senderid & pass & WebUtility.UrlEncode(textBox4.Text) & apiid & WebUtility.UrlEncode(fnstr)
                                         webReq = System.Net.WebRequest.Create(myurl)
                                         webResp = webReq.GetResponse()
+                                        webResp.Close()
                                     Catch ex As Exception
                                         MsgBox(ex.Message, vbOKOnly)
                                     End Try
