@@ -92,9 +92,10 @@ Public Class TaxPayable
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
             ' Both date bounds are inclusive and cancelled bills are left out. Rows sharing
-            ' Barcode, Customer_ID and Bill_No come back as one row.
-            Dim selCmd As New MySqlCommand("select si.Bill_No, si.Bill_Date, si.Party_Name, c.TIN Tax_Type, si.HSNCode, si.Item_Name, si.Qty, si.S_Rate, si.Dis_Amt, " & _
-                                      "si.CGST_Per, si.CGST_Amt, si.SGST_Per, si.SGST_Amt, si.IGST_Per, si.IGST_Amt " & _
+            ' Barcode, Customer_ID and Bill_No come back as one row, with their quantities and
+            ' amounts summed.
+            Dim selCmd As New MySqlCommand("select si.Bill_No, MAX(si.Bill_Date) Bill_Date, MAX(si.Party_Name) Party_Name, MAX(c.TIN) Tax_Type, MAX(si.HSNCode) HSNCode, MAX(si.Item_Name) Item_Name, SUM(si.Qty) Qty, MAX(si.S_Rate) S_Rate, SUM(si.Dis_Amt) Dis_Amt, " & _
+                                      "MAX(si.CGST_Per) CGST_Per, SUM(si.CGST_Amt) CGST_Amt, MAX(si.SGST_Per) SGST_Per, SUM(si.SGST_Amt) SGST_Amt, MAX(si.IGST_Per) IGST_Per, SUM(si.IGST_Amt) IGST_Amt " & _
                                       "from salesinvoice si, customer c Where si.Customer_ID=c.Customer_ID AND si.Bill_Date >= @DateFrom AND si.Bill_Date <= @DateTo AND si.Status<>'Cancel' " & _
                                       "GROUP BY si.Barcode, si.Customer_ID, si.Bill_No", con)
             selCmd.Parameters.AddWithValue("@DateFrom", DATEFROM)
