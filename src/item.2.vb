@@ -467,10 +467,10 @@ Partial Public Class Item
             ' This replaces the shared cmd, so later methods set CommandText on this new command.
             cmd = New MySqlCommand("Select Item from generateid", con)
             Dim lastId As String = cmd.ExecuteScalar
-            ' The stored counter is read from its last five characters and converted to Integer.
+            ' The stored counter is read whole and converted to Integer.
             ' An empty or non-numeric value throws, and the error is shown as a message. Example:
             ' stored 42 gives 43, which is padded to 000043.
-            tempstr = (Microsoft.VisualBasic.Right(lastId, 5))
+            tempstr = lastId
             tempstr = (tempstr + 1)
             ' UpdateID writes this number back, so AutoGenID must run first. Otherwise UpdateID
             ' stores 0 or the last value it generated.
