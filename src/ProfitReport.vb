@@ -186,7 +186,7 @@ Public Class ProfitReport
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
             cmd = New MySqlCommand("select Logo from printsetting", con)
-            logo = cmd.ExecuteScalar()
+            logo = TryCast(cmd.ExecuteScalar(), Byte())
             If logo IsNot Nothing Then
                 Using mstream As New System.IO.MemoryStream(logo, 0, logo.Length)
                     mstream.Write(logo, 0, logo.Length)
