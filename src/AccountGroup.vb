@@ -55,9 +55,9 @@ Public Class AccountGroup
             ' ExecuteScalar returns the first column of the first row. If the table is empty, the
             ' conversion below throws and the catch shows the message.
             ToBill = cmd.ExecuteScalar
-            ' The counter is kept as a plain number, so taking the last five characters and adding
-            ' one turns a stored "7" into 8.
-            a = Microsoft.VisualBasic.Right(ToBill, 5)
+            ' The counter is kept as a plain number and read whole, so adding one turns a stored
+            ' "7" into 8.
+            a = ToBill
             a = a + 1
             ' Held until Save, so the counter is only advanced after the insert succeeds.
             gbvar1 = a

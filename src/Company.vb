@@ -40,7 +40,7 @@ Public Class Company
             con.Open()
             str = "CM00000"
             cmd = New MySqlCommand("Select Company from generateid where ID=1", con)
-            a = Microsoft.VisualBasic.Right(cmd.ExecuteScalar, 5)
+            a = cmd.ExecuteScalar
             a = a + 1
             gbvar1 = a
             If a < 10 Then

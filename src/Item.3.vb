@@ -143,10 +143,9 @@ Partial Public Class Item
             lname = "L00000"
             cmd = New MySqlCommand("Select Ledger from generateid", con)
             RCode = cmd.ExecuteScalar
-            ' Only the counter's last five characters are read, and the string is converted to an
-            ' integer implicitly, so the stored value must be plain digits, as the UPDATE below
-            ' writes it.
-            RRCCODDE = Microsoft.VisualBasic.Right(RCode, 5)
+            ' The counter is read whole and converted to an integer implicitly, so the stored value
+            ' must be plain digits, as the UPDATE below writes it.
+            RRCCODDE = RCode
             RRCCODDE = RRCCODDE + 1
             ' Pads the number to six digits after the L. For example, a stored 41 becomes 42 and
             ' then "L000042".
@@ -166,8 +165,7 @@ Partial Public Class Item
                 MsgBox("Your Limit is Over")
             End If
             ' LedgerID gets the new code before the counter is saved. The counter keeps the bare
-            ' number, not the L-prefixed code, which is why the read above takes its right-hand
-            ' digits.
+            ' number, not the L-prefixed code.
             LedgerID = lname
             con.Close()
         Catch ex As Exception

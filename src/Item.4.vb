@@ -185,9 +185,8 @@ Partial Public Class Item
         End If
     End Sub
     ''' <summary>
-    ''' Builds the next item group code from the ItemGroup counter in generateid. The last five
-    ''' characters of the stored value are read as a number and incremented, then zero-padded behind
-    ''' "IG" to six digits. For example, a stored "41" gives 42 and the label shows "IG000042". An
+    ''' Builds the next item group code from the ItemGroup counter in generateid. The stored value
+    ''' is read whole as a number and incremented, then zero-padded behind "IG" to six digits. For example, a stored "41" gives 42 and the label shows "IG000042". An
     ''' empty or non-numeric value fails the Integer conversion and ends in the message box.
     ''' </summary>
     Public Sub IGAutoGenID()
@@ -202,7 +201,7 @@ Partial Public Class Item
             NextIDNo = 0
             cmd = New MySqlCommand("Select ItemGroup from generateid", con)
             sMaxOrderNo = cmd.ExecuteScalar
-            sh = Microsoft.VisualBasic.Right(sMaxOrderNo, 5)
+            sh = sMaxOrderNo
             NextIDNo = sh + 1
             ' Kept so that IGUpdateID can write the same number back after the group row is
             ' inserted.
@@ -233,8 +232,8 @@ Partial Public Class Item
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
-            ' Stores the bare number without the "IG" prefix, for example '42'. IGAutoGenID reads
-            ' only the trailing five characters, so the next call still parses it.
+            ' Stores the bare number without the "IG" prefix, for example '42', so the next
+            ' IGAutoGenID call still parses it.
             cmd.CommandText = "UPDATE generateid SET ItemGroup='" & Convert.ToString(gbvar2) & "' Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()

@@ -90,10 +90,10 @@ Public Class Offer
             Dim salesCode As String
             cmd = New MySqlCommand("Select Offer from generateid", con)
             salesCode = cmd.ExecuteScalar
-            ' The stored counter is the bare number that UpdateID writes, for example "41". Right
-            ' takes at most its last 5 characters and converts them to Integer. Text that is not
-            ' numeric throws and is reported by the Catch.
-            no = Microsoft.VisualBasic.Right(salesCode, 5)
+            ' The stored counter is the bare number that UpdateID writes, for example "41". It is
+            ' read whole and converted to Integer. Text that is not numeric throws and is reported
+            ' by the Catch.
+            no = salesCode
             no = no + 1
             ' Holds the number behind the ID now shown, so UpdateID can store it once the insert
             ' has gone through.
