@@ -7,6 +7,7 @@ Public Class Company
     Dim Da As New MySqlDataAdapter
     Dim Dtab As New DataTable
     Dim gbvar1 As Integer
+    Dim idSaved As Boolean
     Dim Query As String
 
     Private Sub Company_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -67,6 +68,7 @@ Public Class Company
     End Sub
 
     Sub UpdateID()
+        idSaved = False
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
@@ -75,6 +77,7 @@ Public Class Company
             cmd.Parameters.AddWithValue("@Company", gbvar1)
             cmd.Connection = con
             cmd.ExecuteNonQuery()
+            idSaved = True
             cmd.Parameters.Clear()
             con.Close()
         Catch ex As Exception
@@ -112,6 +115,19 @@ Public Class Company
                 con.Close()
                 cmd.Parameters.Clear()
                 UpdateID()
+                If Not idSaved Then
+                    ' The counter did not move, so the new row is taken back out and its ID stays
+                    ' free.
+                    con.Open()
+                    cmd.Parameters.Clear()
+                    cmd.CommandText = "DELETE FROM company WHERE Company_ID=@CompanyID"
+                    cmd.Parameters.AddWithValue("@CompanyID", TextBox1.Text)
+                    cmd.Connection = con
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                    cmd.Parameters.Clear()
+                    Return
+                End If
                 Clear()
                 For Each f As Form In Application.OpenForms
                     If TypeOf f Is Item Then

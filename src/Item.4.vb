@@ -18,6 +18,7 @@ Partial Public Class Item
     Private cmd As New MySqlCommand
     Private Da As New MySqlDataAdapter
     Dim gbvar2 As Integer
+    Dim groupIdSaved As Boolean
     Private Sub ComboBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox2.KeyPress
         Dim obj As ComboBox = CType(sender, ComboBox)
         If Char.IsControl(e.KeyChar) Then    'do below if char is control 
@@ -229,6 +230,7 @@ Partial Public Class Item
         End Try
     End Sub
     Public Sub IGUpdateID()
+        groupIdSaved = False
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
@@ -237,6 +239,7 @@ Partial Public Class Item
             cmd.CommandText = "UPDATE generateid SET ItemGroup='" & Convert.ToString(gbvar2) & "' Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
+            groupIdSaved = True
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -273,6 +276,18 @@ Partial Public Class Item
             ' The counter is advanced only after the insert succeeds. An exception in the insert
             ' jumps to the Catch block, so a failed insert does not move the counter.
             IGUpdateID()
+            If Not groupIdSaved Then
+                ' The counter did not move, so the new row is taken back out and its ID stays free.
+                con.Open()
+                cmd.Parameters.Clear()
+                cmd.CommandText = "DELETE FROM itemgroup WHERE Group_ID=@GroupID"
+                cmd.Parameters.AddWithValue("@GroupID", Label26.Text)
+                cmd.Connection = con
+                cmd.ExecuteNonQuery()
+                con.Close()
+                cmd.Parameters.Clear()
+                Return
+            End If
             ' The panel fields are cleared so the next time the panel opens it starts blank.
             Label26.Text = ""
             TextBox21.Text = ""

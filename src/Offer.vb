@@ -12,6 +12,7 @@ Public Class Offer
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
     Dim gbvar1 As Integer
+    Dim idSaved As Boolean
     Dim Query As String
 
 
@@ -125,6 +126,7 @@ Public Class Offer
 
     'Update ID
     Sub UpdateID()
+        idSaved = False
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
@@ -133,6 +135,7 @@ Public Class Offer
             cmd.CommandText = "UPDATE generateid SET Offer='" & Convert.ToString(gbvar1) & "' Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
+            idSaved = True
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -178,6 +181,19 @@ Public Class Offer
                 ' Clear, because Clear calls AutoGenID, which reads the counter to show the next
                 ' ID. In the other order the ID just saved would be offered again.
                 UpdateID()
+                If Not idSaved Then
+                    ' The counter did not move, so the new row is taken back out and its ID stays
+                    ' free.
+                    con.Open()
+                    cmd.Parameters.Clear()
+                    cmd.CommandText = "DELETE FROM offer WHERE Offer_ID=@id"
+                    cmd.Parameters.AddWithValue("@id", TextBox5.Text)
+                    cmd.Connection = con
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                    cmd.Parameters.Clear()
+                    Return
+                End If
                 Clear()
                 MsgBox("Offer Added!")
             Catch ex As Exception

@@ -8,6 +8,7 @@ Partial Public Class Item
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
     Dim gbvar1 As Integer
+    Dim idSaved As Boolean
     Dim Query1 As String
     Dim Query As String
 
@@ -510,6 +511,7 @@ Partial Public Class Item
         End Try
     End Sub
     Public Sub UpdateID()
+        idSaved = False
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
@@ -517,6 +519,7 @@ Partial Public Class Item
             cmd.CommandText = "UPDATE generateid SET Item='" & Convert.ToString(gbvar1) & "'" & " " & "Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
+            idSaved = True
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
