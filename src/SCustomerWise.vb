@@ -24,7 +24,7 @@ Public Class SCustomerWise
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
     Dim gbvar1 As Integer
-    Dim settingName As Boolean
+    Dim skipNameLookup As Boolean
 
     ''' <summary>
     ''' The viewer stays hidden until the first search.
@@ -236,7 +236,7 @@ Public Class SCustomerWise
     ''' equals a stored name. Other text clears TextBox1 and leaves TextBox2 as it was.
     ''' </summary>
     Private Sub textBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textBox3.TextChanged
-        If settingName Then Exit Sub
+        If skipNameLookup Then Exit Sub
         TextBox1.Text = ""
         If textBox3.Text <> "" Then
             Try
@@ -296,12 +296,12 @@ Public Class SCustomerWise
                 MsgBox(ex.Message)
                 con.Close()
             End Try
-            ' This assignment fires textBox3_TextChanged, which skips its lookup while settingName
+            ' This assignment fires textBox3_TextChanged, which skips its lookup while skipNameLookup
             ' is set, so TextBox1 and TextBox2 keep this customer's values. When no mobile matches,
             ' name stays empty, the name box is cleared, and TextBox1 keeps its earlier ID.
-            settingName = True
+            skipNameLookup = True
             textBox3.Text = name
-            settingName = False
+            skipNameLookup = False
         End If
     End Sub
 End Class
