@@ -222,9 +222,11 @@ Public Class PVendorWise
 
     Private Sub textBox3_TextChanged(sender As System.Object, e As System.EventArgs) Handles textBox3.TextChanged
         ' Runs on every keystroke and matches the exact name only. When nothing matches, TextBox1
-        ' and TextBox2 keep their previous values. When several vendors share a name, the first
+        ' is cleared and TextBox2 keeps its value. When several vendors share a name, the first
         ' row read wins.
-        If textBox3.Text <> "" AndAlso Not skipNameLookup Then
+        If skipNameLookup Then Exit Sub
+        TextBox1.Text = ""
+        If textBox3.Text <> "" Then
             Try
 
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
