@@ -97,9 +97,10 @@ Public Class InputCredit
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
             ' GROUP BY keeps one row per barcode, vendor and invoice number, so repeated lines of
-            ' the same item on one invoice appear once. Both date bounds are inclusive, and the
-            ' vendor TIN is returned under the column name Tax_Type.
-            Da = New MySqlDataAdapter("select pi.Invoice_No, pi.Invoice_Date, pi.Vendor_Name, v.TIN Tax_Type, pi.HSNCode, pi.Item_Name, pi.Qty, pi.P_Rate, pi.Dis_Amt, pi.CGST_Per, pi.CGST_Amt, pi.SGST_Per, pi.SGST_Amt, pi.IGST_Per, pi.IGST_Amt from purchaseinvoice pi, vendor v Where pi.Vendor_ID=v.Vendor_ID AND pi.Invoice_Date >= @fromdate AND pi.Invoice_Date <= @todate AND pi.Status<>'Cancel' GROUP BY pi.Barcode, pi.Vendor_ID, pi.Invoice_No", con)
+            ' the same item on one invoice appear once, with their quantities and amounts summed.
+            ' Both date bounds are inclusive, and the vendor TIN is returned under the column name
+            ' Tax_Type.
+            Da = New MySqlDataAdapter("select pi.Invoice_No, MAX(pi.Invoice_Date) Invoice_Date, MAX(pi.Vendor_Name) Vendor_Name, MAX(v.TIN) Tax_Type, MAX(pi.HSNCode) HSNCode, MAX(pi.Item_Name) Item_Name, SUM(pi.Qty) Qty, MAX(pi.P_Rate) P_Rate, SUM(pi.Dis_Amt) Dis_Amt, MAX(pi.CGST_Per) CGST_Per, SUM(pi.CGST_Amt) CGST_Amt, MAX(pi.SGST_Per) SGST_Per, SUM(pi.SGST_Amt) SGST_Amt, MAX(pi.IGST_Per) IGST_Per, SUM(pi.IGST_Amt) IGST_Amt from purchaseinvoice pi, vendor v Where pi.Vendor_ID=v.Vendor_ID AND pi.Invoice_Date >= @fromdate AND pi.Invoice_Date <= @todate AND pi.Status<>'Cancel' GROUP BY pi.Barcode, pi.Vendor_ID, pi.Invoice_No", con)
             Da.SelectCommand.Parameters.AddWithValue("@fromdate", fromdate)
             Da.SelectCommand.Parameters.AddWithValue("@todate", todate)
             Da.Fill(Dt)
