@@ -228,6 +228,7 @@ Public Class Company
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim i As Integer = DataGridView1.CurrentRow.Index
         TextBox1.Text = DataGridView1.Item(0, i).Value.ToString
         TextBox2.Text = DataGridView1.Item(1, i).Value.ToString

@@ -77,6 +77,7 @@ Partial Public Class PurchaseInvoice
     End Sub
 
     Sub GetInvoiceData()
+        If DataGridView3.CurrentRow Is Nothing Then Exit Sub
         Dim fr As Integer = DataGridView3.CurrentRow.Index
         Dim selInvoice As String = DataGridView3.Item(0, fr).Value
         If selInvoice <> "" Then

@@ -150,6 +150,7 @@ Partial Public Class SalesReturn
         End If
         If (e.KeyCode = Keys.S AndAlso e.Modifiers = Keys.Control) Then
             Dim rowindex As Integer
+            If DataGridView3.CurrentRow Is Nothing Then Exit Sub
             rowindex = DataGridView3.CurrentRow.Index
 
             ' A Nothing cell compares equal to "", so an empty first column is not copied and the
@@ -168,6 +169,7 @@ Partial Public Class SalesReturn
         End If
         If (e.KeyCode = Keys.S AndAlso e.Modifiers = Keys.Control) Then
             Dim rowindex As Integer
+            If DataGridView2.CurrentRow Is Nothing Then Exit Sub
             rowindex = DataGridView2.CurrentRow.Index
 
             ' Unlike DataGridView3, this copies the first column without checking that it is
@@ -396,6 +398,7 @@ Partial Public Class SalesReturn
     ''' </summary>
     Private Sub DataGridView5_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView5.CellClick
         Dim rowindex As Integer
+        If DataGridView5.CurrentRow Is Nothing Then Exit Sub
         rowindex = DataGridView5.CurrentRow.Index
         textBox1.Text = DataGridView5.Item(0, rowindex).Value
         LoadReturnData()
@@ -535,6 +538,7 @@ Partial Public Class SalesReturn
         End If
         If (e.KeyCode = Keys.S AndAlso e.Modifiers = Keys.Control) Then
             Dim rowindex As Integer
+            If DataGridView5.CurrentRow Is Nothing Then Exit Sub
             rowindex = DataGridView5.CurrentRow.Index
 
             textBox1.Text = DataGridView5.Item(0, rowindex).Value
