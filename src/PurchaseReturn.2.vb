@@ -97,7 +97,10 @@ Partial Public Class PurchaseReturn
     ''' </summary>
     Public Sub Calculate()
         Dim Dis As Double = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
-        Dim cd As Double = Math.Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+        Dim cd As Double = 0
+        If Val(TextBox34.Text) <> 0 Then
+            cd = Math.Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+        End If
         Dim ta As Double = Math.Round(Dis * cd, 2)
         Dim ted As Double = Math.Round(ta * (Val(textBox13.Text) / 100), 2)
         Dim gst As Double = Math.Round(ta - ted, 2)

@@ -62,9 +62,11 @@ Partial Public Class SalesReturn
         Dim trd As Double = 0
 
         Dis = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
-        ' The division is in Double, so a blank or zero TextBox34 gives Infinity or NaN here
-        ' rather than raising an error, and that value flows into every total below.
-        cd = Math.Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+        ' A blank or zero TextBox34 skips the division, so cd stays 0 and every total below is
+        ' 0.
+        If Val(TextBox34.Text) <> 0 Then
+            cd = Math.Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+        End If
         ta = Math.Round(Dis * cd, 2)
         ted = Math.Round(ta * (Val(textBox13.Text) / 100), 2)
         gst = Math.Round(ta - ted, 2)
