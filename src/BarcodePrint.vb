@@ -25,6 +25,8 @@ Public Class BarcodePrint
     ''' item or the barcode setting is missing.
     ''' </summary>
     Private Function MakeLabel() As Boolean
+        TextBox1.BackColor = SystemColors.Window
+        TextBox2.BackColor = SystemColors.Window
         If TextBox1.Text = "" Then
             TextBox1.BackColor = Color.Red
             TextBox1.Focus()
