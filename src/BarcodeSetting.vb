@@ -327,6 +327,22 @@ Public Class BarcodeSetting
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ComboBox1.BackColor = SystemColors.Window
+        ComboBox2.BackColor = SystemColors.Window
+        TextBox13.BackColor = SystemColors.Window
+        ComboBox3.BackColor = SystemColors.Window
+        TextBox1.BackColor = SystemColors.Window
+        TextBox5.BackColor = SystemColors.Window
+        TextBox3.BackColor = SystemColors.Window
+        TextBox2.BackColor = SystemColors.Window
+        ComboBox5.BackColor = SystemColors.Window
+        TextBox7.BackColor = SystemColors.Window
+        TextBox8.BackColor = SystemColors.Window
+        TextBox9.BackColor = SystemColors.Window
+        TextBox10.BackColor = SystemColors.Window
+        TextBox11.BackColor = SystemColors.Window
+        TextBox12.BackColor = SystemColors.Window
+        TextBox16.BackColor = SystemColors.Window
         ' Fields are checked in this order. The first empty one turns red, gets focus, and cancels
         ' the save. TextBox6 is empty when no serial key was found for the current login.
         ' TextBox14, TextBox15, TextBox17 and TextBox18 are not checked.
