@@ -90,6 +90,7 @@ Public Class Company
     ''' Code and name are required. Open item screens reload their company lists.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        TextBox1.BackColor = SystemColors.Window
         If TextBox1.Text = "" Then
             TextBox1.BackColor = Color.Red
             TextBox1.Focus()
