@@ -14,6 +14,17 @@ Partial Public Class Item
     Private Sub button4_Click(sender As Object, e As EventArgs) Handles button4.Click
         Dim SS As String
         Dim BB As String
+        textBox1.BackColor = SystemColors.Window
+        textBox2.BackColor = SystemColors.Control
+        TextBox3.BackColor = SystemColors.Window
+        TextBox4.BackColor = SystemColors.Window
+        ComboBox1.BackColor = SystemColors.Window
+        ComboBox3.BackColor = SystemColors.Window
+        TextBox7.BackColor = SystemColors.Window
+        TextBox11.BackColor = SystemColors.Window
+        TextBox10.BackColor = SystemColors.Window
+        ComboBox2.BackColor = SystemColors.Window
+        TextBox12.BackColor = SystemColors.Window
         If textBox1.Text = "" Then
             textBox1.BackColor = Color.Red
             textBox1.Focus()
@@ -373,6 +384,16 @@ Partial Public Class Item
     Private Sub button6_Click(sender As Object, e As EventArgs) Handles button6.Click
         Dim SS As String
         Dim BB As String
+        textBox1.BackColor = SystemColors.Window
+        textBox2.BackColor = SystemColors.Control
+        TextBox3.BackColor = SystemColors.Window
+        TextBox4.BackColor = SystemColors.Window
+        ComboBox1.BackColor = SystemColors.Window
+        TextBox7.BackColor = SystemColors.Window
+        TextBox11.BackColor = SystemColors.Window
+        TextBox10.BackColor = SystemColors.Window
+        ComboBox2.BackColor = SystemColors.Window
+        TextBox12.BackColor = SystemColors.Window
         If textBox1.Text = "" Then
             textBox1.BackColor = Color.Red
             textBox1.Focus()
@@ -474,6 +495,8 @@ Partial Public Class Item
     ''' Deletes by item code once the barcode and code boxes hold text.
     ''' </summary>
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        textBox1.BackColor = SystemColors.Window
+        textBox2.BackColor = SystemColors.Control
         If textBox1.Text = "" Then
             textBox1.BackColor = Color.Red
             textBox1.Focus()
