@@ -117,8 +117,8 @@ Partial Public Class Item
         Return dtRetailBill
     End Function
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        textBox1.BackColor = SystemColors.Window
         ' An empty barcode marks the box red and returns focus without opening the print screen.
-        ' Nothing here resets the color.
         If textBox1.Text = "" Then
             textBox1.BackColor = Color.Red
             textBox1.Focus()
@@ -247,6 +247,7 @@ Partial Public Class Item
         End Try
     End Sub
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        TextBox21.BackColor = SystemColors.Window
         ' An empty group name stops here, before any ID is generated, so the counter is not read.
         If TextBox21.Text = "" Then
             TextBox21.BackColor = Color.Red
