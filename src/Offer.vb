@@ -144,6 +144,11 @@ Public Class Offer
     End Sub
 
     Private Sub button4_Click(sender As Object, e As EventArgs) Handles button4.Click
+        TextBox1.BackColor = SystemColors.Window
+        TextBox2.BackColor = SystemColors.Window
+        TextBox3.BackColor = SystemColors.Window
+        TextBox4.BackColor = SystemColors.Window
+        TextBox5.BackColor = SystemColors.Control
         ' Checks run in order, and only the first empty field is marked red and focused.
         If TextBox1.Text = "" Then
             TextBox1.BackColor = Color.Red
@@ -257,6 +262,7 @@ Public Class Offer
     End Sub
 
     Private Sub button6_Click(sender As Object, e As EventArgs) Handles button6.Click
+        TextBox5.BackColor = SystemColors.Control
         If TextBox5.Text = "" Then
             TextBox5.BackColor = Color.Red
             TextBox5.Focus()
@@ -285,6 +291,7 @@ Public Class Offer
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        TextBox5.BackColor = SystemColors.Control
         If TextBox5.Text = "" Then
             TextBox5.BackColor = Color.Red
             TextBox5.Focus()
