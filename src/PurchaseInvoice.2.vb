@@ -242,6 +242,7 @@ Partial Public Class PurchaseInvoice
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        textBox1.BackColor = SystemColors.Window
         ' With no invoice number the field is flagged red and focused instead of cancelling.
         If textBox1.Text = "" Then
             textBox1.BackColor = Color.Red
