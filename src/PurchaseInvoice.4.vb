@@ -17,6 +17,10 @@ Partial Public Class PurchaseInvoice
     ''' red and focused. Nothing is written until all of them pass.
     ''' </summary>
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        textBox1.BackColor = SystemColors.Window
+        ComboBox3.BackColor = SystemColors.Window
+        comboBox1.BackColor = SystemColors.Window
+        comboBox2.BackColor = SystemColors.Window
         If textBox1.Text = "" Then
             textBox1.BackColor = Color.Red
             textBox1.Focus()
