@@ -610,6 +610,9 @@ Partial Public Class PurchaseInvoice
     ''' row per line and, unless bought on credit, a payment voucher.
     ''' </summary>
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        ComboBox3.BackColor = SystemColors.Window
+        comboBox1.BackColor = SystemColors.Window
+        comboBox2.BackColor = SystemColors.Window
         If textBox1.Text = "" Then
             textBox1.BackColor = Color.Red
             textBox1.Focus()
@@ -922,6 +925,14 @@ Partial Public Class PurchaseInvoice
 
     ''' <summary>Saves the new item under the next Item code and puts it on the entry row.</summary>
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        ComboBox5.BackColor = SystemColors.Window
+        ComboBox6.BackColor = SystemColors.Window
+        TextBox44.BackColor = SystemColors.Window
+        TextBox49.BackColor = SystemColors.Window
+        TextBox48.BackColor = SystemColors.Window
+        TextBox47.BackColor = SystemColors.Window
+        ComboBox7.BackColor = SystemColors.Window
+        TextBox53.BackColor = SystemColors.Window
         If TextBox33.Text = "" Then
             TextBox33.BackColor = Color.Red
             TextBox33.Focus()
