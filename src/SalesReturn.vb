@@ -61,6 +61,8 @@ Partial Public Class SalesReturn
     End Sub
 
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
+        comboBox1.BackColor = SystemColors.Window
+        ComboBox3.BackColor = SystemColors.Window
         ' Fields are checked in this order. The first empty one turns red and takes focus, and
         ' nothing is saved.
         If textBox1.Text = "" Then
