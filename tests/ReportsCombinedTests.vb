@@ -85,6 +85,17 @@ Public Class ReportsCombinedTests
             Assert.Equal(1, Pages(f.PrintDocument1))
             Click(f, "Button3")
             Assert.Empty(Column(g, 1))
+            ' May: B5 sells a Shirt at a full discount, then Belt on two lines (1 + 2 for 8 + 16).
+            Row("salesinvoice", "Bill_No,Bill_Date,Item_Code,Item_Name,Qty,Item_Amt,Dis_Amt", "B5", "2026-05-02", "I1", "Shirt", 1, 20, 20)
+            Row("salesinvoice", "Bill_No,Bill_Date,Item_Code,Item_Name,Qty,Item_Amt,Dis_Amt", "B5", "2026-05-02", "I2", "Belt", 1, 8, 0)
+            Row("salesinvoice", "Bill_No,Bill_Date,Item_Code,Item_Name,Qty,Item_Amt,Dis_Amt", "B5", "2026-05-02", "I2", "Belt", 2, 16, 0)
+            Dates(f, New Date(2026, 5, 1), New Date(2026, 5, 31))
+            Click(f, "Button1")
+            Assert.Equal({"Shirt", "Belt"}, Column(g, 2))
+            Assert.Equal({"1", "3"}, Column(g, 3))
+            Assert.Equal({"10.5", "12.75"}, Column(g, 4))
+            Assert.Equal({"0", "24"}, Column(g, 5))
+            Assert.Equal({"0", "46.88"}, Column(g, 6))
             Finish(f)
         End Sub)
     End Sub
