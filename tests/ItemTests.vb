@@ -71,6 +71,10 @@ Public Class ItemTests
                    Assert.True(f.CheckBox1.Checked)
                    Assert.False(f.CheckBox2.Checked)
                    Assert.Equal("18", f.TextBox12.Text)
+                   ' Past 99999 the numbering goes on.
+                   Exec("update generateid set Item=100000 where ID=1")
+                   f.button2.PerformClick()
+                   Assert.Equal("100001", Box(f, "textBox2").Text)
                    Done(f)
                End Sub)
     End Sub

@@ -37,6 +37,10 @@ Public Class MasterTests
                    f.Button3.PerformClick()
                    Assert.Contains("Record Deleted", Messages)
                    Assert.Equal(1L, Scalar("select count(*) from accountgroup"))
+                   ' Past 99999 the numbering goes on.
+                   Exec("update generateid set AccGroup=100000 where ID=1")
+                   f.Button4.PerformClick()
+                   Assert.Equal("AG100001", f.TextBox4.Text)
                    f.Close()
                End Sub)
     End Sub
