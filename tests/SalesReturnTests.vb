@@ -147,6 +147,22 @@ Public Class SalesReturnTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub LineNotOnTheSavedBillGetsNoCost()
+        Ui.Run(Sub() Row("salesinvoice", "Bill_No,Bill_Date,Sales_Type,Barcode,Item_Code,Item_Name,Qty,S_Rate,Item_Amt,P_Rate,Status", "S002", "2026-12-01", "CREDIT", "B2", "I2", "Comb", 5, 100, 500, 30, "Active"))
+        OnScreen(Sub(f)
+                      ' Soap and Comb are picked from S002, then the bill number is corrected to S001,
+                      ' which has Soap (cost 60) but no Comb.
+                      PickLine(f, "S002", 1)
+                      Find(Of TextBox)(f, "TextBox18").Text = "B2"
+                      Type(Find(Of TextBox)(f, "TextBox35"), "1")
+                      Find(Of Button)(f, "Button1").PerformClick()
+                      Find(Of TextBox)(f, "TextBox2").Text = "S001"
+                      Find(Of Button)(f, "Button8").PerformClick()
+                      Assert.Equal("I1 60.00,I2 0.00", Scalar("select group_concat(concat(Item_Code, ' ', P_Rate) order by Item_Code) from salesreturn"))
+                 End Sub)
+    End Sub
+
     Private Shared Sub SavedNote(cn As String, login As String)
         Exec("insert into salesreturn (CN_No, Bill_No, Party_Name, Return_Date, Sales_Type, Tax_Type, Barcode, Item_Code, Item_Name, MRP, Qty_Ret, S_Rate, Item_Amt, Ded_Amt, Tax_Amt, Total_Amt, Total_Value, Total_Ded, Total_Tax, Total_Refund, Ex_Ded_Per, Ex_Ded_Amt, Gross_Refund, Remark, Login_Name, Customer_ID, Refund_Amt, Bal_Amt, P_Rate, Return_Time, HSNCode, CGST_Per, CGST_Amt, SGST_Per, SGST_Amt, IGST_Per, IGST_Amt) " &
              "values (@p0, 'S001', 'Ravi', '2026-12-05', 'CARD', 'LOCAL', 'B1', 'I1', 'Soap', 110, 2, 100, 200, 20, 21.6, 201.6, 200, 20, 21.6, 201.6, 0, 0, 202, 'torn', @p1, 'C1', 150, 52, 120, '11:00:00', '3401', 6, 10.8, 6, 10.8, 0, 0)", cn, login)
