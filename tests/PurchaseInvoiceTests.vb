@@ -75,6 +75,9 @@ Public Class PurchaseInvoiceTests
         Ui.Run(Sub()
                    Dim f = Open()
                    Header(f, "INV-1", "CASH", "LOCAL")
+                   ' A quantity typed before the item leaves the amounts at 0.
+                   KeyUp(f, "TextBox35", "10")
+                   Assert.Equal({"0", "0"}, {Find(Of TextBox)(f, "textBox11").Text, Find(Of TextBox)(f, "TextBox36").Text})
                    AddLine(f, "B100", "10")
                    Assert.Equal("Soap", Grid(f)(3, 0).Value)
                    KeyUp(f, "TextBox57", "5.4")

@@ -126,6 +126,9 @@ Public Class PurchaseReturnTests
     Public Sub AddLineComputesDeductionTaxAndTotals()
         Ui.Run(Sub()
                    Open()
+                   ' A quantity typed before the line leaves the amounts at 0.
+                   KeyIn(C("TextBox35"), "4")
+                   Assert.Equal({"0", "0"}, {C("TextBox25").Text, C("textBox11").Text})
                    AddLine("B1", "4")
                    Dim g = Grid("dataGridView1")
                    Assert.Equal(2, g.Rows.Count)
