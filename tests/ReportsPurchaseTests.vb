@@ -130,6 +130,17 @@ Public Class ReportsPurchaseTests
             Assert.Equal(1, Source(v, "PurchaseReturn").Rows.Count)
             Assert.Equal(2, Source(v, "CreditPayment").Rows.Count)
             Assert.Equal({"TIN1"}, Values(v, "Vendor", "TIN"))
+            ' A name that matches nobody clears the ID; a second Ven1, found by its mobile, is
+            ' the one reported.
+            C(f, "textBox3").Text = "Ven9"
+            Assert.Equal("", C(f, "TextBox1").Text)
+            Row("vendor", "Vendor_ID,Vendor_Name,Mobile,TIN", "V3", "Ven1", "9003", "TIN3")
+            C(f, "TextBox2").Text = "9003"
+            Key(C(f, "TextBox2"), Keys.D3)
+            Assert.Equal({"Ven1", "V3"}, {C(f, "textBox3").Text, C(f, "TextBox1").Text})
+            Click(f, "Button1")
+            Assert.Equal({"TIN3"}, Values(v, "Vendor", "TIN"))
+            Assert.Equal(0, Source(v, "PurchaseInvoice").Rows.Count)
             Click(f, "Button3")
             Assert.Equal("", C(f, "TextBox1").Text)
             Finish(f)

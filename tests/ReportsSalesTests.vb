@@ -128,6 +128,17 @@ Public Class ReportsSalesTests
             Assert.Equal({"R0", "R2"}, Values(v, "CreditReceipt", "Recpt_No"))
             Assert.Equal({"Ann"}, Values(v, "Customer", "Customer_Name"))
             Assert.Equal({"4"}, Values(v, "Points", "Rewardz_Pt"))
+            ' A name that matches nobody clears the ID; a second Ann, found by her mobile, is
+            ' the one reported.
+            C(f, "textBox3").Text = "Anne"
+            Assert.Equal("", C(f, "TextBox1").Text)
+            Row("customer", "Customer_ID,Customer_Name,Mobile", "CU3", "Ann", "8003")
+            C(f, "TextBox2").Text = "8003"
+            Key(C(f, "TextBox2"), Keys.D3)
+            Assert.Equal({"Ann", "CU3"}, {C(f, "textBox3").Text, C(f, "TextBox1").Text})
+            Click(f, "Button1")
+            Assert.Equal({"CU3"}, Values(v, "Customer", "Customer_ID"))
+            Assert.Empty(Values(v, "SalesInvoice", "Bill_No"))
             Click(f, "Button3")
             Assert.Equal("", C(f, "TextBox1").Text)
             Finish(f)
