@@ -72,6 +72,11 @@ Public Class ReportsStockTests
             Assert.Equal(2, Source(f.ReportViewer1, "Damage").Rows.Count)
             Assert.Equal("22.5", Param(f.ReportViewer1, "TotalBill"))
             Assert.Equal("01/03/2026", Param(f.ReportViewer1, "DateFrom"))
+            ' The range is widened to April and printed without a new search.
+            C(f, "DateTimePicker2").Value = New Date(2026, 4, 30)
+            f.Button2.PerformClick()
+            Assert.Equal(3, Source(f.ReportViewer1, "Damage").Rows.Count)
+            Assert.Equal("26.5", Param(f.ReportViewer1, "TotalBill"))
             f.Button3.PerformClick()
             Assert.Equal("0", C(f, "Label8").Text)
             Assert.False(f.Button2.Enabled)
