@@ -118,6 +118,11 @@ Public Class ReportsStockTests
             Assert.Equal({"Purchase", "Purchase Return", "Sale", "Sale Return"}, Column(f.DataGridView6, 4))
             Assert.Equal("01/02/2026", Column(f.DataGridView6, 0)(0))
             Assert.Equal({"Shirt", "R1", "3", "G1", "25", "Slim", "XY"}, {f.Label94.Text, f.Label104.Text, f.Label103.Text, f.Label102.Text, f.Label101.Text, f.Label100.Text, f.Label105.Text})
+            ' A barcode with no purchase and no item row shows no name and no details.
+            C(f, "TextBox47").Text = "A9"
+            Click(f, "Button21")
+            Assert.False(f.Label94.Visible)
+            Assert.Equal({"--", "--", "--", "--", "--", "--"}, {f.Label104.Text, f.Label103.Text, f.Label102.Text, f.Label101.Text, f.Label100.Text, f.Label105.Text})
             Click(f, "Button20")
             Assert.Empty(Column(f.DataGridView6, 1))
             Assert.Equal("--", f.Label103.Text)
