@@ -69,6 +69,16 @@ Public Class ReportsSalesTests
             C(f, "dateTimePicker1").Value = New Date(2026, 4, 30)
             Click(f, "Button1")
             Assert.Equal({"B2", "B4"}, Values(v, "SalesInvoice", "Bill_No"))
+            ' Under a day-first culture a day above 12 is still read as the day.
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Try
+                C(f, "dateTimePicker1").Value = New Date(2026, 4, 15)
+                Click(f, "Button1")
+                Assert.Equal(New Date(2026, 4, 15), CDate(Param(v, "TillDate")))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
             Finish(f)
         End Sub)
     End Sub
