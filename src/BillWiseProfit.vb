@@ -107,7 +107,7 @@ Public Class BillWiseProfit
     ''' page.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim FT, HL1, HL2 As String
+        Dim FooterLine, HeaderLine2, HeaderLine1 As String
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
@@ -117,9 +117,9 @@ Public Class BillWiseProfit
             If dr.Read Then
                 ' Header_Line_1 is drawn large at the top and Header_Line_2 in small type below
                 ' it. Only the first printsetting row is used.
-                HL2 = dr(0)
-                HL1 = dr(1)
-                FT = dr(2)
+                HeaderLine1 = dr(0)
+                HeaderLine2 = dr(1)
+                FooterLine = dr(2)
             End If
             con.Close()
         Catch ex As Exception
@@ -157,8 +157,8 @@ Public Class BillWiseProfit
 
         Dim top As Integer = 100
 
-        e.Graphics.DrawString(HL2, f6, Brushes.Black, 250, 20)
-        e.Graphics.DrawString(HL1, f3, Brushes.Black, 250, 60)
+        e.Graphics.DrawString(HeaderLine1, f6, Brushes.Black, 250, 20)
+        e.Graphics.DrawString(HeaderLine2, f3, Brushes.Black, 250, 60)
         e.Graphics.DrawString("Profit Report (Bill Wise) from " & dateTimePicker1.Text & " To " & DateTimePicker2.Text, f5, Brushes.Black, 10, top + 10)
 
         e.Graphics.DrawString("Date", f1, Brushes.Black, 10, top + 70)
@@ -214,7 +214,7 @@ Public Class BillWiseProfit
                     Exit While
                 End If
             End While
-            e.Graphics.DrawString(FT, f1, Brushes.Black, 10, top + 1000)
+            e.Graphics.DrawString(FooterLine, f1, Brushes.Black, 10, top + 1000)
             e.Graphics.DrawLine(System.Drawing.Pens.Black, 5, top + 995, 820, top + 995)
             e.Graphics.DrawLine(System.Drawing.Pens.Black, 5, top + 5, 820, top + 5)
             e.Graphics.DrawLine(System.Drawing.Pens.Black, 5, top + 990, 815, top + 990)

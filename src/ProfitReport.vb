@@ -158,9 +158,9 @@ Public Class ProfitReport
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim Y As Integer
-        Dim bottomMargin As String
-        Dim HeadText1 As String
-        Dim HeadText2 As String
+        Dim FooterLine As String
+        Dim HeaderLine2 As String
+        Dim HeaderLine1 As String
 
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -171,9 +171,9 @@ Public Class ProfitReport
             ' The first column is drawn as the large top heading, and the second as the smaller
             ' line under it.
             If dr.Read = True Then
-                HeadText2 = (dr.Item(0))
-                HeadText1 = (dr.Item(1))
-                bottomMargin = (dr.Item(2))
+                HeaderLine1 = (dr.Item(0))
+                HeaderLine2 = (dr.Item(1))
+                FooterLine = (dr.Item(2))
             End If
             con.Close()
         Catch ex As Exception
@@ -210,8 +210,8 @@ Public Class ProfitReport
         Dim Font6 As Font = New Font("Calibri", 22, FontStyle.Bold)
         Dim printFromY As Integer = 100
 
-        e.Graphics.DrawString(HeadText2, Font6, Brushes.Black, 250, 20)
-        e.Graphics.DrawString(HeadText1, Font4, Brushes.Black, 250, 60)
+        e.Graphics.DrawString(HeaderLine1, Font6, Brushes.Black, 250, 20)
+        e.Graphics.DrawString(HeaderLine2, Font4, Brushes.Black, 250, 60)
         e.Graphics.DrawString("Profit Report (Income-Expense) from " & dateTimePicker1.Text & " To " & DateTimePicker2.Text, Font5, Brushes.Black, 10, printFromY + 10)
         e.Graphics.DrawString("Date", Font1, Brushes.Black, 10, printFromY + 70)
         e.Graphics.DrawString("Income", Font1, Brushes.Black, 170, printFromY + 70)
@@ -257,7 +257,7 @@ Public Class ProfitReport
                     Exit While
                 End If
             End While
-            e.Graphics.DrawString(bottomMargin, Font1, Brushes.Black, 10, printFromY + (1000))
+            e.Graphics.DrawString(FooterLine, Font1, Brushes.Black, 10, printFromY + (1000))
             e.Graphics.DrawLine(Pens.Black, 5, printFromY + 995, 820, printFromY + 995)
             e.Graphics.DrawLine(Pens.Black, 5, printFromY + 5, 820, printFromY + 5)
             e.Graphics.DrawLine(Pens.Black, 5, printFromY + 990, 810, printFromY + 990)
