@@ -201,9 +201,9 @@ Public Class CombinedReport
         Me.Close()
     End Sub
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim Line1 As String
-        Dim Line2 As String
-        Dim FLine As String
+        Dim HeaderLine1 As String
+        Dim HeaderLine2 As String
+        Dim FooterLine As String
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
@@ -211,9 +211,9 @@ Public Class CombinedReport
             cmd.Connection = con
             dr = cmd.ExecuteReader
             If dr.Read Then
-                Line1 = dr.Item(0)
-                Line2 = dr.Item(1)
-                FLine = dr.Item(2)
+                HeaderLine1 = dr.Item(0)
+                HeaderLine2 = dr.Item(1)
+                FooterLine = dr.Item(2)
             End If
             con.Close()
         Catch ex As Exception
@@ -254,8 +254,8 @@ Public Class CombinedReport
         Dim i As New Font("Calibri", 14, FontStyle.Bold)
         Dim f As New Font("Calibri", 22, FontStyle.Bold)
         Dim X As Int32 = 100
-        e.Graphics.DrawString(Line1, f, Brushes.Black, 350, 20)
-        e.Graphics.DrawString(Line2, c, Brushes.Black, 350, 60)
+        e.Graphics.DrawString(HeaderLine1, f, Brushes.Black, 350, 20)
+        e.Graphics.DrawString(HeaderLine2, c, Brushes.Black, 350, 60)
         e.Graphics.DrawString("Combined Sales-Purchase Report from " + DateTimePicker1.Text + " To " + DateTimePicker2.Text, i, Brushes.Black, 10, X + 10)
         e.Graphics.DrawString("Item Name", h, Brushes.Black, 10, X + 70)
         e.Graphics.DrawString("Group Name", h, Brushes.Black, 250, X + 70)
@@ -339,7 +339,7 @@ Public Class CombinedReport
             e.Graphics.DrawString(PRA4, c, Brushes.Black, 620, X + 40)
             e.Graphics.DrawString("Total Sale Ret (Rs.) :", h, Brushes.Black, 750, X + 40)
             e.Graphics.DrawString(SRQ7, c, Brushes.Black, 880, X + 40)
-            e.Graphics.DrawString(FLine, h, Brushes.Black, 10, X + 700)
+            e.Graphics.DrawString(FooterLine, h, Brushes.Black, 10, X + 700)
             e.Graphics.DrawLine(Pens.Black, 5, X + 695, 1169, X + 695)
             e.Graphics.DrawLine(Pens.Black, 5, X + 5, 1169, X + 5)
             e.Graphics.DrawLine(Pens.Black, 5, X + 690, 1075, X + 690)
