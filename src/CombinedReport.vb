@@ -274,15 +274,15 @@ Public Class CombinedReport
         Dim iRow As Int32 = DataGridView1.RowCount - 1
         ' These totals are locals, so they restart at zero on every PrintPage call and only cover
         ' the rows drawn on the current page. They are Doubles, so fractional amounts are kept.
-        Dim PQ1, PA2, PRQ3, PRA4, SQ5, SA6, SRQ7, SRA8 As Double
-        PQ1 = 0
-        PA2 = 0
-        PRQ3 = 0
-        PRA4 = 0
-        SQ5 = 0
-        SA6 = 0
-        SRQ7 = 0
-        SRA8 = 0
+        Dim TotalPurAmt, TotalPurQty, TotalPurRetAmt, TotalSaleAmt, TotalPurRetQty, TotalSaleQty, TotalSaleRetAmt, TotalSaleRetQty As Double
+        TotalPurAmt = 0
+        TotalPurQty = 0
+        TotalPurRetAmt = 0
+        TotalSaleAmt = 0
+        TotalPurRetQty = 0
+        TotalSaleQty = 0
+        TotalSaleRetAmt = 0
+        TotalSaleRetQty = 0
         ' CNT is a class field, not a local, so it survives between PrintPage calls and each new
         ' page resumes at the next unprinted row. It is set back to 0 only after the last page, so
         ' the next preview starts again from the first row.
@@ -313,18 +313,15 @@ Public Class CombinedReport
                 Dim J As String = DataGridView1.Item(11, CNT).Value
                 e.Graphics.DrawString(J, c, Brushes.Black, 990, cprint)
 
-                ' The names do not match the columns: PQ1 takes column 4 (purchase amount), PRQ3
-                ' takes column 6 (purchase-return amount), PRA4 takes column 8 (sales amount) and
-                ' SRQ7 takes column 10 (sale-return amount). Only these four are printed as the
-                ' "(Rs.)" totals below.
-                PQ1 = PQ1 + Convert.ToDouble(M)
-                PA2 = PA2 + Convert.ToDouble(L)
-                PRA4 = PRA4 + Convert.ToDouble(Q)
-                SA6 = SA6 + Convert.ToDouble(P)
-                PRQ3 = PRQ3 + Convert.ToDouble(O)
-                SQ5 = SQ5 + Convert.ToDouble(N)
-                SRQ7 = SRQ7 + Convert.ToDouble(S)
-                SRA8 = SRA8 + Convert.ToDouble(R)
+                ' Only the four amount totals are printed, as the "(Rs.)" totals below.
+                TotalPurAmt = TotalPurAmt + Convert.ToDouble(M)
+                TotalPurQty = TotalPurQty + Convert.ToDouble(L)
+                TotalSaleAmt = TotalSaleAmt + Convert.ToDouble(Q)
+                TotalSaleQty = TotalSaleQty + Convert.ToDouble(P)
+                TotalPurRetAmt = TotalPurRetAmt + Convert.ToDouble(O)
+                TotalPurRetQty = TotalPurRetQty + Convert.ToDouble(N)
+                TotalSaleRetAmt = TotalSaleRetAmt + Convert.ToDouble(S)
+                TotalSaleRetQty = TotalSaleRetQty + Convert.ToDouble(R)
                 cprint = cprint + 20
                 CNT = CNT + 1
                 If CNT = iRow Then
@@ -332,13 +329,13 @@ Public Class CombinedReport
                 End If
             Loop
             e.Graphics.DrawString("Total Purchase (Rs.) :", h, Brushes.Black, 10, X + 40)
-            e.Graphics.DrawString(PQ1, c, Brushes.Black, 140, X + 40)
+            e.Graphics.DrawString(TotalPurAmt, c, Brushes.Black, 140, X + 40)
             e.Graphics.DrawString("Total Pur Return (Rs.) :", h, Brushes.Black, 270, X + 40)
-            e.Graphics.DrawString(PRQ3, c, Brushes.Black, 420, X + 40)
+            e.Graphics.DrawString(TotalPurRetAmt, c, Brushes.Black, 420, X + 40)
             e.Graphics.DrawString("Total Sale (Rs.) :", h, Brushes.Black, 510, X + 40)
-            e.Graphics.DrawString(PRA4, c, Brushes.Black, 620, X + 40)
+            e.Graphics.DrawString(TotalSaleAmt, c, Brushes.Black, 620, X + 40)
             e.Graphics.DrawString("Total Sale Ret (Rs.) :", h, Brushes.Black, 750, X + 40)
-            e.Graphics.DrawString(SRQ7, c, Brushes.Black, 880, X + 40)
+            e.Graphics.DrawString(TotalSaleRetAmt, c, Brushes.Black, 880, X + 40)
             e.Graphics.DrawString(FooterLine, h, Brushes.Black, 10, X + 700)
             e.Graphics.DrawLine(Pens.Black, 5, X + 695, 1169, X + 695)
             e.Graphics.DrawLine(Pens.Black, 5, X + 5, 1169, X + 5)
