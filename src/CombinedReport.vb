@@ -247,27 +247,27 @@ Public Class CombinedReport
             MsgBox(ex.Message)
             con.Close()
         End Try
-        Dim h As New Font("Calibri", 10, FontStyle.Bold)
-        Dim a As New Font("Calibri", 11, FontStyle.Bold)
-        Dim b As New Font("Calibri", 11, FontStyle.Regular)
-        Dim c As New Font("Calibri", 10, FontStyle.Regular)
-        Dim i As New Font("Calibri", 14, FontStyle.Bold)
-        Dim f As New Font("Calibri", 22, FontStyle.Bold)
+        Dim boldFont10 As New Font("Calibri", 10, FontStyle.Bold)
+        Dim boldFont11 As New Font("Calibri", 11, FontStyle.Bold)
+        Dim font11 As New Font("Calibri", 11, FontStyle.Regular)
+        Dim font10 As New Font("Calibri", 10, FontStyle.Regular)
+        Dim titleFont As New Font("Calibri", 14, FontStyle.Bold)
+        Dim headFont As New Font("Calibri", 22, FontStyle.Bold)
         Dim X As Int32 = 100
-        e.Graphics.DrawString(HeaderLine1, f, Brushes.Black, 350, 20)
-        e.Graphics.DrawString(HeaderLine2, c, Brushes.Black, 350, 60)
-        e.Graphics.DrawString("Combined Sales-Purchase Report from " + DateTimePicker1.Text + " To " + DateTimePicker2.Text, i, Brushes.Black, 10, X + 10)
-        e.Graphics.DrawString("Item Name", h, Brushes.Black, 10, X + 70)
-        e.Graphics.DrawString("Group Name", h, Brushes.Black, 250, X + 70)
-        e.Graphics.DrawString("Pur. Qty", h, Brushes.Black, 350, X + 70)
-        e.Graphics.DrawString("Pur. Amt", h, Brushes.Black, 430, X + 70)
-        e.Graphics.DrawString("Pur.RetQty", h, Brushes.Black, 510, X + 70)
-        e.Graphics.DrawString("Pur.RetAmt", h, Brushes.Black, 590, X + 70)
-        e.Graphics.DrawString("Sale Qty", h, Brushes.Black, 670, X + 70)
-        e.Graphics.DrawString("Sale Amt", h, Brushes.Black, 750, X + 70)
-        e.Graphics.DrawString("SaleRetQty", h, Brushes.Black, 830, X + 70)
-        e.Graphics.DrawString("SaleRetAmt", h, Brushes.Black, 910, X + 70)
-        e.Graphics.DrawString("Current Stock", h, Brushes.Black, 990, X + 70)
+        e.Graphics.DrawString(HeaderLine1, headFont, Brushes.Black, 350, 20)
+        e.Graphics.DrawString(HeaderLine2, font10, Brushes.Black, 350, 60)
+        e.Graphics.DrawString("Combined Sales-Purchase Report from " + DateTimePicker1.Text + " To " + DateTimePicker2.Text, titleFont, Brushes.Black, 10, X + 10)
+        e.Graphics.DrawString("Item Name", boldFont10, Brushes.Black, 10, X + 70)
+        e.Graphics.DrawString("Group Name", boldFont10, Brushes.Black, 250, X + 70)
+        e.Graphics.DrawString("Pur. Qty", boldFont10, Brushes.Black, 350, X + 70)
+        e.Graphics.DrawString("Pur. Amt", boldFont10, Brushes.Black, 430, X + 70)
+        e.Graphics.DrawString("Pur.RetQty", boldFont10, Brushes.Black, 510, X + 70)
+        e.Graphics.DrawString("Pur.RetAmt", boldFont10, Brushes.Black, 590, X + 70)
+        e.Graphics.DrawString("Sale Qty", boldFont10, Brushes.Black, 670, X + 70)
+        e.Graphics.DrawString("Sale Amt", boldFont10, Brushes.Black, 750, X + 70)
+        e.Graphics.DrawString("SaleRetQty", boldFont10, Brushes.Black, 830, X + 70)
+        e.Graphics.DrawString("SaleRetAmt", boldFont10, Brushes.Black, 910, X + 70)
+        e.Graphics.DrawString("Current Stock", boldFont10, Brushes.Black, 990, X + 70)
         Dim cprint As Integer = X + 90
         ' RowCount - 1 leaves out the grid's trailing new-row placeholder. With no data rows iRow
         ' is 0, the outer loop is skipped, and only the header and column titles are printed.
@@ -291,52 +291,52 @@ Public Class CombinedReport
             ' (690 - 90) / 20 = 30.
             Do While cprint < X + 690
                 Dim ItemName As String = DataGridView1.Item(0, CNT).Value
-                e.Graphics.DrawString(ItemName, c, Brushes.Black, 10, cprint)
-                Dim K As String = DataGridView1.Item(2, CNT).Value
-                e.Graphics.DrawString(K, c, Brushes.Black, 250, cprint)
-                Dim L As String = DataGridView1.Item(3, CNT).Value
-                e.Graphics.DrawString(L, c, Brushes.Black, 350, cprint)
-                Dim M As String = DataGridView1.Item(4, CNT).Value
-                e.Graphics.DrawString(M, c, Brushes.Black, 430, cprint)
-                Dim N As String = DataGridView1.Item(5, CNT).Value
-                e.Graphics.DrawString(N, c, Brushes.Black, 510, cprint)
-                Dim O As String = DataGridView1.Item(6, CNT).Value
-                e.Graphics.DrawString(O, c, Brushes.Black, 590, cprint)
-                Dim P As String = DataGridView1.Item(7, CNT).Value
-                e.Graphics.DrawString(P, c, Brushes.Black, 670, cprint)
-                Dim Q As String = DataGridView1.Item(8, CNT).Value
-                e.Graphics.DrawString(Q, c, Brushes.Black, 750, cprint)
-                Dim R As String = DataGridView1.Item(9, CNT).Value
-                e.Graphics.DrawString(R, c, Brushes.Black, 830, cprint)
-                Dim S As String = DataGridView1.Item(10, CNT).Value
-                e.Graphics.DrawString(S, c, Brushes.Black, 910, cprint)
-                Dim J As String = DataGridView1.Item(11, CNT).Value
-                e.Graphics.DrawString(J, c, Brushes.Black, 990, cprint)
+                e.Graphics.DrawString(ItemName, font10, Brushes.Black, 10, cprint)
+                Dim groupName As String = DataGridView1.Item(2, CNT).Value
+                e.Graphics.DrawString(groupName, font10, Brushes.Black, 250, cprint)
+                Dim purQty As String = DataGridView1.Item(3, CNT).Value
+                e.Graphics.DrawString(purQty, font10, Brushes.Black, 350, cprint)
+                Dim purAmt As String = DataGridView1.Item(4, CNT).Value
+                e.Graphics.DrawString(purAmt, font10, Brushes.Black, 430, cprint)
+                Dim purRetQty As String = DataGridView1.Item(5, CNT).Value
+                e.Graphics.DrawString(purRetQty, font10, Brushes.Black, 510, cprint)
+                Dim purRetAmt As String = DataGridView1.Item(6, CNT).Value
+                e.Graphics.DrawString(purRetAmt, font10, Brushes.Black, 590, cprint)
+                Dim saleQty As String = DataGridView1.Item(7, CNT).Value
+                e.Graphics.DrawString(saleQty, font10, Brushes.Black, 670, cprint)
+                Dim saleAmt As String = DataGridView1.Item(8, CNT).Value
+                e.Graphics.DrawString(saleAmt, font10, Brushes.Black, 750, cprint)
+                Dim saleRetQty As String = DataGridView1.Item(9, CNT).Value
+                e.Graphics.DrawString(saleRetQty, font10, Brushes.Black, 830, cprint)
+                Dim saleRetAmt As String = DataGridView1.Item(10, CNT).Value
+                e.Graphics.DrawString(saleRetAmt, font10, Brushes.Black, 910, cprint)
+                Dim stock As String = DataGridView1.Item(11, CNT).Value
+                e.Graphics.DrawString(stock, font10, Brushes.Black, 990, cprint)
 
                 ' Only the four amount totals are printed, as the "(Rs.)" totals below.
-                TotalPurAmt = TotalPurAmt + Convert.ToDouble(M)
-                TotalPurQty = TotalPurQty + Convert.ToDouble(L)
-                TotalSaleAmt = TotalSaleAmt + Convert.ToDouble(Q)
-                TotalSaleQty = TotalSaleQty + Convert.ToDouble(P)
-                TotalPurRetAmt = TotalPurRetAmt + Convert.ToDouble(O)
-                TotalPurRetQty = TotalPurRetQty + Convert.ToDouble(N)
-                TotalSaleRetAmt = TotalSaleRetAmt + Convert.ToDouble(S)
-                TotalSaleRetQty = TotalSaleRetQty + Convert.ToDouble(R)
+                TotalPurAmt = TotalPurAmt + Convert.ToDouble(purAmt)
+                TotalPurQty = TotalPurQty + Convert.ToDouble(purQty)
+                TotalSaleAmt = TotalSaleAmt + Convert.ToDouble(saleAmt)
+                TotalSaleQty = TotalSaleQty + Convert.ToDouble(saleQty)
+                TotalPurRetAmt = TotalPurRetAmt + Convert.ToDouble(purRetAmt)
+                TotalPurRetQty = TotalPurRetQty + Convert.ToDouble(purRetQty)
+                TotalSaleRetAmt = TotalSaleRetAmt + Convert.ToDouble(saleRetAmt)
+                TotalSaleRetQty = TotalSaleRetQty + Convert.ToDouble(saleRetQty)
                 cprint = cprint + 20
                 CNT = CNT + 1
                 If CNT = iRow Then
                     Exit Do
                 End If
             Loop
-            e.Graphics.DrawString("Total Purchase (Rs.) :", h, Brushes.Black, 10, X + 40)
-            e.Graphics.DrawString(TotalPurAmt, c, Brushes.Black, 140, X + 40)
-            e.Graphics.DrawString("Total Pur Return (Rs.) :", h, Brushes.Black, 270, X + 40)
-            e.Graphics.DrawString(TotalPurRetAmt, c, Brushes.Black, 420, X + 40)
-            e.Graphics.DrawString("Total Sale (Rs.) :", h, Brushes.Black, 510, X + 40)
-            e.Graphics.DrawString(TotalSaleAmt, c, Brushes.Black, 620, X + 40)
-            e.Graphics.DrawString("Total Sale Ret (Rs.) :", h, Brushes.Black, 750, X + 40)
-            e.Graphics.DrawString(TotalSaleRetAmt, c, Brushes.Black, 880, X + 40)
-            e.Graphics.DrawString(FooterLine, h, Brushes.Black, 10, X + 700)
+            e.Graphics.DrawString("Total Purchase (Rs.) :", boldFont10, Brushes.Black, 10, X + 40)
+            e.Graphics.DrawString(TotalPurAmt, font10, Brushes.Black, 140, X + 40)
+            e.Graphics.DrawString("Total Pur Return (Rs.) :", boldFont10, Brushes.Black, 270, X + 40)
+            e.Graphics.DrawString(TotalPurRetAmt, font10, Brushes.Black, 420, X + 40)
+            e.Graphics.DrawString("Total Sale (Rs.) :", boldFont10, Brushes.Black, 510, X + 40)
+            e.Graphics.DrawString(TotalSaleAmt, font10, Brushes.Black, 620, X + 40)
+            e.Graphics.DrawString("Total Sale Ret (Rs.) :", boldFont10, Brushes.Black, 750, X + 40)
+            e.Graphics.DrawString(TotalSaleRetAmt, font10, Brushes.Black, 880, X + 40)
+            e.Graphics.DrawString(FooterLine, boldFont10, Brushes.Black, 10, X + 700)
             e.Graphics.DrawLine(Pens.Black, 5, X + 695, 1169, X + 695)
             e.Graphics.DrawLine(Pens.Black, 5, X + 5, 1169, X + 5)
             e.Graphics.DrawLine(Pens.Black, 5, X + 690, 1075, X + 690)
@@ -359,23 +359,23 @@ Public Class CombinedReport
             If Not CNT = iRow Then
                 e.HasMorePages = True
                 cprint = X
-                h.Dispose()
-                a.Dispose()
-                b.Dispose()
-                c.Dispose()
-                i.Dispose()
-                f.Dispose()
+                boldFont10.Dispose()
+                boldFont11.Dispose()
+                font11.Dispose()
+                font10.Dispose()
+                titleFont.Dispose()
+                headFont.Dispose()
                 Return
             End If
         Loop
         e.HasMorePages = False
         CNT = 0
-        h.Dispose()
-        a.Dispose()
-        b.Dispose()
-        c.Dispose()
-        i.Dispose()
-        f.Dispose()
+        boldFont10.Dispose()
+        boldFont11.Dispose()
+        font11.Dispose()
+        font10.Dispose()
+        titleFont.Dispose()
+        headFont.Dispose()
     End Sub
 
     Private Sub dateTimePicker1_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DateTimePicker1.KeyPress
