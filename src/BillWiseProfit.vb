@@ -171,7 +171,7 @@ Public Class BillWiseProfit
         e.Graphics.DrawString("Profit (Rs)", f1, Brushes.Black, 750, top + 70)
 
         Dim i As Integer
-        Dim a, b, c, d, e1, f, g, h As String
+        Dim billNo, profitAmt, itemName, purchaseAmt, billDate, profitPer, saleAmt, qty As String
         i = top + 90
         ' RowCount includes the grid's empty new-row line, so subtracting one leaves only the data
         ' rows. With no rows, only the headings are printed, with no grid lines or footer.
@@ -181,29 +181,29 @@ Public Class BillWiseProfit
             ' rows.
             While i < top + 970
 
-                e1 = DataGridView1(0, CNT).Value
-                e.Graphics.DrawString(e1, f3, Brushes.Black, 10, i)
+                billDate = DataGridView1(0, CNT).Value
+                e.Graphics.DrawString(billDate, f3, Brushes.Black, 10, i)
 
-                a = DataGridView1(1, CNT).Value
-                e.Graphics.DrawString(a, f3, Brushes.Black, 100, i)
+                billNo = DataGridView1(1, CNT).Value
+                e.Graphics.DrawString(billNo, f3, Brushes.Black, 100, i)
 
-                c = DataGridView1(2, CNT).Value
-                e.Graphics.DrawString(c, f3, Brushes.Black, 180, i)
+                itemName = DataGridView1(2, CNT).Value
+                e.Graphics.DrawString(itemName, f3, Brushes.Black, 180, i)
 
-                h = DataGridView1(3, CNT).Value
-                e.Graphics.DrawString(h, f3, Brushes.Black, 380, i)
+                qty = DataGridView1(3, CNT).Value
+                e.Graphics.DrawString(qty, f3, Brushes.Black, 380, i)
 
-                d = DataGridView1(4, CNT).Value
-                e.Graphics.DrawString(d, f3, Brushes.Black, 450, i)
+                purchaseAmt = DataGridView1(4, CNT).Value
+                e.Graphics.DrawString(purchaseAmt, f3, Brushes.Black, 450, i)
 
-                g = DataGridView1(5, CNT).Value
-                e.Graphics.DrawString(g, f3, Brushes.Black, 550, i)
+                saleAmt = DataGridView1(5, CNT).Value
+                e.Graphics.DrawString(saleAmt, f3, Brushes.Black, 550, i)
 
-                f = DataGridView1(6, CNT).Value
-                e.Graphics.DrawString(f, f3, Brushes.Black, 650, i)
+                profitPer = DataGridView1(6, CNT).Value
+                e.Graphics.DrawString(profitPer, f3, Brushes.Black, 650, i)
 
-                b = DataGridView1(7, CNT).Value
-                e.Graphics.DrawString(b, f3, Brushes.Black, 750, i)
+                profitAmt = DataGridView1(7, CNT).Value
+                e.Graphics.DrawString(profitAmt, f3, Brushes.Black, 750, i)
 
                 i = i + 20
                 CNT = CNT + 1
