@@ -94,20 +94,20 @@ Public Class PDateWise
         End Try
     End Sub
     Sub Billdata()
-        Dim dttoday As String = dateTimePicker1.Text
-        Dim strarr() As String = dttoday.Split("/")
+        Dim fromText As String = dateTimePicker1.Text
+        Dim fromParts() As String = fromText.Split("/")
         ' The picker's custom format is dd/MM/yyyy, so the parts are day, month and year; they are
         ' reassembled as yyyy-MM-dd for the SQL text. Changing the picker format breaks this index
         ' mapping.
-        Dim dattoday As String = strarr(2) + "-" + strarr(1) + "-" + strarr(0)
+        Dim fromDate As String = fromParts(2) + "-" + fromParts(1) + "-" + fromParts(0)
 
-        Dim dttoday1 As String = DateTimePicker2.Text
-        Dim strarr1() As String = dttoday1.Split("/")
-        Dim datToday1 As String = strarr1(2) + "-" + strarr1(1) + "-" + strarr1(0)
+        Dim toText As String = DateTimePicker2.Text
+        Dim toParts() As String = toText.Split("/")
+        Dim toDate As String = toParts(2) + "-" + toParts(1) + "-" + toParts(0)
         Dim WhereClause As String = ""
         Dim WhereClause1 As String = ""
         Dim invno As String = textBox3.Text
-        Dim invname As String = TextBox1.Text
+        Dim vendorName As String = TextBox1.Text
 
         If textBox3.Text <> "" Then
             WhereClause = "AND p.Invoice_No=@invno"
@@ -131,21 +131,21 @@ Public Class PDateWise
             ' Paid (column 11) counts only positive payments, and Type (column 12) is always
             ' 'Purchase'. LoadDetail reads Type at index 12 and the invoice number at index 0, so
             ' this column order is part of its contract. Both date bounds are inclusive.
-            Da = New MySqlDataAdapter("select p.Invoice_No InvoiceNo, p.Invoice_Date InvoiceDate, p.Vendor_Name VendorName, p.Purchase_Type PurchaseType, p.Tax_Type TaxType, p.Total_Value Total, p.Total_Dis Dis, p.Total_Tax Tax, p.Freight Freight, p.Other_Charges Charges, p.Gross_Bill Gross, (Select Sum(Pay_Amt) from creditpayment where Pay_Amt>0 AND Invoice_No=p.Invoice_No AND Status<>'Cancel') Paid, If((p.Invoice_No)<>'','Purchase','Purchase') Type from purchaseinvoice p Where p.Invoice_Date >= '" + dattoday + "' AND p.Invoice_Date <= '" + datToday1 + "' AND Status<>'Cancel'" + WhereClause + " GROUP BY p.Invoice_No Order By p.Invoice_Date", con)
+            Da = New MySqlDataAdapter("select p.Invoice_No InvoiceNo, p.Invoice_Date InvoiceDate, p.Vendor_Name VendorName, p.Purchase_Type PurchaseType, p.Tax_Type TaxType, p.Total_Value Total, p.Total_Dis Dis, p.Total_Tax Tax, p.Freight Freight, p.Other_Charges Charges, p.Gross_Bill Gross, (Select Sum(Pay_Amt) from creditpayment where Pay_Amt>0 AND Invoice_No=p.Invoice_No AND Status<>'Cancel') Paid, If((p.Invoice_No)<>'','Purchase','Purchase') Type from purchaseinvoice p Where p.Invoice_Date >= '" + fromDate + "' AND p.Invoice_Date <= '" + toDate + "' AND Status<>'Cancel'" + WhereClause + " GROUP BY p.Invoice_No Order By p.Invoice_Date", con)
             ' Both parameters are always added, but the SQL refers to them only when the matching
             ' filter box is non-empty. The match here is exact, unlike the LIKE matching used for
             ' the printed report.
             Da.SelectCommand.Parameters.AddWithValue("@invno", invno)
-            Da.SelectCommand.Parameters.AddWithValue("@invname", invname)
+            Da.SelectCommand.Parameters.AddWithValue("@invname", vendorName)
             Da.Fill(ds, "purchaseinvoice")
             Da.Fill(Dtab)
             ' Each alias and its position mirror the purchase query above, so this second Fill
             ' appends return rows into the same Dtab columns. Freight and Charges are the constant
             ' '0' and Type the constant 'Return' only to keep that shape; renaming or reordering a
             ' column here splits the grid or shifts the indexes LoadDetail reads.
-            Da1 = New MySqlDataAdapter("select r.Invoice_No InvoiceNo, r.Return_Date InvoiceDate, r.Vendor_Name VendorName, r.Purchase_Type PurchaseType, r.Tax_Type TaxType, r.Total_Value Total, r.Total_Ded Dis, r.Total_Tax Tax, If((r.DN_No)<>'','0','0') Freight, If((r.DN_No)<>'','0','0') Charges, r.Gross_Refund Gross, (Select Sum(Pay_Amt) from creditpayment where Pay_Amt<0 AND Invoice_No=r.Invoice_No AND Status<>'Cancel') Paid, If((r.DN_No)<>'','Return','Return') Type from purchasereturn r Where r.Return_Date >= '" + dattoday + "' AND r.Return_Date <= '" + datToday1 + "'" + WhereClause1 + " GROUP BY r.DN_No Order By r.Return_Date", con)
+            Da1 = New MySqlDataAdapter("select r.Invoice_No InvoiceNo, r.Return_Date InvoiceDate, r.Vendor_Name VendorName, r.Purchase_Type PurchaseType, r.Tax_Type TaxType, r.Total_Value Total, r.Total_Ded Dis, r.Total_Tax Tax, If((r.DN_No)<>'','0','0') Freight, If((r.DN_No)<>'','0','0') Charges, r.Gross_Refund Gross, (Select Sum(Pay_Amt) from creditpayment where Pay_Amt<0 AND Invoice_No=r.Invoice_No AND Status<>'Cancel') Paid, If((r.DN_No)<>'','Return','Return') Type from purchasereturn r Where r.Return_Date >= '" + fromDate + "' AND r.Return_Date <= '" + toDate + "'" + WhereClause1 + " GROUP BY r.DN_No Order By r.Return_Date", con)
             Da1.SelectCommand.Parameters.AddWithValue("@invno", invno)
-            Da1.SelectCommand.Parameters.AddWithValue("@invname", invname)
+            Da1.SelectCommand.Parameters.AddWithValue("@invname", vendorName)
             Da1.Fill(ds1, "purchasereturn")
             Da1.Fill(Dtab)
             DataGridView1.DataSource = Dtab
@@ -162,19 +162,19 @@ Public Class PDateWise
     ''' and closes con on its own, so a failure in one still lets the others run.
     ''' </summary>
     Sub Total()
-        Dim dttoday As String = dateTimePicker1.Text
-        Dim strarr() As String = dttoday.Split("/")
-        Dim dattoday As String = strarr(2) + "-" + strarr(1) + "-" + strarr(0)
+        Dim fromText As String = dateTimePicker1.Text
+        Dim fromParts() As String = fromText.Split("/")
+        Dim fromDate As String = fromParts(2) + "-" + fromParts(1) + "-" + fromParts(0)
 
-        Dim dttoday1 As String = DateTimePicker2.Text
-        Dim strarr1() As String = dttoday1.Split("/")
-        Dim datToday1 As String = strarr1(2) + "-" + strarr1(1) + "-" + strarr1(0)
+        Dim toText As String = DateTimePicker2.Text
+        Dim toParts() As String = toText.Split("/")
+        Dim toDate As String = toParts(2) + "-" + toParts(1) + "-" + toParts(0)
         Dim Gross As Double = 0
         Dim Gross1 As Double = 0
         Dim paid As Double = 0
         Dim WhereClause1 As String = ""
         Dim invno As String = textBox3.Text
-        Dim invname As String = TextBox1.Text
+        Dim vendorName As String = TextBox1.Text
 
         If textBox3.Text <> "" Then
             WhereClause1 = "AND Invoice_No=@invno"
@@ -188,12 +188,12 @@ Public Class PDateWise
         ' alike.
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("@invno", invno)
-        cmd.Parameters.AddWithValue("@invname", invname)
+        cmd.Parameters.AddWithValue("@invname", vendorName)
 
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            cmd.CommandText = "select Gross_Bill from purchaseinvoice Where Invoice_Date >= '" + dattoday + "' AND Invoice_Date <= '" + datToday1 + "' AND Status<>'Cancel'" + WhereClause1 + " GROUP BY Invoice_No"
+            cmd.CommandText = "select Gross_Bill from purchaseinvoice Where Invoice_Date >= '" + fromDate + "' AND Invoice_Date <= '" + toDate + "' AND Status<>'Cancel'" + WhereClause1 + " GROUP BY Invoice_No"
             cmd.Connection = con
             dr = cmd.ExecuteReader()
 
@@ -209,7 +209,7 @@ Public Class PDateWise
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            cmd.CommandText = "select Gross_Refund from purchasereturn Where Return_Date >= '" + dattoday + "' AND Return_Date <= '" + datToday1 + "'" + WhereClause1 + " GROUP BY DN_No"
+            cmd.CommandText = "select Gross_Refund from purchasereturn Where Return_Date >= '" + fromDate + "' AND Return_Date <= '" + toDate + "'" + WhereClause1 + " GROUP BY DN_No"
             cmd.Connection = con
             dr = cmd.ExecuteReader()
             While dr.Read
@@ -227,7 +227,7 @@ Public Class PDateWise
             ' There is no sign filter on Pay_Amt here, so negative amounts are netted into paid.
             ' Rows are picked by Pay_Date, not by invoice date. Sum returns one NULL row when
             ' nothing matches, hence the empty-string check.
-            cmd.CommandText = "select Sum(Pay_Amt) from creditpayment Where Pay_Date >= '" + dattoday + "' AND Pay_Date <= '" + datToday1 + "' AND Status<>'Cancel'" + WhereClause1 + ""
+            cmd.CommandText = "select Sum(Pay_Amt) from creditpayment Where Pay_Date >= '" + fromDate + "' AND Pay_Date <= '" + toDate + "' AND Status<>'Cancel'" + WhereClause1 + ""
             cmd.Connection = con
             dr = cmd.ExecuteReader()
             While dr.Read
@@ -281,13 +281,13 @@ Public Class PDateWise
     End Function
     Private Function LoadPurchaseData() As DataTable
 
-        Dim dttoday As String = dateTimePicker1.Text
-        Dim strarr() As String = dttoday.Split("/")
-        Dim dattoday As String = strarr(2) + "-" + strarr(1) + "-" + strarr(0)
+        Dim fromText As String = dateTimePicker1.Text
+        Dim fromParts() As String = fromText.Split("/")
+        Dim fromDate As String = fromParts(2) + "-" + fromParts(1) + "-" + fromParts(0)
 
-        Dim dttoday1 As String = DateTimePicker2.Text
-        Dim strarr1() As String = dttoday1.Split("/")
-        Dim datToday1 As String = strarr1(2) + "-" + strarr1(1) + "-" + strarr1(0)
+        Dim toText As String = DateTimePicker2.Text
+        Dim toParts() As String = toText.Split("/")
+        Dim toDate As String = toParts(2) + "-" + toParts(1) + "-" + toParts(0)
         Dim ResultTable As New DataTable
         Dim WhereClause As String = ""
         Dim invno As String = ""
@@ -295,8 +295,8 @@ Public Class PDateWise
         ' The LIKE clause is added only for non-empty text, so an empty box still matches
         ' everything.
         invno = invno + "%" + textBox3.Text + "%"
-        Dim invname As String = ""
-        invname = invname + "%" + TextBox1.Text + "%"
+        Dim vendorName As String = ""
+        vendorName = vendorName + "%" + TextBox1.Text + "%"
 
         If textBox3.Text <> "" Then
             WhereClause = "AND p.Invoice_No LIKE @invno"
@@ -314,9 +314,9 @@ Public Class PDateWise
                     con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                     con.Open()
 
-                    Da = New MySqlDataAdapter("select * from purchaseinvoice Where Invoice_Date >= '" + dattoday + "' AND Invoice_Date <= '" + datToday1 + "' AND Status<>'Cancel' AND Group_Name='NOBILL'" + WhereClause + " GROUP BY Invoice_No Order By Invoice_Date", con)
+                    Da = New MySqlDataAdapter("select * from purchaseinvoice Where Invoice_Date >= '" + fromDate + "' AND Invoice_Date <= '" + toDate + "' AND Status<>'Cancel' AND Group_Name='NOBILL'" + WhereClause + " GROUP BY Invoice_No Order By Invoice_Date", con)
                     Da.SelectCommand.Parameters.AddWithValue("@invno", invno)
-                    Da.SelectCommand.Parameters.AddWithValue("@invname", invname)
+                    Da.SelectCommand.Parameters.AddWithValue("@invname", vendorName)
                     Da.Fill(ResultTable)
 
                     con.Close()
@@ -329,9 +329,9 @@ Public Class PDateWise
                     con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                     con.Open()
 
-                    Da = New MySqlDataAdapter("select * from purchaseinvoice Where Invoice_Date >= '" + dattoday + "' AND Invoice_Date <= '" + datToday1 + "' AND Status<>'Cancel' AND Group_Name<>'NOBILL'" + WhereClause + " GROUP BY Invoice_No Order By Invoice_Date", con)
+                    Da = New MySqlDataAdapter("select * from purchaseinvoice Where Invoice_Date >= '" + fromDate + "' AND Invoice_Date <= '" + toDate + "' AND Status<>'Cancel' AND Group_Name<>'NOBILL'" + WhereClause + " GROUP BY Invoice_No Order By Invoice_Date", con)
                     Da.SelectCommand.Parameters.AddWithValue("@invno", invno)
-                    Da.SelectCommand.Parameters.AddWithValue("@invname", invname)
+                    Da.SelectCommand.Parameters.AddWithValue("@invname", vendorName)
                     Da.Fill(ResultTable)
 
                     con.Close()
@@ -349,9 +349,9 @@ Public Class PDateWise
 
                 ' Total_Amt sums every payment for the invoice, negatives included, unlike the
                 ' grid's Paid column, which counts positive amounts only.
-                Da = New MySqlDataAdapter("select p.Invoice_No, p.Invoice_Date, p.Vendor_Name, p.Purchase_Type, p.Tax_Type, p.Total_Value, p.Total_Dis, p.Total_Tax, p.Freight, p.Other_Charges, p.Gross_Bill, (Select Sum(Pay_Amt) from creditpayment where Invoice_No=p.Invoice_No AND Status<>'Cancel') Total_Amt from purchaseinvoice p Where p.Invoice_Date >= '" + dattoday + "' AND p.Invoice_Date <= '" + datToday1 + "' AND Status<>'Cancel'" + WhereClause + " GROUP BY p.Invoice_No Order By p.Invoice_Date", con)
+                Da = New MySqlDataAdapter("select p.Invoice_No, p.Invoice_Date, p.Vendor_Name, p.Purchase_Type, p.Tax_Type, p.Total_Value, p.Total_Dis, p.Total_Tax, p.Freight, p.Other_Charges, p.Gross_Bill, (Select Sum(Pay_Amt) from creditpayment where Invoice_No=p.Invoice_No AND Status<>'Cancel') Total_Amt from purchaseinvoice p Where p.Invoice_Date >= '" + fromDate + "' AND p.Invoice_Date <= '" + toDate + "' AND Status<>'Cancel'" + WhereClause + " GROUP BY p.Invoice_No Order By p.Invoice_Date", con)
                 Da.SelectCommand.Parameters.AddWithValue("@invno", invno)
-                Da.SelectCommand.Parameters.AddWithValue("@invname", invname)
+                Da.SelectCommand.Parameters.AddWithValue("@invname", vendorName)
                 Da.Fill(ResultTable)
 
                 con.Close()
@@ -364,19 +364,19 @@ Public Class PDateWise
     End Function
     Private Function LoadReturnData() As DataTable
 
-        Dim dttoday As String = dateTimePicker1.Text
-        Dim strarr() As String = dttoday.Split("/")
-        Dim dattoday As String = strarr(2) + "-" + strarr(1) + "-" + strarr(0)
+        Dim fromText As String = dateTimePicker1.Text
+        Dim fromParts() As String = fromText.Split("/")
+        Dim fromDate As String = fromParts(2) + "-" + fromParts(1) + "-" + fromParts(0)
 
-        Dim dttoday1 As String = DateTimePicker2.Text
-        Dim strarr1() As String = dttoday1.Split("/")
-        Dim datToday1 As String = strarr1(2) + "-" + strarr1(1) + "-" + strarr1(0)
+        Dim toText As String = DateTimePicker2.Text
+        Dim toParts() As String = toText.Split("/")
+        Dim toDate As String = toParts(2) + "-" + toParts(1) + "-" + toParts(0)
         Dim ResultTable As New DataTable
         Dim WhereClause As String = ""
         Dim invno As String = ""
         invno = invno + "%" + textBox3.Text + "%"
-        Dim invname As String = ""
-        invname = invname + "%" + TextBox1.Text + "%"
+        Dim vendorName As String = ""
+        vendorName = vendorName + "%" + TextBox1.Text + "%"
 
         If textBox3.Text <> "" Then
             WhereClause = "AND r.Invoice_No LIKE @invno"
@@ -392,9 +392,9 @@ Public Class PDateWise
                     con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                     con.Open()
 
-                    Da = New MySqlDataAdapter("select * from purchasereturn Where Return_Date >= '" + dattoday + "' AND Return_Date <= '" + datToday1 + "' AND Group_Name='NOBILL'" + WhereClause + " GROUP BY DN_No Order By Return_Date", con)
+                    Da = New MySqlDataAdapter("select * from purchasereturn Where Return_Date >= '" + fromDate + "' AND Return_Date <= '" + toDate + "' AND Group_Name='NOBILL'" + WhereClause + " GROUP BY DN_No Order By Return_Date", con)
                     Da.SelectCommand.Parameters.AddWithValue("@invno", invno)
-                    Da.SelectCommand.Parameters.AddWithValue("@invname", invname)
+                    Da.SelectCommand.Parameters.AddWithValue("@invname", vendorName)
                     Da.Fill(ResultTable)
 
                     con.Close()
@@ -407,9 +407,9 @@ Public Class PDateWise
                     con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                     con.Open()
 
-                    Da = New MySqlDataAdapter("select * from purchasereturn Where Return_Date >= '" + dattoday + "' AND Return_Date <= '" + datToday1 + "' AND Group_Name<>'NOBILL'" + WhereClause + " GROUP BY DN_No Order By Return_Date", con)
+                    Da = New MySqlDataAdapter("select * from purchasereturn Where Return_Date >= '" + fromDate + "' AND Return_Date <= '" + toDate + "' AND Group_Name<>'NOBILL'" + WhereClause + " GROUP BY DN_No Order By Return_Date", con)
                     Da.SelectCommand.Parameters.AddWithValue("@invno", invno)
-                    Da.SelectCommand.Parameters.AddWithValue("@invname", invname)
+                    Da.SelectCommand.Parameters.AddWithValue("@invname", vendorName)
                     Da.Fill(ResultTable)
 
                     con.Close()
@@ -427,9 +427,9 @@ Public Class PDateWise
 
                 ' Return payments are the negative Pay_Amt rows, as in the grid's Paid column for
                 ' returns. Return rows carry no Status filter, as in the grid.
-                Da = New MySqlDataAdapter("select r.Invoice_No, r.Return_Date, r.Vendor_Name, r.Purchase_Type, r.Tax_Type, r.Total_Value, r.Total_Ded, r.Total_Tax, r.Gross_Refund, (Select Sum(Pay_Amt) from creditpayment where Pay_Amt<0 AND Invoice_No=r.Invoice_No AND Status<>'Cancel') Total_Amt from purchasereturn r Where r.Return_Date >= '" + dattoday + "' AND r.Return_Date <= '" + datToday1 + "'" + WhereClause + " GROUP BY r.DN_No Order By r.Return_Date", con)
+                Da = New MySqlDataAdapter("select r.Invoice_No, r.Return_Date, r.Vendor_Name, r.Purchase_Type, r.Tax_Type, r.Total_Value, r.Total_Ded, r.Total_Tax, r.Gross_Refund, (Select Sum(Pay_Amt) from creditpayment where Pay_Amt<0 AND Invoice_No=r.Invoice_No AND Status<>'Cancel') Total_Amt from purchasereturn r Where r.Return_Date >= '" + fromDate + "' AND r.Return_Date <= '" + toDate + "'" + WhereClause + " GROUP BY r.DN_No Order By r.Return_Date", con)
                 Da.SelectCommand.Parameters.AddWithValue("@invno", invno)
-                Da.SelectCommand.Parameters.AddWithValue("@invname", invname)
+                Da.SelectCommand.Parameters.AddWithValue("@invname", vendorName)
                 Da.Fill(ResultTable)
 
                 con.Close()
