@@ -14,13 +14,13 @@ Public Class SInvoiceDetails
     End Sub
 
     Private Sub LoadInvoice()
-        Dim pubCon As New MySqlConnection
+        Dim con As New MySqlConnection
         Try
 
-            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             ' Grouping gives one suggestion per bill even though a bill has several rows.
             ' Cancelled bills are not offered.
-            Dim com As New MySqlCommand("SELECT Bill_No FROM salesinvoice Where Status<>'Cancel' GROUP BY Bill_No", pubCon)
+            Dim com As New MySqlCommand("SELECT Bill_No FROM salesinvoice Where Status<>'Cancel' GROUP BY Bill_No", con)
             Dim ds As New DataSet
             Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter(com)
             da.Fill(ds, "salesinvoice")
@@ -39,89 +39,89 @@ Public Class SInvoiceDetails
         End Try
     End Sub
     Private Function Print() As DataTable
-        Dim pubCon As New MySql.Data.MySqlClient.MySqlConnection
+        Dim con As New MySql.Data.MySqlClient.MySqlConnection
         Dim dt As New DataTable
         Try
-            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
-            pubCon.Open()
-            Dim vtblAccountHead As New MySql.Data.MySqlClient.MySqlDataAdapter
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            con.Open()
+            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
             ' Only the settings row with ID 1 feeds the report header.
-            vtblAccountHead = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from printsetting Where ID='1'", pubCon)
-            vtblAccountHead.Fill(dt)
-            pubCon.Close()
+            da = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from printsetting Where ID='1'", con)
+            da.Fill(dt)
+            con.Close()
         Catch ex As Exception
             ' On failure the caller still gets an empty table, so the report renders without these
             ' rows.
             MsgBox(ex.Message)
-            pubCon.Close()
+            con.Close()
         End Try
         Return dt
     End Function
     Private Function LoadSI() As DataTable
-        Dim pubCon As New MySql.Data.MySqlClient.MySqlConnection
+        Dim con As New MySql.Data.MySqlClient.MySqlConnection
 
         Dim dt As New DataTable
         Try
-            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
-            pubCon.Open()
-            Dim vtblAccountHead As New MySql.Data.MySqlClient.MySqlDataAdapter
-            vtblAccountHead = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from salesinvoice Where Bill_No = @billNo AND Status<>'Cancel'", pubCon)
-            vtblAccountHead.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
-            vtblAccountHead.Fill(dt)
-            pubCon.Close()
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            con.Open()
+            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
+            da = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from salesinvoice Where Bill_No = @billNo AND Status<>'Cancel'", con)
+            da.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
+            da.Fill(dt)
+            con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-            pubCon.Close()
+            con.Close()
         End Try
         Return dt
     End Function
     Private Function LoadSR() As DataTable
-        Dim pubCon As New MySql.Data.MySqlClient.MySqlConnection
+        Dim con As New MySql.Data.MySqlClient.MySqlConnection
 
         Dim dt As New DataTable
         Try
-            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
-            pubCon.Open()
-            Dim vtblAccountHead As New MySql.Data.MySqlClient.MySqlDataAdapter
-            vtblAccountHead = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from salesreturn Where Bill_No = @billNo", pubCon)
-            vtblAccountHead.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
-            vtblAccountHead.Fill(dt)
-            pubCon.Close()
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            con.Open()
+            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
+            da = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from salesreturn Where Bill_No = @billNo", con)
+            da.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
+            da.Fill(dt)
+            con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-            pubCon.Close()
+            con.Close()
         End Try
         Return dt
     End Function
 
     Private Function LoadReceipt() As DataTable
-        Dim pubCon As New MySql.Data.MySqlClient.MySqlConnection
+        Dim con As New MySql.Data.MySqlClient.MySqlConnection
         Dim dt As New DataTable
         Dim com As New MySqlCommand
         Try
-            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
-            pubCon.Open()
-            Dim vtblAccountHead As New MySqlDataAdapter
-            vtblAccountHead = New MySqlDataAdapter("select * from creditreceipt Where Bill_No = @billNo AND Status<>'Cancel'", pubCon)
-            vtblAccountHead.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
-            vtblAccountHead.Fill(dt)
-            pubCon.Close()
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            con.Open()
+            Dim da As New MySqlDataAdapter
+            da = New MySqlDataAdapter("select * from creditreceipt Where Bill_No = @billNo AND Status<>'Cancel'", con)
+            da.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
+            da.Fill(dt)
+            con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-            pubCon.Close()
+            con.Close()
         End Try
         Try
             Dim str As String
             str = ""
             Dim firstTime As Boolean = True
-            pubCon.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
-            pubCon.Open()
+            con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
+            con.Open()
             com.CommandText = "select CN_No from salesreturn Where Bill_No=@billNo"
             com.Parameters.AddWithValue("@billNo", Trim(TextBox1.Text))
             ' Every number read here is taken as a bill number for receipts. They are joined with
             ' commas and split again, so a number that itself contains a comma would be split into
             ' separate lookups.
-            com.Connection = pubCon
+            com.Connection = con
             Dim rev As MySqlDataReader = com.ExecuteReader()
             Do While rev.Read()
                 If firstTime Then
@@ -139,18 +139,18 @@ Public Class SInvoiceDetails
                 ' With no returns the joined text is empty and Split yields one empty part, which
                 ' this test skips.
                 If part <> "" Then
-                    Dim vtblAccountHead As New MySqlDataAdapter
-                    vtblAccountHead = New MySqlDataAdapter("select * from creditreceipt Where Bill_No = @billNo AND Status<>'Cancel'", pubCon)
-                    vtblAccountHead.SelectCommand.Parameters.AddWithValue("@billNo", part)
+                    Dim da As New MySqlDataAdapter
+                    da = New MySqlDataAdapter("select * from creditreceipt Where Bill_No = @billNo AND Status<>'Cancel'", con)
+                    da.SelectCommand.Parameters.AddWithValue("@billNo", part)
                     ' Filling the same table appends these rows after the receipts for the bill
                     ' itself, so the report gets both sets.
-                    vtblAccountHead.Fill(dt)
+                    da.Fill(dt)
                 End If
             Next
-            pubCon.Close()
+            con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-            pubCon.Close()
+            con.Close()
         End Try
         Return dt
     End Function
