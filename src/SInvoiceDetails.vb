@@ -177,10 +177,6 @@ Public Class SInvoiceDetails
             Dim rds1 As New ReportDataSource("SalesInvoice", LoadSI)
             Dim rds2 As New ReportDataSource("SalesReturn", LoadSR)
             Dim rds5 As New ReportDataSource("Receipt", LoadReceipt)
-            ' From here the unqualified name means this new local viewer. The form's visible
-            ' viewer is reached only through Me.ReportViewer1.
-            Dim ReportViewer1 As New ReportViewer()
-            ReportViewer1.ProcessingMode = ProcessingMode.Local
             ' A 32-bit install lands under Program Files (x86) on 64-bit Windows, hence two paths.
             If Environment.Is64BitOperatingSystem Then
                 Me.ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\SInvoiceDetails.rdlc"
