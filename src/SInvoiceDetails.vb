@@ -44,7 +44,7 @@ Public Class SInvoiceDetails
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
-            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
+            Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             ' Only the settings row with ID 1 feeds the report header.
             da = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from printsetting Where ID='1'", con)
             da.Fill(dt)
@@ -64,7 +64,7 @@ Public Class SInvoiceDetails
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
-            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
+            Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             da = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from salesinvoice Where Bill_No = @billNo AND Status<>'Cancel'", con)
             da.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
             da.Fill(dt)
@@ -82,7 +82,7 @@ Public Class SInvoiceDetails
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
-            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
+            Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             da = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from salesreturn Where Bill_No = @billNo", con)
             da.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
             da.Fill(dt)
@@ -101,7 +101,7 @@ Public Class SInvoiceDetails
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
-            Dim da As New MySqlDataAdapter
+            Dim da As MySqlDataAdapter
             da = New MySqlDataAdapter("select * from creditreceipt Where Bill_No = @billNo AND Status<>'Cancel'", con)
             da.SelectCommand.Parameters.AddWithValue("@billNo", TextBox1.Text)
             da.Fill(dt)
@@ -139,7 +139,7 @@ Public Class SInvoiceDetails
                 ' With no returns the joined text is empty and Split yields one empty part, which
                 ' this test skips.
                 If part <> "" Then
-                    Dim da As New MySqlDataAdapter
+                    Dim da As MySqlDataAdapter
                     da = New MySqlDataAdapter("select * from creditreceipt Where Bill_No = @billNo AND Status<>'Cancel'", con)
                     da.SelectCommand.Parameters.AddWithValue("@billNo", part)
                     ' Filling the same table appends these rows after the receipts for the bill
