@@ -19,11 +19,11 @@ Public Class CombinedCompanyWise
             Conn.ConnectionString = _
             System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             Conn.Open()
-            Dim cmd As New MySql.Data.MySqlClient.MySqlDataAdapter
+            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
             ' Reads only the printsetting row with ID '1'. The report gets it as the "Print"
             ' dataset.
-            cmd = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from printsetting Where ID='1'", Conn)
-            cmd.Fill(DT)
+            da = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from printsetting Where ID='1'", Conn)
+            da.Fill(DT)
             Conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -45,25 +45,25 @@ Public Class CombinedCompanyWise
         Dim TDate = s1(2) + "-" + s1(1) + "-" + s1(0)
 
         Dim Conn As New MySql.Data.MySqlClient.MySqlConnection
-        Dim DTIRB As New DataTable
+        Dim dt As New DataTable
         Try
             Conn.ConnectionString = _
             System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             Conn.Open()
-            Dim cmd As New MySql.Data.MySqlClient.MySqlDataAdapter
+            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
             ' Returns one row per distinct Company_Name in item, so a company with purchases or
             ' sales but no item rows never appears. Purchase and sales figures skip rows whose
             ' Status is 'Cancel'; return figures take every status. Both date bounds are
             ' inclusive. Sum of no rows gives NULL, while Count gives 0.
-            cmd = New MySql.Data.MySqlClient.MySqlDataAdapter("select Company_Name,(Select Count(DISTINCT(Barcode)) from purchaseinvoice Where Company_Name=i.Company_Name AND Invoice_Date >= @FDate" _
+            da = New MySql.Data.MySqlClient.MySqlDataAdapter("select Company_Name,(Select Count(DISTINCT(Barcode)) from purchaseinvoice Where Company_Name=i.Company_Name AND Invoice_Date >= @FDate" _
             + " AND Invoice_Date <= @TDate AND Status<>'Cancel') P_Items,(Select Sum(Qty) from purchaseinvoice Where Company_Name=i.Company_Name AND Invoice_Date >= @FDate" _
             + " AND Invoice_Date <= @TDate AND Status<>'Cancel') P_Qty,(Select Sum(Item_Amt) from purchaseinvoice Where Company_Name=i.Company_Name AND Invoice_Date >= @FDate AND Invoice_Date <= @TDate AND Status<>'Cancel') P_Amt,(Select Count(DISTINCT(Barcode)) from purchasereturn Where Company_Name=i.Company_Name AND Return_Date >= @FDate AND Return_Date <= @TDate) PR_Items,(Select Sum(Qty_Ret) from purchasereturn Where Company_Name=i.Company_Name AND Return_Date >= @FDate AND Return_Date <= @TDate) PR_Qty,(Select Sum(Item_Amt) from purchasereturn Where Company_Name=i.Company_Name AND Return_Date >= @FDate AND Return_Date <= @TDate) PR_Amt,(Select Count(DISTINCT(Barcode)) from salesinvoice Where Company_Name=i.Company_Name AND Bill_Date >= @FDate AND Bill_Date <= @TDate AND Status<>'Cancel') S_Items,(Select Sum(Qty) from salesinvoice Where Company_Name=i.Company_Name AND Bill_Date >= @FDate AND Bill_Date <= @TDate AND Status<>'Cancel') S_Qty,(Select Sum(Item_Amt) from salesinvoice Where Company_Name=i.Company_Name AND Bill_Date >= @FDate AND Bill_Date <= @TDate AND Status<>'Cancel') S_Amt,(Select Count(DISTINCT(Barcode)) from salesreturn Where Company_Name=i.Company_Name AND Return_Date >= @FDate AND Return_Date <= @TDate) SR_Items,(Select Sum(Qty_Ret) from salesreturn Where Company_Name=i.Company_Name AND Return_Date >= @FDate AND Return_Date <= @TDate) SR_Qty,(Select Sum(Item_Amt) from salesreturn Where Company_Name=i.Company_Name AND Return_Date >= @FDate AND Return_Date <= @TDate) SR_Amt,Sum(i.Stock) AStock, Sum(i.Stock * i.P_Rate) PV, Sum(i.Stock * i.S_Rate) SV " _
             + " from item i GROUP BY i.Company_Name", Conn)
             ' Both parameters are the yyyy-MM-dd text built above, one value for every @FDate and
             ' @TDate in the query.
-            cmd.SelectCommand.Parameters.AddWithValue("@FDate", FDate)
-            cmd.SelectCommand.Parameters.AddWithValue("@TDate", TDate)
-            cmd.Fill(DTIRB)
+            da.SelectCommand.Parameters.AddWithValue("@FDate", FDate)
+            da.SelectCommand.Parameters.AddWithValue("@TDate", TDate)
+            da.Fill(dt)
             Conn.Close()
 
         Catch ex As Exception
@@ -73,7 +73,7 @@ Public Class CombinedCompanyWise
             Conn.Close()
         End Try
 
-        Return DTIRB
+        Return dt
 
     End Function
 
@@ -89,7 +89,7 @@ Public Class CombinedCompanyWise
 
         Dim Conn As New MySql.Data.MySqlClient.MySqlConnection
         Dim com As New MySql.Data.MySqlClient.MySqlCommand
-        Dim DTIRB As New DataTable
+        Dim dt As New DataTable
         Dim com1 As String = ""
         Dim myReader As MySql.Data.MySqlClient.MySqlDataReader
         Dim Fst As Boolean = True
@@ -120,7 +120,7 @@ Public Class CombinedCompanyWise
 
         For Each n In Comp1
             If n <> "" Then
-                Dim r As DataRow = DTIRB.NewRow()
+                Dim r As DataRow = dt.NewRow()
                 Try
                     Conn.ConnectionString = _
                     System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -144,10 +144,10 @@ Public Class CombinedCompanyWise
                     MsgBox(ex.Message)
                     Conn.Close()
                 End Try
-                DTIRB.Rows.Add(r)
+                dt.Rows.Add(r)
             End If
         Next
-        Return DTIRB
+        Return dt
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
