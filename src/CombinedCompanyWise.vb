@@ -175,8 +175,6 @@ Public Class CombinedCompanyWise
             Dim p1 As New ReportParameter("FromDate", Me.dateTimePicker1.Text, False)
             Dim p2 As New ReportParameter("ToDate", Me.DateTimePicker2.Text, False)
 
-            Dim Rep As New ReportViewer
-            Rep.ProcessingMode = ProcessingMode.Local
             ' On a 64-bit Windows the 32-bit install folder is Program Files (x86), so the path is
             ' chosen by OS bitness.
             If System.Environment.Is64BitOperatingSystem Then
