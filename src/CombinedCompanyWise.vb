@@ -19,7 +19,7 @@ Public Class CombinedCompanyWise
             Conn.ConnectionString = _
             System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             Conn.Open()
-            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
+            Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             ' Reads only the printsetting row with ID '1'. The report gets it as the "Print"
             ' dataset.
             da = New MySql.Data.MySqlClient.MySqlDataAdapter("select * from printsetting Where ID='1'", Conn)
@@ -50,7 +50,7 @@ Public Class CombinedCompanyWise
             Conn.ConnectionString = _
             System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             Conn.Open()
-            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
+            Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             ' Returns one row per distinct Company_Name in item, so a company with purchases or
             ' sales but no item rows never appears. Purchase and sales figures skip rows whose
             ' Status is 'Cancel'; return figures take every status. Both date bounds are
