@@ -22,7 +22,7 @@ Public Class PBillWise
             Dim constr As String = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString
             Conn.ConnectionString = constr.Trim
             Conn.Open()
-            Dim sda As New MySqlDataAdapter
+            Dim sda As MySqlDataAdapter
             sda = New MySqlDataAdapter("select * from printsetting Where ID='1'", Conn)
             sda.Fill(dbDataSet)
             Conn.Close()
@@ -48,7 +48,7 @@ Public Class PBillWise
             Dim constr As String = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString
             Conn.ConnectionString = constr.Trim
             Conn.Open()
-            Dim sda As New MySqlDataAdapter
+            Dim sda As MySqlDataAdapter
             ' Both date bounds are inclusive, and rows with Status 'Cancel' are left out. Each
             ' return column is a per-bill subquery on salesreturn, so bills without returns get
             ' NULL there. Total_Value adds up only the invoice rows with Barcode '000000', giving
