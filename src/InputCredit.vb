@@ -42,8 +42,6 @@ Public Class InputCredit
         Dim rd2 As New ReportDataSource("Print", Print())
         Dim reportParam1 As New ReportParameter("DateFrom", dateTimePicker1.Text, False)
         Dim reportParam2 As New ReportParameter("DateTo", DateTimePicker2.Text, False)
-        Dim rptViewer As New ReportViewer
-        rptViewer.ProcessingMode = ProcessingMode.Local
         ' The report file is looked up under the folder that matches the operating system's
         ' bitness.
         If Environment.Is64BitOperatingSystem = True Then

@@ -85,8 +85,6 @@ Public Class PBillWise
             ' False passes the date as a hidden report parameter.
             Dim paramFromDate As ReportParameter = New ReportParameter("FromDate", dateTimePicker1.Text, False)
             Dim paramToDate As ReportParameter = New ReportParameter("ToDate", DateTimePicker2.Text, False)
-            Dim report As ReportViewer = New ReportViewer()
-            report.ProcessingMode = ProcessingMode.Local
             ' The report file path depends on whether the system is 64-bit.
             If Environment.Is64BitOperatingSystem Then
                 ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\PBillWise.rdlc"

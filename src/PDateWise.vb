@@ -471,8 +471,6 @@ Public Class PDateWise
         Dim p3 As New ReportParameter("TotalPurchase", Label8.Text, False)
         Dim p5 As New ReportParameter("TotalRefund", Label5.Text, False)
         Dim p4 As New ReportParameter("TotalPaid", Label11.Text, False)
-        Dim R As New ReportViewer
-        R.ProcessingMode = ProcessingMode.Local
 
         If RadioButton1.Checked = True Then
             ' The folder follows the bitness of the operating system, not of the running process.

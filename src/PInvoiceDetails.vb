@@ -202,9 +202,6 @@ Public Class PInvoiceDetails
         Dim datasource3 As New ReportDataSource("PurchaseReturn", LoadPR())
         Dim datasource4 As New ReportDataSource("Payment", LoadPayment())
 
-        Dim viewer As ReportViewer = New ReportViewer
-
-        viewer.ProcessingMode = ProcessingMode.Local
         ' The report file is read from a fixed install path; a 32-bit install sits under Program
         ' Files (x86) on 64-bit Windows.
         If (Environment.Is64BitOperatingSystem) Then

@@ -83,8 +83,6 @@ Public Class PPaymentDetails
             Dim FromDate As New Microsoft.Reporting.WinForms.ReportParameter("FromDate", dateTimePicker1.Text, False)
             Dim ToD As New Microsoft.Reporting.WinForms.ReportParameter("ToDate", DateTimePicker2.Text, False)
 
-            Dim viewer As New ReportViewer
-            viewer.ProcessingMode = ProcessingMode.Local
             ' On a 64-bit OS the report file is looked up under Program Files (x86).
             If (Environment.Is64BitOperatingSystem) Then
                 ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\PPaymentDetails.rdlc"

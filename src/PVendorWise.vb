@@ -204,8 +204,6 @@ Public Class PVendorWise
         Dim rd4 As New ReportDataSource("Vendor", LoadVendorData())
         Dim rd3 As New ReportDataSource("Print", Print())
 
-        Dim rv As New ReportViewer
-        rv.ProcessingMode = ProcessingMode.Local
         ' On a 64-bit Windows, 32-bit programs are installed under Program Files (x86).
         If Environment.Is64BitOperatingSystem = True Then
             Me.ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\PVendorWise.rdlc"

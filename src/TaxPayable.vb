@@ -47,8 +47,6 @@ Public Class TaxPayable
         Dim rdsb As New ReportDataSource("Print", Print())
         Dim rp1 As New ReportParameter("DateFrom", dateTimePicker1.Text, False)
         Dim rp2 As New ReportParameter("DateTo", DateTimePicker2.Text, False)
-        Dim Rview As New ReportViewer
-        Rview.ProcessingMode = ProcessingMode.Local
         If Environment.Is64BitOperatingSystem = True Then
             ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\TaxPayable.rdlc"
         Else
