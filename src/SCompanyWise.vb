@@ -82,8 +82,6 @@ Public Class SCompanyWise
             ' parameter prompt area.
             Dim p1 As New Microsoft.Reporting.WinForms.ReportParameter("TillDate", CStr(Convert.ToDateTime(datep, System.Globalization.CultureInfo.InvariantCulture)), False)
 
-            Dim rep As New Microsoft.Reporting.WinForms.ReportViewer
-            rep.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
             ' On a 64-bit system the install folder is looked up under Program Files (x86).
             If Environment.Is64BitOperatingSystem = True Then
                 ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\SCompanyWise.rdlc"

@@ -144,8 +144,6 @@ Public Class SCounter
         Dim rptParameter2 As ReportParameter = New ReportParameter("DateTo", Me.DateTimePicker2.Text, False)
         Dim rptParameter3 As ReportParameter = New ReportParameter("Card", TotalLoyalty.ToString, False)
         Dim rptParameter4 As ReportParameter = New ReportParameter("LoginName", Me.ComboBox1.Text, False)
-        Dim viewer As New ReportViewer()
-        viewer.ProcessingMode = ProcessingMode.Local
         ' On a 64-bit OS the report file is looked up under the Program Files (x86) folder.
         If System.Environment.Is64BitOperatingSystem Then
             ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\SCounter.rdlc"

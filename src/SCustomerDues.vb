@@ -156,8 +156,6 @@ Public Class SCustomerDues
             Dim rdDTillDate As New ReportParameter("TillDate", Convert.ToDateTime(TillDate, CultureInfo.InvariantCulture), False)
 
 
-            Dim report As New ReportViewer
-            report.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
             ' On 64-bit Windows the report file is looked up under the 32-bit Program Files
             ' folder.
             If Environment.Is64BitOperatingSystem = True Then

@@ -214,8 +214,6 @@ Public Class SCustomerWise
         Dim MyCustomerData As ReportDataSource = New ReportDataSource("Customer", LoadCustomerData)
         Dim MyPrintData As ReportDataSource = New ReportDataSource("Print", Print)
         Dim MyPointData As ReportDataSource = New ReportDataSource("Points", LoadPointData)
-        Dim REP As New ReportViewer
-        REP.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
         ' On a 64-bit OS the installed files are looked up under Program Files (x86).
         If Environment.Is64BitOperatingSystem Then
             Me.ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\SCustomerWise.rdlc"

@@ -164,9 +164,6 @@ Public Class SDues
 
             Dim p1 As New ReportParameter("TillDate", Convert.ToDateTime(SelectedDate, System.Globalization.CultureInfo.InvariantCulture), False)
 
-            Dim rview As New ReportViewer()
-
-            rview.ProcessingMode = ProcessingMode.Local
             ' On a 64-bit OS the install folder is under Program Files (x86).
             If Environment.Is64BitOperatingSystem = True Then
                 ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\SDues.rdlc"

@@ -79,9 +79,6 @@ Public Class SPendingInvoices
             Dim p1 As ReportDataSource = New ReportDataSource("Print", Print)
             Dim dataSource1 As ReportDataSource = New ReportDataSource("SalesInvoice", LoadSI)
             Dim p As New ReportParameter("TillDate", CStr(Convert.ToDateTime(datefrom, System.Globalization.CultureInfo.InvariantCulture)), False)
-            Dim viewer As New ReportViewer
-
-            viewer.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
             ' A 64-bit Windows puts 32-bit installs under Program Files (x86).
             If System.Environment.Is64BitOperatingSystem = True Then
                 Me.ReportViewer1.LocalReport.ReportPath = "C:\Program Files (x86)\Galravan\BeltaVan\SPendingInvoices.rdlc"
