@@ -370,8 +370,6 @@ Public Class AvailableStock
         Dim rp1 As New ReportParameter("filter", _filter, False) 'pass parameter values to report
 
         '*************************************************************
-        Dim rv As New ReportViewer
-        rv.ProcessingMode = ProcessingMode.Local
         ' On a 64-bit OS a 32-bit install goes under Program Files (x86), so the path is chosen by
         ' the OS bitness.
         If System.Environment.Is64BitOperatingSystem Then

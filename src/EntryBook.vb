@@ -723,8 +723,6 @@ Public Class EntryBook
         ' The third argument False hides the parameter from the viewer's parameter prompt area.
         Dim pm3 As New ReportParameter("Ledger", ComboBox1.Text, False)
 
-        Dim viewer As New Microsoft.Reporting.WinForms.ReportViewer()
-        viewer.ProcessingMode = ProcessingMode.Local
         ' The install folder is chosen by OS bitness, and the .rdlc file must exist at the chosen
         ' path or the report fails to load.
         If Environment.Is64BitOperatingSystem Then

@@ -102,8 +102,6 @@ Public Class ReorderReport
         ' The names "Item" and "Print" must match the dataset names defined in the report file.
         Dim rptds As New ReportDataSource("Item", LoadSalesData())
         Dim rptds1 As New ReportDataSource("Print", Print())
-        Dim viewer As New ReportViewer
-        viewer.ProcessingMode = ProcessingMode.Local
 
         ' On a 64-bit system the report file is looked up under Program Files (x86).
         If (Environment.Is64BitOperatingSystem) Then
