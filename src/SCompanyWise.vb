@@ -35,11 +35,11 @@ Public Class SCompanyWise
     End Function
 
     Private Function LoadSI() As DataTable
-        Dim dateentry As String = (dateTimePicker1.Text)
-        Dim pp As String() = dateentry.Split("/")
+        Dim tillText As String = (dateTimePicker1.Text)
+        Dim tillParts As String() = tillText.Split("/")
         ' The picker shows dd/MM/yyyy, so the three parts are reordered into yyyy-MM-dd for the
         ' query parameter.
-        Dim datepopp As String = pp(2) & "-" & pp(1) & "-" & pp(0)
+        Dim tillDate As String = tillParts(2) & "-" & tillParts(1) & "-" & tillParts(0)
         Dim con As New MySqlConnection
         Dim dt As New DataTable
         Try
@@ -49,7 +49,7 @@ Public Class SCompanyWise
             ' Grouping lists each company once; only bills dated on or before the chosen date
             ' count.
             da = New MySqlDataAdapter("select i.Company_Name PartyName from salesinvoice s, item i Where s.Barcode = i.Barcode AND s.Bill_Date <= @BillDate GROUP BY i.Company_Name", con)
-            da.SelectCommand.Parameters.AddWithValue("@BillDate", datepopp)
+            da.SelectCommand.Parameters.AddWithValue("@BillDate", tillDate)
             da.Fill(dt)
             con.Close()
         Catch ex As Exception
@@ -64,11 +64,11 @@ Public Class SCompanyWise
             dateTimePicker1.BackColor = Color.Red
             dateTimePicker1.Focus()
         Else
-            Dim ppp As String = dateTimePicker1.Text
-            Dim et As String() = ppp.Split("/")
+            Dim tillText As String = dateTimePicker1.Text
+            Dim tillParts As String() = tillText.Split("/")
             ' Reordered into MM/dd/yyyy before Convert.ToDateTime parses it for the report
             ' parameter.
-            Dim datep As String = et(1) & "/" & et(0) & "/" & et(2)
+            Dim tillDate As String = tillParts(1) & "/" & tillParts(0) & "/" & tillParts(2)
             Me.ReportViewer1.Visible = True
 
             ' Reset clears the data sources added by an earlier search, so repeated clicks do not
@@ -80,7 +80,7 @@ Public Class SCompanyWise
             Dim rptDataSourceSI As New Microsoft.Reporting.WinForms.ReportDataSource("SalesInvoice", LoadSI)
             ' The name must match the report parameter; False keeps it out of the viewer's
             ' parameter prompt area.
-            Dim p1 As New Microsoft.Reporting.WinForms.ReportParameter("TillDate", CStr(Convert.ToDateTime(datep, System.Globalization.CultureInfo.InvariantCulture)), False)
+            Dim p1 As New Microsoft.Reporting.WinForms.ReportParameter("TillDate", CStr(Convert.ToDateTime(tillDate, System.Globalization.CultureInfo.InvariantCulture)), False)
 
             ' On a 64-bit system the install folder is looked up under Program Files (x86).
             If Environment.Is64BitOperatingSystem = True Then
