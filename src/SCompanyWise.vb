@@ -23,7 +23,7 @@ Public Class SCompanyWise
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            Dim da As New MySqlDataAdapter
+            Dim da As MySqlDataAdapter
             da = New MySqlDataAdapter("select * from printsetting Where ID='1'", con)
             da.Fill(dt)
             con.Close()
@@ -45,7 +45,7 @@ Public Class SCompanyWise
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            Dim da As New MySqlDataAdapter
+            Dim da As MySqlDataAdapter
             ' Grouping lists each company once; only bills dated on or before the chosen date
             ' count.
             da = New MySqlDataAdapter("select i.Company_Name PartyName from salesinvoice s, item i Where s.Barcode = i.Barcode AND s.Bill_Date <= @BillDate GROUP BY i.Company_Name", con)
