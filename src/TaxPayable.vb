@@ -75,15 +75,15 @@ Public Class TaxPayable
         Return dt
     End Function
     Private Function LoadSalesData() As DataTable
-        Dim DF As String = dateTimePicker1.Text
-        Dim DFG2() = DF.Split(New Char() {"/"c})
+        Dim fromText As String = dateTimePicker1.Text
+        Dim fromParts() = fromText.Split(New Char() {"/"c})
         ' The picker text is in dd/MM/yyyy form, so the parts are reversed into yyyy-MM-dd, the
         ' form MySQL compares as a date. Changing the pickers' CustomFormat breaks these indexes.
-        Dim DATEFROM As String = DFG2(2) & "-" & DFG2(1) & "-" & DFG2(0)
+        Dim fromDate As String = fromParts(2) & "-" & fromParts(1) & "-" & fromParts(0)
 
-        Dim DTStr As String = DateTimePicker2.Text
-        Dim DTG2() = DTStr.Split(New Char() {"/"c})
-        Dim DATETO As String = DTG2(2) & "-" & DTG2(1) & "-" & DTG2(0)
+        Dim toText As String = DateTimePicker2.Text
+        Dim toParts() = toText.Split(New Char() {"/"c})
+        Dim toDate As String = toParts(2) & "-" & toParts(1) & "-" & toParts(0)
 
         Dim dt As New DataTable
         Try
@@ -96,8 +96,8 @@ Public Class TaxPayable
                                       "MAX(si.CGST_Per) CGST_Per, SUM(si.CGST_Amt) CGST_Amt, MAX(si.SGST_Per) SGST_Per, SUM(si.SGST_Amt) SGST_Amt, MAX(si.IGST_Per) IGST_Per, SUM(si.IGST_Amt) IGST_Amt " & _
                                       "from salesinvoice si, customer c Where si.Customer_ID=c.Customer_ID AND si.Bill_Date >= @DateFrom AND si.Bill_Date <= @DateTo AND si.Status<>'Cancel' " & _
                                       "GROUP BY si.Barcode, si.Customer_ID, si.Bill_No", con)
-            selCmd.Parameters.AddWithValue("@DateFrom", DATEFROM)
-            selCmd.Parameters.AddWithValue("@DateTo", DATETO)
+            selCmd.Parameters.AddWithValue("@DateFrom", fromDate)
+            selCmd.Parameters.AddWithValue("@DateTo", toDate)
             Da = New MySqlDataAdapter(selCmd)
             Da.Fill(dt)
             con.Close()
