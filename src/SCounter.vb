@@ -86,21 +86,21 @@ Public Class SCounter
         Dim TotalLoyalty As Double = 0
         ' With no login name, nothing is queried and the report panel stays hidden.
         If ComboBox1.Text <> "" Then
-            Dim dx As String
-            dx = dateTimePicker1.Text
-            Dim dsarr(), dsdate As String
+            Dim fromText As String
+            fromText = dateTimePicker1.Text
+            Dim fromParts(), fromDate As String
             ' The picker's CustomFormat is dd/MM/yyyy, so the parts come back as day, month, year
             ' and are rejoined as year-month-day for MySQL. Changing that format in the designer
             ' breaks these indexes. LoadSalesData and LoadCreditReceipt repeat this conversion and
             ' must stay in step.
-            dsarr = dx.Split("/")
-            dsdate = dsarr(2) & "-" & dsarr(1) & "-" & dsarr(0)
+            fromParts = fromText.Split("/")
+            fromDate = fromParts(2) & "-" & fromParts(1) & "-" & fromParts(0)
 
-            Dim dx1 As String
-            dx1 = DateTimePicker2.Text
-            Dim dsarr1(), dsdate1 As String
-            dsarr1 = dx1.Split("/")
-            dsdate1 = dsarr1(2) & "-" & dsarr1(1) & "-" & dsarr1(0)
+            Dim toText As String
+            toText = DateTimePicker2.Text
+            Dim toParts(), toDate As String
+            toParts = toText.Split("/")
+            toDate = toParts(2) & "-" & toParts(1) & "-" & toParts(0)
             Try
                 con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                 con.Open()
@@ -110,8 +110,8 @@ Public Class SCounter
                 cmd.Parameters.Clear()
                 ' Both bounds are inclusive, so choosing the same day for From and To reports that
                 ' single day.
-                cmd.Parameters.AddWithValue("@DateFrom", dsdate)
-                cmd.Parameters.AddWithValue("@DateTo", dsdate1)
+                cmd.Parameters.AddWithValue("@DateFrom", fromDate)
+                cmd.Parameters.AddWithValue("@DateTo", toDate)
                 cmd.Parameters.AddWithValue("@LoginName", Me.ComboBox1.Text)
                 cmd.Connection = con
                 dr = cmd.ExecuteReader
@@ -173,17 +173,17 @@ Public Class SCounter
         Return table
     End Function
     Private Function LoadSalesData() As DataTable
-        Dim dx As String
-        dx = dateTimePicker1.Text
-        Dim dsarr(), dsdate As String
-        dsarr = dx.Split("/")
-        dsdate = dsarr(2) & "-" & dsarr(1) & "-" & dsarr(0)
+        Dim fromText As String
+        fromText = dateTimePicker1.Text
+        Dim fromParts(), fromDate As String
+        fromParts = fromText.Split("/")
+        fromDate = fromParts(2) & "-" & fromParts(1) & "-" & fromParts(0)
 
-        Dim dx1 As String
-        dx1 = DateTimePicker2.Text
-        Dim dsarr1(), dsdate1 As String
-        dsarr1 = dx1.Split("/")
-        dsdate1 = dsarr1(2) & "-" & dsarr1(1) & "-" & dsarr1(0)
+        Dim toText As String
+        toText = DateTimePicker2.Text
+        Dim toParts(), toDate As String
+        toParts = toText.Split("/")
+        toDate = toParts(2) & "-" & toParts(1) & "-" & toParts(0)
         Dim table As DataTable
         table = New DataTable
         Try
@@ -192,8 +192,8 @@ Public Class SCounter
             ' GROUP BY Bill_No returns one row per bill, so a bill stored as several rows appears
             ' once.
             Da = New MySqlDataAdapter("select * from salesinvoice Where Bill_Date >= @DateFrom AND Bill_Date <= @DateTo AND Login_Name=@LoginName AND Status<>'Cancel' GROUP BY Bill_No", con)
-            Da.SelectCommand.Parameters.AddWithValue("@DateFrom", dsdate)
-            Da.SelectCommand.Parameters.AddWithValue("@DateTo", dsdate1)
+            Da.SelectCommand.Parameters.AddWithValue("@DateFrom", fromDate)
+            Da.SelectCommand.Parameters.AddWithValue("@DateTo", toDate)
             Da.SelectCommand.Parameters.AddWithValue("@LoginName", Me.ComboBox1.Text)
             Da.Fill(table)
             con.Close()
@@ -204,25 +204,25 @@ Public Class SCounter
         Return table
     End Function
     Private Function LoadCreditReceipt() As DataTable
-        Dim dx As String
-        dx = dateTimePicker1.Text
-        Dim dsarr(), dsdate As String
-        dsarr = dx.Split("/")
-        dsdate = dsarr(2) & "-" & dsarr(1) & "-" & dsarr(0)
+        Dim fromText As String
+        fromText = dateTimePicker1.Text
+        Dim fromParts(), fromDate As String
+        fromParts = fromText.Split("/")
+        fromDate = fromParts(2) & "-" & fromParts(1) & "-" & fromParts(0)
 
-        Dim dx1 As String
-        dx1 = DateTimePicker2.Text
-        Dim dsarr1(), dsdate1 As String
-        dsarr1 = dx1.Split("/")
-        dsdate1 = dsarr1(2) & "-" & dsarr1(1) & "-" & dsarr1(0)
+        Dim toText As String
+        toText = DateTimePicker2.Text
+        Dim toParts(), toDate As String
+        toParts = toText.Split("/")
+        toDate = toParts(2) & "-" & toParts(1) & "-" & toParts(0)
         Dim table As DataTable
         table = New DataTable
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
             Da = New MySqlDataAdapter("select * from creditreceipt Where Recpt_Date >= @DateFrom AND Recpt_Date <= @DateTo AND Login_Name=@LoginName AND Status<>'Cancel'", con)
-            Da.SelectCommand.Parameters.AddWithValue("@DateFrom", dsdate)
-            Da.SelectCommand.Parameters.AddWithValue("@DateTo", dsdate1)
+            Da.SelectCommand.Parameters.AddWithValue("@DateFrom", fromDate)
+            Da.SelectCommand.Parameters.AddWithValue("@DateTo", toDate)
             Da.SelectCommand.Parameters.AddWithValue("@LoginName", Me.ComboBox1.Text)
             Da.Fill(table)
             con.Close()
