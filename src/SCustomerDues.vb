@@ -58,15 +58,15 @@ Public Class SCustomerDues
     End Function
 
     Private Function LoadCustomerData() As DataTable
-        Dim StartT As String
-        Dim StartA() As String
+        Dim tillText As String
+        Dim tillParts() As String
         Dim TillDate As String
 
-        StartT = dateTimePicker1.Text
-        StartA = StartT.Split("/")
+        tillText = dateTimePicker1.Text
+        tillParts = tillText.Split("/")
         ' The picker's custom format is dd/MM/yyyy, so Text splits into day, month and year and is
         ' rebuilt as yyyy-MM-dd for MySQL, e.g. 05/03/YYYY becomes YYYY-03-05.
-        TillDate = StartA(2) & "-" & StartA(1) & "-" & StartA(0)
+        TillDate = tillParts(2) & "-" & tillParts(1) & "-" & tillParts(0)
 
         Dim Dtab As New DataTable
         Try
@@ -108,21 +108,21 @@ Public Class SCustomerDues
         Me.Close()
     End Sub
     Private Sub dateTimePicker1_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles dateTimePicker1.KeyPress
-        Dim theEvent As System.Windows.Forms.DateTimePicker = CType(sender, System.Windows.Forms.DateTimePicker)
+        Dim picker As System.Windows.Forms.DateTimePicker = CType(sender, System.Windows.Forms.DateTimePicker)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(Keys.Return)) Then
                 ' Enter moves focus to the next control like Tab, and Handled stops further
                 ' handling of the key.
-                Me.SelectNextControl(theEvent, True, True, True, True)
+                Me.SelectNextControl(picker, True, True, True, True)
                 e.Handled = True
             End If
         End If
     End Sub
     Private Sub dateTimePicker2_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-        Dim theEvent As System.Windows.Forms.DateTimePicker = CType(sender, System.Windows.Forms.DateTimePicker)
+        Dim picker As System.Windows.Forms.DateTimePicker = CType(sender, System.Windows.Forms.DateTimePicker)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(Keys.Return)) Then
-                Me.SelectNextControl(theEvent, True, True, True, True)
+                Me.SelectNextControl(picker, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -135,14 +135,14 @@ Public Class SCustomerDues
             dateTimePicker1.BackColor = Color.Red
             dateTimePicker1.Focus()
         Else
-            Dim StartT As String
-            Dim StartA() As String
+            Dim tillText As String
+            Dim tillParts() As String
             Dim TillDate As String
 
-            StartT = dateTimePicker1.Text
-            StartA = StartT.Split("/")
+            tillText = dateTimePicker1.Text
+            tillParts = tillText.Split("/")
             ' Rebuilt as MM/dd/yyyy because the invariant culture parses month first.
-            TillDate = StartA(1) & "/" & StartA(0) & "/" & StartA(2)
+            TillDate = tillParts(1) & "/" & tillParts(0) & "/" & tillParts(2)
             ReportViewer1.Visible = True
 
             ' Reset before adding the data sources, so a repeated search starts with an empty
