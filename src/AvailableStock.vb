@@ -45,23 +45,23 @@ Public Class AvailableStock
         '*********************************************************************************************************************************************
         'AUTO COMPLETE
         Dim conAutocomplete As New MySqlConnection
-        Dim cmd0 As MySqlCommand
-        Dim Da0 As MySqlDataAdapter
-        Dim ds0 As DataSet
-        Dim i0 As Integer
+        Dim cmd As MySqlCommand
+        Dim da As MySqlDataAdapter
+        Dim ds As DataSet
+        Dim i As Integer
 
         Try
             'SELECT Item_Name
             conAutocomplete.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
-            cmd0 = New MySqlCommand("SELECT Item_Name FROM item", conAutocomplete)
-            ds0 = New DataSet
-            Da0 = New MySqlDataAdapter(cmd0)
+            cmd = New MySqlCommand("SELECT Item_Name FROM item", conAutocomplete)
+            ds = New DataSet
+            da = New MySqlDataAdapter(cmd)
             ' Fill opens the connection itself when it is closed, so conAutocomplete is never
             ' opened explicitly.
-            Da0.Fill(ds0, "item")
+            da.Fill(ds, "item")
             Dim namesData As New AutoCompleteStringCollection()
-            For i0 = 0 To ds0.Tables(0).Rows.Count - 1
-                namesData.Add(ds0.Tables(0).Rows(i0)("Item_Name").ToString)
+            For i = 0 To ds.Tables(0).Rows.Count - 1
+                namesData.Add(ds.Tables(0).Rows(i)("Item_Name").ToString)
             Next
             With TextBox3
                 .AutoCompleteCustomSource = namesData
@@ -78,13 +78,13 @@ Public Class AvailableStock
         Try
             'SELECT Group_Name
             conAutocomplete.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
-            cmd0 = New MySqlCommand("SELECT Group_Name FROM itemgroup", conAutocomplete)
-            ds0 = New DataSet
-            Da0 = New MySqlDataAdapter(cmd0)
-            Da0.Fill(ds0, "itemgroup")
+            cmd = New MySqlCommand("SELECT Group_Name FROM itemgroup", conAutocomplete)
+            ds = New DataSet
+            da = New MySqlDataAdapter(cmd)
+            da.Fill(ds, "itemgroup")
             Dim namesData As New AutoCompleteStringCollection()
-            For i0 = 0 To ds0.Tables(0).Rows.Count - 1
-                namesData.Add(ds0.Tables(0).Rows(i0)("Group_Name").ToString)
+            For i = 0 To ds.Tables(0).Rows.Count - 1
+                namesData.Add(ds.Tables(0).Rows(i)("Group_Name").ToString)
             Next
             With TextBox2
                 .AutoCompleteCustomSource = namesData
@@ -101,13 +101,13 @@ Public Class AvailableStock
         Try
             'SELECT Company_Name
             conAutocomplete.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
-            cmd0 = New MySqlCommand("SELECT Company_Name FROM company", conAutocomplete)
-            ds0 = New DataSet
-            Da0 = New MySqlDataAdapter(cmd0)
-            Da0.Fill(ds0, "company")
+            cmd = New MySqlCommand("SELECT Company_Name FROM company", conAutocomplete)
+            ds = New DataSet
+            da = New MySqlDataAdapter(cmd)
+            da.Fill(ds, "company")
             Dim namesData As New AutoCompleteStringCollection()
-            For i0 = 0 To ds0.Tables(0).Rows.Count - 1
-                namesData.Add(ds0.Tables(0).Rows(i0)("Company_Name").ToString)
+            For i = 0 To ds.Tables(0).Rows.Count - 1
+                namesData.Add(ds.Tables(0).Rows(i)("Company_Name").ToString)
             Next
             With TextBox4
                 .AutoCompleteCustomSource = namesData
@@ -212,16 +212,16 @@ Public Class AvailableStock
 
     Sub TotalStock()
         Dim Amt As Double = 0
-        Dim StckVlu As Integer = 0
+        Dim row As Integer = 0
 
         ' Column 11 is StockValue, which only the Admin query returns, so this must only run for
         ' Admin. Rows.Count - 1 leaves out the grid's trailing new-row entry. Example: rows worth
         ' 3 x 10.5 and 2 x 4.25 give "Total Stock Value : 40".
-        While StckVlu < DataGridView1.Rows.Count - 1
+        While row < DataGridView1.Rows.Count - 1
             ' Each row is rounded to 2 decimals before it is added, so the total is a sum of
             ' rounded values.
-            Amt = Amt + Math.Round(Convert.ToDouble(DataGridView1.Item(11, StckVlu).Value), 2)
-            StckVlu += 1
+            Amt = Amt + Math.Round(Convert.ToDouble(DataGridView1.Item(11, row).Value), 2)
+            row += 1
         End While
         Label4.Text = "Total Stock Value : " & Amt.ToString
     End Sub
