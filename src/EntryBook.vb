@@ -42,8 +42,8 @@ Public Class EntryBook
         ' Print is enabled before the query runs, so it stays enabled even if the query fails.
         Button2.Enabled = True
 
-        Dim a As Double = 0
-        Dim b As Double = 0
+        Dim crTotal As Double = 0
+        Dim drTotal As Double = 0
 
         Dim fd1 As String = DateTimePicker1.Text
         Dim arrfd() As String
@@ -94,8 +94,8 @@ Public Class EntryBook
                     ' the comparison throw, which ends the loop in the Catch with the totals not
                     ' written.
                     If dr(2) = "RECEIPT" And dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         ' Grid and reader columns are in different orders. The grid is Date,
                         ' Voucher No, Party, Narration, Credit, Debit, Type. The reader is date,
@@ -109,8 +109,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf dr(2) = "PAYMENT" And dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -120,8 +120,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf dr(2) = "DEBIT NOTE" And dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -131,8 +131,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf dr(2) = "CREDIT NOTE" And dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -142,8 +142,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf dr(2) = "CONTRA" And dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -153,8 +153,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf dr(2) = "JOURNAL" And dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -164,8 +164,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf dr(2) = "PURCHASE" And dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -175,8 +175,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf dr(2) = "SALES" And dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -188,10 +188,10 @@ Public Class EntryBook
                     End If
 
                 End While
-                ' a sums Cr_Amt and b sums Dr_Amt of the listed rows only. Skipped rows add
-                ' nothing to either total. With no matching rows both totals show 0.
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                ' crTotal sums Cr_Amt and drTotal sums Dr_Amt of the listed rows only. Skipped rows
+                ' add nothing to either total. With no matching rows both totals show 0.
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 ' con must be closed here, because the next click opens it again and opening an
                 ' already open connection throws.
                 con.Close()
@@ -220,8 +220,8 @@ Public Class EntryBook
                     Dim j As Integer
                     j = DataGridView1.RowCount - 1
                     If dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -233,8 +233,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -257,8 +257,8 @@ Public Class EntryBook
                     Dim j As Integer
                     j = DataGridView1.RowCount - 1
                     If dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -270,8 +270,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -294,8 +294,8 @@ Public Class EntryBook
                     Dim j As Integer
                     j = DataGridView1.RowCount - 1
                     If dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -307,8 +307,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -331,8 +331,8 @@ Public Class EntryBook
                     Dim j As Integer
                     j = DataGridView1.RowCount - 1
                     If dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -344,8 +344,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -368,8 +368,8 @@ Public Class EntryBook
                     Dim j As Integer
                     j = DataGridView1.RowCount - 1
                     If dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -381,8 +381,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -405,8 +405,8 @@ Public Class EntryBook
                     Dim j As Integer
                     j = DataGridView1.RowCount - 1
                     If dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -418,8 +418,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -442,8 +442,8 @@ Public Class EntryBook
                     Dim j As Integer
                     j = DataGridView1.RowCount - 1
                     If dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -455,8 +455,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -479,8 +479,8 @@ Public Class EntryBook
                     Dim j As Integer
                     j = DataGridView1.RowCount - 1
                     If dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -492,8 +492,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -518,8 +518,8 @@ Public Class EntryBook
                     ' Only types whose checkbox is ticked are listed, with the same side rule as
                     ' DAY BOOK. With no box ticked the grid stays empty and both totals show 0.
                     If CheckBox3.Checked = True And dr(2) = "RECEIPT" And dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -529,8 +529,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf CheckBox4.Checked = True And dr(2) = "PAYMENT" And dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -540,8 +540,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf CheckBox6.Checked = True And dr(2) = "DEBIT NOTE" And dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -551,8 +551,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf CheckBox7.Checked = True And dr(2) = "CREDIT NOTE" And dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -562,8 +562,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf CheckBox8.Checked = True And dr(2) = "CONTRA" And dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -573,8 +573,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf CheckBox5.Checked = True And dr(2) = "JOURNAL" And dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -584,8 +584,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf CheckBox2.Checked = True And dr(2) = "PURCHASE" And dr(5) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -595,8 +595,8 @@ Public Class EntryBook
                         DataGridView1.Item(5, j).Value = dr(6)
                         DataGridView1.Item(6, j).Value = dr(2)
                     ElseIf CheckBox1.Checked = True And dr(2) = "SALES" And dr(6) > 0 Then
-                        a = a + dr(5)
-                        b = b + dr(6)
+                        crTotal = crTotal + dr(5)
+                        drTotal = drTotal + dr(6)
                         DataGridView1.Rows.Add(1)
                         DataGridView1.Item(0, j).Value = Format(dr(0), "dd/MM/yyyy")
                         DataGridView1.Item(1, j).Value = dr(1)
@@ -608,8 +608,8 @@ Public Class EntryBook
                     End If
 
                 End While
-                Label6.Text = Convert.ToString(a)
-                Label7.Text = Convert.ToString(b)
+                Label6.Text = Convert.ToString(crTotal)
+                Label7.Text = Convert.ToString(drTotal)
                 con.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
