@@ -179,7 +179,7 @@ Public Class ItemTransaction
         If Char.IsControl(e.KeyChar) Then
             ' Enter moves focus forward in tab order, which with the designer's tab indexes is the
             ' Search button. Marking the key handled stops the default beep.
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(buttonTextBox, True, True, True, True)
                 e.Handled = True
             End If

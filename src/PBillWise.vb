@@ -117,7 +117,7 @@ Public Class PBillWise
         Dim KeyChar As Char = e.KeyChar
         If Char.IsControl(KeyChar) Then
             ' Enter moves focus to the next control instead of reaching the picker.
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(PDT, True, True, True, True)
                 e.Handled = True
             End If
@@ -128,7 +128,7 @@ Public Class PBillWise
         Dim PDT As DateTimePicker = DirectCast(sender, DateTimePicker)
         Dim KeyChar As Char = e.KeyChar
         If Char.IsControl(KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(PDT, True, True, True, True)
                 e.Handled = True
             End If

@@ -619,9 +619,9 @@ Public Class PDateWise
 
         c = DirectCast(sender, DateTimePicker)
         If Char.IsControl(e.KeyChar) Then
-            ' Enter (13) moves focus to the next tab stop, wrapping at the end. Handled suppresses
+            ' Enter moves focus to the next tab stop, wrapping at the end. Handled suppresses
             ' the control's own Enter handling.
-            If e.KeyChar.Equals(ChrW(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(c, True, True, True, True)
                 e.Handled = True
             End If
@@ -632,7 +632,7 @@ Public Class PDateWise
 
         c = DirectCast(sender, DateTimePicker)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(ChrW(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(c, True, True, True, True)
                 e.Handled = True
             End If
@@ -643,7 +643,7 @@ Public Class PDateWise
 
         c = DirectCast(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(ChrW(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(c, True, True, True, True)
                 e.Handled = True
             End If
@@ -654,7 +654,7 @@ Public Class PDateWise
 
         c = DirectCast(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(ChrW(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(c, True, True, True, True)
                 e.Handled = True
             End If
@@ -665,7 +665,7 @@ Public Class PDateWise
 
         c = DirectCast(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(ChrW(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(c, True, True, True, True)
                 e.Handled = True
             End If

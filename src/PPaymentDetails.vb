@@ -112,7 +112,7 @@ Public Class PPaymentDetails
     Private Sub dateTimePicker1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dateTimePicker1.KeyPress
         Dim send = CType(sender, DateTimePicker)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(13)) Then
+            If e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(send, True, True, True, True)
                 e.Handled = True
             End If
@@ -121,7 +121,7 @@ Public Class PPaymentDetails
     Private Sub dateTimePicker2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DateTimePicker2.KeyPress
         Dim send = CType(sender, DateTimePicker)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(13)) Then
+            If e.KeyChar.Equals(Microsoft.VisualBasic.ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(send, True, True, True, True)
                 e.Handled = True
             End If

@@ -178,7 +178,7 @@ Public Class PVendorWise
     Private Sub textBox3_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles textBox3.KeyPress
         Dim frm As TextBox = DirectCast(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 ' Enter moves to the next control in tab order. Handled stops the key from
                 ' reaching the box.
                 Me.SelectNextControl(frm, True, True, True, True)

@@ -126,7 +126,7 @@ Public Class TaxPayable
         If Char.IsControl(e.KeyChar) Then
             ' Enter moves focus to the next control in tab order, wrapping at the end, instead of
             ' reaching the picker.
-            If e.KeyChar.Equals(ChrW(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(dtp, True, True, True, True)
                 e.Handled = True
             End If
@@ -135,7 +135,7 @@ Public Class TaxPayable
     Private Sub DateTimePicker2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DateTimePicker2.KeyPress
         Dim dtp As DateTimePicker = CType(sender, DateTimePicker)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(ChrW(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(dtp, True, True, True, True)
                 e.Handled = True
             End If
