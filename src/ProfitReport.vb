@@ -171,9 +171,9 @@ Public Class ProfitReport
             ' The first column is drawn as the large top heading, and the second as the smaller
             ' line under it.
             If dr.Read = True Then
-                HeaderLine1 = (dr.Item(0))
-                HeaderLine2 = (dr.Item(1))
-                FooterLine = (dr.Item(2))
+                HeaderLine1 = dr.Item(0)
+                HeaderLine2 = dr.Item(1)
+                FooterLine = dr.Item(2)
             End If
             con.Close()
         Catch ex As Exception
