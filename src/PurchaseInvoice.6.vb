@@ -282,15 +282,15 @@ Partial Public Class PurchaseInvoice
             Exit Sub
         End If
         textBox5.BackColor = SystemColors.Window
-        Dim cgstp, cgst, sgstp, sgst, igstp, igst As Double
+        Dim cgstp, cgsta, sgstp, sgsta, igstp, igsta As Double
         If comboBox2.Text = "LOCAL" Then
             cgstp = Math.Round(Val(textBox15.Text) / 2, 2)
             sgstp = cgstp
-            cgst = Math.Round(Val(textBox14.Text) / 2, 2)
-            sgst = cgst
+            cgsta = Math.Round(Val(textBox14.Text) / 2, 2)
+            sgsta = cgsta
         ElseIf comboBox2.Text = "CENTRAL" Then
             igstp = Val(textBox15.Text)
-            igst = Val(textBox14.Text)
+            igsta = Val(textBox14.Text)
         End If
         Dim qty As Double = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
         Dim row As DataGridViewRow = Nothing
@@ -339,11 +339,11 @@ Partial Public Class PurchaseInvoice
         row.Cells(17).Value = TextBox39.Text
         row.Cells(18).Value = TextBox60.Text
         row.Cells(19).Value = cgstp
-        row.Cells(20).Value = Math.Round(Val(row.Cells(20).Value) + cgst, 2)
+        row.Cells(20).Value = Math.Round(Val(row.Cells(20).Value) + cgsta, 2)
         row.Cells(21).Value = sgstp
-        row.Cells(22).Value = Math.Round(Val(row.Cells(22).Value) + sgst, 2)
+        row.Cells(22).Value = Math.Round(Val(row.Cells(22).Value) + sgsta, 2)
         row.Cells(23).Value = igstp
-        row.Cells(24).Value = Math.Round(Val(row.Cells(24).Value) + igst, 2)
+        row.Cells(24).Value = Math.Round(Val(row.Cells(24).Value) + igsta, 2)
         Renumber()
         TotalCal()
         AcntEntry()

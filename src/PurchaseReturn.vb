@@ -18,21 +18,21 @@ Partial Public Class PurchaseReturn
             Exit Sub
         End If
 
-        Dim tradedisc, billrate, cgst, sgst, igst, cess As Double
-        tradedisc = 0 : billrate = 0 : cgst = 0 : sgst = 0 : igst = 0 : cess = 0
+        Dim cgstp, cgsta, sgstp, sgsta, igstp, igsta As Double
+        cgstp = 0 : cgsta = 0 : sgstp = 0 : sgsta = 0 : igstp = 0 : igsta = 0
 
         If comboBox2.Text = "LOCAL" Then
             ' LOCAL splits each input in half: textBox15 feeds cells 16 and 18, and textBox14
             ' feeds cells 17 and 19. For example, 12 and 60.5 give 6, 6, 30.25 and 30.25. CENTRAL
-            ' puts the whole values into igst and cess. Any other combo text leaves all six at
+            ' puts the whole values into igstp and igsta. Any other combo text leaves all six at
             ' zero.
-            tradedisc = Math.Round(textBox15.Text / 2, 2)
-            cgst = Math.Round(textBox15.Text / 2, 2)
-            billrate = Math.Round(textBox14.Text / 2, 2)
-            sgst = Math.Round(textBox14.Text / 2, 2)
+            cgstp = Math.Round(textBox15.Text / 2, 2)
+            sgstp = Math.Round(textBox15.Text / 2, 2)
+            cgsta = Math.Round(textBox14.Text / 2, 2)
+            sgsta = Math.Round(textBox14.Text / 2, 2)
         ElseIf comboBox2.Text = "CENTRAL" Then
-            igst = textBox15.Text
-            cess = textBox14.Text
+            igstp = textBox15.Text
+            igsta = textBox14.Text
         End If
 
 
@@ -96,12 +96,12 @@ Partial Public Class PurchaseReturn
             ' cell 9 = 50 and cell 10 = 500 gives 10.
             dataGridView1.Item(14, indx).Value = Math.Round(Val(dataGridView1.Item(9, indx).Value) / Val(dataGridView1.Item(10, indx).Value) * 100, 2)
             dataGridView1.Item(15, indx).Value = TextBox37.Text
-            dataGridView1.Item(16, indx).Value = tradedisc
-            dataGridView1.Item(17, indx).Value = billrate + Val(dataGridView1.Item(17, indx).Value)
-            dataGridView1.Item(18, indx).Value = cgst
-            dataGridView1.Item(19, indx).Value = sgst + Val(dataGridView1.Item(19, indx).Value)
-            dataGridView1.Item(20, indx).Value = igst
-            dataGridView1.Item(21, indx).Value = cess + Val(dataGridView1.Item(21, indx).Value)
+            dataGridView1.Item(16, indx).Value = cgstp
+            dataGridView1.Item(17, indx).Value = cgsta + Val(dataGridView1.Item(17, indx).Value)
+            dataGridView1.Item(18, indx).Value = sgstp
+            dataGridView1.Item(19, indx).Value = sgsta + Val(dataGridView1.Item(19, indx).Value)
+            dataGridView1.Item(20, indx).Value = igstp
+            dataGridView1.Item(21, indx).Value = igsta + Val(dataGridView1.Item(21, indx).Value)
         Else
             Try
                 ' The last grid row is the empty new-row line, so the added row lands at index j,
@@ -127,12 +127,12 @@ Partial Public Class PurchaseReturn
                 dataGridView1.Item(13, j).Value = textBox15.Text
                 dataGridView1.Item(14, j).Value = textBox13.Text
                 dataGridView1.Item(15, j).Value = TextBox37.Text
-                dataGridView1.Item(16, j).Value = tradedisc
-                dataGridView1.Item(17, j).Value = billrate
-                dataGridView1.Item(18, j).Value = cgst
-                dataGridView1.Item(19, j).Value = sgst
-                dataGridView1.Item(20, j).Value = igst
-                dataGridView1.Item(21, j).Value = cess
+                dataGridView1.Item(16, j).Value = cgstp
+                dataGridView1.Item(17, j).Value = cgsta
+                dataGridView1.Item(18, j).Value = sgstp
+                dataGridView1.Item(19, j).Value = sgsta
+                dataGridView1.Item(20, j).Value = igstp
+                dataGridView1.Item(21, j).Value = igsta
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
