@@ -197,40 +197,40 @@ Partial Public Class PurchaseReturn
     End Sub
 
     Private Sub TotalCal()
-        Dim totalamt1, totalfreeqty, totalfreegrossamt, totalcess As Double
-        Dim freeqty As Integer
+        Dim amt, ded, tax, total As Double
+        Dim qty As Integer
         label22.Text = ""
         TextBox23.Text = 0
         textBox19.Text = 0
-        totalamt1 = 0 : totalfreeqty = 0 : totalfreegrossamt = 0 : totalcess = 0
-        freeqty = 0
+        amt = 0 : ded = 0 : tax = 0 : total = 0
+        qty = 0
 
         For index As Integer = 0 To dataGridView1.RowCount - 1
             ' Cells that are Nothing or zero convert to False and are skipped. This covers the
             ' empty new-row line.
-            If dataGridView1.Rows.Item(index).Cells(10).Value Then totalamt1 += dataGridView1.Rows.Item(index).Cells(10).Value
-            If dataGridView1.Rows.Item(index).Cells(9).Value Then totalfreeqty += dataGridView1.Rows.Item(index).Cells(9).Value
-            If dataGridView1.Rows.Item(index).Cells(11).Value Then totalfreegrossamt += dataGridView1.Rows.Item(index).Cells(11).Value
-            If dataGridView1.Rows.Item(index).Cells(12).Value Then totalcess += dataGridView1.Rows.Item(index).Cells(12).Value
-            ' freeqty is an Integer, so each row's cell 5 is rounded to a whole number as it is
+            If dataGridView1.Rows.Item(index).Cells(10).Value Then amt += dataGridView1.Rows.Item(index).Cells(10).Value
+            If dataGridView1.Rows.Item(index).Cells(9).Value Then ded += dataGridView1.Rows.Item(index).Cells(9).Value
+            If dataGridView1.Rows.Item(index).Cells(11).Value Then tax += dataGridView1.Rows.Item(index).Cells(11).Value
+            If dataGridView1.Rows.Item(index).Cells(12).Value Then total += dataGridView1.Rows.Item(index).Cells(12).Value
+            ' qty is an Integer, so each row's cell 5 is rounded to a whole number as it is
             ' added.
-            If dataGridView1.Rows.Item(index).Cells(5).Value Then freeqty += dataGridView1.Rows.Item(index).Cells(5).Value
+            If dataGridView1.Rows.Item(index).Cells(5).Value Then qty += dataGridView1.Rows.Item(index).Cells(5).Value
         Next
 
-        TextBox23.Text = totalcess
+        TextBox23.Text = total
         ' For example, TextBox22 = 10 and a cell 12 total of 1250 give 125.
         TextBox5.Text = Math.Round(TextBox22.Text * TextBox23.Text / 100, 2)
         ' CInt rounds the net to a whole number using banker's rounding, so 1124.5 becomes 1124.
-        textBox19.Text = CInt(totalcess - Val(TextBox5.Text))
+        textBox19.Text = CInt(total - Val(TextBox5.Text))
         ' This holds the round-off: the rounded net minus the exact net. For example, 1125 minus
         ' 1124.6 gives 0.4.
         TextBox40.Text = Math.Round(Val(textBox19.Text) - (Val(TextBox23.Text) - Val(TextBox5.Text)), 2)
-        label22.Text = Convert.ToString(totalamt1)
-        label23.Text = Math.Round(totalfreeqty + (TextBox5.Text - totalfreegrossamt * (TextBox22.Text / 100)), 2).ToString
-        label25.Text = Math.Round(totalfreegrossamt - totalfreegrossamt * (TextBox22.Text / 100), 2).ToString
+        label22.Text = Convert.ToString(amt)
+        label23.Text = Math.Round(ded + (TextBox5.Text - tax * (TextBox22.Text / 100)), 2).ToString
+        label25.Text = Math.Round(tax - tax * (TextBox22.Text / 100), 2).ToString
         ' The count excludes the empty new-row line.
         Label55.Text = "Total Items : " & (dataGridView1.RowCount - 1).ToString
-        Label57.Text = "Total Qty : " & freeqty.ToString
+        Label57.Text = "Total Qty : " & qty.ToString
     End Sub
 
     Private Sub TextBox22_TextChanged(sender As Object, e As EventArgs) Handles TextBox22.TextChanged

@@ -124,23 +124,23 @@ Partial Public Class SalesReturn
     ''' extra deduction percent off, and recomputes the balance against the refund.
     ''' </summary>
     Private Sub TotalCal()
-        Dim tv, td, tt, tr, tq As Double
+        Dim amt, ded, tax, total, qty As Double
         For i As Integer = 0 To dataGridView1.RowCount - 2
-            tv += Val(dataGridView1.Item(9, i).Value)
-            td += Val(dataGridView1.Item(8, i).Value)
-            tt += Val(dataGridView1.Item(10, i).Value)
-            tr += Val(dataGridView1.Item(11, i).Value)
-            tq += Val(dataGridView1.Item(5, i).Value)
+            amt += Val(dataGridView1.Item(9, i).Value)
+            ded += Val(dataGridView1.Item(8, i).Value)
+            tax += Val(dataGridView1.Item(10, i).Value)
+            total += Val(dataGridView1.Item(11, i).Value)
+            qty += Val(dataGridView1.Item(5, i).Value)
         Next
-        label22.Text = Math.Round(tv, 2)
-        label23.Text = Math.Round(td, 2)
-        label25.Text = Math.Round(tt, 2)
-        TextBox23.Text = Math.Round(tr, 2)
-        TextBox5.Text = Math.Round(tr * Val(TextBox22.Text) / 100, 2)
-        textBox19.Text = CInt(tr - Val(TextBox5.Text))
+        label22.Text = Math.Round(amt, 2)
+        label23.Text = Math.Round(ded, 2)
+        label25.Text = Math.Round(tax, 2)
+        TextBox23.Text = Math.Round(total, 2)
+        TextBox5.Text = Math.Round(total * Val(TextBox22.Text) / 100, 2)
+        textBox19.Text = CInt(total - Val(TextBox5.Text))
         TextBox28.Text = Math.Round(Val(textBox19.Text) - Val(TextBox27.Text), 2)
         Label47.Text = "Total Items : " & (dataGridView1.RowCount - 1).ToString
-        Label48.Text = "Total Qty : " & tq.ToString
+        Label48.Text = "Total Qty : " & qty.ToString
     End Sub
 
     ''' <summary>
