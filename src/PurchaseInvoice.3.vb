@@ -536,48 +536,48 @@ Partial Public Class PurchaseInvoice
     ''' '.' as the decimal point, whatever the culture, which matches the key filter.
     ''' </summary>
     Public Sub Calculate()
-        Dim cp As Double = 0.0
-        Dim cstp As Double = 0.0
-        Dim rtp As Double = 0.0
-        Dim fcp As Double = 0.0
-        Dim ffcp As Double = 0.0
-        Dim cpr As Double = 0.0
-        Dim tp As Double = 0.0
+        Dim qty As Double = 0.0
+        Dim grossAmt As Double = 0.0
+        Dim disAmt As Double = 0.0
+        Dim taxableAmt As Double = 0.0
+        Dim taxAmt As Double = 0.0
+        Dim pieceRate As Double = 0.0
+        Dim itemAmt As Double = 0.0
 
-        ' cp is TextBox34 × TextBox35 + textBox8. Example: 2 × 50 + 0 = 100.
-        cp = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
+        ' qty is TextBox34 × TextBox35 + textBox8. Example: 2 × 50 + 0 = 100.
+        qty = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
 
-        ' cpr is rounded to 2 places before it is used, so later amounts carry that rounding. If
-        ' TextBox34 is empty or 0, the division is skipped and cpr stays 0, so every result below
+        ' pieceRate is rounded to 2 places before it is used, so later amounts carry that rounding. If
+        ' TextBox34 is empty or 0, the division is skipped and pieceRate stays 0, so every result below
         ' is 0.
         If Val(TextBox34.Text) <> 0 Then
-            cpr = Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+            pieceRate = Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
         End If
 
         ' Math.Round defaults to banker's rounding, so Round(0.125, 2) is 0.12, not 0.13.
-        ' Continuing the example with TextBox16 = 4: cpr = 2 and cstp = 200.
-        cstp = Round(cp * cpr, 2)
-        ' textBox13 is a percentage of cstp. At 10, rtp = 20.
-        rtp = Round(cstp * (Val(textBox13.Text) / 100), 2)
-        ' The second percentage is taken after rtp is removed. With fcp = 180 and textBox15 = 5,
-        ' ffcp = 9.
-        fcp = Round(cstp - rtp, 2)
-        ffcp = Round(fcp * (Val(textBox15.Text) / 100), 2)
+        ' Continuing the example with TextBox16 = 4: pieceRate = 2 and grossAmt = 200.
+        grossAmt = Round(qty * pieceRate, 2)
+        ' textBox13 is a percentage of grossAmt. At 10, disAmt = 20.
+        disAmt = Round(grossAmt * (Val(textBox13.Text) / 100), 2)
+        ' The second percentage is taken after disAmt is removed. With taxableAmt = 180 and textBox15 = 5,
+        ' taxAmt = 9.
+        taxableAmt = Round(grossAmt - disAmt, 2)
+        taxAmt = Round(taxableAmt * (Val(textBox15.Text) / 100), 2)
 
-        ' With "Included", ffcp comes out of tp: 200 − 9 = 191. Otherwise tp stays at 200.
+        ' With "Included", taxAmt comes out of itemAmt: 200 − 9 = 191. Otherwise itemAmt stays at 200.
         If TI = "Included" Then
-            tp = cstp - ffcp
+            itemAmt = grossAmt - taxAmt
         Else
-            tp = cstp
+            itemAmt = grossAmt
         End If
 
-        textBox12.Text = rtp
-        textBox14.Text = ffcp
-        textBox11.Text = tp
-        ' With "Included", the ffcp terms cancel and TextBox36 equals fcp: 191 − 20 + 9 = 180.
-        ' Otherwise it is fcp + ffcp: 200 − 20 + 9 = 189. The Doubles are turned into text with
+        textBox12.Text = disAmt
+        textBox14.Text = taxAmt
+        textBox11.Text = itemAmt
+        ' With "Included", the taxAmt terms cancel and TextBox36 equals taxableAmt: 191 − 20 + 9 = 180.
+        ' Otherwise it is taxableAmt + taxAmt: 200 − 20 + 9 = 189. The Doubles are turned into text with
         ' the current culture's format.
-        TextBox36.Text = tp - rtp + ffcp
+        TextBox36.Text = itemAmt - disAmt + taxAmt
     End Sub
     Private Sub TextBox42_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox42.KeyPress
         Dim TBox As TextBox

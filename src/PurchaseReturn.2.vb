@@ -96,25 +96,25 @@ Partial Public Class PurchaseReturn
     ''' TextBox25 item amount, textBox12 deduction, textBox14 tax and textBox11 line total.
     ''' </summary>
     Public Sub Calculate()
-        Dim Dis As Double = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
-        Dim cd As Double = 0
+        Dim qty As Double = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
+        Dim pieceRate As Double = 0
         If Val(TextBox34.Text) <> 0 Then
-            cd = Math.Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+            pieceRate = Math.Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
         End If
-        Dim ta As Double = Math.Round(Dis * cd, 2)
-        Dim ted As Double = Math.Round(ta * (Val(textBox13.Text) / 100), 2)
-        Dim gst As Double = Math.Round(ta - ted, 2)
-        Dim nt As Double = Math.Round(gst * (Val(textBox15.Text) / 100), 2)
-        Dim trd As Double
+        Dim grossAmt As Double = Math.Round(qty * pieceRate, 2)
+        Dim dedAmt As Double = Math.Round(grossAmt * (Val(textBox13.Text) / 100), 2)
+        Dim taxableAmt As Double = Math.Round(grossAmt - dedAmt, 2)
+        Dim taxAmt As Double = Math.Round(taxableAmt * (Val(textBox15.Text) / 100), 2)
+        Dim itemAmt As Double
         If TI = "Included" Then
-            trd = ta - nt
+            itemAmt = grossAmt - taxAmt
         Else
-            trd = ta
+            itemAmt = grossAmt
         End If
-        textBox12.Text = ted
-        textBox14.Text = nt
-        TextBox25.Text = trd
-        textBox11.Text = (trd - ted) + nt
+        textBox12.Text = dedAmt
+        textBox14.Text = taxAmt
+        TextBox25.Text = itemAmt
+        textBox11.Text = (itemAmt - dedAmt) + taxAmt
     End Sub
 
     ''' <summary>Loads the header of purchase invoice TextBox2 (vendor, types, address).</summary>

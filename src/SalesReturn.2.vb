@@ -48,46 +48,46 @@ Partial Public Class SalesReturn
     ''' <summary>
     ''' Each step rounds to 2 places before the next uses it, so changing the order or dropping a
     ''' round moves the totals by a paisa or more. Example: TextBox34=10, TextBox35=2, textBox8=3,
-    ''' TextBox16=150, textBox13=10, textBox15=12 gives Dis=23, cd=15, ta=345, ted=34.5, gst=310.5,
-    ''' nt=37.26. With TI="Included", trd=307.74 and textBox11=310.5. Otherwise trd=345 and
+    ''' TextBox16=150, textBox13=10, textBox15=12 gives qty=23, pieceRate=15, grossAmt=345, dedAmt=34.5, taxableAmt=310.5,
+    ''' taxAmt=37.26. With TI="Included", itemAmt=307.74 and textBox11=310.5. Otherwise itemAmt=345 and
     ''' textBox11=347.76.
     ''' </summary>
     Public Sub Calculate()
-        Dim Dis As Double = 0
-        Dim cd As Double = 0
-        Dim ta As Double = 0
-        Dim ted As Double = 0
-        Dim gst As Double = 0
-        Dim nt As Double = 0
-        Dim trd As Double = 0
+        Dim qty As Double = 0
+        Dim pieceRate As Double = 0
+        Dim grossAmt As Double = 0
+        Dim dedAmt As Double = 0
+        Dim taxableAmt As Double = 0
+        Dim taxAmt As Double = 0
+        Dim itemAmt As Double = 0
 
-        Dis = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
-        ' A blank or zero TextBox34 skips the division, so cd stays 0 and every total below is
+        qty = Val(TextBox34.Text) * Val(TextBox35.Text) + Val(textBox8.Text)
+        ' A blank or zero TextBox34 skips the division, so pieceRate stays 0 and every total below is
         ' 0.
         If Val(TextBox34.Text) <> 0 Then
-            cd = Math.Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
+            pieceRate = Math.Round(Val(TextBox16.Text) / Val(TextBox34.Text), 2)
         End If
-        ta = Math.Round(Dis * cd, 2)
-        ted = Math.Round(ta * (Val(textBox13.Text) / 100), 2)
-        gst = Math.Round(ta - ted, 2)
-        nt = Math.Round(gst * (Val(textBox15.Text) / 100), 2)
+        grossAmt = Math.Round(qty * pieceRate, 2)
+        dedAmt = Math.Round(grossAmt * (Val(textBox13.Text) / 100), 2)
+        taxableAmt = Math.Round(grossAmt - dedAmt, 2)
+        taxAmt = Math.Round(taxableAmt * (Val(textBox15.Text) / 100), 2)
         ' Only the exact string "Included" takes the tax out of the refund base. Any other value,
-        ' including blank, leaves trd equal to ta.
+        ' including blank, leaves itemAmt equal to grossAmt.
         If TI = "Included" Then
-            trd = ta - nt
+            itemAmt = grossAmt - taxAmt
         Else
-            trd = ta
+            itemAmt = grossAmt
         End If
 
-        textBox12.Text = ted
-        textBox14.Text = nt
-        TextBox25.Text = trd
-        textBox11.Text = (trd - ted) + nt
+        textBox12.Text = dedAmt
+        textBox14.Text = taxAmt
+        TextBox25.Text = itemAmt
+        textBox11.Text = (itemAmt - dedAmt) + taxAmt
     End Sub
     Private Sub TextBox35_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox35.KeyUp
         Dim PQ As Integer = 0
         Dim RQ As Integer = 0
-        ' PQ and RQ use the same unit as Dis in Calculate: the count times TextBox34, plus the
+        ' PQ and RQ use the same unit as qty in Calculate: the count times TextBox34, plus the
         ' loose count. Example: Label34=2, Label35=5, TextBox34=10 gives PQ=25. Assigning to
         ' Integer rounds any fraction.
         PQ = Val(Label34.Text) * Val(TextBox34.Text) + Val(Label35.Text)
