@@ -508,15 +508,15 @@ Partial Public Class PurchaseInvoice
             ' textBox12 is a discount amount taken off the value in textBox11, and textBox15 is a
             ' percentage applied to what remains. Example: 200, 20 and 5 give textBox13 = 20 * 100
             ' / 200 = 10, textBox14 = 180 * 5 / 100 = 9 and TextBox36 = 200 - 20 + 9 = 189.
-            Dim tax As Double = CDbl(textBox11.Text)
-            Dim reqDis As Double = CDbl(textBox12.Text)
+            Dim itemAmt As Double = CDbl(textBox11.Text)
+            Dim disAmt As Double = CDbl(textBox12.Text)
             ' A zero in textBox11 is a Double division and yields Infinity, not an exception.
-            Dim rDis As Double = Math.Round((reqDis * 100) / tax, 2)
-            Dim dis1 As Double = CDbl(textBox15.Text)
-            Dim rDis1 As Double = Math.Round(((tax - reqDis) * (dis1 / 100)), 2)
-            textBox13.Text = Convert.ToString(rDis)
-            textBox14.Text = Convert.ToString(rDis1)
-            TextBox36.Text = Convert.ToString(Math.Round(tax - reqDis + rDis1, 2))
+            Dim disPer As Double = Math.Round((disAmt * 100) / itemAmt, 2)
+            Dim taxPer As Double = CDbl(textBox15.Text)
+            Dim taxAmt As Double = Math.Round(((itemAmt - disAmt) * (taxPer / 100)), 2)
+            textBox13.Text = Convert.ToString(disPer)
+            textBox14.Text = Convert.ToString(taxAmt)
+            TextBox36.Text = Convert.ToString(Math.Round(itemAmt - disAmt + taxAmt, 2))
         End If
     End Sub
 
