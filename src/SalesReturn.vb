@@ -106,7 +106,7 @@ Partial Public Class SalesReturn
                 ' use final date format for mysql 
                 Dim srdate As String = words(2) + "-" + words(1) + "-" + words(0)
 
-                Dim q2 As Integer = 0
+                Dim row As Integer = 0
                 Dim ptrate As Double = 0
 
                 ' The last grid row is never saved. The stock loop, the quantity total and the SMS
@@ -115,27 +115,27 @@ Partial Public Class SalesReturn
 
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                 con.Open()
-                ' Every command below is bound to ar1. Stock, return lines, receipt, commission,
+                ' Every command below is bound to trans. Stock, return lines, receipt, commission,
                 ' points and the counter are therefore saved together or not at all.
-                Dim ar1 As MySqlTransaction = con.BeginTransaction
+                Dim trans As MySqlTransaction = con.BeginTransaction
 
                 Try
-                    While q2 < k
+                    While row < k
                         Dim newStock As Double = 0
                         Dim company As String = ""
                         Dim group As String = ""
 
                         cmd.Connection = con
-                        cmd.Transaction = ar1
+                        cmd.Transaction = trans
                         cmd.Parameters.Clear()
                         cmd.CommandText = "select Stock, Company_Name, Group_Name from item Where Item_Code=@Item_Code"
-                        cmd.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, q2).Value))
+                        cmd.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, row).Value))
                         dr = cmd.ExecuteReader
                         If dr.Read Then
                             ' Returned quantity goes back into stock. For example, a stock of 10
                             ' with 3 returned becomes 13. If the item code is not found, newStock
                             ' stays 0 and the update below matches no row.
-                            newStock = Convert.ToDouble(dr(0)) + Convert.ToDouble(dataGridView1.Item(5, q2).Value)
+                            newStock = Convert.ToDouble(dr(0)) + Convert.ToDouble(dataGridView1.Item(5, row).Value)
                             company = dr(1).ToString()
                             group = dr(2).ToString()
                         End If
@@ -144,33 +144,33 @@ Partial Public Class SalesReturn
                         dr.Dispose()
 
                         cmd1.Connection = con
-                        cmd1.Transaction = ar1
+                        cmd1.Transaction = trans
                         cmd1.Parameters.Clear()
                         cmd1.CommandText = "update item set Stock=@Stock where Item_Code=@Item_Code"
                         cmd1.Parameters.AddWithValue("@Stock", Trim(newStock))
-                        cmd1.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, q2).Value))
+                        cmd1.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, row).Value))
                         cmd1.ExecuteNonQuery()
 
                         cmd2.Connection = con
-                        cmd2.Transaction = ar1
+                        cmd2.Transaction = trans
                         cmd2.Parameters.Clear()
                         cmd2.CommandText = "select P_Rate from salesinvoice Where Bill_No=@Bill_No AND Item_Code=@Item_Code"
                         cmd2.Parameters.AddWithValue("@Bill_No", Trim(TextBox2.Text))
-                        cmd2.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, q2).Value))
+                        cmd2.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, row).Value))
                         Dim drpr As MySqlDataReader = cmd2.ExecuteReader
                         ptrate = 0
                         If drpr.Read Then
                             ' The cost of the returned line is the bill's purchase rate times the
                             ' returned quantity, for example 40 x 3 = 120. Only the first matching
                             ' bill line is read.
-                            ptrate = Convert.ToDouble(drpr(0)) * Convert.ToDouble(dataGridView1.Item(5, q2).Value)
+                            ptrate = Convert.ToDouble(drpr(0)) * Convert.ToDouble(dataGridView1.Item(5, row).Value)
                         End If
                         drpr.Dispose()
 
                         '---------- INSERT INTO salesreturn table  -----------
 
                         cmd3.Connection = con
-                        cmd3.Transaction = ar1
+                        cmd3.Transaction = trans
                         cmd3.Parameters.Clear()
                         ' Each grid row becomes one salesreturn row. The screen totals
                         ' (Total_Value through Bal_Amt) are repeated on every row of the same
@@ -184,16 +184,16 @@ Partial Public Class SalesReturn
                         cmd3.Parameters.AddWithValue("@Return_Date", Trim(srdate))
                         cmd3.Parameters.AddWithValue("@Sales_Type", Trim(comboBox1.Text))
                         cmd3.Parameters.AddWithValue("@Tax_Type", Trim(comboBox2.Text))
-                        cmd3.Parameters.AddWithValue("@Barcode", Trim(dataGridView1.Item(1, q2).Value))
-                        cmd3.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, q2).Value))
-                        cmd3.Parameters.AddWithValue("@Item_Name", Trim(dataGridView1.Item(3, q2).Value))
-                        cmd3.Parameters.AddWithValue("@MRP", Trim(dataGridView1.Item(6, q2).Value))
-                        cmd3.Parameters.AddWithValue("@Qty_Ret", Trim(dataGridView1.Item(5, q2).Value))
-                        cmd3.Parameters.AddWithValue("@S_Rate", Trim(dataGridView1.Item(7, q2).Value))
-                        cmd3.Parameters.AddWithValue("@Item_Amt", Trim(dataGridView1.Item(9, q2).Value))
-                        cmd3.Parameters.AddWithValue("@Ded_Amt", Trim(dataGridView1.Item(8, q2).Value))
-                        cmd3.Parameters.AddWithValue("@Tax_Amt", Trim(dataGridView1.Item(10, q2).Value))
-                        cmd3.Parameters.AddWithValue("@Total_Amt", Trim(dataGridView1.Item(11, q2).Value))
+                        cmd3.Parameters.AddWithValue("@Barcode", Trim(dataGridView1.Item(1, row).Value))
+                        cmd3.Parameters.AddWithValue("@Item_Code", Trim(dataGridView1.Item(2, row).Value))
+                        cmd3.Parameters.AddWithValue("@Item_Name", Trim(dataGridView1.Item(3, row).Value))
+                        cmd3.Parameters.AddWithValue("@MRP", Trim(dataGridView1.Item(6, row).Value))
+                        cmd3.Parameters.AddWithValue("@Qty_Ret", Trim(dataGridView1.Item(5, row).Value))
+                        cmd3.Parameters.AddWithValue("@S_Rate", Trim(dataGridView1.Item(7, row).Value))
+                        cmd3.Parameters.AddWithValue("@Item_Amt", Trim(dataGridView1.Item(9, row).Value))
+                        cmd3.Parameters.AddWithValue("@Ded_Amt", Trim(dataGridView1.Item(8, row).Value))
+                        cmd3.Parameters.AddWithValue("@Tax_Amt", Trim(dataGridView1.Item(10, row).Value))
+                        cmd3.Parameters.AddWithValue("@Total_Amt", Trim(dataGridView1.Item(11, row).Value))
                         cmd3.Parameters.AddWithValue("@Total_Value", Trim(label22.Text))
                         cmd3.Parameters.AddWithValue("@Total_Ded", Trim(label23.Text))
                         cmd3.Parameters.AddWithValue("@Total_Tax", Trim(label25.Text))
@@ -211,16 +211,16 @@ Partial Public Class SalesReturn
                         cmd3.Parameters.AddWithValue("@P_Rate", Trim(ptrate))
                         ' The time is stored apart from the date, in 24-hour form.
                         cmd3.Parameters.AddWithValue("@Return_Time", Now.ToString("HH:mm:ss"))
-                        cmd3.Parameters.AddWithValue("@HSNCode", Trim(dataGridView1.Item(14, q2).Value))
-                        cmd3.Parameters.AddWithValue("@CGST_Per", Trim(dataGridView1.Item(15, q2).Value))
-                        cmd3.Parameters.AddWithValue("@CGST_Amt", Trim(dataGridView1.Item(16, q2).Value))
-                        cmd3.Parameters.AddWithValue("@SGST_Per", Trim(dataGridView1.Item(17, q2).Value))
-                        cmd3.Parameters.AddWithValue("@SGST_Amt", Trim(dataGridView1.Item(18, q2).Value))
-                        cmd3.Parameters.AddWithValue("@IGST_Per", Trim(dataGridView1.Item(19, q2).Value))
-                        cmd3.Parameters.AddWithValue("@IGST_Amt", Trim(dataGridView1.Item(20, q2).Value))
+                        cmd3.Parameters.AddWithValue("@HSNCode", Trim(dataGridView1.Item(14, row).Value))
+                        cmd3.Parameters.AddWithValue("@CGST_Per", Trim(dataGridView1.Item(15, row).Value))
+                        cmd3.Parameters.AddWithValue("@CGST_Amt", Trim(dataGridView1.Item(16, row).Value))
+                        cmd3.Parameters.AddWithValue("@SGST_Per", Trim(dataGridView1.Item(17, row).Value))
+                        cmd3.Parameters.AddWithValue("@SGST_Amt", Trim(dataGridView1.Item(18, row).Value))
+                        cmd3.Parameters.AddWithValue("@IGST_Per", Trim(dataGridView1.Item(19, row).Value))
+                        cmd3.Parameters.AddWithValue("@IGST_Amt", Trim(dataGridView1.Item(20, row).Value))
 
                         cmd3.ExecuteNonQuery()
-                        q2 = q2 + 1
+                        row = row + 1
                     End While
 
                     Dim adjVal As Double = 0
@@ -233,7 +233,7 @@ Partial Public Class SalesReturn
 
                         Dim cmdrc As New MySqlCommand
                         cmdrc.Connection = con
-                        cmdrc.Transaction = ar1
+                        cmdrc.Transaction = trans
                         ' Max(ID) is NULL on an empty table, and its text is then "", so recptno
                         ' stays 0 and the first receipt is number 1. It is read inside the same
                         ' transaction as the insert.
@@ -271,7 +271,7 @@ Partial Public Class SalesReturn
 
                         Dim cmdcr As New MySqlCommand
                         cmdcr.Connection = con
-                        cmdcr.Transaction = ar1
+                        cmdcr.Transaction = trans
                         ' Amounts are stored negated, so the refund offsets ordinary receipts in
                         ' any total. Status and Bank_Amt are fixed in the SQL.
                         cmdcr.CommandText = "insert into creditreceipt" & _
@@ -304,7 +304,7 @@ Partial Public Class SalesReturn
                     empname = ""
                     Dim cmdcm1 As New MySqlCommand
                     cmdcm1.Connection = con
-                    cmdcm1.Transaction = ar1
+                    cmdcm1.Transaction = trans
                     ' If the bill has several commission rows, the last one read supplies the
                     ' salesperson. With none, Emp_ID and Emp_Name are saved empty.
                     cmdcm1.CommandText = "SELECT Emp_ID, Emp_Name FROM salescomm where Bill_No=@Bill_No"
@@ -318,26 +318,26 @@ Partial Public Class SalesReturn
 
                     drcm.Dispose()
 
-                    ' Despite its name, tamt sums the returned quantities from column 5, not
-                    ' amounts. For example, quantities 2 and 3 store Tot_Item as -5. Fractional
-                    ' quantities are rounded into the Integer.
-                    Dim tqty As Integer = 0
-                    Dim tamt As Integer = 0
+                    ' totalQty sums the returned quantities from column 5. For example, quantities
+                    ' 2 and 3 store Tot_Item as -5. Fractional quantities are rounded into the
+                    ' Integer.
+                    Dim i As Integer = 0
+                    Dim totalQty As Integer = 0
 
-                    While tqty < dataGridView1.Rows.Count - 1
-                        tamt = tamt + dataGridView1.Item(5, tqty).Value
-                        tqty = tqty + 1
+                    While i < dataGridView1.Rows.Count - 1
+                        totalQty = totalQty + dataGridView1.Item(5, i).Value
+                        i = i + 1
                     End While
 
                     Dim cmdcm As New MySqlCommand
                     cmdcm.Connection = con
-                    cmdcm.Transaction = ar1
+                    cmdcm.Transaction = trans
                     cmdcm.CommandText = "INSERT INTO salescomm(Bill_Date, Bill_No, Emp_ID, Emp_Name, Tot_Item, Tot_Amt, Recvd_Amt, Type, Status) VALUES (@Bill_Date, @Bill_No, @Emp_ID, @Emp_Name, @Tot_Item, @Tot_Amt, @Recvd_Amt, 'Return', 'Active')"
                     cmdcm.Parameters.AddWithValue("@Bill_Date", srdate)
                     cmdcm.Parameters.AddWithValue("@Bill_No", TextBox2.Text)
                     cmdcm.Parameters.AddWithValue("@Emp_ID", empid)
                     cmdcm.Parameters.AddWithValue("@Emp_Name", empname)
-                    cmdcm.Parameters.AddWithValue("@Tot_Item", (-1 * tamt).ToString())
+                    cmdcm.Parameters.AddWithValue("@Tot_Item", (-1 * totalQty).ToString())
                     ' CInt throws on an empty or non-numeric gross or refund box, even when the
                     ' refund is zero and no receipt was written. The exception reaches the outer
                     ' Catch and rolls back the whole return, so both boxes must hold a number.
@@ -348,11 +348,11 @@ Partial Public Class SalesReturn
 
                     '--------------------code to UPDATE IN POINTSTRANS table
                     'GET REWARDZ PERCENT
-                    Dim rwpnt As Double = 0.0
+                    Dim rewardPer As Double = 0.0
 
                     Dim cmdrz As New MySqlCommand
                     cmdrz.Connection = con
-                    cmdrz.Transaction = ar1
+                    cmdrz.Transaction = trans
                     ' The last RW_Per row read wins. With no rows the rate stays 0 and no points
                     ' are deducted.
                     cmdrz.CommandText = "SELECT RW_Per FROM rewardzpoint"
@@ -360,63 +360,63 @@ Partial Public Class SalesReturn
                     Dim drrs As MySqlDataReader = cmdrz.ExecuteReader
 
                     While drrs.Read
-                        rwpnt = drrs(0)
+                        rewardPer = drrs(0)
                     End While
 
                     drrs.Dispose()
 
                     'CALCULATE REWARDZ POINTS AGAINST THE GROSS BILL VALUE
-                    Dim rwpts As Integer = 0
+                    Dim hundreds As Integer = 0
                     ' Points are reversed only for each whole 100 of the gross refund. For
                     ' example, a gross of 1250 leaves 50, giving (1250 - 50) / 100 = 12; at an
-                    ' RW_Per of 2, rptrs is -24. The product is rounded into an Integer.
-                    rwpts = CInt(textBox19.Text) Mod 100
-                    rwpts = (CInt(textBox19.Text) - rwpts) / 100
-                    Dim rptrs As Integer = -1 * (rwpts * rwpnt)
+                    ' RW_Per of 2, rewardPoints is -24. The product is rounded into an Integer.
+                    hundreds = CInt(textBox19.Text) Mod 100
+                    hundreds = (CInt(textBox19.Text) - hundreds) / 100
+                    Dim rewardPoints As Integer = -1 * (hundreds * rewardPer)
 
-                    Dim cpts As Integer = 0
-                    Dim topt As Integer = 0
+                    Dim openPoints As Integer = 0
+                    Dim closePoints As Integer = 0
 
                     Dim cmdpt1 As New MySqlCommand
                     cmdpt1.Connection = con
-                    cmdpt1.Transaction = ar1
+                    cmdpt1.Transaction = trans
                     cmdpt1.CommandText = "SELECT RW_Points FROM customer where Customer_ID=@Customer_ID"
                     cmdpt1.Parameters.AddWithValue("@Customer_ID", TextBox30.Text)
                     Dim drpt1 As MySqlDataReader = cmdpt1.ExecuteReader
 
                     While drpt1.Read
-                        cpts = drpt1(0)
+                        openPoints = drpt1(0)
                     End While
 
                     drpt1.Dispose()
 
                     ' Nothing stops the closing balance from going below zero. An unknown
-                    ' Customer_ID opens at 0 and closes at rptrs.
-                    topt = cpts + rptrs
+                    ' Customer_ID opens at 0 and closes at rewardPoints.
+                    closePoints = openPoints + rewardPoints
                     Dim cmd4 As New MySqlCommand
                     cmd4.Connection = con
-                    cmd4.Transaction = ar1
+                    cmd4.Transaction = trans
                     cmd4.CommandText = "INSERT INTO pointstrans(Bill_Date, Bill_No, Cust_ID, Cust_Name, Open_Pt, Rewardz_Pt, Redeem_Pt, Close_Pt) VALUES (@Bill_Date, @Bill_No, @Cust_ID, @Cust_Name, @Open_Pt, @Rewardz_Pt, '0', @Close_Pt)"
                     cmd4.Parameters.AddWithValue("@Bill_Date", srdate)
                     cmd4.Parameters.AddWithValue("@Bill_No", TextBox2.Text)
                     cmd4.Parameters.AddWithValue("@Cust_ID", TextBox30.Text)
                     cmd4.Parameters.AddWithValue("@Cust_Name", TextBox3.Text)
-                    cmd4.Parameters.AddWithValue("@Open_Pt", cpts.ToString())
-                    cmd4.Parameters.AddWithValue("@Rewardz_Pt", rptrs.ToString())
-                    cmd4.Parameters.AddWithValue("@Close_Pt", topt.ToString())
+                    cmd4.Parameters.AddWithValue("@Open_Pt", openPoints.ToString())
+                    cmd4.Parameters.AddWithValue("@Rewardz_Pt", rewardPoints.ToString())
+                    cmd4.Parameters.AddWithValue("@Close_Pt", closePoints.ToString())
                     cmd4.ExecuteNonQuery()
 
                     Dim cmd5 As New MySqlCommand
                     cmd5.Connection = con
-                    cmd5.Transaction = ar1
+                    cmd5.Transaction = trans
                     cmd5.CommandText = "Update customer set RW_Points=@RW_Points where Customer_ID=@Customer_ID"
-                    cmd5.Parameters.AddWithValue("@RW_Points", topt.ToString())
+                    cmd5.Parameters.AddWithValue("@RW_Points", closePoints.ToString())
                     cmd5.Parameters.AddWithValue("@Customer_ID", TextBox30.Text)
                     cmd5.ExecuteNonQuery()
 
                     Dim cmd6 As New MySqlCommand
                     cmd6.Connection = con
-                    cmd6.Transaction = ar1
+                    cmd6.Transaction = trans
                     ' The credit-note counter is written inside the transaction, so it advances
                     ' only when the return commits.
                     cmd6.CommandText = "UPDATE generateid SET CreditNote='" & Convert.ToString(gbvar1) & "' Where ID='1'"
@@ -424,7 +424,7 @@ Partial Public Class SalesReturn
 
                     ' Printing and the SMS come after the commit, so a failed SMS cannot undo the
                     ' saved return. The SMS code reopens the same connection on its own.
-                    ar1.Commit()
+                    trans.Commit()
                     con.Close()
                     MsgBox("Bill Returned.. (" & TextBox2.Text & ") CN No (" & textBox1.Text & ")", vbOKOnly)
 
@@ -463,7 +463,7 @@ Partial Public Class SalesReturn
                                         str9 = New String(chars)
                                     End If
 
-                                    Dim fnstr As String = "Hi " & TextBox3.Text & ", You Returned " & str9 & " Worth " & Label18.Text & " " & textBox19.Text & " from us. Available Points " & topt & " Inconvinience caused is regretted. HAPPY SHOPPING.. Visit Again!"
+                                    Dim fnstr As String = "Hi " & TextBox3.Text & ", You Returned " & str9 & " Worth " & Label18.Text & " " & textBox19.Text & " from us. Available Points " & closePoints & " Inconvinience caused is regretted. HAPPY SHOPPING.. Visit Again!"
 
                                     Try
                                         ' The URL is plain concatenation of the stored smsconfig
@@ -496,7 +496,7 @@ Partial Public Class SalesReturn
                     ' Rollback has its own Try, so a failed rollback is still reported and the
                     ' connection still gets closed.
                     Try
-                        ar1.Rollback()
+                        trans.Rollback()
 
                     Catch ex2 As Exception
                         MsgBox("Rollback Exception : " & ex2.Message, vbOKOnly)
