@@ -98,13 +98,13 @@ Partial Public Class SalesReturn
                     ComboBox3.Focus()
                     Exit Sub
                 End If
-                Dim s9 As String = dateTimePicker1.Text
+                Dim dateText As String = dateTimePicker1.Text
                 ' This assumes the picker text is day/month/year separated by "/", and rebuilds it
                 ' as year-month-day for MySQL. Text with fewer than three parts throws before the
                 ' connection is opened.
-                Dim words() As String = s9.Split(New Char() {"/"c})
+                Dim dateParts() As String = dateText.Split(New Char() {"/"c})
                 ' use final date format for mysql 
-                Dim srdate As String = words(2) + "-" + words(1) + "-" + words(0)
+                Dim returnDate As String = dateParts(2) + "-" + dateParts(1) + "-" + dateParts(0)
 
                 Dim row As Integer = 0
                 Dim ptrate As Double = 0
@@ -181,7 +181,7 @@ Partial Public Class SalesReturn
                         cmd3.Parameters.AddWithValue("@CN_No", Trim(textBox1.Text))
                         cmd3.Parameters.AddWithValue("@Bill_No", Trim(TextBox2.Text))
                         cmd3.Parameters.AddWithValue("@Party_Name", Trim(TextBox3.Text))
-                        cmd3.Parameters.AddWithValue("@Return_Date", Trim(srdate))
+                        cmd3.Parameters.AddWithValue("@Return_Date", Trim(returnDate))
                         cmd3.Parameters.AddWithValue("@Sales_Type", Trim(comboBox1.Text))
                         cmd3.Parameters.AddWithValue("@Tax_Type", Trim(comboBox2.Text))
                         cmd3.Parameters.AddWithValue("@Barcode", Trim(dataGridView1.Item(1, row).Value))
@@ -278,7 +278,7 @@ Partial Public Class SalesReturn
                                          "(Recpt_No, Recpt_Date, Bill_No, Cust_ID, Customer_Name, Gross_Amt, Recpt_Amt, Bal_Amt, Mode, Mode_No, Mode_Date, Bank_Name, Remarks, Status, Login_Name, Cash_Amt, Bank_Amt) VALUES " & _
                                          "(@Recpt_No, @Recpt_Date, @Bill_No, @Cust_ID, @Customer_Name, @Gross_Amt, @Recpt_Amt, @Bal_Amt, @Mode, @Mode_No, @Mode_Date, @Bank_Name, @Remarks, 'Paid', @Login_Name, @Cash_Amt, '0')"
                         cmdcr.Parameters.AddWithValue("@Recpt_No", Trim(CRecpt))
-                        cmdcr.Parameters.AddWithValue("@Recpt_Date", Trim(srdate))
+                        cmdcr.Parameters.AddWithValue("@Recpt_Date", Trim(returnDate))
                         ' Bill_No in creditreceipt gets the credit-note number from textBox1, not
                         ' the original bill in TextBox2 that the other tables use.
                         cmdcr.Parameters.AddWithValue("@Bill_No", Trim(textBox1.Text))
@@ -289,7 +289,7 @@ Partial Public Class SalesReturn
                         cmdcr.Parameters.AddWithValue("@Bal_Amt", Trim(-Val(TextBox28.Text)))
                         cmdcr.Parameters.AddWithValue("@Mode", Trim(comboBox1.Text))
                         cmdcr.Parameters.AddWithValue("@Mode_No", Trim(TextBox33.Text))
-                        cmdcr.Parameters.AddWithValue("@Mode_Date", Trim(srdate))
+                        cmdcr.Parameters.AddWithValue("@Mode_Date", Trim(returnDate))
                         cmdcr.Parameters.AddWithValue("@Bank_Name", Trim(ComboBox3.Text))
                         cmdcr.Parameters.AddWithValue("@Remarks", Trim(textBox21.Text))
                         cmdcr.Parameters.AddWithValue("@Login_Name", Trim(Login.Username))
@@ -333,7 +333,7 @@ Partial Public Class SalesReturn
                     cmdcm.Connection = con
                     cmdcm.Transaction = trans
                     cmdcm.CommandText = "INSERT INTO salescomm(Bill_Date, Bill_No, Emp_ID, Emp_Name, Tot_Item, Tot_Amt, Recvd_Amt, Type, Status) VALUES (@Bill_Date, @Bill_No, @Emp_ID, @Emp_Name, @Tot_Item, @Tot_Amt, @Recvd_Amt, 'Return', 'Active')"
-                    cmdcm.Parameters.AddWithValue("@Bill_Date", srdate)
+                    cmdcm.Parameters.AddWithValue("@Bill_Date", returnDate)
                     cmdcm.Parameters.AddWithValue("@Bill_No", TextBox2.Text)
                     cmdcm.Parameters.AddWithValue("@Emp_ID", empid)
                     cmdcm.Parameters.AddWithValue("@Emp_Name", empname)
@@ -397,7 +397,7 @@ Partial Public Class SalesReturn
                     cmd4.Connection = con
                     cmd4.Transaction = trans
                     cmd4.CommandText = "INSERT INTO pointstrans(Bill_Date, Bill_No, Cust_ID, Cust_Name, Open_Pt, Rewardz_Pt, Redeem_Pt, Close_Pt) VALUES (@Bill_Date, @Bill_No, @Cust_ID, @Cust_Name, @Open_Pt, @Rewardz_Pt, '0', @Close_Pt)"
-                    cmd4.Parameters.AddWithValue("@Bill_Date", srdate)
+                    cmd4.Parameters.AddWithValue("@Bill_Date", returnDate)
                     cmd4.Parameters.AddWithValue("@Bill_No", TextBox2.Text)
                     cmd4.Parameters.AddWithValue("@Cust_ID", TextBox30.Text)
                     cmd4.Parameters.AddWithValue("@Cust_Name", TextBox3.Text)
@@ -454,23 +454,23 @@ Partial Public Class SalesReturn
                                     ' The message names the first item, cut to 15 characters, plus
                                     ' a count of the others. For example, with three saved lines
                                     ' (Rows.Count 4) it reads "name + 2 Items".
-                                    Dim s5 As String = dataGridView1.Item(3, 0).Value
-                                    Dim chars() As Char = s5.Take(15).ToArray()
-                                    Dim str9 As String
+                                    Dim firstItem As String = dataGridView1.Item(3, 0).Value
+                                    Dim chars() As Char = firstItem.Take(15).ToArray()
+                                    Dim itemText As String
                                     If dataGridView1.Rows.Count - 1 > 1 Then
-                                        str9 = New String(chars) & " + " & (dataGridView1.Rows.Count - 2).ToString & " Items"
+                                        itemText = New String(chars) & " + " & (dataGridView1.Rows.Count - 2).ToString & " Items"
                                     Else
-                                        str9 = New String(chars)
+                                        itemText = New String(chars)
                                     End If
 
-                                    Dim fnstr As String = "Hi " & TextBox3.Text & ", You Returned " & str9 & " Worth " & Label18.Text & " " & textBox19.Text & " from us. Available Points " & closePoints & " Inconvinience caused is regretted. HAPPY SHOPPING.. Visit Again!"
+                                    Dim message As String = "Hi " & TextBox3.Text & ", You Returned " & itemText & " Worth " & Label18.Text & " " & textBox19.Text & " from us. Available Points " & closePoints & " Inconvinience caused is regretted. HAPPY SHOPPING.. Visit Again!"
 
                                     Try
                                         ' The URL is plain concatenation of the stored smsconfig
                                         ' fields with the encoded number and message. The stored
                                         ' values must therefore carry every separator the address
                                         ' needs, and only the number and message are encoded here.
-                                        Dim myurl As String = senderid & pass & WebUtility.UrlEncode(textBox4.Text) & apiid & WebUtility.UrlEncode(fnstr)
+                                        Dim myurl As String = senderid & pass & WebUtility.UrlEncode(textBox4.Text) & apiid & WebUtility.UrlEncode(message)
                                         webReq = System.Net.WebRequest.Create(myurl)
                                         webResp = webReq.GetResponse()
                                         webResp.Close()
