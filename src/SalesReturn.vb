@@ -223,9 +223,6 @@ Partial Public Class SalesReturn
                         row = row + 1
                     End While
 
-                    Dim adjVal As Double = 0
-                    Dim redf As Double = 0
-
                     ' A refund receipt is written only when the refund amount is non-zero. Val
                     ' gives 0 for empty or non-numeric text.
                     If Val(TextBox27.Text) <> 0 Then
