@@ -12,8 +12,8 @@ Partial Public Class Item
     ''' takes focus and stops the save.
     ''' </summary>
     Private Sub button4_Click(sender As Object, e As EventArgs) Handles button4.Click
-        Dim SS As String
-        Dim BB As String
+        Dim STaxIncluded As String
+        Dim TaxIncluded As String
         textBox1.BackColor = SystemColors.Window
         textBox2.BackColor = SystemColors.Control
         TextBox3.BackColor = SystemColors.Window
@@ -74,17 +74,17 @@ Partial Public Class Item
             ' write into the boxes is what gets inserted.
             AutoGenID()
             BarcodeSetting()
-            BB = ""
+            TaxIncluded = ""
             If CheckBox1.Checked Then
-                BB = "Included"
+                TaxIncluded = "Included"
             Else
-                BB = "Excluded"
+                TaxIncluded = "Excluded"
             End If
-            SS = ""
+            STaxIncluded = ""
             If CheckBox2.Checked Then
-                SS = "Included"
+                STaxIncluded = "Included"
             Else
-                SS = "Excluded"
+                STaxIncluded = "Excluded"
             End If
             Try
                 ' con and cmd are shared by every method on this form, so each path closes con
@@ -112,14 +112,14 @@ Partial Public Class Item
                 cmd.Parameters.AddWithValue("@TaxPer", TextBox12.Text)
                 ' Tax flags are stored as the literal words "Included" or "Excluded". Readers test
                 ' for "Included" only.
-                cmd.Parameters.AddWithValue("@TaxIncluded", BB)
+                cmd.Parameters.AddWithValue("@TaxIncluded", TaxIncluded)
                 cmd.Parameters.AddWithValue("@BoxPack", TextBox15.Text)
                 cmd.Parameters.AddWithValue("@PCode", TextBox17.Text)
                 cmd.Parameters.AddWithValue("@SCode", TextBox16.Text)
                 cmd.Parameters.AddWithValue("@Custom1", TextBox19.Text)
                 cmd.Parameters.AddWithValue("@Custom2", TextBox18.Text)
                 cmd.Parameters.AddWithValue("@Custom3", TextBox22.Text)
-                cmd.Parameters.AddWithValue("@STaxIncluded", SS)
+                cmd.Parameters.AddWithValue("@STaxIncluded", STaxIncluded)
                 cmd.Parameters.AddWithValue("@HSNCode", TextBox23.Text)
                 cmd.Connection = con
                 cmd.ExecuteNonQuery()
@@ -382,8 +382,8 @@ Partial Public Class Item
     ''' without the company box.
     ''' </summary>
     Private Sub button6_Click(sender As Object, e As EventArgs) Handles button6.Click
-        Dim SS As String
-        Dim BB As String
+        Dim STaxIncluded As String
+        Dim TaxIncluded As String
         textBox1.BackColor = SystemColors.Window
         textBox2.BackColor = SystemColors.Control
         TextBox3.BackColor = SystemColors.Window
@@ -435,17 +435,17 @@ Partial Public Class Item
             TextBox12.Focus()
             Return
         Else
-            BB = ""
+            TaxIncluded = ""
             If CheckBox1.Checked Then
-                BB = "Included"
+                TaxIncluded = "Included"
             Else
-                BB = "Excluded"
+                TaxIncluded = "Excluded"
             End If
-            SS = ""
+            STaxIncluded = ""
             If CheckBox2.Checked Then
-                SS = "Included"
+                STaxIncluded = "Included"
             Else
-                SS = "Excluded"
+                STaxIncluded = "Excluded"
             End If
             Try
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -467,14 +467,14 @@ Partial Public Class Item
                 cmd.Parameters.AddWithValue("@Reorder", TextBox8.Text)
                 cmd.Parameters.AddWithValue("@TaxType", ComboBox2.Text)
                 cmd.Parameters.AddWithValue("@TaxPer", TextBox12.Text)
-                cmd.Parameters.AddWithValue("@TaxIncluded", BB)
+                cmd.Parameters.AddWithValue("@TaxIncluded", TaxIncluded)
                 cmd.Parameters.AddWithValue("@BoxPack", TextBox15.Text)
                 cmd.Parameters.AddWithValue("@PCode", TextBox17.Text)
                 cmd.Parameters.AddWithValue("@SCode", TextBox16.Text)
                 cmd.Parameters.AddWithValue("@Custom1", TextBox19.Text)
                 cmd.Parameters.AddWithValue("@Custom2", TextBox18.Text)
                 cmd.Parameters.AddWithValue("@Custom3", TextBox22.Text)
-                cmd.Parameters.AddWithValue("@STaxIncluded", SS)
+                cmd.Parameters.AddWithValue("@STaxIncluded", STaxIncluded)
                 cmd.Parameters.AddWithValue("@HSNCode", TextBox23.Text)
                 ' Named parameters bind by name, so adding @ItemCode last is fine.
                 cmd.Parameters.AddWithValue("@ItemCode", textBox2.Text)
