@@ -35,7 +35,7 @@ Public Class Login
             Exit Sub
         End If
         Username = found
-        UpdateDB.n()
+        UpdateDB.UpgradeSchema()
         BeltaVan.Show()
         Try
             con.Open()

@@ -13,7 +13,7 @@ Public Class UpdateDB
     ''' ccode after gname, pc0 after ccode, item.HSNCode after STax_Included, and Bill_Time after
     ''' Point_Amt.
     ''' </summary>
-    Public Shared Sub n()
+    Public Shared Sub UpgradeSchema()
         Dim connect As New MySqlConnection
         Dim cmd_item As New MySqlCommand
         Dim cmd_itemno As New MySqlCommand
@@ -366,7 +366,7 @@ Public Class UpdateDB
 
     ''' <summary>
     ''' Adds salesinvoice.Bill_Time, salesreturn.Return_Time and setting.gname. It depends on
-    ''' Point_Amt (U22200), P_Rate (U22180) and Version (n) already existing.
+    ''' Point_Amt (U22200), P_Rate (U22180) and Version (UpgradeSchema) already existing.
     ''' </summary>
     Public Shared Sub U22240()
         Dim connect As New MySqlConnection
@@ -464,7 +464,7 @@ Public Class UpdateDB
 
     ''' <summary>
     ''' Adds setting.ccode and HSNCode to itemgroup and item. It needs gname from U22240 and
-    ''' item.STax_Included from n.
+    ''' item.STax_Included from UpgradeSchema.
     ''' </summary>
     Public Shared Sub PreGST()
         Dim connect As New MySqlConnection
