@@ -381,8 +381,8 @@ Partial Public Class PurchaseInvoice
             SelectNextControl(t, True, True, True, True)
             e.Handled = True
         End If
-        Dim invalidChars As String = "0123456789." + Microsoft.VisualBasic.ChrW(Keys.Back)
-        If Not invalidChars.Contains(e.KeyChar) Then
+        Dim allowedChars As String = "0123456789." + Microsoft.VisualBasic.ChrW(Keys.Back)
+        If Not allowedChars.Contains(e.KeyChar) Then
             e.KeyChar = Nothing
         End If
     End Sub
@@ -393,8 +393,8 @@ Partial Public Class PurchaseInvoice
             SelectNextControl(t, True, True, True, True)
             e.Handled = True
         End If
-        Dim invalidChars As String = "0123456789." + Microsoft.VisualBasic.ChrW(Keys.Back)
-        If Not invalidChars.Contains(e.KeyChar) Then
+        Dim allowedChars As String = "0123456789." + Microsoft.VisualBasic.ChrW(Keys.Back)
+        If Not allowedChars.Contains(e.KeyChar) Then
             e.KeyChar = Nothing
         End If
     End Sub
