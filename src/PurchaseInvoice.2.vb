@@ -9,7 +9,7 @@ Partial Public Class PurchaseInvoice
     ''' Nothing is loaded when the login row is not found.
     ''' </summary>
     Sub FilterInvoice()
-        Dim role As String = ""
+        Dim loginType As String = ""
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
@@ -19,7 +19,7 @@ Partial Public Class PurchaseInvoice
             cmd.Connection = con
             dr = cmd.ExecuteReader
             While dr.Read
-                role = dr(0).ToString
+                loginType = dr(0).ToString
             End While
             con.Close()
         Catch ex As Exception
@@ -28,7 +28,7 @@ Partial Public Class PurchaseInvoice
         End Try
 
         Dim str As String = ""
-        If role <> "" Then
+        If loginType <> "" Then
 
             Dim dt As New DataTable
             Dim sSql1 As String = ""
@@ -47,7 +47,7 @@ Partial Public Class PurchaseInvoice
 
             ' With both search boxes empty the grid is cleared instead of listing every invoice.
             If sSql1 <> "" Then
-                If role = "Admin" Then
+                If loginType = "Admin" Then
                     ' GROUP BY Invoice_No collapses the per-item rows so each invoice is listed
                     ' once.
                     str = "select Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Total_Value, Total_Dis, Total_Tax, Total_Bill, Gross_Bill, Remark from purchaseinvoice Where Status<>'Cancel' " & sSql1 & " GROUP BY Invoice_No ORDER BY ID DESC"
@@ -257,7 +257,7 @@ Partial Public Class PurchaseInvoice
                 ' Needs the picker text to hold at least two slashes, otherwise words(2) throws
                 ' before any database work. A d/m/y text is rebuilt in y-m-d order.
                 Dim vDt As String = words(2) & "-" & words(1) & "-" & words(0)
-                Dim lType As String = ""
+                Dim loginType As String = ""
                 Try
                     con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                     con.Open()
@@ -267,7 +267,7 @@ Partial Public Class PurchaseInvoice
                     cmd.Connection = con
                     dr = cmd.ExecuteReader
                     While dr.Read
-                        lType = dr(0).ToString
+                        loginType = dr(0).ToString
                     End While
                     dr.Dispose()
                     con.Close()
@@ -276,9 +276,9 @@ Partial Public Class PurchaseInvoice
                     con.Close()
                 End Try
 
-                If lType <> "" Then
+                If loginType <> "" Then
                     ' Non-admin login types stop here before anything is changed.
-                    If lType <> "Admin" Then
+                    If loginType <> "Admin" Then
                         MsgBox("Only Admin can delete...")
                         Exit Sub
                     End If

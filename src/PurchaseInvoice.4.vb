@@ -54,7 +54,7 @@ Partial Public Class PurchaseInvoice
                 i = 0
                 ' The loop below runs i from 0 to k - 1, so the last grid row is never saved.
                 k = dataGridView1.Rows.Count - 1
-                Dim Per_Name As String = ""
+                Dim loginType As String = ""
                 Try
                     con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                     con.Open()
@@ -64,7 +64,7 @@ Partial Public Class PurchaseInvoice
                     cmd.Connection = con
                     dr = cmd.ExecuteReader
                     While dr.Read
-                        Per_Name = dr(0).ToString
+                        loginType = dr(0).ToString
                     End While
                     dr.Dispose()
                     con.Close()
@@ -75,8 +75,8 @@ Partial Public Class PurchaseInvoice
 
                 ' A login type that is found and is not "Admin" stops the save before the
                 ' transaction opens.
-                If Per_Name <> "" Then
-                    If Per_Name <> "Admin" Then
+                If loginType <> "" Then
+                    If loginType <> "Admin" Then
                         MsgBox("Only Admin can update...")
                         Return
                     End If

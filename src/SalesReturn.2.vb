@@ -255,11 +255,11 @@ Partial Public Class SalesReturn
     End Sub
     ''' <summary>
     ''' The grid's contents depend on the login type. Admin sees every return, and other users see
-    ''' only rows with their own Login_Name. If the login type lookup fails or finds no row, H stays
+    ''' only rows with their own Login_Name. If the login type lookup fails or finds no row, loginType stays
     ''' empty and the grid is left unchanged.
     ''' </summary>
     Public Sub LoadCN()
-        Dim H As String = ""
+        Dim loginType As String = ""
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
@@ -270,15 +270,15 @@ Partial Public Class SalesReturn
             dr = cmd.ExecuteReader
             ' If several login rows match, the last Login_Type read is the one used.
             While dr.Read
-                H = dr.Item(0).ToString
+                loginType = dr.Item(0).ToString
             End While
             con.Close()
         Catch myerror As Exception
             MsgBox(myerror.Message)
             con.Close()
         End Try
-        If H <> "" Then
-            If H = "Admin" Then
+        If loginType <> "" Then
+            If loginType = "Admin" Then
                 Try
                     con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                     ' Dtab1 is cleared before each refill so the grid does not pile up rows from
@@ -325,7 +325,7 @@ Partial Public Class SalesReturn
     ''' </summary>
     Private Sub TextBox26_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox26.KeyUp
         If TextBox26.Text <> "" Then
-            Dim H As String = ""
+            Dim loginType As String = ""
             Try
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                 con.Open()
@@ -335,15 +335,15 @@ Partial Public Class SalesReturn
                 cmd.Connection = con
                 dr = cmd.ExecuteReader
                 While dr.Read
-                    H = dr.Item(0).ToString
+                    loginType = dr.Item(0).ToString
                 End While
                 con.Close()
             Catch myerror As Exception
                 MsgBox(myerror.Message)
                 con.Close()
             End Try
-            If H <> "" Then
-                If H = "Admin" Then
+            If loginType <> "" Then
+                If loginType = "Admin" Then
                     'Admin Start
                     Try
                         Dim phn As String = ""
