@@ -121,12 +121,12 @@ Partial Public Class Item
         If textBox1.Text <> "" Then
 
 
-            Dim BillNumber As String = TextBox3.Text
+            Dim itemName As String = TextBox3.Text
             If TextBox3.Text = "" Then
-                BillNumber = ""
+                itemName = ""
             End If
             ' Keeps at most the first 15 characters of the name. Shorter text is kept whole.
-            Dim chars() As Char = BillNumber.Take(15).ToArray()
+            Dim chars() As Char = itemName.Take(15).ToArray()
             Dim result As String = New String(chars)
 
 
