@@ -122,9 +122,6 @@ Partial Public Class Item
 
 
             Dim itemName As String = TextBox3.Text
-            If TextBox3.Text = "" Then
-                itemName = ""
-            End If
             ' Keeps at most the first 15 characters of the name. Shorter text is kept whole.
             Dim chars() As Char = itemName.Take(15).ToArray()
             Dim result As String = New String(chars)
