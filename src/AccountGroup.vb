@@ -42,42 +42,42 @@ Public Class AccountGroup
     End Sub
 
     Sub AutoGenID()
-        Dim a As Integer = 0
+        Dim nextNo As Integer = 0
         Try
-            Dim str As String
-            Dim ToBill As String
+            Dim newId As String
+            Dim lastNo As String
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             ' con is shared by every handler. Each path closes it, including the catch, because
             ' opening an already open connection throws.
             con.Open()
-            str = "AG00000"
+            newId = "AG00000"
             cmd = New MySqlCommand("Select AccGroup from generateid", con)
             ' ExecuteScalar returns the first column of the first row. If the table is empty, the
             ' conversion below throws and the catch shows the message.
-            ToBill = cmd.ExecuteScalar
+            lastNo = cmd.ExecuteScalar
             ' The counter is kept as a plain number and read whole, so adding one turns a stored
             ' "7" into 8.
-            a = ToBill
-            a = a + 1
+            nextNo = lastNo
+            nextNo = nextNo + 1
             ' Held until Save, so the counter is only advanced after the insert succeeds.
-            gbvar1 = a
+            gbvar1 = nextNo
             ' Pads to six digits after "AG": 8 gives "AG000008", 123 gives "AG000123".
-            If a < 10 Then
-                str = "AG00000" & a
-            ElseIf a < 100 Then
-                str = "AG0000" & a
-            ElseIf a < 1000 Then
-                str = "AG000" & a
-            ElseIf a < 10000 Then
-                str = "AG00" & a
-            ElseIf a < 100000 Then
-                str = "AG0" & a
-            ElseIf a < 1000000 Then
-                str = "AG" & a
+            If nextNo < 10 Then
+                newId = "AG00000" & nextNo
+            ElseIf nextNo < 100 Then
+                newId = "AG0000" & nextNo
+            ElseIf nextNo < 1000 Then
+                newId = "AG000" & nextNo
+            ElseIf nextNo < 10000 Then
+                newId = "AG00" & nextNo
+            ElseIf nextNo < 100000 Then
+                newId = "AG0" & nextNo
+            ElseIf nextNo < 1000000 Then
+                newId = "AG" & nextNo
             Else
                 MsgBox("Your Limit is Over")
             End If
-            TextBox4.Text = str
+            TextBox4.Text = newId
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

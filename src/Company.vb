@@ -34,32 +34,32 @@ Public Class Company
     ''' The counter is written back only after a save.
     ''' </summary>
     Sub AutoGenID()
-        Dim a As Integer = 0
+        Dim nextNo As Integer = 0
         Try
-            Dim str As String
+            Dim newId As String
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            str = "CM00000"
+            newId = "CM00000"
             cmd = New MySqlCommand("Select Company from generateid where ID=1", con)
-            a = cmd.ExecuteScalar
-            a = a + 1
-            gbvar1 = a
-            If a < 10 Then
-                str = "CM00000" & a
-            ElseIf a < 100 Then
-                str = "CM0000" & a
-            ElseIf a < 1000 Then
-                str = "CM000" & a
-            ElseIf a < 10000 Then
-                str = "CM00" & a
-            ElseIf a < 100000 Then
-                str = "CM0" & a
-            ElseIf a < 1000000 Then
-                str = "CM" & a
+            nextNo = cmd.ExecuteScalar
+            nextNo = nextNo + 1
+            gbvar1 = nextNo
+            If nextNo < 10 Then
+                newId = "CM00000" & nextNo
+            ElseIf nextNo < 100 Then
+                newId = "CM0000" & nextNo
+            ElseIf nextNo < 1000 Then
+                newId = "CM000" & nextNo
+            ElseIf nextNo < 10000 Then
+                newId = "CM00" & nextNo
+            ElseIf nextNo < 100000 Then
+                newId = "CM0" & nextNo
+            ElseIf nextNo < 1000000 Then
+                newId = "CM" & nextNo
             Else
                 MsgBox("Your Limit is Over")
             End If
-            TextBox1.Text = str
+            TextBox1.Text = newId
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

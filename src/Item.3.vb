@@ -158,39 +158,39 @@ Partial Public Class Item
     ''' Builds the next ledger code into LedgerID, then saves the raised counter.
     ''' </summary>
     Public Sub LedgerAutoGenID()
-        Dim lname As String
-        Dim RCode As String
-        Dim RRCCODDE As Integer = 0
+        Dim newId As String
+        Dim lastNo As String
+        Dim nextNo As Integer = 0
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            lname = "L00000"
+            newId = "L00000"
             cmd = New MySqlCommand("Select Ledger from generateid", con)
-            RCode = cmd.ExecuteScalar
+            lastNo = cmd.ExecuteScalar
             ' The counter is read whole and converted to an integer implicitly, so the stored value
             ' must be plain digits, as the UPDATE below writes it.
-            RRCCODDE = RCode
-            RRCCODDE = RRCCODDE + 1
+            nextNo = lastNo
+            nextNo = nextNo + 1
             ' Pads the number to six digits after the L. For example, a stored 41 becomes 42 and
             ' then "L000042".
-            If RRCCODDE < 10 Then
-                lname = "L00000" & RRCCODDE
-            ElseIf RRCCODDE < 100 Then
-                lname = "L0000" & RRCCODDE
-            ElseIf RRCCODDE < 1000 Then
-                lname = "L000" & RRCCODDE
-            ElseIf RRCCODDE < 10000 Then
-                lname = "L00" & RRCCODDE
-            ElseIf RRCCODDE < 100000 Then
-                lname = "L0" & RRCCODDE
-            ElseIf RRCCODDE < 1000000 Then
-                lname = "L" & RRCCODDE
+            If nextNo < 10 Then
+                newId = "L00000" & nextNo
+            ElseIf nextNo < 100 Then
+                newId = "L0000" & nextNo
+            ElseIf nextNo < 1000 Then
+                newId = "L000" & nextNo
+            ElseIf nextNo < 10000 Then
+                newId = "L00" & nextNo
+            ElseIf nextNo < 100000 Then
+                newId = "L0" & nextNo
+            ElseIf nextNo < 1000000 Then
+                newId = "L" & nextNo
             Else
                 MsgBox("Your Limit is Over")
             End If
             ' LedgerID gets the new code before the counter is saved. The counter keeps the bare
             ' number, not the L-prefixed code.
-            LedgerID = lname
+            LedgerID = newId
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -201,7 +201,7 @@ Partial Public Class Item
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
             ' Row ID 1 of generateid holds the single counter row.
-            cmd.CommandText = "UPDATE generateid SET ledger='" & Convert.ToString(RRCCODDE) & "' Where ID='1'"
+            cmd.CommandText = "UPDATE generateid SET ledger='" & Convert.ToString(nextNo) & "' Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             con.Close()

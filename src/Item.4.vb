@@ -194,35 +194,35 @@ Partial Public Class Item
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
             con.Open()
-            Dim IDNo As String
-            Dim sh As Integer
-            Dim NextIDNo As Integer
-            Dim sMaxOrderNo As String
-            IDNo = "IG00000"
-            NextIDNo = 0
+            Dim newId As String
+            Dim lastNum As Integer
+            Dim nextNo As Integer
+            Dim lastNo As String
+            newId = "IG00000"
+            nextNo = 0
             cmd = New MySqlCommand("Select ItemGroup from generateid", con)
-            sMaxOrderNo = cmd.ExecuteScalar
-            sh = sMaxOrderNo
-            NextIDNo = sh + 1
+            lastNo = cmd.ExecuteScalar
+            lastNum = lastNo
+            nextNo = lastNum + 1
             ' Kept so that IGUpdateID can write the same number back after the group row is
             ' inserted.
-            gbvar2 = sh + 1
-            If (NextIDNo < 10) Then
-                IDNo = "IG00000" & CInt(NextIDNo)
-            ElseIf NextIDNo < 100 Then
-                IDNo = "IG0000" & CInt(NextIDNo)
-            ElseIf (NextIDNo < 1000) Then
-                IDNo = "IG000" & CInt(NextIDNo)
-            ElseIf (NextIDNo < 10000) Then
-                IDNo = "IG00" & CInt(NextIDNo)
-            ElseIf (NextIDNo < 100000) Then
-                IDNo = "IG0" & CInt(NextIDNo)
-            ElseIf (NextIDNo < 1000000) Then
-                IDNo = "IG" & CInt(NextIDNo)
+            gbvar2 = lastNum + 1
+            If (nextNo < 10) Then
+                newId = "IG00000" & CInt(nextNo)
+            ElseIf nextNo < 100 Then
+                newId = "IG0000" & CInt(nextNo)
+            ElseIf (nextNo < 1000) Then
+                newId = "IG000" & CInt(nextNo)
+            ElseIf (nextNo < 10000) Then
+                newId = "IG00" & CInt(nextNo)
+            ElseIf (nextNo < 100000) Then
+                newId = "IG0" & CInt(nextNo)
+            ElseIf (nextNo < 1000000) Then
+                newId = "IG" & CInt(nextNo)
             Else
                 MsgBox("Your Limit is Over")
             End If
-            Label26.Text = IDNo
+            Label26.Text = newId
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -86,37 +86,37 @@ Public Class Offer
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
-            Dim caseno As String = "OF00000"
-            Dim no As Integer = 0
-            Dim salesCode As String
+            Dim newId As String = "OF00000"
+            Dim nextNo As Integer = 0
+            Dim lastNo As String
             cmd = New MySqlCommand("Select Offer from generateid", con)
-            salesCode = cmd.ExecuteScalar
+            lastNo = cmd.ExecuteScalar
             ' The stored counter is the bare number that UpdateID writes, for example "41". It is
             ' read whole and converted to Integer. Text that is not numeric throws and is reported
             ' by the Catch.
-            no = salesCode
-            no = no + 1
+            nextNo = lastNo
+            nextNo = nextNo + 1
             ' Holds the number behind the ID now shown, so UpdateID can store it once the insert
             ' has gone through.
-            gbvar1 = no
+            gbvar1 = nextNo
             ' Pads the number to six digits after "OF". For example, a stored 41 becomes 42, then
             ' "OF0000" & 42 gives "OF000042".
-            If no < 10 Then
-                caseno = "OF00000" & no
-            ElseIf no < 100 Then
-                caseno = "OF0000" & no
-            ElseIf no < 1000 Then
-                caseno = "OF000" & no
-            ElseIf no < 10000 Then
-                caseno = "OF00" & no
-            ElseIf no < 100000 Then
-                caseno = "OF0" & no
-            ElseIf no < 1000000 Then
-                caseno = "OF" & no
+            If nextNo < 10 Then
+                newId = "OF00000" & nextNo
+            ElseIf nextNo < 100 Then
+                newId = "OF0000" & nextNo
+            ElseIf nextNo < 1000 Then
+                newId = "OF000" & nextNo
+            ElseIf nextNo < 10000 Then
+                newId = "OF00" & nextNo
+            ElseIf nextNo < 100000 Then
+                newId = "OF0" & nextNo
+            ElseIf nextNo < 1000000 Then
+                newId = "OF" & nextNo
             Else
                 MsgBox("Your Limit is Over")
             End If
-            TextBox5.Text = caseno
+            TextBox5.Text = newId
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -457,38 +457,38 @@ Partial Public Class Item
         End Try
     End Sub
     Public Sub AutoGenID()
-        Dim tempstr As Integer = 0
+        Dim nextNo As Integer = 0
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
             Dim newId As String = "00000"
             ' This replaces the shared cmd, so later methods set CommandText on this new command.
             cmd = New MySqlCommand("Select Item from generateid", con)
-            Dim lastId As String = cmd.ExecuteScalar
+            Dim lastNo As String = cmd.ExecuteScalar
             ' The stored counter is read whole and converted to Integer.
             ' An empty or non-numeric value throws, and the error is shown as a message. Example:
             ' stored 42 gives 43, which is padded to 000043.
-            tempstr = lastId
-            tempstr = (tempstr + 1)
+            nextNo = lastNo
+            nextNo = (nextNo + 1)
             ' UpdateID writes this number back, so AutoGenID must run first. Otherwise UpdateID
             ' stores 0 or the last value it generated.
-            gbvar1 = tempstr
+            gbvar1 = nextNo
             ' Padding gives six digits for every value below 1,000,000, e.g. 7 becomes 000007 and
             ' 12345 becomes 012345.
-            If (tempstr < 10) Then
-                newId = "00000" & tempstr
-            ElseIf (tempstr < 100) Then
-                newId = "0000" & tempstr
-            ElseIf (tempstr < 1000) Then
-                newId = "000" & tempstr
-            ElseIf (tempstr < 10000) Then
-                newId = "00" & tempstr
-            ElseIf (tempstr < 100000) Then
-                newId = "0" + "" & tempstr
-            ElseIf (tempstr < 1000000) Then
-                newId = "" + "" & tempstr
+            If (nextNo < 10) Then
+                newId = "00000" & nextNo
+            ElseIf (nextNo < 100) Then
+                newId = "0000" & nextNo
+            ElseIf (nextNo < 1000) Then
+                newId = "000" & nextNo
+            ElseIf (nextNo < 10000) Then
+                newId = "00" & nextNo
+            ElseIf (nextNo < 100000) Then
+                newId = "0" + "" & nextNo
+            ElseIf (nextNo < 1000000) Then
+                newId = "" + "" & nextNo
             Else
-                newId = "" + "" & tempstr
+                newId = "" + "" & nextNo
             End If
 
             ' When the code box still matches the suggested number, both boxes advance. When the
