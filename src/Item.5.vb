@@ -375,14 +375,14 @@ Partial Public Class Item
     ''' conversion and throws.
     ''' </summary>
     Private Sub TextBox25_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox25.KeyUp
-        Dim Ansr, VAl1, PerAnsr As Double
-        Ansr = TextBox7.Text
-        VAl1 = TextBox25.Text
-        PerAnsr = Math.Round(Ansr + (Ansr * VAl1) / 100)
+        Dim purchaseRate, markupPer, saleRate As Double
+        purchaseRate = TextBox7.Text
+        markupPer = TextBox25.Text
+        saleRate = Math.Round(purchaseRate + (purchaseRate * markupPer) / 100)
         ' Writing TextBox11 raises TextBox11_TextChanged, so the selling-price code in TextBox16
         ' is rebuilt from this result.
-        TextBox11.Text = PerAnsr.ToString
-        TextBox10.Text = PerAnsr.ToString
+        TextBox11.Text = saleRate.ToString
+        TextBox10.Text = saleRate.ToString
     End Sub
 
     Private Sub TextBox25_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox25.KeyPress
