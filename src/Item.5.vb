@@ -401,8 +401,8 @@ Partial Public Class Item
     ''' &amp; pc0 &amp; pc5.
     ''' </summary>
     Private Sub TextBox7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
-        Dim st As String = ""
-        Dim i As Integer = 0
+        Dim priceCode As String = ""
+        Dim pos As Integer = 0
         If TextBox7.Text <> "" Then
             Try
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -411,57 +411,57 @@ Partial Public Class Item
                 cmd.Connection = con
                 dr = cmd.ExecuteReader
                 While dr.Read()
-                    Dim dd0 As String = dr.Item(0).ToString()
-                    Dim dd1 As String = dr.Item(1).ToString()
-                    Dim dd2 As String = dr.Item(2).ToString()
-                    Dim dd3 As String = dr.Item(3).ToString()
-                    Dim dd4 As String = dr.Item(4).ToString()
-                    Dim dd5 As String = dr.Item(5).ToString()
-                    Dim dd6 As String = dr.Item(6).ToString()
-                    Dim dd7 As String = dr.Item(7).ToString()
-                    Dim dd8 As String = dr.Item(8).ToString()
-                    Dim dd9 As String = dr.Item(9).ToString()
+                    Dim code0 As String = dr.Item(0).ToString()
+                    Dim code1 As String = dr.Item(1).ToString()
+                    Dim code2 As String = dr.Item(2).ToString()
+                    Dim code3 As String = dr.Item(3).ToString()
+                    Dim code4 As String = dr.Item(4).ToString()
+                    Dim code5 As String = dr.Item(5).ToString()
+                    Dim code6 As String = dr.Item(6).ToString()
+                    Dim code7 As String = dr.Item(7).ToString()
+                    Dim code8 As String = dr.Item(8).ToString()
+                    Dim code9 As String = dr.Item(9).ToString()
                     ' CInt rounds a fractional price to a whole number, halves to even, and drops
                     ' leading zeros, so "007" is coded as pc7 alone. Non-numeric text throws here
                     ' and is reported by the Catch below.
-                    Dim sty As Integer = CInt(TextBox7.Text)
+                    Dim price As Integer = CInt(TextBox7.Text)
                     ' A minus sign cannot be parsed as a digit, so a negative price throws here.
-                    Dim result As Integer() = Array.ConvertAll(sty.ToString.ToCharArray, Function(c) Integer.Parse(c))
-                    Dim rg As Integer = result.Length
-                    ' i is declared outside the reader loop and is never reset, so only the first
+                    Dim digits As Integer() = Array.ConvertAll(price.ToString.ToCharArray, Function(c) Integer.Parse(c))
+                    Dim digitCount As Integer = digits.Length
+                    ' pos is declared outside the reader loop and is never reset, so only the first
                     ' row returned gets coded.
-                    While i < rg
-                        If result(i) = "0" Then
-                            st &= dd0
+                    While pos < digitCount
+                        If digits(pos) = "0" Then
+                            priceCode &= code0
                         End If
-                        If result(i) = "1" Then
-                            st &= dd1
+                        If digits(pos) = "1" Then
+                            priceCode &= code1
                         End If
-                        If result(i) = "2" Then
-                            st &= dd2
+                        If digits(pos) = "2" Then
+                            priceCode &= code2
                         End If
-                        If result(i) = "3" Then
-                            st &= dd3
+                        If digits(pos) = "3" Then
+                            priceCode &= code3
                         End If
-                        If result(i) = "4" Then
-                            st &= dd4
+                        If digits(pos) = "4" Then
+                            priceCode &= code4
                         End If
-                        If result(i) = "5" Then
-                            st &= dd5
+                        If digits(pos) = "5" Then
+                            priceCode &= code5
                         End If
-                        If result(i) = "6" Then
-                            st &= dd6
+                        If digits(pos) = "6" Then
+                            priceCode &= code6
                         End If
-                        If result(i) = "7" Then
-                            st &= dd7
+                        If digits(pos) = "7" Then
+                            priceCode &= code7
                         End If
-                        If result(i) = "8" Then
-                            st &= dd8
+                        If digits(pos) = "8" Then
+                            priceCode &= code8
                         End If
-                        If result(i) = "9" Then
-                            st &= dd9
+                        If digits(pos) = "9" Then
+                            priceCode &= code9
                         End If
-                        i = i + 1
+                        pos = pos + 1
                     End While
                 End While
                 dr.Dispose()
@@ -473,7 +473,7 @@ Partial Public Class Item
         End If
         ' Runs even when the Try failed, so the box gets whatever had been built so far. An empty
         ' price clears it.
-        TextBox17.Text = st
+        TextBox17.Text = priceCode
     End Sub
 
     ''' <summary>
@@ -481,8 +481,8 @@ Partial Public Class Item
     ''' writes the selling-price code to TextBox16. For example, 120 gives sc1 &amp; sc2 &amp; sc0.
     ''' </summary>
     Private Sub TextBox11_TextChanged(sender As Object, e As EventArgs) Handles TextBox11.TextChanged
-        Dim st As String = ""
-        Dim i As Integer = 0
+        Dim priceCode As String = ""
+        Dim pos As Integer = 0
         If TextBox11.Text <> "" Then
             Try
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -491,51 +491,51 @@ Partial Public Class Item
                 cmd.Connection = con
                 dr = cmd.ExecuteReader
                 While dr.Read()
-                    Dim dd0 As String = dr.Item(0).ToString()
-                    Dim dd1 As String = dr.Item(1).ToString()
-                    Dim dd2 As String = dr.Item(2).ToString()
-                    Dim dd3 As String = dr.Item(3).ToString()
-                    Dim dd4 As String = dr.Item(4).ToString()
-                    Dim dd5 As String = dr.Item(5).ToString()
-                    Dim dd6 As String = dr.Item(6).ToString()
-                    Dim dd7 As String = dr.Item(7).ToString()
-                    Dim dd8 As String = dr.Item(8).ToString()
-                    Dim dd9 As String = dr.Item(9).ToString()
-                    Dim sty As Integer = CInt(TextBox11.Text)
-                    Dim result As Integer() = Array.ConvertAll(sty.ToString.ToCharArray, Function(c) Integer.Parse(c))
-                    Dim rg As Integer = result.Length
-                    While i < rg
-                        If result(i) = "0" Then
-                            st &= dd0
+                    Dim code0 As String = dr.Item(0).ToString()
+                    Dim code1 As String = dr.Item(1).ToString()
+                    Dim code2 As String = dr.Item(2).ToString()
+                    Dim code3 As String = dr.Item(3).ToString()
+                    Dim code4 As String = dr.Item(4).ToString()
+                    Dim code5 As String = dr.Item(5).ToString()
+                    Dim code6 As String = dr.Item(6).ToString()
+                    Dim code7 As String = dr.Item(7).ToString()
+                    Dim code8 As String = dr.Item(8).ToString()
+                    Dim code9 As String = dr.Item(9).ToString()
+                    Dim price As Integer = CInt(TextBox11.Text)
+                    Dim digits As Integer() = Array.ConvertAll(price.ToString.ToCharArray, Function(c) Integer.Parse(c))
+                    Dim digitCount As Integer = digits.Length
+                    While pos < digitCount
+                        If digits(pos) = "0" Then
+                            priceCode &= code0
                         End If
-                        If result(i) = "1" Then
-                            st &= dd1
+                        If digits(pos) = "1" Then
+                            priceCode &= code1
                         End If
-                        If result(i) = "2" Then
-                            st &= dd2
+                        If digits(pos) = "2" Then
+                            priceCode &= code2
                         End If
-                        If result(i) = "3" Then
-                            st &= dd3
+                        If digits(pos) = "3" Then
+                            priceCode &= code3
                         End If
-                        If result(i) = "4" Then
-                            st &= dd4
+                        If digits(pos) = "4" Then
+                            priceCode &= code4
                         End If
-                        If result(i) = "5" Then
-                            st &= dd5
+                        If digits(pos) = "5" Then
+                            priceCode &= code5
                         End If
-                        If result(i) = "6" Then
-                            st &= dd6
+                        If digits(pos) = "6" Then
+                            priceCode &= code6
                         End If
-                        If result(i) = "7" Then
-                            st &= dd7
+                        If digits(pos) = "7" Then
+                            priceCode &= code7
                         End If
-                        If result(i) = "8" Then
-                            st &= dd8
+                        If digits(pos) = "8" Then
+                            priceCode &= code8
                         End If
-                        If result(i) = "9" Then
-                            st &= dd9
+                        If digits(pos) = "9" Then
+                            priceCode &= code9
                         End If
-                        i = i + 1
+                        pos = pos + 1
                     End While
                 End While
                 dr.Dispose()
@@ -545,7 +545,7 @@ Partial Public Class Item
                 con.Close()
             End Try
         End If
-        TextBox16.Text = st
+        TextBox16.Text = priceCode
     End Sub
 
 End Class

@@ -10,74 +10,74 @@ Partial Public Class PurchaseInvoice
     ''' row or any error leaves TextBox51 empty.
     ''' </summary>
     Private Sub TextBox49_TextChanged(sender As Object, e As EventArgs) Handles TextBox49.TextChanged
-        Dim ab As String = ""
-        Dim count As Integer = 0
+        Dim priceCode As String = ""
+        Dim pos As Integer = 0
         If TextBox49.Text <> "" Then
             Try
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                 con.Open()
-                ' Column order must match sfd0..sfd9, because column i holds the code for digit i.
+                ' Column order must match code0..code9, because column i holds the code for digit i.
                 cmd.CommandText = ("select pc0,pc1,pc2,pc3,pc4,pc5,pc6,pc7,pc8,pc9 FROM setting Where ID='1'")
                 cmd.Connection = con
                 dr = cmd.ExecuteReader()
-                ' count is never reset, so only the first returned row adds codes.
+                ' pos is never reset, so only the first returned row adds codes.
                 Do While dr.Read()
-                    Dim sfd0 As String, sfd1 As String, sfd2 As String, sfd3 As String, sfd4 As String, sfd5 As String, sfd6 As String, sfd7 As String, sfd8 As String, sfd9 As String
+                    Dim code0 As String, code1 As String, code2 As String, code3 As String, code4 As String, code5 As String, code6 As String, code7 As String, code8 As String, code9 As String
                     ' A NULL column gives an empty string, so that digit adds nothing to the coded
                     ' text.
-                    sfd0 = dr(0).ToString()
-                    sfd1 = dr(1).ToString()
-                    sfd2 = dr(2).ToString()
-                    sfd3 = dr(3).ToString()
-                    sfd4 = dr(4).ToString()
-                    sfd5 = dr(5).ToString()
-                    sfd6 = dr(6).ToString()
-                    sfd7 = dr(7).ToString()
-                    sfd8 = dr(8).ToString()
-                    sfd9 = dr(9).ToString()
+                    code0 = dr(0).ToString()
+                    code1 = dr(1).ToString()
+                    code2 = dr(2).ToString()
+                    code3 = dr(3).ToString()
+                    code4 = dr(4).ToString()
+                    code5 = dr(5).ToString()
+                    code6 = dr(6).ToString()
+                    code7 = dr(7).ToString()
+                    code8 = dr(8).ToString()
+                    code9 = dr(9).ToString()
 
                     ' CInt rounds fractions to the nearest even number, so "12.5" becomes 12 and
                     ' "13.5" becomes 14. Leading zeros are dropped, so "007" gives one code.
                     ' Non-numeric text throws and is caught below.
-                    Dim ju As Integer = CInt(TextBox49.Text)
+                    Dim price As Integer = CInt(TextBox49.Text)
                     ' Splits the number into its digits, so 405 becomes {4, 0, 5} and the result
                     ' is pc4, pc0, pc5 joined in that order.
-                    Dim index As Integer() = Array.ConvertAll(ju.ToString().ToCharArray(), Function(c) (Int32.Parse(c.ToString())))
+                    Dim digits As Integer() = Array.ConvertAll(price.ToString().ToCharArray(), Function(c) (Int32.Parse(c.ToString())))
 
-                    Dim it As Integer = index.Length
+                    Dim digitCount As Integer = digits.Length
 
-                    Do While count < it
-                        If index(count) = "0" Then
-                            ab = ab + sfd0
+                    Do While pos < digitCount
+                        If digits(pos) = "0" Then
+                            priceCode = priceCode + code0
                         End If
-                        If index(count) = "1" Then
-                            ab = ab + sfd1
+                        If digits(pos) = "1" Then
+                            priceCode = priceCode + code1
                         End If
-                        If index(count) = "2" Then
-                            ab = ab + sfd2
+                        If digits(pos) = "2" Then
+                            priceCode = priceCode + code2
                         End If
-                        If index(count) = "3" Then
-                            ab = ab + sfd3
+                        If digits(pos) = "3" Then
+                            priceCode = priceCode + code3
                         End If
-                        If index(count) = "4" Then
-                            ab = ab + sfd4
+                        If digits(pos) = "4" Then
+                            priceCode = priceCode + code4
                         End If
-                        If index(count) = "5" Then
-                            ab = ab + sfd5
+                        If digits(pos) = "5" Then
+                            priceCode = priceCode + code5
                         End If
-                        If index(count) = "6" Then
-                            ab = ab + sfd6
+                        If digits(pos) = "6" Then
+                            priceCode = priceCode + code6
                         End If
-                        If index(count) = "7" Then
-                            ab = ab + sfd7
+                        If digits(pos) = "7" Then
+                            priceCode = priceCode + code7
                         End If
-                        If index(count) = "8" Then
-                            ab = ab + sfd8
+                        If digits(pos) = "8" Then
+                            priceCode = priceCode + code8
                         End If
-                        If index(count) = "9" Then
-                            ab = ab + sfd9
+                        If digits(pos) = "9" Then
+                            priceCode = priceCode + code9
                         End If
-                        count = count + 1
+                        pos = pos + 1
                     Loop
 
                 Loop
@@ -92,7 +92,7 @@ Partial Public Class PurchaseInvoice
             End Try
         End If
         ' Runs even when the input is empty or the query failed, so stale codes are cleared.
-        TextBox51.Text = ab
+        TextBox51.Text = priceCode
     End Sub
 
     ''' <summary>
@@ -100,8 +100,8 @@ Partial Public Class PurchaseInvoice
     ''' to TextBox50.
     ''' </summary>
     Private Sub TextBox48_TextChanged(sender As Object, e As EventArgs) Handles TextBox48.TextChanged
-        Dim ab As String = ""
-        Dim count As Integer = 0
+        Dim priceCode As String = ""
+        Dim pos As Integer = 0
         If TextBox48.Text <> "" Then
             Try
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
@@ -110,55 +110,55 @@ Partial Public Class PurchaseInvoice
                 cmd.Connection = con
                 dr = cmd.ExecuteReader()
                 Do While dr.Read()
-                    Dim sfd0 As String, sfd1 As String, sfd2 As String, sfd3 As String, sfd4 As String, sfd5 As String, sfd6 As String, sfd7 As String, sfd8 As String, sfd9 As String
-                    sfd0 = dr(0).ToString()
-                    sfd1 = dr(1).ToString()
-                    sfd2 = dr(2).ToString()
-                    sfd3 = dr(3).ToString()
-                    sfd4 = dr(4).ToString()
-                    sfd5 = dr(5).ToString()
-                    sfd6 = dr(6).ToString()
-                    sfd7 = dr(7).ToString()
-                    sfd8 = dr(8).ToString()
-                    sfd9 = dr(9).ToString()
+                    Dim code0 As String, code1 As String, code2 As String, code3 As String, code4 As String, code5 As String, code6 As String, code7 As String, code8 As String, code9 As String
+                    code0 = dr(0).ToString()
+                    code1 = dr(1).ToString()
+                    code2 = dr(2).ToString()
+                    code3 = dr(3).ToString()
+                    code4 = dr(4).ToString()
+                    code5 = dr(5).ToString()
+                    code6 = dr(6).ToString()
+                    code7 = dr(7).ToString()
+                    code8 = dr(8).ToString()
+                    code9 = dr(9).ToString()
 
-                    Dim ju As Integer = CInt(TextBox48.Text)
-                    Dim index As Integer() = Array.ConvertAll(ju.ToString().ToCharArray(), Function(c) (Int32.Parse(c.ToString())))
+                    Dim price As Integer = CInt(TextBox48.Text)
+                    Dim digits As Integer() = Array.ConvertAll(price.ToString().ToCharArray(), Function(c) (Int32.Parse(c.ToString())))
 
-                    Dim it As Integer = index.Length
+                    Dim digitCount As Integer = digits.Length
 
-                    Do While count < it
-                        If index(count) = "0" Then
-                            ab = ab + sfd0
+                    Do While pos < digitCount
+                        If digits(pos) = "0" Then
+                            priceCode = priceCode + code0
                         End If
-                        If index(count) = "1" Then
-                            ab = ab + sfd1
+                        If digits(pos) = "1" Then
+                            priceCode = priceCode + code1
                         End If
-                        If index(count) = "2" Then
-                            ab = ab + sfd2
+                        If digits(pos) = "2" Then
+                            priceCode = priceCode + code2
                         End If
-                        If index(count) = "3" Then
-                            ab = ab + sfd3
+                        If digits(pos) = "3" Then
+                            priceCode = priceCode + code3
                         End If
-                        If index(count) = "4" Then
-                            ab = ab + sfd4
+                        If digits(pos) = "4" Then
+                            priceCode = priceCode + code4
                         End If
-                        If index(count) = "5" Then
-                            ab = ab + sfd5
+                        If digits(pos) = "5" Then
+                            priceCode = priceCode + code5
                         End If
-                        If index(count) = "6" Then
-                            ab = ab + sfd6
+                        If digits(pos) = "6" Then
+                            priceCode = priceCode + code6
                         End If
-                        If index(count) = "7" Then
-                            ab = ab + sfd7
+                        If digits(pos) = "7" Then
+                            priceCode = priceCode + code7
                         End If
-                        If index(count) = "8" Then
-                            ab = ab + sfd8
+                        If digits(pos) = "8" Then
+                            priceCode = priceCode + code8
                         End If
-                        If index(count) = "9" Then
-                            ab = ab + sfd9
+                        If digits(pos) = "9" Then
+                            priceCode = priceCode + code9
                         End If
-                        count = count + 1
+                        pos = pos + 1
                     Loop
 
                 Loop
@@ -170,6 +170,6 @@ Partial Public Class PurchaseInvoice
                 con.Close()
             End Try
         End If
-        TextBox50.Text = ab
+        TextBox50.Text = priceCode
     End Sub
 End Class
