@@ -83,49 +83,49 @@ Partial Public Class Item
         loadMyCoolAutoCompleteList1(ComboBox3)
 
 
-        Dim cmd13 As MySqlCommand
-        cmd13 = New MySqlCommand("SELECT Item_Name FROM item", con)
+        Dim itemCmd As MySqlCommand
+        itemCmd = New MySqlCommand("SELECT Item_Name FROM item", con)
 
-        Dim dat14 As New DataSet
-        Dim adapter13 As New MySqlDataAdapter(cmd13)
+        Dim itemDs As New DataSet
+        Dim itemAdapter As New MySqlDataAdapter(itemCmd)
         ' Fill opens the connection itself if it is closed and closes it again afterwards. An open
         ' connection is left open.
-        adapter13.Fill(dat14, "item")
+        itemAdapter.Fill(itemDs, "item")
 
 
-        Dim autoSource3 As New AutoCompleteStringCollection()
+        Dim itemNames As New AutoCompleteStringCollection()
 
         ' An empty item table runs the loop zero times and leaves TextBox3 with no suggestions
         ' rather than failing.
-        For local3 As Integer = 0 To dat14.Tables(0).Rows.Count - 1
-            autoSource3.Add(dat14.Tables(0).Rows(local3).Item("Item_Name").ToString)
-        Next local3
+        For i As Integer = 0 To itemDs.Tables(0).Rows.Count - 1
+            itemNames.Add(itemDs.Tables(0).Rows(i).Item("Item_Name").ToString)
+        Next i
         With TextBox3
 
-            .AutoCompleteCustomSource = autoSource3
+            .AutoCompleteCustomSource = itemNames
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
             .AutoCompleteSource = AutoCompleteSource.CustomSource
             .Visible = True
 
         End With
 
-        Dim cmd15 As MySqlCommand
-        cmd15 = New MySqlCommand("SELECT HSNCode FROM hsn", con)
+        Dim hsnCmd As MySqlCommand
+        hsnCmd = New MySqlCommand("SELECT HSNCode FROM hsn", con)
 
-        Dim dat15 As New DataSet
-        Dim adapter14 As New MySqlDataAdapter(cmd15)
-        adapter14.Fill(dat15, "hsn")
+        Dim hsnDs As New DataSet
+        Dim hsnAdapter As New MySqlDataAdapter(hsnCmd)
+        hsnAdapter.Fill(hsnDs, "hsn")
 
 
-        Dim autoSource4 As New AutoCompleteStringCollection()
+        Dim hsnCodes As New AutoCompleteStringCollection()
 
         ' One suggestion per hsn row, taken from HSNCode, for the classification code box.
-        For local4 As Integer = 0 To dat15.Tables(0).Rows.Count - 1
-            autoSource4.Add(dat15.Tables(0).Rows(local4).Item("HSNCode").ToString)
-        Next local4
+        For i As Integer = 0 To hsnDs.Tables(0).Rows.Count - 1
+            hsnCodes.Add(hsnDs.Tables(0).Rows(i).Item("HSNCode").ToString)
+        Next i
         With TextBox24
 
-            .AutoCompleteCustomSource = autoSource4
+            .AutoCompleteCustomSource = hsnCodes
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
             .AutoCompleteSource = AutoCompleteSource.CustomSource
             .Visible = True
