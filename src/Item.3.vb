@@ -264,15 +264,15 @@ Partial Public Class Item
         With ComboBox1
             .AutoCompleteSource = AutoCompleteSource.CustomSource
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
-            AddHandler .Validating, AddressOf cmb_Validating
+            AddHandler .Validating, AddressOf LabelValue_Validating
         End With
-        loadMyCoolAutoCompleteList(ComboBox1)
+        LoadLabelValueAutoComplete(ComboBox1)
         With ComboBox3
             .AutoCompleteSource = AutoCompleteSource.CustomSource
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
-            AddHandler .Validating, AddressOf cmb_Validating1
+            AddHandler .Validating, AddressOf LabelValue_Validating1
         End With
-        loadMyCoolAutoCompleteList1(ComboBox3)
+        LoadLabelValueAutoComplete1(ComboBox3)
         ' con is closed at this point. Fill opens and closes it itself.
         itemCmd = New MySqlCommand("SELECT Item_Name FROM item", con)
         itemDs = New DataSet()

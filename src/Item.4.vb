@@ -398,7 +398,7 @@ Partial Public Class Item
     ''' and the text starting two characters after the colon. "Box: 12" gives "Box: 12" and "12". An
     ''' item with no colon loses only its first character.
     ''' </summary>
-    Private Sub loadMyCoolAutoCompleteList(selectedComboBox As ComboBox)
+    Private Sub LoadLabelValueAutoComplete(selectedComboBox As ComboBox)
 
         With selectedComboBox
             .AutoCompleteCustomSource.Clear()
@@ -417,7 +417,7 @@ Partial Public Class Item
     ''' If the typed text equals the value part of an item, it is replaced by that item's full
     ''' "label: value" text. The first match wins, and unmatched text is left as typed.
     ''' </summary>
-    Private Sub cmb_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub LabelValue_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs)
 
         With CType(sender, ComboBox)
             For Each ob As String In .Items
@@ -430,7 +430,7 @@ Partial Public Class Item
 
     End Sub
 
-    Private Sub loadMyCoolAutoCompleteList1(selectedComboBox As ComboBox)
+    Private Sub LoadLabelValueAutoComplete1(selectedComboBox As ComboBox)
 
         With selectedComboBox
             .AutoCompleteCustomSource.Clear()
@@ -445,7 +445,7 @@ Partial Public Class Item
 
     End Sub
 
-    Private Sub cmb_Validating1(sender As System.Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub LabelValue_Validating1(sender As System.Object, e As System.ComponentModel.CancelEventArgs)
 
         With CType(sender, ComboBox)
             For Each ob As String In .Items

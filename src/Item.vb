@@ -71,16 +71,16 @@ Partial Public Class Item
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
             ' Handlers are attached on each Load, so a second Load on the same instance would run
             ' each validation twice.
-            AddHandler .Validating, AddressOf cmb_Validating
+            AddHandler .Validating, AddressOf LabelValue_Validating
         End With
-        loadMyCoolAutoCompleteList(ComboBox1)
+        LoadLabelValueAutoComplete(ComboBox1)
 
         With ComboBox3
             .AutoCompleteSource = AutoCompleteSource.CustomSource
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
-            AddHandler .Validating, AddressOf cmb_Validating1
+            AddHandler .Validating, AddressOf LabelValue_Validating1
         End With
-        loadMyCoolAutoCompleteList1(ComboBox3)
+        LoadLabelValueAutoComplete1(ComboBox3)
 
 
         Dim itemCmd As MySqlCommand
