@@ -129,14 +129,14 @@ Partial Public Class Item
         End If
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim MyDial As New ColorDialog()
-        MyDial.AllowFullOpen = False
-        MyDial.SolidColorOnly = True
-        MyDial.ShowHelp = True
-        MyDial.Color = Me.TextBox19.ForeColor
-        If MyDial.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Me.TextBox19.ForeColor = MyDial.Color
-            TextBox19.Text = MyDial.Color.Name.ToString()
+        Dim colorDialog As New ColorDialog()
+        colorDialog.AllowFullOpen = False
+        colorDialog.SolidColorOnly = True
+        colorDialog.ShowHelp = True
+        colorDialog.Color = Me.TextBox19.ForeColor
+        If colorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Me.TextBox19.ForeColor = colorDialog.Color
+            TextBox19.Text = colorDialog.Color.Name.ToString()
         End If
     End Sub
 
