@@ -65,43 +65,43 @@ Partial Public Class PurchaseReturn
             End Try
         End If
 
-        Dim myval As Boolean = False : Dim indx As Integer = 0
+        Dim found As Boolean = False : Dim foundRow As Integer = 0
         For k As Integer = 0 To dataGridView1.RowCount - 1
             ' A row merges only when both the barcode (cell 1) and the tax % (cell 13) match. If
-            ' several rows match, the last one wins because indx is overwritten.
+            ' several rows match, the last one wins because foundRow is overwritten.
             If dataGridView1.Rows(k).Cells(1).Value = TextBox18.Text And dataGridView1.Rows(k).Cells(13).Value = textBox15.Text Then
-                myval = True
-                indx = k
+                found = True
+                foundRow = k
             End If
         Next
 
         Dim totalminsdisc As Double = (TextBox34.Text * TextBox35.Text + textBox8.Text) * (TextBox16.Text / TextBox34.Text)
-        If myval = True Then
-            dataGridView1.Item(1, indx).Value = TextBox18.Text
-            dataGridView1.Item(2, indx).Value = textBox6.Text
-            dataGridView1.Item(3, indx).Value = textBox7.Text
-            dataGridView1.Item(4, indx).Value = textBox9.Text
+        If found = True Then
+            dataGridView1.Item(1, foundRow).Value = TextBox18.Text
+            dataGridView1.Item(2, foundRow).Value = textBox6.Text
+            dataGridView1.Item(3, foundRow).Value = textBox7.Text
+            dataGridView1.Item(4, foundRow).Value = textBox9.Text
             ' Cells 5, 6, 9 to 12, 17, 19 and 21 add up across merges. Cells 16, 18 and 20 come
             ' from textBox15 and are replaced, the same way cell 13 is.
-            dataGridView1.Item(5, indx).Value = Val(TextBox34.Text * TextBox35.Text + textBox8.Text) + Val(dataGridView1.Item(5, indx).Value)
-            dataGridView1.Item(6, indx).Value = Val(TextBox17.Text) + Val(dataGridView1.Item(6, indx).Value)
-            dataGridView1.Item(7, indx).Value = textBox10.Text
-            dataGridView1.Item(8, indx).Value = TextBox16.Text
-            dataGridView1.Item(9, indx).Value = Val(textBox12.Text) + Val(dataGridView1.Item(9, indx).Value)
-            dataGridView1.Item(10, indx).Value = Val(TextBox25.Text) + Val(dataGridView1.Item(10, indx).Value)
-            dataGridView1.Item(11, indx).Value = Val(textBox14.Text) + Val(dataGridView1.Item(11, indx).Value)
-            dataGridView1.Item(12, indx).Value = Val(textBox11.Text) + Val(dataGridView1.Item(12, indx).Value)
-            dataGridView1.Item(13, indx).Value = textBox15.Text
+            dataGridView1.Item(5, foundRow).Value = Val(TextBox34.Text * TextBox35.Text + textBox8.Text) + Val(dataGridView1.Item(5, foundRow).Value)
+            dataGridView1.Item(6, foundRow).Value = Val(TextBox17.Text) + Val(dataGridView1.Item(6, foundRow).Value)
+            dataGridView1.Item(7, foundRow).Value = textBox10.Text
+            dataGridView1.Item(8, foundRow).Value = TextBox16.Text
+            dataGridView1.Item(9, foundRow).Value = Val(textBox12.Text) + Val(dataGridView1.Item(9, foundRow).Value)
+            dataGridView1.Item(10, foundRow).Value = Val(TextBox25.Text) + Val(dataGridView1.Item(10, foundRow).Value)
+            dataGridView1.Item(11, foundRow).Value = Val(textBox14.Text) + Val(dataGridView1.Item(11, foundRow).Value)
+            dataGridView1.Item(12, foundRow).Value = Val(textBox11.Text) + Val(dataGridView1.Item(12, foundRow).Value)
+            dataGridView1.Item(13, foundRow).Value = textBox15.Text
             ' The deduction % is recomputed from the merged totals rather than copied. For example,
             ' cell 9 = 50 and cell 10 = 500 gives 10.
-            dataGridView1.Item(14, indx).Value = Math.Round(Val(dataGridView1.Item(9, indx).Value) / Val(dataGridView1.Item(10, indx).Value) * 100, 2)
-            dataGridView1.Item(15, indx).Value = TextBox37.Text
-            dataGridView1.Item(16, indx).Value = cgstp
-            dataGridView1.Item(17, indx).Value = cgsta + Val(dataGridView1.Item(17, indx).Value)
-            dataGridView1.Item(18, indx).Value = sgstp
-            dataGridView1.Item(19, indx).Value = sgsta + Val(dataGridView1.Item(19, indx).Value)
-            dataGridView1.Item(20, indx).Value = igstp
-            dataGridView1.Item(21, indx).Value = igsta + Val(dataGridView1.Item(21, indx).Value)
+            dataGridView1.Item(14, foundRow).Value = Math.Round(Val(dataGridView1.Item(9, foundRow).Value) / Val(dataGridView1.Item(10, foundRow).Value) * 100, 2)
+            dataGridView1.Item(15, foundRow).Value = TextBox37.Text
+            dataGridView1.Item(16, foundRow).Value = cgstp
+            dataGridView1.Item(17, foundRow).Value = cgsta + Val(dataGridView1.Item(17, foundRow).Value)
+            dataGridView1.Item(18, foundRow).Value = sgstp
+            dataGridView1.Item(19, foundRow).Value = sgsta + Val(dataGridView1.Item(19, foundRow).Value)
+            dataGridView1.Item(20, foundRow).Value = igstp
+            dataGridView1.Item(21, foundRow).Value = igsta + Val(dataGridView1.Item(21, foundRow).Value)
         Else
             Try
                 ' The last grid row is the empty new-row line, so the added row lands at index j,
@@ -156,7 +156,7 @@ Partial Public Class PurchaseReturn
         DataGridView4.Rows.Clear()
         While i < dataGridView1.Rows.Count - 1
             Dim j As Integer = 0
-            Dim ans As Boolean = True
+            Dim newGroup As Boolean = True
             While j < DataGridView4.Rows.Count - 1
                 If DataGridView4.Item(0, j).Value = dataGridView1.Item(13, i).Value Then
                     DataGridView4.Item(0, j).Value = dataGridView1.Item(13, i).Value
@@ -164,12 +164,12 @@ Partial Public Class PurchaseReturn
                     ' grid row sharing this group's cell 13.
                     DataGridView4.Item(1, j).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(1, j).Value) + (CDbl(dataGridView1.Item(10, i).Value) - CDbl(dataGridView1.Item(9, i).Value)), 2))
                     DataGridView4.Item(2, j).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(2, j).Value) + CDbl(dataGridView1.Item(11, i).Value), 2))
-                    ans = False
+                    newGroup = False
                 End If
                 j = j + 1
             End While
 
-            If ans = True Then
+            If newGroup = True Then
                 DataGridView4.Rows.Add(1)
                 ' When no group matched, j equals the summary's data-row count, so the new group
                 ' goes just before its empty new-row line.
@@ -181,15 +181,15 @@ Partial Public Class PurchaseReturn
         End While
 
 
-        Dim loop1, Count As Integer
-        loop1 = 0
+        Dim row, Count As Integer
+        row = 0
         Count = DataGridView4.Rows.Count - 1
-        While (loop1 < Count)
+        While (row < Count)
             ' The discount percent is applied after grouping, so every group shrinks by the same
             ' share. For example, 1000 at 5 becomes 950.
-            DataGridView4.Item(1, loop1).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(1, loop1).Value) - (CDbl(DataGridView4.Item(1, loop1).Value) * (CDbl(TextBox22.Text) / 100)), 2))
-            DataGridView4.Item(2, loop1).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(2, loop1).Value) - (CDbl(DataGridView4.Item(2, loop1).Value) * (CDbl(TextBox22.Text) / 100)), 2))
-            loop1 = loop1 + 1
+            DataGridView4.Item(1, row).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(1, row).Value) - (CDbl(DataGridView4.Item(1, row).Value) * (CDbl(TextBox22.Text) / 100)), 2))
+            DataGridView4.Item(2, row).Value = Convert.ToString(Math.Round(CDbl(DataGridView4.Item(2, row).Value) - (CDbl(DataGridView4.Item(2, row).Value) * (CDbl(TextBox22.Text) / 100)), 2))
+            row = row + 1
 
 
         End While
