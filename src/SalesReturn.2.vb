@@ -346,15 +346,15 @@ Partial Public Class SalesReturn
                 If loginType = "Admin" Then
                     'Admin Start
                     Try
-                        Dim phn As String = ""
+                        Dim billPattern As String = ""
                         ' The bill number matches anywhere in Bill_No. A % or _ typed by the user
                         ' also acts as a wildcard.
-                        phn += "%" + TextBox26.Text + "%"
+                        billPattern += "%" + TextBox26.Text + "%"
                         Query3 = "select CN_No, Bill_No, Party_Name, Sales_Type, Return_Date, Tax_Type, Total_Value, Total_Ded, Total_Tax, Gross_Refund, Remark from salesreturn Where Bill_No  like @BillNo ORDER BY ID DESC"
                         Dtab1.Clear()
                         ds = New DataSet
                         da = New MySqlDataAdapter(Query3, con)
-                        da.SelectCommand.Parameters.AddWithValue("@BillNo", phn)
+                        da.SelectCommand.Parameters.AddWithValue("@BillNo", billPattern)
                         da.Fill(ds, "salesreturn")
                         da.Fill(Dtab1)
                         DataGridView5.DataSource = Dtab1
@@ -365,14 +365,14 @@ Partial Public Class SalesReturn
                     End Try
                 Else
                     Try
-                        Dim phn As String = ""
-                        phn += "%" + TextBox26.Text + "%"
+                        Dim billPattern As String = ""
+                        billPattern += "%" + TextBox26.Text + "%"
                         Query3 = "select CN_No, Bill_No, Party_Name, Sales_Type, Return_Date, Tax_Type, Total_Value, Total_Ded, Total_Tax, Gross_Refund, Remark from salesreturn Where Login_Name=@LoginName AND Bill_No  like @BillNo ORDER BY ID DESC"
                         Dtab1.Clear()
                         ds = New DataSet
                         da = New MySqlDataAdapter(Query3, con)
                         da.SelectCommand.Parameters.AddWithValue("@LoginName", Login.Username)
-                        da.SelectCommand.Parameters.AddWithValue("@BillNo", phn)
+                        da.SelectCommand.Parameters.AddWithValue("@BillNo", billPattern)
                         da.Fill(ds, "salesreturn")
                         da.Fill(Dtab1)
                         DataGridView5.DataSource = Dtab1
