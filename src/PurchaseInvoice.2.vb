@@ -284,7 +284,7 @@ Partial Public Class PurchaseInvoice
                     End If
                 End If
                 Dim sr As Integer = 0
-                Dim pp As Boolean = True
+                Dim isFirst As Boolean = True
                 Dim isCommit As Boolean = False
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                 con.Open()
@@ -292,7 +292,7 @@ Partial Public Class PurchaseInvoice
                 ' exception undoes all of them and stock is left as it was before the click.
                 Dim trn As MySqlTransaction = con.BeginTransaction()
                 Try
-                    Dim iStr As String = ""
+                    Dim codeList As String = ""
                     cmd.Connection = con
                     cmd.Transaction = trn
                     cmd.CommandText = "select Item_Code from purchaseinvoice Where Invoice_No=@Invoice_No"
@@ -300,11 +300,11 @@ Partial Public Class PurchaseInvoice
                     cmd.Parameters.AddWithValue("@Invoice_No", Trim(textBox1.Text))
                     dr = cmd.ExecuteReader
                     While dr.Read
-                        If pp = True Then
-                            iStr = dr(0).ToString
-                            pp = False
+                        If isFirst = True Then
+                            codeList = dr(0).ToString
+                            isFirst = False
                         Else
-                            iStr &= "," & dr(0).ToString
+                            codeList &= "," & dr(0).ToString
                         End If
                     End While
                     dr.Dispose()
@@ -312,22 +312,22 @@ Partial Public Class PurchaseInvoice
                     ' Item codes are gathered into one comma-joined string first and split here,
                     ' because the reader on cmd must be disposed before cmd1, cmd2 and cmd3 can
                     ' run on the same connection.
-                    Dim words1 As String() = iStr.Split(","c)
-                    For Each word In words1
-                        Dim bStr As String = word
-                        If bStr <> "" Then
-                            Dim sVal As Double = 0
+                    Dim codes As String() = codeList.Split(","c)
+                    For Each itemCode In codes
+                        Dim code As String = itemCode
+                        If code <> "" Then
+                            Dim newStock As Double = 0
                             cmd1.Connection = con
                             cmd1.Transaction = trn
                             cmd1.CommandText = "select Qty, Free_Qty from purchaseinvoice Where Invoice_No=@Invoice_No AND Item_Code=@Item_Code"
                             cmd1.Parameters.Clear()
                             cmd1.Parameters.AddWithValue("@Invoice_No", Trim(textBox1.Text))
-                            cmd1.Parameters.AddWithValue("@Item_Code", bStr)
+                            cmd1.Parameters.AddWithValue("@Item_Code", code)
                             dr1 = cmd1.ExecuteReader
                             While dr1.Read
                                 ' Paid and free quantity both came into stock with the invoice, so
                                 ' both are taken back out.
-                                sVal = CDbl(dr1(0)) + CDbl(dr1(1))
+                                newStock = CDbl(dr1(0)) + CDbl(dr1(1))
                             End While
                             dr1.Dispose()
 
@@ -335,14 +335,14 @@ Partial Public Class PurchaseInvoice
                             cmd2.Transaction = trn
                             cmd2.CommandText = "select Stock from item Where Item_Code=@Item_Code"
                             cmd2.Parameters.Clear()
-                            cmd2.Parameters.AddWithValue("@Item_Code", bStr)
+                            cmd2.Parameters.AddWithValue("@Item_Code", code)
                             dr2 = cmd2.ExecuteReader
                             While dr2.Read
                                 ' Stock is read here and written back by the next command rather
                                 ' than adjusted inside SQL, so the figure saved is the one
                                 ' computed here. Example: Stock 50, Qty 8 and Free_Qty 2 give 50 -
                                 ' (8 + 2) = 40.
-                                sVal = CDbl(dr2(0)) - sVal
+                                newStock = CDbl(dr2(0)) - newStock
                             End While
                             dr2.Dispose()
 
@@ -350,8 +350,8 @@ Partial Public Class PurchaseInvoice
                             cmd3.Transaction = trn
                             cmd3.CommandText = "update item set Stock=@Stock where Item_Code=@Item_Code"
                             cmd3.Parameters.Clear()
-                            cmd3.Parameters.AddWithValue("@Stock", Trim(CStr(sVal)))
-                            cmd3.Parameters.AddWithValue("@Item_Code", Trim(bStr))
+                            cmd3.Parameters.AddWithValue("@Stock", Trim(CStr(newStock)))
+                            cmd3.Parameters.AddWithValue("@Item_Code", Trim(code))
                             cmd3.ExecuteNonQuery()
                         End If
                         sr += 1

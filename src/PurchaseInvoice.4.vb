@@ -84,8 +84,8 @@ Partial Public Class PurchaseInvoice
                 Dim i1 As Integer
                 i1 = 0
 
-                Dim Str1 As Boolean
-                Str1 = True
+                Dim isFirst As Boolean
+                isFirst = True
 
                 Dim Par_Status As String = "Paid"
 
@@ -95,7 +95,7 @@ Partial Public Class PurchaseInvoice
                     Par_Status = "Unpaid"
                 End If
 
-                Dim first As String
+                Dim codeList As String
 
                 ' Every write from here to the commit shares this one transaction, so a failure
                 ' anywhere rolls back the stock changes, the deletes and the inserts together.
@@ -110,7 +110,7 @@ Partial Public Class PurchaseInvoice
                     ' other command runs. Connector/NET allows only one open reader per
                     ' connection, so this reader must be disposed before the per-item queries
                     ' start.
-                    first = ""
+                    codeList = ""
                     cmd.Connection = con
                     cmd.Transaction = trans
                     cmd.CommandText = "select Item_Code from purchaseinvoice Where Invoice_No=@Invoice_No"
@@ -118,19 +118,19 @@ Partial Public Class PurchaseInvoice
                     cmd.Parameters.AddWithValue("@Invoice_No", Trim(textBox1.Text))
                     dr = cmd.ExecuteReader
                     While dr.Read
-                        If Str1 = True Then
-                            first = dr(0).ToString
-                            Str1 = False
+                        If isFirst = True Then
+                            codeList = dr(0).ToString
+                            isFirst = False
                         Else
-                            first = first + "," + dr(0).ToString
+                            codeList = codeList + "," + dr(0).ToString
                         End If
                     End While
                     dr.Dispose()
 
                     ' An invoice with no saved lines gives a single empty code, which the check
                     ' below skips.
-                    Dim colors As String() = first.Split(",")
-                    For Each itemCode As String In colors
+                    Dim codes As String() = codeList.Split(",")
+                    For Each itemCode As String In codes
                         If itemCode <> "" Then
                             Dim Qty As Double = 0
 
