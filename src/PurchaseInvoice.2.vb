@@ -31,34 +31,34 @@ Partial Public Class PurchaseInvoice
         If loginType <> "" Then
 
             Dim dt As New DataTable
-            Dim sSql1 As String = ""
+            Dim whereSql As String = ""
             ' Both terms are wrapped in % so LIKE matches them anywhere in the stored value.
-            Dim ival1 As String = "%" & TextBox37.Text & "%"
-            Dim ival2 As String = "%" & TextBox42.Text & "%"
+            Dim invoiceLike As String = "%" & TextBox37.Text & "%"
+            Dim vendorLike As String = "%" & TextBox42.Text & "%"
             If TextBox37.Text <> "" Then
                 ' Each fragment starts with AND because it is appended after the Status condition
                 ' in the WHERE clause.
-                sSql1 = "AND Invoice_No LIKE @Invoice_No"
+                whereSql = "AND Invoice_No LIKE @Invoice_No"
             End If
 
             If TextBox42.Text <> "" Then
-                sSql1 = sSql1 & " AND" & " Vendor_Name LIKE @Vendor_Name"
+                whereSql = whereSql & " AND" & " Vendor_Name LIKE @Vendor_Name"
             End If
 
             ' With both search boxes empty the grid is cleared instead of listing every invoice.
-            If sSql1 <> "" Then
+            If whereSql <> "" Then
                 If loginType = "Admin" Then
                     ' GROUP BY Invoice_No collapses the per-item rows so each invoice is listed
                     ' once.
-                    str = "select Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Total_Value, Total_Dis, Total_Tax, Total_Bill, Gross_Bill, Remark from purchaseinvoice Where Status<>'Cancel' " & sSql1 & " GROUP BY Invoice_No ORDER BY ID DESC"
+                    str = "select Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Total_Value, Total_Dis, Total_Tax, Total_Bill, Gross_Bill, Remark from purchaseinvoice Where Status<>'Cancel' " & whereSql & " GROUP BY Invoice_No ORDER BY ID DESC"
                 Else
-                    str = "select Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Total_Value, Total_Dis, Total_Tax, Total_Bill, Gross_Bill, Remark from purchaseinvoice Where Status<>'Cancel' AND Login_Name=@Login_Name " & sSql1 & " GROUP BY Invoice_No ORDER BY ID DESC"
+                    str = "select Invoice_No, Invoice_Date, Vendor_Name, Purchase_Type, Tax_Type, Address, Total_Value, Total_Dis, Total_Tax, Total_Bill, Gross_Bill, Remark from purchaseinvoice Where Status<>'Cancel' AND Login_Name=@Login_Name " & whereSql & " GROUP BY Invoice_No ORDER BY ID DESC"
                 End If
                 dt.Clear()
                 ds = New DataSet
                 Dim selCmd As New MySqlCommand(str, con)
-                selCmd.Parameters.AddWithValue("@Invoice_No", ival1)
-                selCmd.Parameters.AddWithValue("@Vendor_Name", ival2)
+                selCmd.Parameters.AddWithValue("@Invoice_No", invoiceLike)
+                selCmd.Parameters.AddWithValue("@Vendor_Name", vendorLike)
                 selCmd.Parameters.AddWithValue("@Login_Name", Login.Username)
                 Da = New MySqlDataAdapter(selCmd)
                 ' The same query fills both ds and dt; only dt is bound to the grid.
