@@ -99,10 +99,10 @@ Partial Public Class PurchaseInvoice
                 While dr.Read
                     textBox1.Text = dr(1).ToString()
                     dateTimePicker1.Value = Convert.ToDateTime(dr(2))
-                    ' VSts is False only while ComboBox3 is being set from the record.
-                    VSts = False
+                    ' LoadingDone is False only while ComboBox3 is being set from the record.
+                    LoadingDone = False
                     ComboBox3.Text = dr(3).ToString()
-                    VSts = True
+                    LoadingDone = True
                     TextBox30.Text = dr(28).ToString()
                     comboBox1.Text = dr(4).ToString()
                     comboBox2.Text = dr(5).ToString()

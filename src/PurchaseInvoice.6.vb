@@ -127,10 +127,10 @@ Partial Public Class PurchaseInvoice
 
     ''' <summary>Empties the whole invoice and returns the screen to entering a new one.</summary>
     Sub Clear()
-        VSts = False
+        LoadingDone = False
         textBox1.Text = ""
         ComboBox3.Text = ""
-        VSts = True
+        LoadingDone = True
         dateTimePicker1.Value = Date.Today
         TextBox30.Text = ""
         TextBox31.Text = ""
@@ -553,7 +553,7 @@ Partial Public Class PurchaseInvoice
     End Sub
 
     Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
-        If Not VSts Then Exit Sub
+        If Not LoadingDone Then Exit Sub
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()

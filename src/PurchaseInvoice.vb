@@ -10,7 +10,7 @@ Partial Public Class PurchaseInvoice
     Private cmd As New MySqlCommand, cmd1 As New MySqlCommand, cmd2 As New MySqlCommand, cmd3 As New MySqlCommand
     Private Da As New MySqlDataAdapter, Dtab As New DataTable, Dtab1 As New DataTable, Dtab2 As New DataTable, Dtab3 As New DataTable, Dtab4 As New DataTable
     Private Property bsData As New BindingSource
-    Private VSts As Boolean = True
+    Private LoadingDone As Boolean = True
 
     Public Sub New()
         InitializeComponent()

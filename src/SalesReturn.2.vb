@@ -424,9 +424,9 @@ Partial Public Class SalesReturn
                 ' on every row, so the last row's values are the ones left on screen.
                 While dr.Read
                     dataGridView1.Rows.Add(1)
-                    VSts = False
+                    LoadingDone = False
                     TextBox2.Text = dr.Item(2).ToString
-                    VSts = True
+                    LoadingDone = True
 
                     ' The string is converted to Date implicitly, so the value is parsed with the
                     ' current culture's date format.

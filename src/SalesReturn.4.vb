@@ -12,7 +12,7 @@ Partial Public Class SalesReturn
     ''' While False, a change of the bill number (TextBox2) does not load the bill; LoadReturnData
     ''' clears it around filling TextBox2 from a saved credit note.
     ''' </summary>
-    Dim VSts As Boolean = True
+    Dim LoadingDone As Boolean = True
     ''' <summary>
     ''' The item's STax_Included of the loaded bill line; "Included" takes the tax out of the refund
     ''' base in Calculate.
@@ -56,9 +56,9 @@ Partial Public Class SalesReturn
             con.Close()
         End Try
         textBox1.Text = "CN" & gbvar1.ToString("00000")
-        VSts = False
+        LoadingDone = False
         TextBox2.Text = ""
-        VSts = True
+        LoadingDone = True
         dateTimePicker1.Value = Date.Now
         TextBox3.Text = ""
         TextBox3.BackColor = SystemColors.Window
@@ -268,10 +268,10 @@ Partial Public Class SalesReturn
     End Sub
 
     ''' <summary>
-    ''' Loads the bill's header when its number is entered (not while VSts is False).
+    ''' Loads the bill's header when its number is entered (not while LoadingDone is False).
     ''' </summary>
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
-        If VSts = True And TextBox2.Text <> "" Then
+        If LoadingDone = True And TextBox2.Text <> "" Then
             Try
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                 con.Open()
