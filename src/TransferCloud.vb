@@ -142,7 +142,7 @@ Public Class TransferCloud
 
 
             Dim syncsts As Boolean = False
-            Dim pathrp As String = ""
+            Dim backupPath As String = ""
             Try
 
                 con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -166,7 +166,7 @@ Public Class TransferCloud
                 While dr1.Read
 
                     If dr1(0).ToString <> "" Then
-                        pathrp = dr1(0).ToString
+                        backupPath = dr1(0).ToString
                     End If
 
                 End While
@@ -179,7 +179,7 @@ Public Class TransferCloud
                 con.Close()
             End Try
 
-            If pathrp = "" Then
+            If backupPath = "" Then
                 Cursor = Cursors.Default
                 MsgBox("Please set a backup path..")
                 Exit Sub
@@ -191,7 +191,7 @@ Public Class TransferCloud
                 Exit Sub
             End If
 
-            If syncsts = False And pathrp <> "" Then
+            If syncsts = False And backupPath <> "" Then
 
                 Try
                     con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -209,7 +209,7 @@ Public Class TransferCloud
                 BeltaVan.ToolStripStatusLabel17.Text = "SYNC : ON"
 
                 Dim constr As String = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
-                Dim backupfilepath As String = pathrp & "/beltavan.sql"
+                Dim backupfilepath As String = backupPath & "/beltavan.sql"
                 Using conn As New MySqlConnection(constr)
                     Using cmd As New MySqlCommand()
                         Using mb As New MySqlBackup(cmd)
