@@ -683,23 +683,23 @@ Partial Public Class PurchaseInvoice
                     ' The right edge is read before the text changes, because an auto-sizing
                     ' label's Width follows its new text. Example: Left 100 and Width 50 give an
                     ' edge at 150. A new Width of 80 moves Left to 70.
-                    Dim Lleft As Integer = Label75.Left + Label75.Width
+                    Dim rightEdge As Integer = Label75.Left + Label75.Width
                     Label75.Text = dr(0).ToString()
-                    Label75.Left = Lleft - Label75.Width
+                    Label75.Left = rightEdge - Label75.Width
                 End If
                 If dr(1).ToString() <> "" Then
                     Label74.Visible = True
                     TextBox55.Visible = True
-                    Dim Lleft1 As Integer = Label74.Left + Label74.Width
+                    Dim rightEdge As Integer = Label74.Left + Label74.Width
                     Label74.Text = dr(1).ToString()
-                    Label74.Left = Lleft1 - Label74.Width
+                    Label74.Left = rightEdge - Label74.Width
                 End If
                 If dr(2).ToString() <> "" Then
                     Label73.Visible = True
                     TextBox54.Visible = True
-                    Dim Lleft2 As Integer = Label73.Left + Label73.Width
+                    Dim rightEdge As Integer = Label73.Left + Label73.Width
                     Label73.Text = dr(2).ToString()
-                    Label73.Left = Lleft2 - Label73.Width
+                    Label73.Left = rightEdge - Label73.Width
                 End If
             End While
             ' The reader is released before the connection closes. Connector/NET allows only one

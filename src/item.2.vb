@@ -54,27 +54,27 @@ Partial Public Class Item
                     ' Keeps the right edge fixed while the text changes, on a label that resizes
                     ' to its text. Example: Left 100, Width 50 gives a right edge at 150; a new
                     ' width of 80 moves Left to 70.
-                    Dim new22left As Integer = Label22.Left + Label22.Width
+                    Dim rightEdge As Integer = Label22.Left + Label22.Width
                     Label22.Text = dr(0).ToString
-                    Label22.Left = new22left - Label22.Width
+                    Label22.Left = rightEdge - Label22.Width
                     CheckBox8.Text = dr(0).ToString
                 End If
                 If dr(1).ToString <> "" Then
                     Label21.Visible = True
                     TextBox18.Visible = True
                     CheckBox7.Visible = True
-                    Dim new21left As Integer = Label21.Left + Label21.Width
+                    Dim rightEdge As Integer = Label21.Left + Label21.Width
                     Label21.Text = dr(1).ToString
-                    Label21.Left = new21left - Label21.Width
+                    Label21.Left = rightEdge - Label21.Width
                     CheckBox7.Text = dr(1).ToString
                 End If
                 If dr(2).ToString <> "" Then
                     Label27.Visible = True
                     TextBox22.Visible = True
                     CheckBox9.Visible = True
-                    Dim new27left As Integer = Label27.Left + Label27.Width
+                    Dim rightEdge As Integer = Label27.Left + Label27.Width
                     Label27.Text = dr(2).ToString
-                    Label27.Left = new27left - Label27.Width
+                    Label27.Left = rightEdge - Label27.Width
                     CheckBox9.Text = dr(2).ToString
                 End If
                 If dr(3).ToString <> "" Then
