@@ -135,8 +135,8 @@ Public Class BarcodePrint
             dr.Close()
             con.Close()
             If cur = "INR" Then
-                Dim NewIndianRupee As New System.Globalization.RegionInfo("en-IN")
-                cur = NewIndianRupee.CurrencySymbol
+                Dim india As New System.Globalization.RegionInfo("en-IN")
+                cur = india.CurrencySymbol
             End If
             Label5.Text = it.Item("Item_Name").ToString
 

@@ -146,8 +146,8 @@ Partial Public Class Item
             ' INR is shown as the rupee symbol of the en-IN region. Any other code is printed as
             ' its text. If currency has several rows, the last one wins.
             If currentcurrency = "INR" Then
-                Dim NewIndianRupee As New System.Globalization.RegionInfo("en-IN")
-                currentcurrency = NewIndianRupee.CurrencySymbol
+                Dim india As New System.Globalization.RegionInfo("en-IN")
+                currentcurrency = india.CurrencySymbol
             End If
             Dim barstring As String = ""
             Dim barstring2 As String = ""
