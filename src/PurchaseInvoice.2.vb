@@ -283,9 +283,7 @@ Partial Public Class PurchaseInvoice
                         Exit Sub
                     End If
                 End If
-                Dim sr As Integer = 0
                 Dim isFirst As Boolean = True
-                Dim isCommit As Boolean = False
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                 con.Open()
                 ' The stock reversals and both status updates share this one transaction, so any
@@ -354,7 +352,6 @@ Partial Public Class PurchaseInvoice
                             cmd3.Parameters.AddWithValue("@Item_Code", Trim(code))
                             cmd3.ExecuteNonQuery()
                         End If
-                        sr += 1
                     Next
 
                     Dim cmd5 As New MySqlCommand

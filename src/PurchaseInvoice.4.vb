@@ -81,9 +81,6 @@ Partial Public Class PurchaseInvoice
                         Return
                     End If
                 End If
-                Dim i1 As Integer
-                i1 = 0
-
                 Dim isFirst As Boolean
                 isFirst = True
 
@@ -169,7 +166,6 @@ Partial Public Class PurchaseInvoice
                             cmd3.Parameters.AddWithValue("@Item_Code", Trim(itemCode))
                             cmd3.ExecuteNonQuery()
                         End If
-                        i1 = i1 + 1
                     Next
 
                     ' The old lines and payment rows are deleted only after the reversal above,
