@@ -229,11 +229,10 @@ Public Class DatabaseManager
 
             If lst.Count > 0 Then
                 For Each driveFile As Google.Apis.Drive.v3.Data.File In lst
-                    Dim bln As Boolean = False
                     ' Trashed = False yields a nullable result. If Trashed is missing, the result
                     ' is Nothing, which the If treats as False. Only entries explicitly marked not
                     ' trashed can match.
-                    Dim trash As Boolean? = driveFile.Trashed = bln
+                    Dim trash As Boolean? = driveFile.Trashed = False
 
                     ' The match needs the exact name, the folder MIME type and the not-trashed
                     ' flag. A trashed or renamed folder causes a new one to be created.
@@ -352,8 +351,7 @@ Public Class DatabaseManager
         ' folder from the one backups go to.
         If lst.Count > 0 Then
             For Each driveFile As Google.Apis.Drive.v3.Data.File In lst
-                Dim bln As Boolean = False
-                Dim trash As Boolean? = driveFile.Trashed = bln
+                Dim trash As Boolean? = driveFile.Trashed = False
 
                 If driveFile.Name = "BeltaVan" And driveFile.MimeType = "application/vnd.google-apps.folder" And trash Then
                     folderId = driveFile.Id
@@ -414,7 +412,6 @@ Public Class DatabaseManager
         ' Service for the Files.Get below.
         If ComboBox1.Text <> "" Then
             Dim fileId As String = DirectCast(ComboBox1.SelectedItem, KeyValuePair(Of String, String)).Key
-            Dim title As String = DirectCast(ComboBox1.SelectedItem, KeyValuePair(Of String, String)).Value
             Try
                 Cursor = Cursors.WaitCursor
                 ' The temp file takes the Drive file name as displayed, so the selected name must
