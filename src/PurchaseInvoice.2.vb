@@ -530,7 +530,7 @@ Partial Public Class PurchaseInvoice
                 ' Enter moves focus to the next tab stop, including ones inside nested containers,
                 ' and wraps around after the last. Marking the key handled keeps it from reaching
                 ' the control itself. The other KeyPress handlers below follow the same rule.
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -540,7 +540,7 @@ Partial Public Class PurchaseInvoice
         Dim dttxtBox As DateTimePicker = CType(sender, DateTimePicker)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(dttxtBox, Control), True, True, True, True)
+                SelectNextControl(dttxtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -550,7 +550,7 @@ Partial Public Class PurchaseInvoice
         Dim cbBox As ComboBox = CType(sender, ComboBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(cbBox, Control), True, True, True, True)
+                SelectNextControl(cbBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -560,7 +560,7 @@ Partial Public Class PurchaseInvoice
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -570,7 +570,7 @@ Partial Public Class PurchaseInvoice
         Dim cbBox As ComboBox = CType(sender, ComboBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(cbBox, Control), True, True, True, True)
+                SelectNextControl(cbBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -580,7 +580,7 @@ Partial Public Class PurchaseInvoice
         Dim cbBox As ComboBox = CType(sender, ComboBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(cbBox, Control), True, True, True, True)
+                SelectNextControl(cbBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -590,7 +590,7 @@ Partial Public Class PurchaseInvoice
         Dim cbBox As ComboBox = CType(sender, ComboBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(cbBox, Control), True, True, True, True)
+                SelectNextControl(cbBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -600,7 +600,7 @@ Partial Public Class PurchaseInvoice
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -610,7 +610,7 @@ Partial Public Class PurchaseInvoice
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -628,7 +628,7 @@ Partial Public Class PurchaseInvoice
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -638,7 +638,7 @@ Partial Public Class PurchaseInvoice
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -648,7 +648,7 @@ Partial Public Class PurchaseInvoice
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -658,7 +658,7 @@ Partial Public Class PurchaseInvoice
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
@@ -668,7 +668,7 @@ Partial Public Class PurchaseInvoice
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
             If e.KeyChar.Equals(ControlChars.Cr) Then
-                SelectNextControl(DirectCast(txtBox, Control), True, True, True, True)
+                SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
         End If
