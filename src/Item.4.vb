@@ -136,7 +136,7 @@ Partial Public Class Item
         colorDialog.Color = Me.TextBox19.ForeColor
         If colorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Me.TextBox19.ForeColor = colorDialog.Color
-            TextBox19.Text = colorDialog.Color.Name.ToString()
+            TextBox19.Text = colorDialog.Color.Name
         End If
     End Sub
 
@@ -208,17 +208,17 @@ Partial Public Class Item
             ' inserted.
             gbvar2 = lastNum + 1
             If (nextNo < 10) Then
-                newId = "IG00000" & CInt(nextNo)
+                newId = "IG00000" & nextNo
             ElseIf nextNo < 100 Then
-                newId = "IG0000" & CInt(nextNo)
+                newId = "IG0000" & nextNo
             ElseIf (nextNo < 1000) Then
-                newId = "IG000" & CInt(nextNo)
+                newId = "IG000" & nextNo
             ElseIf (nextNo < 10000) Then
-                newId = "IG00" & CInt(nextNo)
+                newId = "IG00" & nextNo
             ElseIf (nextNo < 100000) Then
-                newId = "IG0" & CInt(nextNo)
+                newId = "IG0" & nextNo
             ElseIf (nextNo < 1000000) Then
-                newId = "IG" & CInt(nextNo)
+                newId = "IG" & nextNo
             Else
                 MsgBox("Your Limit is Over")
             End If
