@@ -484,11 +484,11 @@ Partial Public Class Item
             ElseIf (nextNo < 10000) Then
                 newId = "00" & nextNo
             ElseIf (nextNo < 100000) Then
-                newId = "0" + "" & nextNo
+                newId = "0" & nextNo
             ElseIf (nextNo < 1000000) Then
-                newId = "" + "" & nextNo
+                newId = CStr(nextNo)
             Else
-                newId = "" + "" & nextNo
+                newId = CStr(nextNo)
             End If
 
             ' When the code box still matches the suggested number, both boxes advance. When the
