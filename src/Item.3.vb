@@ -301,17 +301,17 @@ Partial Public Class Item
             dr = cmd.ExecuteReader
             While dr.Read
                 ' Any value other than "Included", including NULL, leaves the box unchecked.
-                If (dr.Item(0)).ToString = "Included" Then
+                If dr.Item(0).ToString = "Included" Then
                     CheckBox1.Checked = True
                 Else
                     CheckBox1.Checked = False
                 End If
-                If (dr.Item(1)).ToString = "Included" Then
+                If dr.Item(1).ToString = "Included" Then
                     CheckBox2.Checked = True
                 Else
                     CheckBox2.Checked = False
                 End If
-                TextBox12.Text = (dr.Item(2)).ToString
+                TextBox12.Text = dr.Item(2).ToString
             End While
             con.Close()
         Catch ex As Exception

@@ -338,7 +338,7 @@ Partial Public Class Item
                 cmd.Connection = con
                 dr = cmd.ExecuteReader
                 While dr.Read()
-                    st = CType(dr.Item(0).ToString(), String)
+                    st = dr.Item(0).ToString()
                     TextBox20.Text = st
                 End While
                 dr.Dispose()

@@ -17,7 +17,7 @@ Partial Public Class PurchaseInvoice
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                 con.Open()
                 ' Column order must match code0..code9, because column i holds the code for digit i.
-                cmd.CommandText = ("select pc0,pc1,pc2,pc3,pc4,pc5,pc6,pc7,pc8,pc9 FROM setting Where ID='1'")
+                cmd.CommandText = "select pc0,pc1,pc2,pc3,pc4,pc5,pc6,pc7,pc8,pc9 FROM setting Where ID='1'"
                 cmd.Connection = con
                 dr = cmd.ExecuteReader()
                 ' pos is never reset, so only the first returned row adds codes.
@@ -106,7 +106,7 @@ Partial Public Class PurchaseInvoice
             Try
                 con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
                 con.Open()
-                cmd.CommandText = ("select sc0,sc1,sc2,sc3,sc4,sc5,sc6,sc7,sc8,sc9 FROM setting Where ID='1'")
+                cmd.CommandText = "select sc0,sc1,sc2,sc3,sc4,sc5,sc6,sc7,sc8,sc9 FROM setting Where ID='1'"
                 cmd.Connection = con
                 dr = cmd.ExecuteReader()
                 Do While dr.Read()

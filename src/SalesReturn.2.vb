@@ -442,7 +442,7 @@ Partial Public Class SalesReturn
                     dataGridView1.Item(5, Y).Value = dr.Item(11).ToString
                     ' This is a late-bound addition of the raw column value. N is the sum of
                     ' column 11 over all items, and it is shown as Total Qty.
-                    N += (dr.Item(11))
+                    N += dr.Item(11)
                     dataGridView1.Item(6, Y).Value = dr.Item(10).ToString
                     dataGridView1.Item(7, Y).Value = dr.Item(12).ToString
                     dataGridView1.Item(8, Y).Value = dr.Item(14).ToString

@@ -242,35 +242,35 @@ Partial Public Class Item
                     BarcodeSettings.ApplyKey("YOUR-SPIRE-BARCODE-LICENSE-KEY")
 
 
-                    Dim barcodeTypeName As String = (dr(2)).ToString()
+                    Dim barcodeTypeName As String = dr(2).ToString()
                     ' An unknown type name throws here. The rest of the settings row is then
                     ' skipped, but the barcode data is still set after the Try.
                     BarCodeControl1.Type = CType([Enum].Parse(GetType(BarCodeType), barcodeTypeName), BarCodeType)
                     ' Only the exact text True enables the border. Any other value leaves
                     ' HasBorder as a previous call set it, because it is never set back to False
                     ' here.
-                    If (dr(10).ToString()) = "True" Then
-                        Dim borderStyle As String = (dr(3)).ToString()
+                    If dr(10).ToString() = "True" Then
+                        Dim borderStyle As String = dr(3).ToString()
                         BarCodeControl1.HasBorder = True
                         BarCodeControl1.BorderDashStyle = CType([Enum].Parse(GetType(Drawing2D.DashStyle), borderStyle), Drawing2D.DashStyle)
                     End If
-                    Dim colorName As String = (dr(4)).ToString()
+                    Dim colorName As String = dr(4).ToString()
                     BarCodeControl1.TopTextColor = Color.FromName(colorName)
                     Dim fontName As String = "Arial"
-                    fontName = (dr(5)).ToString()
+                    fontName = dr(5).ToString()
                     Dim fontSize As Int16 = 8
                     ' This overwrites the default of 8. An empty or non-numeric size, or one
                     ' outside Int16 range, throws and skips the remaining settings.
-                    fontSize = Convert.ToInt16((dr(6)).ToString())
+                    fontSize = Convert.ToInt16(dr(6).ToString())
                     BarCodeControl1.TextFont = New Font(fontName, fontSize)
                     BarCodeControl1.TopTextFont = New Font(fontName, fontSize)
-                    BarCodeControl1.X = (dr(7)).ToString()
-                    BarCodeControl1.BarHeight = Convert.ToInt32((dr(8)).ToString())
-                    If (dr(9).ToString()) = "True" Then
+                    BarCodeControl1.X = dr(7).ToString()
+                    BarCodeControl1.BarHeight = Convert.ToInt32(dr(8).ToString())
+                    If dr(9).ToString() = "True" Then
                         BarCodeControl1.ShowTopText = True
                         ' Column 12 is the base top text. The field lines are added below it, each
                         ' on its own line.
-                        Dim topText As String = (dr(12)).ToString()
+                        Dim topText As String = dr(12).ToString()
                         If barstring <> "" Then
                             topText = topText & Environment.NewLine & barstring
                         End If
@@ -283,12 +283,12 @@ Partial Public Class Item
                         BarCodeControl1.TopText = topText
                         BarCodeControl1.TopTextAligment = StringAlignment.Center
                     End If
-                    If (dr(11).ToString()) = "True" Then
+                    If dr(11).ToString() = "True" Then
                         BarCodeControl1.ShowCheckSumChar = True
                     End If
                     ' The same column sets both DPI axes.
-                    BarCodeControl1.DpiX = CInt((dr(22)).ToString())
-                    BarCodeControl1.DpiY = CInt((dr(22)).ToString())
+                    BarCodeControl1.DpiX = CInt(dr(22).ToString())
+                    BarCodeControl1.DpiY = CInt(dr(22).ToString())
 
                 End While
                 dr.Dispose()
@@ -370,7 +370,7 @@ Partial Public Class Item
             con.Open()
             ' Custom columns take the current label text as their header. An empty label keeps
             ' Custom1, Custom2 or Custom3.
-            Da = (New MySqlDataAdapter("select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & ", HSNCode from item", con))
+            Da = New MySqlDataAdapter("select Barcode, Item_Code ItemCode, Item_Name ItemName, Company_Name CompanyName, Unit, Stock, Rack, Group_Name GroupName, P_Rate PRate, S_Rate SRate, MRP, Reorder, Tax_Type TaxType, Tax_Per TaxPer, Tax_Included PTaxInc, STax_Included STaxInc, Box_Pack BoxPack, PCode, SCode, Custom1 " & ColumnAlias(customName1) & ", Custom2 " & ColumnAlias(customName2) & ", Custom3 " & ColumnAlias(customName3) & ", HSNCode from item", con)
             Da.Fill(ds, "item")
             Da.Fill(Dtab)
             DataGridView1.DataSource = Dtab
@@ -410,7 +410,7 @@ Partial Public Class Item
         Try
             ' The connection is not opened here. The adapter opens and closes a closed connection
             ' itself during Fill.
-            Da = (New MySqlDataAdapter(Query1, con))
+            Da = New MySqlDataAdapter(Query1, con)
             Da.SelectCommand.Parameters.AddWithValue("@Key", Key)
             Da.Fill(ds, "item")
             Da.Fill(Dtab3)
@@ -445,7 +445,7 @@ Partial Public Class Item
         ds = New DataSet
 
         Try
-            Da = (New MySqlDataAdapter(Query, con))
+            Da = New MySqlDataAdapter(Query, con)
             Da.SelectCommand.Parameters.AddWithValue("@Key", Key)
             Da.Fill(ds, "item")
             Da.Fill(Dtab2)
@@ -469,7 +469,7 @@ Partial Public Class Item
             ' An empty or non-numeric value throws, and the error is shown as a message. Example:
             ' stored 42 gives 43, which is padded to 000043.
             nextNo = lastNo
-            nextNo = (nextNo + 1)
+            nextNo = nextNo + 1
             ' UpdateID writes this number back, so AutoGenID must run first. Otherwise UpdateID
             ' stores 0 or the last value it generated.
             gbvar1 = nextNo
