@@ -562,7 +562,7 @@ Partial Public Class Item
     Private Sub textBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles textBox1.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -572,7 +572,7 @@ Partial Public Class Item
     Private Sub ComboBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBox1.KeyPress
         Dim cmbBox As ComboBox = CType(sender, ComboBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(cmbBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -582,7 +582,7 @@ Partial Public Class Item
     Private Sub ComboBox3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBox3.KeyPress
         Dim cmbBox As ComboBox = CType(sender, ComboBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(cmbBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -592,7 +592,7 @@ Partial Public Class Item
     Private Sub textBox3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox3.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -602,7 +602,7 @@ Partial Public Class Item
     Private Sub textBox5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox5.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -612,7 +612,7 @@ Partial Public Class Item
     Private Sub textBox9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox9.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -622,7 +622,7 @@ Partial Public Class Item
     Private Sub textBox14_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox14.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -632,7 +632,7 @@ Partial Public Class Item
     Private Sub textBox15_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox15.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -642,7 +642,7 @@ Partial Public Class Item
     Private Sub textBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox4.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -652,7 +652,7 @@ Partial Public Class Item
     Private Sub textBox7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox7.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -662,7 +662,7 @@ Partial Public Class Item
     Private Sub textBox11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox11.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
@@ -672,7 +672,7 @@ Partial Public Class Item
     Private Sub textBox10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox10.KeyPress
         Dim txtBox As TextBox = CType(sender, TextBox)
         If Char.IsControl(e.KeyChar) Then
-            If e.KeyChar.Equals(Chr(13)) Then
+            If e.KeyChar.Equals(ChrW(Keys.Enter)) Then
                 Me.SelectNextControl(txtBox, True, True, True, True)
                 e.Handled = True
             End If
