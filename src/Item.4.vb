@@ -2,7 +2,6 @@ Imports MySql.Data.MySqlClient
 Imports MySql.Data
 Imports Spire.Barcode
 Imports Spire
-Imports Spire.Common
 Imports System.ComponentModel
 Imports System.Configuration
 

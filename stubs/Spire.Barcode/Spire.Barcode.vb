@@ -6,15 +6,6 @@ Imports System.Drawing
 Imports System.Drawing.Drawing2D
 Imports System.Windows.Forms
 
-Namespace Spire.Common
-    ' Item.4.vb imports this namespace; a namespace exists only through a type, so it holds this
-    ' one, which offers nothing.
-    Public NotInheritable Class NamespaceHolder
-        Private Sub New()
-        End Sub
-    End Class
-End Namespace
-
 Namespace Spire.Barcode
 
     ' The type names the program stores in barcodesetting.Barcode_Type and turns back into this
