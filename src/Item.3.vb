@@ -1,8 +1,6 @@
 Imports MySql.Data.MySqlClient
 Imports System.Configuration
 Imports System.Windows.Forms
-Imports TortaLor.AutoCompleteClass
-Imports TortaLor.AutoCompleteClass1
 
 Partial Public Class Item
     Inherits Form
