@@ -4,7 +4,7 @@ Imports System.Configuration
 Partial Public Class PurchaseInvoice
     Inherits System.Windows.Forms.Form
 
-    ' Objects InitializeComponent creates that no other piece declares.
+    ' Objects InitializeComponent creates that are declared nowhere else.
     Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents Button13 As System.Windows.Forms.Button
