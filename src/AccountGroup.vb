@@ -15,7 +15,7 @@ Public Class AccountGroup
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim Query As String
     Dim idSaved As Boolean
     Private Sub AccountGroup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -60,7 +60,7 @@ Public Class AccountGroup
             nextNo = lastNo
             nextNo = nextNo + 1
             ' Held until Save, so the counter is only advanced after the insert succeeds.
-            gbvar1 = nextNo
+            nextCounter = nextNo
             ' Pads to six digits after "AG": 8 gives "AG000008", 123 gives "AG000123".
             If nextNo < 10 Then
                 newId = "AG00000" & nextNo
@@ -109,7 +109,7 @@ Public Class AccountGroup
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
             ' Writes the counter on the row with ID 1. AutoGenID reads whichever row comes first.
-            cmd.CommandText = "UPDATE generateid SET AccGroup='" & Convert.ToString(gbvar1) & "' Where ID='1'"
+            cmd.CommandText = "UPDATE generateid SET AccGroup='" & Convert.ToString(nextCounter) & "' Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             idSaved = True

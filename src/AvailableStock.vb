@@ -25,7 +25,7 @@ Public Class AvailableStock
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
     Dim Dtab4 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim LoginType As String = ""
 
     Private Sub AvailableStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

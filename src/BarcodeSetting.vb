@@ -18,7 +18,7 @@ Public Class BarcodeSetting
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private Sub BarcodeSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadBarcodeType()

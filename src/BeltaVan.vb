@@ -56,7 +56,7 @@ Partial Public Class BeltaVan
     ''' <summary>
     ''' An Integer field starts at 0 until it is assigned.
     ''' </summary>
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     'For RETAIL CUSTOMER
     Dim LedgerID As String
 

@@ -26,7 +26,7 @@ Public Class BillWiseProfit
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Private Sub BillWiseProfit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Print stays off until a search has run, because printing reads its rows from the grid.
         Button2.Enabled = False

@@ -7,7 +7,7 @@ Public Class CombinedReport
     Dim ds As DataSet
     Dim Da As New MySqlDataAdapter
     Dim Dtab, Dtab1, Dtab2, Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim CNT As Integer = 0
     Private Sub CombinedReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Button2.Enabled = False

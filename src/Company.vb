@@ -6,7 +6,7 @@ Public Class Company
     Dim ds As DataSet
     Dim Da As New MySqlDataAdapter
     Dim Dtab As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim idSaved As Boolean
     Dim Query As String
 
@@ -43,7 +43,7 @@ Public Class Company
             cmd = New MySqlCommand("Select Company from generateid where ID=1", con)
             nextNo = cmd.ExecuteScalar
             nextNo = nextNo + 1
-            gbvar1 = nextNo
+            nextCounter = nextNo
             If nextNo < 10 Then
                 newId = "CM00000" & nextNo
             ElseIf nextNo < 100 Then
@@ -74,7 +74,7 @@ Public Class Company
             con.Open()
             cmd.Parameters.Clear()
             cmd.CommandText = "UPDATE generateid SET Company=@Company Where ID=1"
-            cmd.Parameters.AddWithValue("@Company", gbvar1)
+            cmd.Parameters.AddWithValue("@Company", nextCounter)
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             idSaved = True

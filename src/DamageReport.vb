@@ -18,7 +18,7 @@ Public Class DamageReport
     Private Dtab1 As New DataTable
     Private Dtab2 As New DataTable
     Private Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private Sub DamageReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Button2.Enabled = False

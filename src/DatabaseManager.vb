@@ -24,7 +24,7 @@ Public Class DatabaseManager
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private bwExport As System.ComponentModel.BackgroundWorker
     Private _currentTableName As String = ""

@@ -11,7 +11,7 @@ Public Class EmailSetting
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private Sub EmailSetting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Existing()

@@ -13,7 +13,7 @@ Public Class EntryBook
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private Sub EntryBook_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         GroupBox1.Enabled = False

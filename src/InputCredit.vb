@@ -23,7 +23,7 @@ Public Class InputCredit
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Private Sub InputCredit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ReportViewer1.Visible = False
         Panel1.Hide()

@@ -16,7 +16,7 @@ Partial Public Class Item
     Private con As New MySqlConnection
     Private cmd As New MySqlCommand
     Private Da As New MySqlDataAdapter
-    Dim gbvar2 As Integer
+    Dim nextGroupCounter As Integer
     Dim groupIdSaved As Boolean
     Private Sub ComboBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox2.KeyPress
         Dim obj As ComboBox = CType(sender, ComboBox)
@@ -205,7 +205,7 @@ Partial Public Class Item
             nextNo = lastNum + 1
             ' Kept so that IGUpdateID can write the same number back after the group row is
             ' inserted.
-            gbvar2 = lastNum + 1
+            nextGroupCounter = lastNum + 1
             If (nextNo < 10) Then
                 newId = "IG00000" & nextNo
             ElseIf nextNo < 100 Then
@@ -235,7 +235,7 @@ Partial Public Class Item
             con.Open()
             ' Stores the bare number without the "IG" prefix, for example '42', so the next
             ' IGAutoGenID call still parses it.
-            cmd.CommandText = "UPDATE generateid SET ItemGroup='" & Convert.ToString(gbvar2) & "' Where ID='1'"
+            cmd.CommandText = "UPDATE generateid SET ItemGroup='" & Convert.ToString(nextGroupCounter) & "' Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             groupIdSaved = True
@@ -254,7 +254,7 @@ Partial Public Class Item
             Exit Sub
         Else
             ' Must run before the insert. It sets Label26, which becomes Group_ID, and it sets
-            ' gbvar2. It also creates cmd, which this handler then reuses.
+            ' nextGroupCounter. It also creates cmd, which this handler then reuses.
             IGAutoGenID()
         End If
         Try

@@ -25,7 +25,7 @@ Public Class ItemTransaction
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
     Dim Dtab4 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Private Sub ItemTransaction_Load(sender As Object, e As EventArgs) Handles Me.Load
         TextBox47.Focus()
 

@@ -11,7 +11,7 @@ Public Class Offer
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim idSaved As Boolean
     Dim Query As String
 
@@ -98,7 +98,7 @@ Public Class Offer
             nextNo = nextNo + 1
             ' Holds the number behind the ID now shown, so UpdateID can store it once the insert
             ' has gone through.
-            gbvar1 = nextNo
+            nextCounter = nextNo
             ' Pads the number to six digits after "OF". For example, a stored 41 becomes 42, then
             ' "OF0000" & 42 gives "OF000042".
             If nextNo < 10 Then
@@ -132,7 +132,7 @@ Public Class Offer
             con.Open()
             ' Only the row with ID 1 holds the offer counter. Update and delete never touch it, so
             ' deleted IDs are not handed out again.
-            cmd.CommandText = "UPDATE generateid SET Offer='" & Convert.ToString(gbvar1) & "' Where ID='1'"
+            cmd.CommandText = "UPDATE generateid SET Offer='" & Convert.ToString(nextCounter) & "' Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             idSaved = True

@@ -23,7 +23,7 @@ Public Class PDateWise
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Private Sub PurchaseInvoiceReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The grid, the report viewer and the detail panel overlap on the form, so visibility
         ' decides which one the user sees. The viewer stays hidden until Print.

@@ -25,7 +25,7 @@ Public Class PVendorWise
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim skipNameLookup As Boolean
 
     Private Sub PVendorWise_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load

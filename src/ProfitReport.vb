@@ -26,7 +26,7 @@ Public Class ProfitReport
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
 
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim CNT As Integer = 0
     Private Sub ProfitReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Print stays off until a search has filled the grid.

@@ -5,7 +5,7 @@ Partial Public Class PurchaseReturn
     Inherits System.Windows.Forms.Form
 
     ' Next DebitNote counter, written to generateid when the debit note is saved.
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     ' Tax_Included of the picked item; Calculate takes the tax out of the amount when "Included".
     Dim TI As String
 
@@ -24,8 +24,8 @@ Partial Public Class PurchaseReturn
             cmd.Parameters.Clear()
             cmd.CommandText = "select DebitNote from generateid Where ID='1'"
             cmd.Connection = con
-            gbvar1 = Val(Convert.ToString(cmd.ExecuteScalar)) + 1
-            textBox1.Text = "DN" & gbvar1.ToString("000000")
+            nextCounter = Val(Convert.ToString(cmd.ExecuteScalar)) + 1
+            textBox1.Text = "DN" & nextCounter.ToString("000000")
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -450,7 +450,7 @@ Partial Public Class PurchaseReturn
 
                 cmd.Parameters.Clear()
                 cmd.CommandText = "UPDATE generateid SET DebitNote=@DebitNote Where ID='1'"
-                cmd.Parameters.AddWithValue("@DebitNote", gbvar1)
+                cmd.Parameters.AddWithValue("@DebitNote", nextCounter)
                 cmd.ExecuteNonQuery()
 
                 tr.Commit()

@@ -21,7 +21,7 @@ Public Class ReorderReport
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Private gbvar1 As Integer
+    Private nextCounter As Integer
     Dim Query As String
 
 

@@ -25,7 +25,7 @@ Public Class SCounter
     Dim Dtab1 As DataTable = New DataTable
     Dim Dtab2 As DataTable = New DataTable
     Dim Dtab3 As DataTable = New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Private Sub SalesInvoiceReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ComboBox1.Focus()
         Login()

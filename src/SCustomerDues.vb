@@ -25,7 +25,7 @@ Public Class SCustomerDues
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private Sub SCustomerDues_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.ReportViewer1.RefreshReport()

@@ -23,7 +23,7 @@ Public Class SCustomerWise
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim skipNameLookup As Boolean
 
     ''' <summary>

@@ -15,7 +15,7 @@ Public Class SDues
     Dim ds As DataSet
     Dim Da As New MySqlDataAdapter
     Dim Dtab, Dtab1, Dtab2, Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
 
     Private Sub SDues_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

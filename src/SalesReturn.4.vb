@@ -39,8 +39,8 @@ Partial Public Class SalesReturn
     End Sub
 
     ''' <summary>
-    ''' Resets the screen for a new credit note: gbvar1 and textBox1 get the next number after
-    ''' generateid.CreditNote (Button8 saves gbvar1 back), and the credit-note list is reloaded.
+    ''' Resets the screen for a new credit note: nextCounter and textBox1 get the next number after
+    ''' generateid.CreditNote (Button8 saves nextCounter back), and the credit-note list is reloaded.
     ''' </summary>
     Private Sub ClearAll()
         Try
@@ -49,13 +49,13 @@ Partial Public Class SalesReturn
             cmd.Parameters.Clear()
             cmd.CommandText = "select CreditNote from generateid Where ID='1'"
             cmd.Connection = con
-            gbvar1 = Val(Convert.ToString(cmd.ExecuteScalar)) + 1
+            nextCounter = Val(Convert.ToString(cmd.ExecuteScalar)) + 1
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
             con.Close()
         End Try
-        textBox1.Text = "CN" & gbvar1.ToString("00000")
+        textBox1.Text = "CN" & nextCounter.ToString("00000")
         LoadingDone = False
         TextBox2.Text = ""
         LoadingDone = True

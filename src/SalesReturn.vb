@@ -16,7 +16,7 @@ Partial Public Class SalesReturn
     ''' </summary>
     Dim cmd As New MySqlCommand, cmd1 As New MySqlCommand, cmd2 As New MySqlCommand, cmd3 As New MySqlCommand
     Dim dr As MySqlDataReader
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private WithEvents label25 As System.Windows.Forms.Label
 
@@ -416,7 +416,7 @@ Partial Public Class SalesReturn
                     cmd6.Transaction = trans
                     ' The credit-note counter is written inside the transaction, so it advances
                     ' only when the return commits.
-                    cmd6.CommandText = "UPDATE generateid SET CreditNote='" & Convert.ToString(gbvar1) & "' Where ID='1'"
+                    cmd6.CommandText = "UPDATE generateid SET CreditNote='" & Convert.ToString(nextCounter) & "' Where ID='1'"
                     cmd6.ExecuteNonQuery()
 
                     ' Printing and the SMS come after the commit, so a failed SMS cannot undo the

@@ -26,7 +26,7 @@ Public Class TaxPayable
     Dim Dtab1 As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private Sub TaxPayable_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The report stays hidden until the first search.

@@ -22,7 +22,7 @@ Public Class TransferCloud
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
 
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
 
     Private Sub TransferCloud_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadSetting()

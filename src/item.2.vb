@@ -7,7 +7,7 @@ Partial Public Class Item
     Dim Dtab As New DataTable
     Dim Dtab2 As New DataTable
     Dim Dtab3 As New DataTable
-    Dim gbvar1 As Integer
+    Dim nextCounter As Integer
     Dim idSaved As Boolean
     Dim Query1 As String
     Dim Query As String
@@ -472,7 +472,7 @@ Partial Public Class Item
             nextNo = nextNo + 1
             ' UpdateID writes this number back, so AutoGenID must run first. Otherwise UpdateID
             ' stores 0 or the last value it generated.
-            gbvar1 = nextNo
+            nextCounter = nextNo
             ' Padding gives six digits for every value below 1,000,000, e.g. 7 becomes 000007 and
             ' 12345 becomes 012345.
             If (nextNo < 10) Then
@@ -513,7 +513,7 @@ Partial Public Class Item
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
             con.Open()
             ' Stores the plain number without padding in row ID 1, e.g. 43 rather than 000043.
-            cmd.CommandText = "UPDATE generateid SET Item='" & Convert.ToString(gbvar1) & "'" & " " & "Where ID='1'"
+            cmd.CommandText = "UPDATE generateid SET Item='" & Convert.ToString(nextCounter) & "'" & " " & "Where ID='1'"
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             idSaved = True
