@@ -1,5 +1,5 @@
-' The smooth progress-bar control whose members stood inside Item (Item.4.vb); moved here
-' unchanged but for the class head.
+' The smooth progress-bar control whose members stood inside Item (Item.GroupsAndOptions.vb);
+' moved here unchanged but for the class head.
 Public Class SmoothProgressBar
     Inherits System.Windows.Forms.UserControl
 

@@ -8,7 +8,8 @@
 -- ALTER ... AFTER puts them, with its types, and the alteration and cloudsetting tables are its
 -- CREATE TABLE statements.
 -- Tables with no DataSet column list: item (ID and Barcode before Item_Code, from the INSERTs in
--- Item.3.vb/Item.5.vb), currency (ID, Code) and hsn (ID, Chapter, HSNCode, Description).
+-- Item.Save.vb/Item.ExportImportAndPriceCodes.vb), currency (ID, Code) and hsn (ID, Chapter,
+-- HSNCode, Description).
 
 SET NAMES utf8;
 
@@ -785,7 +786,7 @@ VALUES (1, 'A4', 'MY SHOP', 'Shop address', 'Thank you. Visit again!', NULL,
   0x89504E470D0A1A0A0000000D4948445200000001000000010802000000907753DE0000000C49444154789C63F8FFFF3F0005FE02FE0DEF46B80000000049454E44AE426082,
   NULL, NULL);
 
--- barcodesetting row 1: read by position in Item (item.2.vb) and BarcodeSetting.vb.
+-- barcodesetting row 1: read by position in Item (Item.ListAndPreview.vb) and BarcodeSetting.vb.
 -- Barcode_Type is a BarCodeType name, Border_Type a DashStyle name, Fore_Color a colour name;
 -- Bar_Height must read back as a whole number (Convert.ToInt32). Preview values are the
 -- BarcodeSetting form's own defaults; the sheet is A4 with 5 x 13 labels, in inches.
@@ -805,7 +806,7 @@ INSERT IGNORE INTO `generateid` (`ID`, `SalesInvoice`, `ItemGroup`, `Item`, `Ven
   `CreditNote`, `ExpHead`, `ExpID`, `Employee`, `Alteration`)
 VALUES (1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0);
 
--- currency: item.2.vb reads Code; INR prints as the rupee sign on labels.
+-- currency: Item.ListAndPreview.vb reads Code; INR prints as the rupee sign on labels.
 INSERT IGNORE INTO `currency` (`ID`, `Code`) VALUES (1, 'INR');
 
 -- One Admin login. Serial_Key and CPUID are left empty: no licence key is supplied here.
