@@ -278,7 +278,7 @@ Public Class AvailableStock
     ''' Returns the printsetting row with ID 1 for the report's "Print" data source. There is no Try
     ''' here, so errors go up to the click handler.
     ''' </summary>
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
 
         '******************************PRINT SETTING******************************
         con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -365,7 +365,7 @@ Public Class AvailableStock
         Dim rdsMain As New ReportDataSource("Item", LoadSalesData) 'to pass dataTable
         ' The names "Item" and "Print" must match the dataset names in the rdlc file, and "filter"
         ' must match its parameter.
-        Dim rdsMain2 As New ReportDataSource("Print", Print) 'to pass dataTable
+        Dim rdsMain2 As New ReportDataSource("Print", LoadPrintSetting) 'to pass dataTable
 
         Dim rp1 As New ReportParameter("filter", _filter, False) 'pass parameter values to report
 

@@ -12,7 +12,7 @@ Public Class CombinedCompanyWise
         Me.DateTimePicker2.Value = Date.Now
         Me.dateTimePicker1.Focus()
     End Sub
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim Conn As New MySql.Data.MySqlClient.MySqlConnection
         Dim DT As New DataTable
         Try
@@ -167,7 +167,7 @@ Public Class CombinedCompanyWise
 
             ' "Print" and "CCompanyWise" must match the dataset names inside CCompanyWise.rdlc, or
             ' the report cannot bind them.
-            Dim rds As New ReportDataSource("Print", Print())
+            Dim rds As New ReportDataSource("Print", LoadPrintSetting())
             Dim rds1 As New ReportDataSource("CCompanyWise", LoadCW())
 
             ' The dates go to the report as displayed dd/MM/yyyy text. The third argument hides

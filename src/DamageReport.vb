@@ -105,7 +105,7 @@ Public Class DamageReport
         Button2.Enabled = True
     End Sub
 
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim a As New DataTable
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
@@ -153,7 +153,7 @@ Public Class DamageReport
             ReportViewer1.Visible = True
             ' The data source and parameter names must match those defined in DamageReport.rdlc.
             Dim rds As New ReportDataSource("Damage", Me.Damage())
-            Dim rds2 As New ReportDataSource("Print", Print())
+            Dim rds2 As New ReportDataSource("Print", LoadPrintSetting())
             Total()
             Dim rparam As New ReportParameter("DateFrom", dateTimePicker1.Text, False)
             Dim rparam1 As New ReportParameter("DateTo", DateTimePicker2.Text, False)

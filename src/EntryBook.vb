@@ -698,7 +698,7 @@ Public Class EntryBook
     ''' Supplies the "Print" dataset from the printsetting row whose ID is '1'. If no such row
     ''' exists, the table is empty.
     ''' </summary>
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
         Dim dt As New DataTable
         Da = New MySqlDataAdapter("select * from printsetting Where ID='1'", con)
@@ -713,7 +713,7 @@ Public Class EntryBook
         ' "Entry" and "Print" must match the dataset names defined in the .rdlc file, or the
         ' report cannot bind them.
         Dim datasource As New ReportDataSource("Entry", LoadSalesData)
-        Dim datasource2 As New ReportDataSource("Print", Print)
+        Dim datasource2 As New ReportDataSource("Print", LoadPrintSetting)
 
         ' "DateFrom", "DateTo" and "Ledger" must exist as parameters in the report; SetParameters
         ' throws for a name the report does not define. The dates are passed as shown in the

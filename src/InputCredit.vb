@@ -39,7 +39,7 @@ Public Class InputCredit
         ' The names "PurchaseInvoice" and "Print" must match the dataset names in the report
         ' definition, as must the DateFrom and DateTo parameters.
         Dim rd1 As New ReportDataSource("PurchaseInvoice", LoadPurchaseData())
-        Dim rd2 As New ReportDataSource("Print", Print())
+        Dim rd2 As New ReportDataSource("Print", LoadPrintSetting())
         Dim reportParam1 As New ReportParameter("DateFrom", dateTimePicker1.Text, False)
         Dim reportParam2 As New ReportParameter("DateTo", DateTimePicker2.Text, False)
         ' The report file is looked up under the folder that matches the operating system's
@@ -55,7 +55,7 @@ Public Class InputCredit
         Me.ReportViewer1.RefreshReport()
 
     End Sub
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim dt As New DataTable
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim

@@ -15,7 +15,7 @@ Public Class PBillWise
     ''' <summary>
     ''' On any error the message is shown and an empty table is returned.
     ''' </summary>
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim Conn As New MySqlConnection
         Dim dbDataSet As New DataTable
         Try
@@ -80,7 +80,7 @@ Public Class PBillWise
             ReportViewer1.Reset()
 
             ' "Print" and "SalesInvoice" must match the dataset names in the report definition.
-            Dim PrintSettings As ReportDataSource = New ReportDataSource("Print", Print)
+            Dim PrintSettings As ReportDataSource = New ReportDataSource("Print", LoadPrintSetting)
             Dim table1 As ReportDataSource = New ReportDataSource("SalesInvoice", LoadPBW)
             ' False passes the date as a hidden report parameter.
             Dim paramFromDate As ReportParameter = New ReportParameter("FromDate", dateTimePicker1.Text, False)

@@ -262,7 +262,7 @@ Public Class PDateWise
         Billdata()
         Total()
     End Sub
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim PrintTable As New DataTable
 
         Try
@@ -464,7 +464,7 @@ Public Class PDateWise
         ' file. The table shape depends on RadioButton1, which also picks the report file below.
         Dim rd1 As New ReportDataSource("PurchaseInvoice", LoadPurchaseData)
         Dim rd3 As New ReportDataSource("PurchaseReturn", LoadReturnData)
-        Dim rd2 As New ReportDataSource("Print", Print)
+        Dim rd2 As New ReportDataSource("Print", LoadPrintSetting)
         Dim p1 As New ReportParameter("DateFrom", dateTimePicker1.Text, False)
         ' The filter summary is appended to the DateTo text, e.g. " ( INVOICE : X VENDOR : Y )".
         Dim p2 As New ReportParameter("DateTo", DateTimePicker2.Text + AdvFilter, False)

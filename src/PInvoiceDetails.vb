@@ -60,7 +60,7 @@ Public Class PInvoiceDetails
     ''' Reads the print settings row with ID 1. On failure the error is shown and the table is still
     ''' returned, so the report still renders.
     ''' </summary>
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim mysqlconn As MySqlConnection
         mysqlconn = New MySqlConnection
         Dim command As MySqlCommand
@@ -197,7 +197,7 @@ Public Class PInvoiceDetails
 
         ' These names must match the dataset names in the .rdlc file, or the report cannot bind
         ' its data.
-        Dim datasource1 As New ReportDataSource("Print", Print())
+        Dim datasource1 As New ReportDataSource("Print", LoadPrintSetting())
         Dim datasource2 As New ReportDataSource("PurchaseInvoice", LoadPI())
         Dim datasource3 As New ReportDataSource("PurchaseReturn", LoadPR())
         Dim datasource4 As New ReportDataSource("Payment", LoadPayment())

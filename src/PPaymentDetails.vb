@@ -12,7 +12,7 @@ Public Class PPaymentDetails
     ''' Reads the print header row with ID 1. On error it shows the message and returns an empty
     ''' table.
     ''' </summary>
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim cnn As MySqlConnection = New MySqlConnection
         Dim dt As New DataTable
         Dim da As New MySqlDataAdapter
@@ -76,7 +76,7 @@ Public Class PPaymentDetails
             ReportViewer1.Reset()
             ' The names "Print" and "CreditPayment" must match the dataset names in the .rdlc
             ' file.
-            Dim datasource As New Microsoft.Reporting.WinForms.ReportDataSource("Print", Print())
+            Dim datasource As New Microsoft.Reporting.WinForms.ReportDataSource("Print", LoadPrintSetting())
             Dim datasource1 As New Microsoft.Reporting.WinForms.ReportDataSource("CreditPayment", LoadCP())
             ' Passes the picker text as shown (dd/MM/yyyy), and False keeps the parameter out of
             ' the viewer's prompt area.

@@ -66,7 +66,7 @@ Public Class PVendorWise
         End Try
     End Sub
 
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim Dta As New DataTable
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -202,7 +202,7 @@ Public Class PVendorWise
         Dim rd1 As New ReportDataSource("PurchaseReturn", LoadPurchaseReturnData())
         Dim rd2 As New ReportDataSource("CreditPayment", LoadPaymentData())
         Dim rd4 As New ReportDataSource("Vendor", LoadVendorData())
-        Dim rd3 As New ReportDataSource("Print", Print())
+        Dim rd3 As New ReportDataSource("Print", LoadPrintSetting())
 
         ' On a 64-bit Windows, 32-bit programs are installed under Program Files (x86).
         If Environment.Is64BitOperatingSystem = True Then

@@ -75,7 +75,7 @@ Public Class ReorderReport
 
     End Sub
 
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
         Dim Dtab3 As New DataTable
         ' Only the print settings row with ID 1 is used; with no such row the table is empty.
@@ -101,7 +101,7 @@ Public Class ReorderReport
         ReportViewer1.Visible = True
         ' The names "Item" and "Print" must match the dataset names defined in the report file.
         Dim rptds As New ReportDataSource("Item", LoadSalesData())
-        Dim rptds1 As New ReportDataSource("Print", Print())
+        Dim rptds1 As New ReportDataSource("Print", LoadPrintSetting())
 
         ' On a 64-bit system the report file is looked up under Program Files (x86).
         If (Environment.Is64BitOperatingSystem) Then

@@ -17,7 +17,7 @@ Public Class SCompanyWise
     ''' <summary>
     ''' On any error the message is shown and an empty table is returned.
     ''' </summary>
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim con As New MySqlConnection
         Dim dt As New DataTable
         Try
@@ -76,7 +76,7 @@ Public Class SCompanyWise
             ReportViewer1.Reset()
 
             ' These names must match the dataset names defined in the report file.
-            Dim rptDataSource As New Microsoft.Reporting.WinForms.ReportDataSource("Print", Print)
+            Dim rptDataSource As New Microsoft.Reporting.WinForms.ReportDataSource("Print", LoadPrintSetting)
             Dim rptDataSourceSI As New Microsoft.Reporting.WinForms.ReportDataSource("SalesInvoice", LoadSI)
             ' The name must match the report parameter; False keeps it out of the viewer's
             ' parameter prompt area.

@@ -135,7 +135,7 @@ Public Class SCounter
         ' These names must match the dataset names in SCounter.rdlc. The parameter names below
         ' (DateFrom, DateTo, Card, LoginName) must match the report's parameters.
         Dim rds As ReportDataSource = New ReportDataSource("SalesInvoice", Me.LoadSalesData)
-        Dim rds0 As ReportDataSource = New ReportDataSource("Print", Me.Print)
+        Dim rds0 As ReportDataSource = New ReportDataSource("Print", Me.LoadPrintSetting)
         Dim rds13 As ReportDataSource = New ReportDataSource("CreditReceipt", Me.LoadCreditReceipt)
 
         ' The report receives the dates as shown in the pickers (dd/MM/yyyy), not the converted
@@ -156,7 +156,7 @@ Public Class SCounter
         ReportViewer1.LocalReport.SetParameters(New ReportParameter() {rptParameter1, rptParameter2, rptParameter3, rptParameter4})
         Me.ReportViewer1.RefreshReport()
     End Sub
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim table As DataTable
         table = New DataTable
         Try

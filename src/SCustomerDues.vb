@@ -37,7 +37,7 @@ Public Class SCustomerDues
     '**********************************************************************
     '***********FUNCTION FOR GETTING COMPANY DATA FOR REPORT***************
     '**********************************************************************
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         ' This local table hides the class field, so each call returns a fresh table.
         Dim Dtab3 As New DataTable
         Try
@@ -152,7 +152,7 @@ Public Class SCustomerDues
 
             ' The names "Customer" and "Print" must match the dataset names in the report file.
             Dim rdDataSource2 As New ReportDataSource("Customer", LoadCustomerData)
-            Dim rdDataSource3 As New ReportDataSource("Print", Print)
+            Dim rdDataSource3 As New ReportDataSource("Print", LoadPrintSetting)
             Dim rdDTillDate As New ReportParameter("TillDate", Convert.ToDateTime(TillDate, CultureInfo.InvariantCulture), False)
 
 

@@ -64,7 +64,7 @@ Public Class SCustomerWise
         End Try
     End Sub
 
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim tb As New DataTable
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -212,7 +212,7 @@ Public Class SCustomerWise
         Dim MySalesReturnData As ReportDataSource = New ReportDataSource("SalesReturn", LoadSalesReturnData)
         Dim MyReceiptData As ReportDataSource = New ReportDataSource("CreditReceipt", LoadReceiptData)
         Dim MyCustomerData As ReportDataSource = New ReportDataSource("Customer", LoadCustomerData)
-        Dim MyPrintData As ReportDataSource = New ReportDataSource("Print", Print)
+        Dim MyPrintData As ReportDataSource = New ReportDataSource("Print", LoadPrintSetting)
         Dim MyPointData As ReportDataSource = New ReportDataSource("Points", LoadPointData)
         ' On a 64-bit OS the installed files are looked up under Program Files (x86).
         If Environment.Is64BitOperatingSystem Then

@@ -28,7 +28,7 @@ Public Class SDues
     ''' <summary>
     ''' Reads the printsetting row with ID 1 for the report header.
     ''' </summary>
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim Dtab As New DataTable
         Try
             con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
@@ -159,7 +159,7 @@ Public Class SDues
             ' The names Customer, Refund and Print must match the dataset names in SDues.rdlc.
             Dim DataSource As New Microsoft.Reporting.WinForms.ReportDataSource("Customer", LoadCustomerData)
             Dim DataSource2 As New Microsoft.Reporting.WinForms.ReportDataSource("Refund", LoadReturnData)
-            Dim DataSource1 As New Microsoft.Reporting.WinForms.ReportDataSource("Print", Print)
+            Dim DataSource1 As New Microsoft.Reporting.WinForms.ReportDataSource("Print", LoadPrintSetting)
 
 
             Dim p1 As New ReportParameter("TillDate", Convert.ToDateTime(SelectedDate, System.Globalization.CultureInfo.InvariantCulture), False)

@@ -38,7 +38,7 @@ Public Class SInvoiceDetails
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim con As New MySql.Data.MySqlClient.MySqlConnection
         Dim dt As New DataTable
         Try
@@ -173,7 +173,7 @@ Public Class SInvoiceDetails
             Me.ReportViewer1.Reset()
             ' These names must match the dataset names inside the rdlc file, or the report cannot
             ' bind them.
-            Dim rds As New ReportDataSource("Print", Print)
+            Dim rds As New ReportDataSource("Print", LoadPrintSetting)
             Dim rds1 As New ReportDataSource("SalesInvoice", LoadSI)
             Dim rds2 As New ReportDataSource("SalesReturn", LoadSR)
             Dim rds5 As New ReportDataSource("Receipt", LoadReceipt)

@@ -23,7 +23,7 @@ Public Class SPendingInvoices
     ''' <summary>
     ''' Loads the print settings row with ID 1.
     ''' </summary>
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim con As MySqlConnection = New MySqlConnection
         Dim dt As DataTable = New DataTable
         Try
@@ -76,7 +76,7 @@ Public Class SPendingInvoices
             ' calls below do not pile up.
             Me.ReportViewer1.Reset()
             ' "Print" and "SalesInvoice" must match the dataset names defined in the .rdlc file.
-            Dim p1 As ReportDataSource = New ReportDataSource("Print", Print)
+            Dim p1 As ReportDataSource = New ReportDataSource("Print", LoadPrintSetting)
             Dim dataSource1 As ReportDataSource = New ReportDataSource("SalesInvoice", LoadSI)
             Dim p As New ReportParameter("TillDate", CStr(Convert.ToDateTime(datefrom, System.Globalization.CultureInfo.InvariantCulture)), False)
             ' A 64-bit Windows puts 32-bit installs under Program Files (x86).

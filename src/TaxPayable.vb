@@ -44,7 +44,7 @@ Public Class TaxPayable
         ' The names "SalesInvoice", "Print", "DateFrom" and "DateTo" must match the names used in
         ' TaxPayable.rdlc.
         Dim rds As New ReportDataSource("SalesInvoice", LoadSalesData())
-        Dim rdsb As New ReportDataSource("Print", Print())
+        Dim rdsb As New ReportDataSource("Print", LoadPrintSetting())
         Dim rp1 As New ReportParameter("DateFrom", dateTimePicker1.Text, False)
         Dim rp2 As New ReportParameter("DateTo", DateTimePicker2.Text, False)
         If Environment.Is64BitOperatingSystem = True Then
@@ -57,7 +57,7 @@ Public Class TaxPayable
         ReportViewer1.LocalReport.SetParameters(New ReportParameter() {rp1, rp2})
         ReportViewer1.RefreshReport()
     End Sub
-    Private Function Print() As DataTable
+    Private Function LoadPrintSetting() As DataTable
         Dim dt As New DataTable
         Try
             ' The same connection is shared with LoadSalesData. Each call closes it before
