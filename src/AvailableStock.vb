@@ -295,7 +295,7 @@ Public Class AvailableStock
     ''' Same filters as Itemdata, but it selects every column for the report whatever the login
     ''' type. If the query fails, it returns an empty table.
     ''' </summary>
-    Private Function LoadSalesData() As DataTable
+    Private Function LoadStockData() As DataTable
 
         Dim _selection As String = ""
 
@@ -362,7 +362,7 @@ Public Class AvailableStock
         ReportViewer1.Reset()
         '*************************************************************
 
-        Dim rdsMain As New ReportDataSource("Item", LoadSalesData) 'to pass dataTable
+        Dim rdsMain As New ReportDataSource("Item", LoadStockData) 'to pass dataTable
         ' The names "Item" and "Print" must match the dataset names in the rdlc file, and "filter"
         ' must match its parameter.
         Dim rdsMain2 As New ReportDataSource("Print", LoadPrintSetting) 'to pass dataTable

@@ -648,7 +648,7 @@ Public Class EntryBook
     ''' Returns the rows the report prints, filtered by the picker dates and the combo box text. It
     ''' reads the pickers again, so changing them after Show changes the printed range.
     ''' </summary>
-    Private Function LoadSalesData() As DataTable
+    Private Function LoadEntryData() As DataTable
 
         Dim fd1 As String = DateTimePicker1.Text
         Dim arrfd() As String
@@ -712,7 +712,7 @@ Public Class EntryBook
         Me.ReportViewer1.Visible = True
         ' "Entry" and "Print" must match the dataset names defined in the .rdlc file, or the
         ' report cannot bind them.
-        Dim datasource As New ReportDataSource("Entry", LoadSalesData)
+        Dim datasource As New ReportDataSource("Entry", LoadEntryData)
         Dim datasource2 As New ReportDataSource("Print", LoadPrintSetting)
 
         ' "DateFrom", "DateTo" and "Ledger" must exist as parameters in the report; SetParameters

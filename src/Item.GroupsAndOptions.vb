@@ -105,15 +105,15 @@ Partial Public Class Item
         Dim bs As New BarcodeSetting
         bs.Show()
     End Sub
-    Private Function LoadSalesData() As DataTable
+    Private Function LoadItemByBarcode() As DataTable
         con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
-        Dim dtRetailBill As New DataTable
+        Dim itemTable As New DataTable
         ' The barcode is passed as a parameter. No match gives an empty table, not an error. Fill
         ' opens and closes the connection itself when it is closed.
         Da = New MySqlDataAdapter("select * from item Where Barcode=@Barcode", con)
         Da.SelectCommand.Parameters.AddWithValue("@Barcode", textBox1.Text)
-        Da.Fill(dtRetailBill)
-        Return dtRetailBill
+        Da.Fill(itemTable)
+        Return itemTable
     End Function
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         textBox1.BackColor = SystemColors.Window

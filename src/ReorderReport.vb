@@ -86,21 +86,21 @@ Public Class ReorderReport
 
     End Function
 
-    Private Function LoadSalesData() As DataTable
+    Private Function LoadReorderData() As DataTable
         con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
 
-        Dim salesds As New DataTable
+        Dim reorderTable As New DataTable
         Da = New MySqlDataAdapter("select * from item Where Stock<=Reorder", con)
-        Da.Fill(salesds)
+        Da.Fill(reorderTable)
 
-        Return salesds
+        Return reorderTable
 
     End Function
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ReportViewer1.Visible = True
         ' The names "Item" and "Print" must match the dataset names defined in the report file.
-        Dim rptds As New ReportDataSource("Item", LoadSalesData())
+        Dim rptds As New ReportDataSource("Item", LoadReorderData())
         Dim rptds1 As New ReportDataSource("Print", LoadPrintSetting())
 
         ' On a 64-bit system the report file is looked up under Program Files (x86).
