@@ -26,7 +26,7 @@ Public Class DamageReport
         ReportViewer1.RefreshReport()
     End Sub
 
-    Public Sub Billdata()
+    Public Sub DamageData()
         Dim a As String = dateTimePicker1.Text
         Dim Date1() As String = a.Split("/")
         ' The picker's custom format is dd/MM/yyyy, so the parts are day, month, year; they are
@@ -99,7 +99,7 @@ Public Class DamageReport
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Billdata()
+        DamageData()
         Total()
         ' Print stays disabled until a search has filled the grid and the total.
         Button2.Enabled = True
