@@ -1,6 +1,6 @@
 Imports Microsoft.Reporting.WinForms
 
-''' <summary>Purchase > Invoice: every job through the screen's own controls.</summary>
+''' <summary>Purchase > Invoice: each task of the screen through its own controls.</summary>
 Public Class PurchaseInvoiceTests
     Public Sub New()
         Ui.Run(Sub()
