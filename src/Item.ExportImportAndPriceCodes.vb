@@ -227,16 +227,6 @@ Partial Public Class Item
                         ' exits first.
                         UpdateID()
                         If Not idSaved Then
-                            ' The counter did not move, so the new row is taken back out and its ID stays
-                            ' free.
-                            con.Open()
-                            cmd.Parameters.Clear()
-                            cmd.CommandText = "DELETE FROM item WHERE Item_Code=@ItemCode"
-                            cmd.Parameters.AddWithValue("@ItemCode", textBox2.Text)
-                            cmd.Connection = con
-                            cmd.ExecuteNonQuery()
-                            con.Close()
-                            cmd.Parameters.Clear()
                             Exit Sub
                         End If
                     Catch ex As Exception

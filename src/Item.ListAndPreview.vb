@@ -522,6 +522,18 @@ Partial Public Class Item
             MsgBox(ex.Message)
             con.Close()
         End Try
+        ' UpdateID runs right after an item is inserted. When the counter did not move, that item
+        ' is taken back out, so its code stays free for the next item.
+        If Not idSaved Then
+            con.Open()
+            cmd.Parameters.Clear()
+            cmd.CommandText = "DELETE FROM item WHERE Item_Code=@ItemCode"
+            cmd.Parameters.AddWithValue("@ItemCode", textBox2.Text)
+            cmd.Connection = con
+            cmd.ExecuteNonQuery()
+            con.Close()
+            cmd.Parameters.Clear()
+        End If
     End Sub
     Private Sub TextBox11_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TextBox11.KeyUp
         ' The preview refreshes only when the rate is printed, since otherwise the label does not

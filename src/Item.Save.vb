@@ -127,16 +127,6 @@ Partial Public Class Item
                 ' counter untouched.
                 UpdateID()
                 If Not idSaved Then
-                    ' The counter did not move, so the new row is taken back out and its ID stays
-                    ' free.
-                    con.Open()
-                    cmd.Parameters.Clear()
-                    cmd.CommandText = "DELETE FROM item WHERE Item_Code=@ItemCode"
-                    cmd.Parameters.AddWithValue("@ItemCode", textBox2.Text)
-                    cmd.Connection = con
-                    cmd.ExecuteNonQuery()
-                    con.Close()
-                    cmd.Parameters.Clear()
                     Return
                 End If
                 MsgBox("New Item Added..")
