@@ -152,9 +152,10 @@ Public Class UpdateDB
                 cmd_salesreturnno.ExecuteNonQuery()
 
                 ' Correlated subquery: each return row takes the P_Rate of the item with the same
-                ' Item_Code. An Item_Code matching more than one item row makes the statement
-                ' fail. It runs only in the pass that adds the column.
-                cmd_up.CommandText = "UPDATE `salesreturn` SET `P_Rate`=(SELECT P_Rate from item Where Item_Code=salesreturn.Item_Code)"
+                ' Item_Code, or 0 when no item has that code any more. An Item_Code matching more
+                ' than one item row makes the statement fail. It runs only in the pass that adds
+                ' the column.
+                cmd_up.CommandText = "UPDATE `salesreturn` SET `P_Rate`=IFNULL((SELECT P_Rate from item Where Item_Code=salesreturn.Item_Code),0)"
                 cmd_up.Connection = connect
                 cmd_up.ExecuteNonQuery()
             End If

@@ -31,4 +31,20 @@ Public Class StartTests
                    main.Close()
                End Sub)
     End Sub
+
+    ' The upgrade at login adds salesreturn.P_Rate and fills it from each line's item.
+    <Fact>
+    Public Sub LoginFillsReturnCostsEvenWhenAnItemIsGone()
+        Ui.Run(Sub()
+                   Clean("salesreturn", "item")
+                   Row("item", "Barcode,Item_Code,Item_Name,P_Rate", "A1", "A1", "Shirt", 12.5)
+                   Exec("alter table salesreturn drop column P_Rate")
+                   Row("salesreturn", "CN_No,Item_Code", "CN1", "A1")
+                   Row("salesreturn", "CN_No,Item_Code", "CN2", "GONE")
+                   LoginAs("admin", "admin")
+                   Assert.Empty(Messages)
+                   Assert.Equal("CN1 12.50,CN2 0.00", Scalar("select group_concat(CN_No, ' ', P_Rate order by CN_No) from salesreturn"))
+                   My.Forms.BeltaVan.Close()
+               End Sub)
+    End Sub
 End Class
