@@ -210,6 +210,7 @@ Public Class TransferCloud
 
                 Dim constr As String = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim
                 Dim backupfilepath As String = backupPath & "/beltavan.sql"
+                Dim exported As Boolean = False
                 Using conn As New MySqlConnection(constr)
                     Using cmd As New MySqlCommand()
                         Using mb As New MySqlBackup(cmd)
@@ -217,6 +218,7 @@ Public Class TransferCloud
                                 cmd.Connection = conn
                                 conn.Open()
                                 mb.ExportToFile(backupfilepath)
+                                exported = True
                                 conn.Close()
                             Catch ex As Exception
                                 MsgBox(ex.Message)
@@ -227,25 +229,28 @@ Public Class TransferCloud
                     End Using
                 End Using
 
-                Dim constr1 As String = "Data Source=" & TextBox1.Text & ";UserId=" & TextBox2.Text & ";PWD=" & TextBox3.Text & ";Database=" & TextBox4.Text & ";Persist Security Info=True;Charset=utf8;Pooling='true'; Max Pool Size=100000;"
-                Using conn As New MySqlConnection(constr1)
-                    Using cmd As New MySqlCommand()
-                        Using mb As New MySqlBackup(cmd)
-                            Try
-                                cmd.Connection = conn
-                                conn.Open()
-                                cmd.CommandTimeout = 100000
-                                mb.ImportFromFile(backupfilepath)
-                                MsgBox("Cloud Data Updated..")
-                                conn.Close()
-                            Catch ex As Exception
-                                MsgBox(ex.Message)
-                                conn.Close()
-                            End Try
+                ' A failed export leaves no fresh file, so nothing is sent to the cloud.
+                If exported = True Then
+                    Dim constr1 As String = "Data Source=" & TextBox1.Text & ";UserId=" & TextBox2.Text & ";PWD=" & TextBox3.Text & ";Database=" & TextBox4.Text & ";Persist Security Info=True;Charset=utf8;Pooling='true'; Max Pool Size=100000;"
+                    Using conn As New MySqlConnection(constr1)
+                        Using cmd As New MySqlCommand()
+                            Using mb As New MySqlBackup(cmd)
+                                Try
+                                    cmd.Connection = conn
+                                    conn.Open()
+                                    cmd.CommandTimeout = 100000
+                                    mb.ImportFromFile(backupfilepath)
+                                    MsgBox("Cloud Data Updated..")
+                                    conn.Close()
+                                Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                    conn.Close()
+                                End Try
 
+                            End Using
                         End Using
                     End Using
-                End Using
+                End If
 
                 Try
                     con.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim

@@ -60,6 +60,22 @@ Public Class TransferCloudTests
                End Sub)
     End Sub
 
+    ' The backup folder setting names a file, so no backup can be written beside it.
+    <Fact>
+    Public Sub TransferStopsWhenTheExportFails()
+        Ui.Run(Sub()
+                   Dim file = IO.Path.GetTempFileName()
+                   Dim f = Open(file, 0)
+                   f.Button1.PerformClick()
+                   Assert.Single(Messages)
+                   Assert.NotEqual("Cloud Data Updated..", Messages(0))
+                   Assert.Equal(0L, CLng(Scalar("select count(*) from information_schema.tables where table_schema=@p0 and table_name='login'", Cloud())))
+                   Assert.Equal(0, CInt(Scalar("select syncsts from cloudsetting where ID=1")))
+                   IO.File.Delete(file)
+                   Done(f)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub TransferRefusedWhileOneIsRunning()
         Ui.Run(Sub()
