@@ -226,6 +226,8 @@ Partial Public Class Item
         Catch ex As Exception
             MsgBox(ex.Message)
             con.Close()
+            ' No new code: the save handler stops on the empty label.
+            Label26.Text = ""
         End Try
     End Sub
     Public Sub IGUpdateID()
@@ -256,6 +258,9 @@ Partial Public Class Item
             ' Must run before the insert. It sets Label26, which becomes Group_ID, and it sets
             ' nextGroupCounter. It also creates cmd, which this handler then reuses.
             IGAutoGenID()
+            If Label26.Text = "" Then
+                Exit Sub
+            End If
         End If
         Try
             con.ConnectionString = ConfigurationManager.ConnectionStrings("MySQLConn").ConnectionString.Trim()
