@@ -183,6 +183,9 @@ Partial Public Class Item
         Catch ex As Exception
             MsgBox(ex.Message)
             con.Close()
+            ' Without a counter there is no new code, and the counter is left as it is.
+            LedgerID = ""
+            Exit Sub
         End Try
         ' Runs as a separate step, after the first block has closed the connection.
         Try
