@@ -525,16 +525,16 @@ Partial Public Class Item
     End Sub
     ''' <summary>
     ''' Stock is boxes times packing; for example, 4 boxes of 6 gives 24. Each handler checks only
-    ''' the box just edited, so the other box must still hold a number.
+    ''' the box just edited; an empty or non-numeric box counts as 0.
     ''' </summary>
     Private Sub TextBox14_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox14.KeyUp
         If TextBox14.Text <> "" Then
-            TextBox4.Text = Convert.ToString(Convert.ToDouble(TextBox14.Text) * Convert.ToDouble(TextBox15.Text))
+            TextBox4.Text = Convert.ToString(Val(TextBox14.Text) * Val(TextBox15.Text))
         End If
     End Sub
     Private Sub TextBox15_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox15.KeyUp
         If TextBox15.Text <> "" Then
-            TextBox4.Text = Convert.ToString(Convert.ToDouble(TextBox14.Text) * Convert.ToDouble(TextBox15.Text))
+            TextBox4.Text = Convert.ToString(Val(TextBox14.Text) * Val(TextBox15.Text))
         End If
     End Sub
     ''' <summary>
@@ -542,7 +542,7 @@ Partial Public Class Item
     ''' </summary>
     Private Sub TextBox4_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox4.KeyUp
         If TextBox4.Text <> "" Then
-            TextBox14.Text = Convert.ToString(TextBox4.Text / TextBox15.Text)
+            TextBox14.Text = Convert.ToString(Val(TextBox4.Text) / Val(TextBox15.Text))
         End If
     End Sub
 
