@@ -205,8 +205,12 @@ Public Class BarcodeSetting
         If TextBox13.Text <> "" Then
             Dim ForeColor As String = TextBox13.Text
             ' The text is read as a colour name, the form that Button1 writes through Color.Name.
-            ' It affects only the top text.
+            ' A colour without a name has its ARGB value in hex there, e.g. "ffff8000". It affects
+            ' only the top text.
             BarCodeControl1.TopTextColor = Color.FromName(ForeColor)
+            If BarCodeControl1.TopTextColor.IsKnownColor = False Then
+                BarCodeControl1.TopTextColor = Color.FromArgb(Val("&H" & ForeColor))
+            End If
         End If
 
         If ComboBox3.Text <> "" Then
@@ -223,15 +227,15 @@ Public Class BarcodeSetting
             BarCodeControl1.TopTextFont = New Font(FontFamily, FontSize)
         End If
 
-        If TextBox1.Text <> "" Then
-            ' The text is converted implicitly using the current culture, so "0.6" gives 0.6, and
-            ' non-numeric text throws. Setting the unit to millimetres makes both X and BarHeight
-            ' millimetre values.
+        If IsNumeric(TextBox1.Text) Then
+            ' The text is converted implicitly using the current culture, so "0.6" gives 0.6; empty
+            ' or non-numeric text leaves the width as it was. Setting the unit to millimetres makes
+            ' both X and BarHeight millimetre values.
             BarCodeControl1.X = TextBox1.Text
             BarCodeControl1.Unit = GraphicsUnit.Millimeter
         End If
 
-        If TextBox2.Text <> "" Then
+        If IsNumeric(TextBox2.Text) Then
             BarCodeControl1.BarHeight = TextBox2.Text
             BarCodeControl1.Unit = GraphicsUnit.Millimeter
         End If
@@ -245,12 +249,14 @@ Public Class BarcodeSetting
             BarCodeControl1.ShowTopText = False
         End If
 
-        ' With the border box ticked and no border type, Enum.Parse receives an empty string and
-        ' throws. The type names in ComboBox2 match DashStyle members.
+        ' With the border box ticked and no border type yet, the border keeps its last style. The
+        ' type names in ComboBox2 match DashStyle members.
         If CheckBox2.Checked = True Then
             Dim BorderType As String = ComboBox2.Text
             BarCodeControl1.HasBorder = True
-            BarCodeControl1.BorderDashStyle = [Enum].Parse(GetType(System.Drawing.Drawing2D.DashStyle), BorderType)
+            If BorderType <> "" Then
+                BarCodeControl1.BorderDashStyle = [Enum].Parse(GetType(System.Drawing.Drawing2D.DashStyle), BorderType)
+            End If
         Else
             BarCodeControl1.HasBorder = False
         End If

@@ -256,6 +256,9 @@ Partial Public Class Item
                     End If
                     Dim colorName As String = dr(4).ToString()
                     BarCodeControl1.TopTextColor = Color.FromName(colorName)
+                    If BarCodeControl1.TopTextColor.IsKnownColor = False Then
+                        BarCodeControl1.TopTextColor = Color.FromArgb(Val("&H" & colorName))
+                    End If
                     Dim fontName As String = "Arial"
                     fontName = dr(5).ToString()
                     Dim fontSize As Int16 = 8

@@ -1200,6 +1200,9 @@ Partial Public Class PurchaseInvoice
                     BarCodeControl1.BorderDashStyle = CType([Enum].Parse(GetType(Drawing2D.DashStyle), style(3).ToString()), Drawing2D.DashStyle)
                 End If
                 BarCodeControl1.TopTextColor = Color.FromName(style(4).ToString())
+                If BarCodeControl1.TopTextColor.IsKnownColor = False Then
+                    BarCodeControl1.TopTextColor = Color.FromArgb(Val("&H" & style(4).ToString()))
+                End If
                 Dim fontSize As Int16 = Convert.ToInt16(style(6).ToString())
                 BarCodeControl1.TextFont = New Font(style(5).ToString(), fontSize)
                 BarCodeControl1.TopTextFont = New Font(style(5).ToString(), fontSize)

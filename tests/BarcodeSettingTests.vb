@@ -65,9 +65,16 @@ Public Class BarcodeSettingTests
                    Dim plain = Picture(f.BarCodeControl1)
                    Assert.True(Bars(plain, 20) >= 15, "bars: " & Bars(plain, 20))
 
+                   f.ComboBox2.Text = ""
                    f.CheckBox2.Checked = True
                    Dim framed = Picture(f.BarCodeControl1)
                    Assert.True(Dark(framed) > Dark(plain) + f.BarCodeControl1.Width)
+
+                   f.TextBox1.Text = "x"
+                   Raise(f.TextBox1, "OnKeyUp", New KeyEventArgs(Keys.X))
+                   f.TextBox2.Text = "y"
+                   Raise(f.TextBox2, "OnKeyUp", New KeyEventArgs(Keys.Y))
+                   Assert.Equal(0.3F, f.BarCodeControl1.X)
 
                    f.ComboBox1.SelectedItem = "Code39"
                    Assert.NotEqual(Bars(framed, 20), Bars(Picture(f.BarCodeControl1), 20))
@@ -159,6 +166,12 @@ Public Class BarcodeSettingTests
                    t.Start()
                    f.Button1.PerformClick()
                    Assert.Equal("WindowText", f.TextBox13.Text)
+                   Dim orange = Drawing.Color.FromArgb(255, 128, 0)
+                   f.TextBox13.ForeColor = orange
+                   t.Start()
+                   f.Button1.PerformClick()
+                   Raise(f.TextBox13, "OnKeyUp", New KeyEventArgs(Keys.O))
+                   Assert.Equal(orange.ToArgb(), f.BarCodeControl1.TopTextColor.ToArgb())
                    Done(f)
                End Sub)
     End Sub

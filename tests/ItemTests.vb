@@ -215,6 +215,9 @@ Public Class ItemTests
                    f.TextBox14.Text = "4"
                    Raise(f.TextBox14, "OnKeyUp", New KeyEventArgs(Keys.D4))
                    Assert.Equal("24", f.TextBox4.Text)
+                   f.TextBox15.Text = ""
+                   Raise(f.TextBox14, "OnKeyUp", New KeyEventArgs(Keys.D4))
+                   Assert.Equal("0", f.TextBox4.Text)
                    Assert.Empty(Messages)
                    Done(f)
                End Sub)
@@ -363,7 +366,10 @@ Public Class ItemTests
         Ui.Run(Sub()
                    Insert("B100", "000100", "RED SOAP")
                    Exec("update setting set mrp=1 where ID=1")
+                   Exec("update barcodesetting set Fore_Color='ffff8000' where ID=1")
+                   Dim orange = System.Drawing.Color.FromArgb(255, 128, 0).ToArgb()
                    Dim f = OpenItem()
+                   Assert.Equal(orange, f.BarCodeControl1.TopTextColor.ToArgb())
                    Box(f, "textBox1").Text = ""
                    Raise(f.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0)))
                    Assert.Equal(System.Drawing.Color.Red, Box(f, "textBox1").BackColor)
@@ -377,6 +383,8 @@ Public Class ItemTests
                    ' 5 x 13 labels a sheet: 70 labels take two sheets.
                    Assert.Equal("Pages : 2", p.Label6.Text)
                    Assert.Equal("RED SOAP", p.Label5.Text)
+                   Assert.Equal(orange, p.BarCodeControl1.TopTextColor.ToArgb())
+                   Exec("update barcodesetting set Fore_Color='Black' where ID=1")
                    Assert.Equal("MY SHOP" & Environment.NewLine & "RED SOAP  " & Environment.NewLine & "MRP:" & New Globalization.RegionInfo("en-IN").CurrencySymbol & "130 ", p.BarCodeControl1.TopText)
                    Dim sheet = CType(p.PictureBox1.Image, System.Drawing.Bitmap)
                    ' The first label (0.18 in from the left, 0.42 in from the top, 1.5 x 0.83 in) holds dark bars.

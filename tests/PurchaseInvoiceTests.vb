@@ -255,6 +255,7 @@ Public Class PurchaseInvoiceTests
     <Fact>
     Public Sub QuickAddItemWithLabelPreview()
         Ui.Run(Sub()
+                   Exec("update barcodesetting set Fore_Color='ffff8000' where ID=1")
                    Dim f = Open()
                    Find(Of Button)(f, "Button20").PerformClick()
                    Find(Of TextBox)(f, "TextBox33").Text = "B300"
@@ -276,6 +277,8 @@ Public Class PurchaseInvoiceTests
                    Assert.Equal("MY SHOP", label(0))
                    Assert.Equal("Lemon Soap  ", label(1))
                    Assert.Matches("^RATE:.*50 MRP:.*60 $", label(2))
+                   Assert.Equal(Drawing.Color.FromArgb(255, 128, 0).ToArgb(), f.BarCodeControl1.TopTextColor.ToArgb())
+                   Exec("update barcodesetting set Fore_Color='Black' where ID=1")
                    Find(Of Button)(f, "Button18").PerformClick()
                    Dim r = Table("select Item_Code, Item_Name, Group_Name, Company_Name, P_Rate, PCode, SCode, Tax_Included, HSNCode, Stock from item where Barcode='B300'")
                    Assert.Equal(New Object() {"000006", "Lemon Soap", "Soaps", "Sunco", 40.0, "EA", "PK", "Included", "3401", 0.0}, r.Rows(0).ItemArray)
