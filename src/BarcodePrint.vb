@@ -207,10 +207,7 @@ Public Class BarcodePrint
             If BarCodeControl1.HasBorder = True Then
                 BarCodeControl1.BorderDashStyle = CType([Enum].Parse(GetType(Drawing2D.DashStyle), Sett.Item("Border_Type").ToString), Drawing2D.DashStyle)
             End If
-            BarCodeControl1.TopTextColor = Color.FromName(Sett.Item("Fore_Color").ToString)
-            If BarCodeControl1.TopTextColor.IsKnownColor = False Then
-                BarCodeControl1.TopTextColor = Color.FromArgb(Val("&H" & Sett.Item("Fore_Color").ToString))
-            End If
+            BarCodeControl1.TopTextColor = BarcodeSetting.SavedColor(Sett.Item("Fore_Color").ToString)
             BarCodeControl1.TextFont = New Font(Sett.Item("Font_Family").ToString, CSng(Sett.Item("Font_Size")))
             BarCodeControl1.TopTextFont = New Font(Sett.Item("Font_Family").ToString, CSng(Sett.Item("Font_Size")))
             BarCodeControl1.Unit = GraphicsUnit.Millimeter

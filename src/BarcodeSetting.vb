@@ -204,13 +204,9 @@ Public Class BarcodeSetting
 
         If TextBox13.Text <> "" Then
             Dim ForeColor As String = TextBox13.Text
-            ' The text is read as a colour name, the form that Button1 writes through Color.Name.
-            ' A colour without a name has its ARGB value in hex there, e.g. "ffff8000". It affects
-            ' only the top text.
-            BarCodeControl1.TopTextColor = Color.FromName(ForeColor)
-            If BarCodeControl1.TopTextColor.IsKnownColor = False Then
-                BarCodeControl1.TopTextColor = Color.FromArgb(Val("&H" & ForeColor))
-            End If
+            ' The text is read in the form that Button1 writes through Color.Name. It affects only
+            ' the top text.
+            BarCodeControl1.TopTextColor = SavedColor(ForeColor)
         End If
 
         If ComboBox3.Text <> "" Then
@@ -549,6 +545,19 @@ Public Class BarcodeSetting
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' Reads a label colour as Button1 writes it through Color.Name: a colour name, or for a
+    ''' colour without a name its ARGB value in hex, e.g. "ffff8000". Other text gives a
+    ''' transparent colour.
+    ''' </summary>
+    Public Shared Function SavedColor(ByVal text As String) As Color
+        Dim named As Color = Color.FromName(text)
+        If named.IsKnownColor = True Then
+            Return named
+        End If
+        Return Color.FromArgb(Val("&H" & text))
+    End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The dialog starts from the colour the box currently shows and offers only solid colours.

@@ -255,10 +255,7 @@ Partial Public Class Item
                         BarCodeControl1.BorderDashStyle = CType([Enum].Parse(GetType(Drawing2D.DashStyle), borderStyle), Drawing2D.DashStyle)
                     End If
                     Dim colorName As String = dr(4).ToString()
-                    BarCodeControl1.TopTextColor = Color.FromName(colorName)
-                    If BarCodeControl1.TopTextColor.IsKnownColor = False Then
-                        BarCodeControl1.TopTextColor = Color.FromArgb(Val("&H" & colorName))
-                    End If
+                    BarCodeControl1.TopTextColor = TortaLor.BarcodeSetting.SavedColor(colorName)
                     Dim fontName As String = "Arial"
                     fontName = dr(5).ToString()
                     Dim fontSize As Int16 = 8

@@ -1199,10 +1199,7 @@ Partial Public Class PurchaseInvoice
                     BarCodeControl1.HasBorder = True
                     BarCodeControl1.BorderDashStyle = CType([Enum].Parse(GetType(Drawing2D.DashStyle), style(3).ToString()), Drawing2D.DashStyle)
                 End If
-                BarCodeControl1.TopTextColor = Color.FromName(style(4).ToString())
-                If BarCodeControl1.TopTextColor.IsKnownColor = False Then
-                    BarCodeControl1.TopTextColor = Color.FromArgb(Val("&H" & style(4).ToString()))
-                End If
+                BarCodeControl1.TopTextColor = BarcodeSetting.SavedColor(style(4).ToString())
                 Dim fontSize As Int16 = Convert.ToInt16(style(6).ToString())
                 BarCodeControl1.TextFont = New Font(style(5).ToString(), fontSize)
                 BarCodeControl1.TopTextFont = New Font(style(5).ToString(), fontSize)
